@@ -1,0 +1,28 @@
+Partial Class KeyButton
+    Inherits System.Windows.Forms.Control
+
+    'Control overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Overloads Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing Then
+                If Not (Me.components Is Nothing) Then
+                    Me.components.Dispose()
+                End If
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class subfrmSetup
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,36 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Diagnostics
+Imports System.Web.Services
+Imports System.Web.Services.Protocols
+Imports System.Xml.Serialization
+
+
+''' <summary>
+''' Completion data for the web server operator login control call. A one-entry results array is
+''' enough, since only slot 0 is read.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "4.0.30319.1"),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute()>  _
+Public Class GetWEBServerOperatorLoginControlCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As EnabledDisabled
+        Get
+            ' Every read re-checks the outcome, so each access after a failure throws again.
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),EnabledDisabled)
+        End Get
+    End Property
+End Class
