@@ -369,14 +369,14 @@ Public Class MDIMain
 
             'load alert settings
             If Not DataAccess.AlertsDAC.LoadSettings() Then
-                sLoadError = PMSG(My.Resources.ERR_DB_APPSETTINGS_READERROR, "") & Environment.NewLine & DataAccess.AlertsDAC.LastError()
+                sLoadError = PMSG(My.Resources.ERR_DB_APPSETTINGS_READERROR, "") & Environment.NewLine & DataAccess.AlertsDAC.LastError
                 bErrorOnLoad = True
                 Return
             End If
 
             'load barcode settings
             If Not DataAccess.BarcodeDAC.LoadSettings() Then
-                sLoadError = PMSG(My.Resources.ERR_DB_APPSETTINGS_READERROR, "") & Environment.NewLine & DataAccess.BarcodeDAC.LastError()
+                sLoadError = PMSG(My.Resources.ERR_DB_APPSETTINGS_READERROR, "") & Environment.NewLine & DataAccess.BarcodeDAC.LastError
                 bErrorOnLoad = True
                 Exit Sub
             End If

@@ -184,7 +184,7 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
     End If
 
     'Load Comapnies
-    cboCompany.DataSource = LocationDAC.get_Location(My.Settings.Location).Companies
+    cboCompany.DataSource = LocationDAC.Location(My.Settings.Location).Companies
   End Sub
   Public Sub SetupListing(Optional ByRef bForceReload As Boolean = False)
     Try

@@ -640,6 +640,30 @@ Public Class frmInfo
 
     End Sub
 
+    ''' <summary>
+    ''' Puts every info message in lblInfo, a list message once for each visitor of its list, and
+    ''' starts the label at the top of the bottom band for Scroll_Tick to move up.
+    ''' </summary>
+    Private Sub MakeScrollingText()
+        Try
+            scrollingText.Clear()
+            For Each oInfo As Info In DataAccess.InfoDAC.Load(Info.InfoType.None)
+                If oInfo.Type = Info.InfoType.PreListInfo Or oInfo.Type = Info.InfoType.InListInfo Then
+                    entryH.LoadEntries(If(oInfo.Type = Info.InfoType.PreListInfo, 0, 1))
+                    For Each en As Entry In entryH.EntryList
+                        scrollingText.AppendLine(Tools.MakeMessage(oInfo.Message, en))
+                    Next
+                Else
+                    scrollingText.AppendLine(oInfo.Message)
+                End If
+            Next
+            lblInfo.Text = scrollingText.ToString
+            lblInfo.Top = hbbBottom.Top
+        Catch ex As Exception
+            Call HandleError(ex.Message, 0, "Info.MakeScrollingText()", 1)
+        End Try
+    End Sub
+
     Public Function HandleBarcodeInput(ByVal sBarCode As String) As Boolean
 
         Try

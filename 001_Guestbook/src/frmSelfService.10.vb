@@ -7,7 +7,7 @@ Imports LANBETEC.Guestbook.Utilities
 Imports System.Threading
 Imports Guestbook.Collections
 Imports System.Threading.Thread
-Imports Guestbook.Proxy.Types
+Imports Proxy.Types
 Imports Guestbook.DataAccess.VisitsDAC
 Imports Guestbook.DataAccess.LabelsDAC
 

@@ -456,7 +456,7 @@ Partial Public Class frmSelfService
             ' narrower than the list. For example, a 600 wide list with 3 columns gives 200 -
             ' 8.33, about 192 each. With no search fields n is 0 and the loop does not run.
             For i = iColCount To 1 Step -1
-                CoolSearchList1.lvSearch.Columns(i - 1).Width = CoolSearchList1.lvSearch.Width / iColCount - (25 / (iColCount))
+                CoolSearchList1.lvSearch.Columns(CInt(i - 1)).Width = CoolSearchList1.lvSearch.Width / iColCount - (25 / (iColCount))
             Next
 
             oCurrencyManager = CType(Me.BindingContext(s), CurrencyManager)

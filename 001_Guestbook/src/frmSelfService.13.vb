@@ -1,6 +1,7 @@
 Imports Guestbook.Types
 Imports Guestbook.DataAccess
 Imports System.Threading
+Imports Proxy.Types
 
 Partial Public Class frmSelfService
 Inherits System.Windows.Forms.Form

@@ -3,8 +3,10 @@ Partial Public Class frmSelfService
     Inherits System.Windows.Forms.Form
 
 #Region "Fields and properties"
+#If False Then
     Private Property oEntry As Types.Entry
     Public Shared Property CurrentLanguage As String
+#End If
 
 #End Region
 
@@ -154,7 +156,7 @@ Partial Public Class frmSelfService
     ''' act like its positive value, and 0 skips that step. For example, 12 hours at 20:00 checks
     ''' out everyone checked in before 08:00.
     ''' </summary>
-    Private Sub tmrCheckOut_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrCheckOut.Tick
+    Friend Shared Sub tmrCheckOut_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrCheckOut.Tick
         Try
             Dim affectedRows As Integer
 

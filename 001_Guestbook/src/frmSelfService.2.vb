@@ -14,6 +14,15 @@ Partial Public Class frmSelfService
     End Property
 
     ''' <summary>
+    ''' The culture id of the kiosk's current language, as button captions are matched with it.
+    ''' </summary>
+    Private ReadOnly Property _currentLanguageId As String
+        Get
+            Return CurrentLanguage
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Read-only view of iCurField, which is 0 until the form assigns it.
     ''' </summary>
     Public ReadOnly Property CurrentField As Integer

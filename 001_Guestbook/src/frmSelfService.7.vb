@@ -52,7 +52,7 @@ Partial Public Class frmSelfService
 
         ' Selects the first company of the location each time this screen is shown, so any company
         ' chosen earlier is replaced.
-        Dim firstCompany As Company = LocationDAC.get_Location(My.Settings.Location).Companies(0)
+        Dim firstCompany As Company = LocationDAC.Location(My.Settings.Location).Companies(0)
         sSelectedCompany = Tools.StripIllegals(firstCompany.ID, 50)
         SetSelectedCompany(True)
 
@@ -270,7 +270,7 @@ Partial Public Class frmSelfService
             Else
 
                 counter = 0
-                buttons = CType(LocationDAC.get_Location(My.Settings.Location).Companies.Count, Int16)
+                buttons = CType(LocationDAC.Location(My.Settings.Location).Companies.Count, Int16)
                 columns = CType(Ceiling(Sqrt(buttons)), Int16)
                 If columns > 7 Then columns = 7
                 If buttons <= 4 Then columns = buttons
@@ -339,7 +339,7 @@ Partial Public Class frmSelfService
                 panelTop = CType((temppanel.Height / 2) - (rows * (86 + sizematters) / 2) + 20, Integer)
                 rest = CInt(temppanel.Width / 2 - (((152 + sizematters) * columns) / 2))
                 panelLeft = rest
-                For Each companies In LocationDAC.get_Location(My.Settings.Location).Companies
+                For Each companies In LocationDAC.Location(My.Settings.Location).Companies
                     Dim logo As String = ""
                     logo = companies.LogoCompanySelector
                     newButton = New HoverGradientButton
@@ -397,7 +397,7 @@ Partial Public Class frmSelfService
             CoolChoice1.lvChoice.Clear()
             ' The column leaves 22 pixels of the list width unused.
             CoolChoice1.lvChoice.Columns.Add("Firma", CoolChoice1.lvChoice.Width - 22)
-            For Each companies In LocationDAC.get_Location(My.Settings.Location).Companies
+            For Each companies In LocationDAC.Location(My.Settings.Location).Companies
                 Dim lvi As ListViewItem
                 lvi = New ListViewItem(companies.Name)
                 lvi.Tag = companies

@@ -13,6 +13,7 @@ Partial Public Class frmSelfService
 
 #End Region
 
+#If False Then
     Public Shared Property CurrentLanguage() As String
 
     Public Property DarkColor() As System.Drawing.Color
@@ -20,6 +21,7 @@ Partial Public Class frmSelfService
     Public Property MidColor() As System.Drawing.Color
 
     Public Property TextColor() As System.Drawing.Color
+#End If
 
     Private Sub GetReadyForNewEntry()
         Try

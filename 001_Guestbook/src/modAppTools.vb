@@ -602,7 +602,7 @@ Module modAppTools
 
 #Region "Excel2010 Store"
 
-    Public Function CreatePrintableDS(ByRef dg As DataGridView, ByRef theEntries As Collections.EntryHolder, bSelected As Boolean) As Data.DataSet
+    Public Function CreatePrintableDS(ByRef dg As DataGridView, ByRef theEntries As Collections.EntryHolder, bSelected As Boolean) As System.Data.DataSet
         'Prepare a temporary sheet we can write the entrycollection into
         Dim ds As New System.Data.DataSet
         ' This local dt hides the module-level dt, which this method never touches.
@@ -862,7 +862,7 @@ Module modAppTools
     ''' Returns "" on success. On failure it logs the error and returns the formatted exception
     ''' message.
     ''' </summary>
-    Public Function SaveToExcel(ds As Data.DataSet, sFilepath As String)
+    Public Function SaveToExcel(ds As System.Data.DataSet, sFilepath As String)
         Try
             Excel2010.ExcelFile.CreateExcelDocument(ds, sFilepath)
             Return ""
@@ -905,7 +905,7 @@ Module modAppTools
 
                     'No file extension given, add 2007 extension.
                     FI = New IO.FileInfo(sFilepath + ".xlsx")
-                    Dim ds As New Data.DataSet
+                    Dim ds As New System.Data.DataSet
 
                     ds = CreatePrintableDS(dg, theEntries, bSelected)
                     ' The path is passed on unchanged. The FileInfo built above is not used to
@@ -914,7 +914,7 @@ Module modAppTools
 
                 Case ".xlsx"
 
-                    Dim ds2010 As New Data.DataSet
+                    Dim ds2010 As New System.Data.DataSet
 
                     ds2010 = CreatePrintableDS(dg, theEntries, bSelected)
                     Return SaveToExcel(ds2010, sFilepath)
@@ -1296,14 +1296,14 @@ Module modAppTools
 
                     'No file extension given, add 2007 extension.
                     FI = New IO.FileInfo(sFilepath + ".xlsx")
-                    Dim ds As New Data.DataSet
+                    Dim ds As New System.Data.DataSet
 
                     ds = CreatePrintableDS(Nothing, theEntries, bSelected)
                     Return SaveToExcel(ds, sFilepath)
 
                 Case ".xlsx"
 
-                    Dim ds2010 As New Data.DataSet
+                    Dim ds2010 As New System.Data.DataSet
                     ds2010 = CreatePrintableDS(Nothing, theEntries, bSelected)
                     Return SaveToExcel(ds2010, sFilepath)
                     'Exit writing the file to Excel 2003 and use Excel 2010 methods.
@@ -1470,7 +1470,7 @@ Module modAppTools
     ''' Returns Nothing on any read failure after logging it, so callers must check for Nothing
     ''' before using the table.
     ''' </summary>
-    Public Function ReadFromExcel(path As String) As Data.DataTable
+    Public Function ReadFromExcel(path As String) As System.Data.DataTable
 
         Try
 
@@ -1493,7 +1493,7 @@ Module modAppTools
     ''' unknown.
     ''' </summary>
     Function CheckVersion() As Integer
-        Dim cmd As New Data.SqlClient.SqlCommand
+        Dim cmd As New System.Data.SqlClient.SqlCommand
 
         Try
 

@@ -29,7 +29,7 @@ Partial Public Class subfrmLog
     ''' menu entry must be added to the clause or it will do nothing.
     ''' </summary>
     Private Sub CheckOut_Click(sender As Object, e As System.EventArgs) Handles tsmnuCheckOut.Click, mnuCheckOut.Click
-        ChangeSelectedCheckState(CheckState.End)
+        ChangeSelectedCheckState(Entry.State.Departed)
     End Sub
 
     ''' <summary>
@@ -41,7 +41,7 @@ Partial Public Class subfrmLog
     End Sub
 
     Private Sub mnuCheckIn_Click(sender As Object, e As System.EventArgs) Handles mnuCheckIn.Click, tsmnuCheckIn.Click
-        ChangeSelectedCheckState(CheckState.In)
+        ChangeSelectedCheckState(Entry.State.OnSite)
     End Sub
 
     ''' <summary>
@@ -54,7 +54,7 @@ Partial Public Class subfrmLog
 
 
     Private Sub MoveToPre_Click(sender As Object, e As System.EventArgs) Handles tsmnuPre.Click, mnuMoveToPre.Click
-        ChangeSelectedCheckState(CheckState.Pre)
+        ChangeSelectedCheckState(Entry.State.PRENotPresent)
     End Sub
 
     ''' <summary>
@@ -71,10 +71,10 @@ Partial Public Class subfrmLog
 
     ''' <summary>
     ''' Deleting uses the same state change as pre-register, check-in and check-out, with
-    ''' CheckState.Delete. Any rule added to that routine applies to deletion too.
+    ''' Entry.State.Deleted. Any rule added to that routine applies to deletion too.
     ''' </summary>
     Private Sub Delete_Click(sender As Object, e As System.EventArgs) Handles tsmnuDelete.Click, mnuDelete.Click
-        ChangeSelectedCheckState(CheckState.Delete)
+        ChangeSelectedCheckState(Entry.State.Deleted)
     End Sub
 
     Private Sub PrintList_Click(sender As Object, e As EventArgs) Handles mnuPrintList.Click, tsmnuPrintList.Click

@@ -4,6 +4,7 @@ Imports System.DirectoryServices
 Imports System.Drawing.Printing
 Imports System.Windows.Forms.VisualStyles
 Imports System.Data.SqlClient
+Imports LANBETEC.Guestbook.Utilities
 Partial Public Class subfrmLog
     Inherits System.Windows.Forms.Form
 

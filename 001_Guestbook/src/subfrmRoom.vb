@@ -66,8 +66,10 @@ Public Class subfrmRoom
     Private Sub btnDeleteReservation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteReservation.Click
         If MsgBox("Er du sikker på at du vil slette reservasjon!", MsgBoxStyle.YesNo, "Slette?") = MsgBoxResult.Yes Then
             ' This deletes the appointment selected in the day view, not the grid row.
-            ' m_Appointments is not changed here.
+            ' It is also taken out of m_Appointments, so the next Save does not insert it again.
             RoomBookingDAC.DeleteBooking(CStr(DayView1.SelectedAppointment.Id))
+            m_Appointments.Remove(DayView1.SelectedAppointment)
+            DayView1.Invalidate()
         End If
     End Sub
 
@@ -177,5 +179,7 @@ Public Class subfrmRoom
                 MsgBox("Feil i lagring av reservasjon av rom " & val.Rom.Name & " den " & val.StartDate.Date & Environment.NewLine & ex.Message)
             End Try
         Next
+        ' Reloaded so new bookings get their Id, and the next Save updates them instead of inserting them again.
+        m_Appointments = RoomBookingDAC.GetBookingList
     End Sub
 End Class

@@ -249,7 +249,7 @@ Partial Public Class subfrmSetup
     Private da As SqlClient.SqlDataAdapter
     Private ds As DataSet
 
-    Private guest As Guestbook.Proxy.Types.GuestNetHP
+    Private guest As Proxy.Types.GuestNetHP
     Private lk As LicenceKey
 
     'Keeping original colors when dark-, mid-, light- and text color are changed

@@ -63,7 +63,7 @@ Public Class CompanyHolder
     Return m_Company.ContainsKey(key)
   End Function
 
-  Public Property Item(ByVal key As String) As Types.Company Implements System.Collections.Generic.IDictionary(Of String, Types.Company).Item
+  Default Public Property Item(ByVal key As String) As Types.Company Implements System.Collections.Generic.IDictionary(Of String, Types.Company).Item
     Get
       Try
         ' A missing or Nothing key returns Nothing instead of throwing. A caller cannot tell a

@@ -15,6 +15,14 @@ Namespace Collections
         ''' successful call does not clear it.
         ''' </summary>
         Public LastError As String
+
+        ''' <summary>
+        ''' The status LoadEntries is called with: 1 loads the visits still checked in.
+        ''' </summary>
+        Public Enum VisitorType
+            Visitors_Still_Present = 1
+        End Enum
+
         Private m_Entries As New Dictionary(Of String, Guestbook.Types.Entry)
         Private m_EntryList As New List(Of Guestbook.Types.Entry)
         Private m_Count As Integer

@@ -114,7 +114,7 @@ Namespace Collections
         ''' Returns the DisplayOrder of the field with the given StoreIndex. When none matches, the
         ''' property ends without a Return and yields 0.
         ''' </summary>
-        Public ReadOnly Property SwapIndex(ByVal storeindex As Integer) As Integer
+        Default Public ReadOnly Property SwapIndex(ByVal storeindex As Integer) As Integer
             Get
                 For Each fld In Fields
                     If fld.StoreIndex = storeindex Then

@@ -19,14 +19,14 @@ Namespace DataAccess
                     While dr.Read
                         btn = New Types.Button
                         With btn
-                            .Id = DataAccess.Tools.Safe(dr, "Id")
-                            .Name = DataAccess.Tools.Safe(dr, "Name")
-                            .DisplayOrder = DataAccess.Tools.SafeInt(dr, "DisplayIndex")
-                            .SendSMS = DataAccess.Tools.SafeBool(dr, "SendSMS")
-                            .SMSMessage = DataAccess.Tools.Safe(dr, "SMSMessage")
-                            .MobileNumber = DataAccess.Tools.Safe(dr, "PhoneNumber")
-                            .PrintLabel = DataAccess.Tools.SafeBool(dr, "PrintLabel")
-                            .FieldMapping = DataAccess.Tools.Safe(dr, "FieldMap")
+                            .Id = Tools.Safe(dr, "Id")
+                            .Name = Tools.Safe(dr, "Name")
+                            .DisplayOrder = Tools.SafeInt(dr, "DisplayIndex")
+                            .SendSMS = Tools.SafeBool(dr, "SendSMS")
+                            .SMSMessage = Tools.Safe(dr, "SMSMessage")
+                            .MobileNumber = Tools.Safe(dr, "PhoneNumber")
+                            .PrintLabel = Tools.SafeBool(dr, "PrintLabel")
+                            .FieldMapping = Tools.Safe(dr, "FieldMap")
                             .IsSaved = True
                             ' If more than one row shares the id, the last row read wins.
                             toReturn = btn
@@ -66,14 +66,14 @@ Namespace DataAccess
                     While dr.Read
                         btn = New Types.Button
                         With btn
-                            .Id = DataAccess.Tools.Safe(dr, "Id")
-                            .Name = DataAccess.Tools.Safe(dr, "Name")
-                            .DisplayOrder = DataAccess.Tools.SafeInt(dr, "DisplayIndex")
-                            .SendSMS = DataAccess.Tools.SafeBool(dr, "SendSMS")
-                            .SMSMessage = DataAccess.Tools.Safe(dr, "SMSMessage")
-                            .MobileNumber = DataAccess.Tools.Safe(dr, "PhoneNumber")
-                            .PrintLabel = DataAccess.Tools.SafeBool(dr, "PrintLabel")
-                            .FieldMapping = DataAccess.Tools.Safe(dr, "FieldMap")
+                            .Id = Tools.Safe(dr, "Id")
+                            .Name = Tools.Safe(dr, "Name")
+                            .DisplayOrder = Tools.SafeInt(dr, "DisplayIndex")
+                            .SendSMS = Tools.SafeBool(dr, "SendSMS")
+                            .SMSMessage = Tools.Safe(dr, "SMSMessage")
+                            .MobileNumber = Tools.Safe(dr, "PhoneNumber")
+                            .PrintLabel = Tools.SafeBool(dr, "PrintLabel")
+                            .FieldMapping = Tools.Safe(dr, "FieldMap")
                             .IsSaved = True
                             toReturn.Add(btn)
                         End With
@@ -265,7 +265,7 @@ Namespace DataAccess
                         btn = New Types.ButtonText
                         btn.ButtonId = dr("ButtonId")
                         btn.Language = dr("CultureId")
-                        btn.Text = DataAccess.Tools.Safe(dr, "Text")
+                        btn.Text = Tools.Safe(dr, "Text")
                         toReturn.Add(btn)
                     End While
                 End If
@@ -301,7 +301,7 @@ Namespace DataAccess
                 If dr.HasRows Then
                     While dr.Read
                         ' If more than one row matches, the last one read wins.
-                        toReturn = DataAccess.Tools.Safe(dr, "Text")
+                        toReturn = Tools.Safe(dr, "Text")
                     End While
                 End If
                 dr.Close()

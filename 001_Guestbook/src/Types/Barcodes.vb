@@ -88,6 +88,12 @@ Public NotInheritable Class Barcodes
         End Set
     End Property
 
+    Public Property AdminManual As Short
+    Public Property EmployeeActive As Short
+    Public Property NoActions As Short
+    Public Property SelfDelete As Short
+    Public Property SelfNoAction As Short
+
     Public Property NoSound() As Boolean
         Get
             Return m_SoundNo

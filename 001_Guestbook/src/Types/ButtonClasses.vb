@@ -34,6 +34,15 @@ Public Class ButtonText
     Public Property Language As String
     Public Property LanguagName As String
     Public Property Text As String
+
+    ''' <summary>
+    ''' The culture id (Language) the caption is for, as the kiosk compares it with its language.
+    ''' </summary>
+    Public ReadOnly Property LanguageId As String
+        Get
+            Return Language
+        End Get
+    End Property
 End Class
 
 Public Class ButtonCompanyFunction

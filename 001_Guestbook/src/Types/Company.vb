@@ -12,6 +12,13 @@ Public Class Company
 
 #Region "Properties and Constructors"
 
+    ''' <summary>
+    ''' ListMode values: Company takes the employee list from the company's own register.
+    ''' </summary>
+    Public Enum Listtype As Short
+        Company = 0
+    End Enum
+
     Private m_ID As String
     Private m_Location As String
     Private m_Name As String

@@ -14,6 +14,24 @@ Namespace Types
     Public Class Entry
 
         ''' <summary>
+        ''' The visit status codes VisitInfo.Status holds (SQL_STATUS_* in modGlobal). EXProgramError
+        ''' is no status: it is passed to HandleError as an error rating.
+        ''' </summary>
+        Public Enum State As Short
+            PRENotPresent = 0
+            OnSite = 1
+            Departed = 2
+            Deleted = 3
+            EXProgramError = 4
+        End Enum
+
+        Public Enum entrystatus As Short
+            Registered = 0
+            CheckedIn = 1
+            CheckedOut = 2
+        End Enum
+
+        ''' <summary>
         ''' Assigning these fields directly bypasses the property setters and so raises no
         ''' PropertyChanged; only the setters notify.
         ''' </summary>

@@ -153,6 +153,21 @@ Namespace Types
     Public Class Field
         Implements System.Collections.Generic.IComparer(Of FieldText)
 #Region "Instance Variables"
+        ''' <summary>
+        ''' FieldType values (see EntryFieldType in Types.vb).
+        ''' </summary>
+        Public Enum FieldTypes As Short
+            InfoField = 5
+            StaticText = 9
+        End Enum
+
+        ''' <summary>
+        ''' ListMode values: 1 means the list values come from ListFile.
+        ''' </summary>
+        Public Enum DataType As Short
+            File = 1
+        End Enum
+
         Public Event PropertyChanged As EventHandler
 
         <DataField("StoreIndex")> Private m_StoreIndex As Integer

@@ -119,7 +119,7 @@ Namespace Data.Bind
 		''' <param name="DefaultValue">The Default Field Value of the Field.</param>
 		''' <param name="ConvertDefaultToDBNull"></param>
 		''' <remarks></remarks>
-		Public Sub New(ByVal FieldName As String, ByVal DefaultValue As String, ByVal ConvertDefaultToDBNull As Boolean)
+		Public Sub New(ByVal FieldName As String, Optional ByVal DefaultValue As String = Nothing, Optional ByVal ConvertDefaultToDBNull As Boolean = False)
 			Me.New(FieldName, DefaultValue)
 			Me.bConvertDefaultToDBNull = ConvertDefaultToDBNull
 		End Sub

@@ -1,0 +1,64 @@
+Imports System.Reflection
+Imports Guestbook
+Imports Guestbook.Components.Calendar
+Imports Guestbook.DataAccess
+
+''' <summary>
+''' Job 24, booking a meeting room in subfrmRoom. Needs the database fixture (ConnectionManager
+''' pointing at a fresh database with the program's schema).
+''' </summary>
+Public Class RoomBookingTests
+
+    <Fact>
+    Public Sub BookRoom_DrawSaveReloadDelete()
+        RoomBookingDAC.Save(New Room With {.Id = "", .Name = "Møterom Fjord", .Description = "2. etg", .Capasity = 8})
+
+        Dim frm As New subfrmRoom()
+        Try
+            Handler(frm, "subfrmRoom_Load")
+            Dim cbo As ComboBox = CType(Member(frm, "cboRoom"), ComboBox)
+            ' The form is not shown, so the combo gets its binding context here.
+            cbo.BindingContext = New BindingContext()
+            cbo.SelectedIndex = cbo.FindStringExact("Møterom Fjord")
+            Assert.True(cbo.SelectedIndex > 0)
+            Handler(frm, "cboRoom_SelectionChangeCommitted")
+
+            ' The span a DrawTool leaves after a drag, then its NewAppointment.
+            Dim dv As DayView = CType(Member(frm, "DayView1"), DayView)
+            Dim dStart As Date = Date.Today.AddDays(1).AddHours(10)
+            dv.SetSelection(dStart, dStart.AddMinutes(90))
+            dv.RaiseNewAppointment()
+            Handler(frm, "tsmnuSave_Click")
+            ' A second Save updates the booking, it does not insert it again.
+            Handler(frm, "tsmnuSave_Click")
+
+            ' Reloaded through the room choice, into the grid's list.
+            Handler(frm, "cboRoom_SelectionChangeCommitted")
+            Dim bs As BindingSource = CType(Member(frm, "BookingBindingSource"), BindingSource)
+            Dim booking As Appointment = CType(Assert.Single(bs.List), Appointment)
+            Assert.Equal(dStart, booking.StartDate)
+            Assert.Equal(dStart.AddMinutes(90), booking.EndDate)
+            Assert.Equal("Ny reservasjon", booking.Title)
+            Assert.Equal("Møterom Fjord", booking.Rom.Name)
+
+            ' btnDeleteReservation_Click asks with a MsgBox first, so the test deletes as it does.
+            Assert.True(RoomBookingDAC.DeleteBooking(CStr(booking.Id)))
+            Handler(frm, "cboRoom_SelectionChangeCommitted")
+            Assert.Empty(CType(Member(frm, "BookingBindingSource"), BindingSource).List)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The form's controls are Friend and its handlers Private, so the test reaches them by name.
+    ''' </summary>
+    Private Shared Function Member(ByVal frm As Form, ByVal name As String) As Object
+        Return frm.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm, Nothing)
+    End Function
+
+    Private Shared Sub Handler(ByVal frm As Form, ByVal name As String)
+        frm.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
+    End Sub
+
+End Class

@@ -1,0 +1,230 @@
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Guestbook
+Imports Guestbook.DataAccess
+Imports Xunit
+
+''' <summary>
+''' Jobs 4, 19 and 32 (in-list, automatic check-out, fields and languages) need the database
+''' fixture: ConnectionManager pointing at a fresh database with the program's schema, where
+''' location "1" (My.Settings.Location), the cultures "no" and "en" and 16 fields exist. Job 16
+''' (door relay) needs socat.
+''' </summary>
+Public Class ScreensTests
+
+    ''' <summary>
+    ''' The program's globals live in the Friend module modGlobal.
+    ''' </summary>
+    Private Shared ReadOnly tGlobal As Type = GetType(subfrmIn).Assembly.GetType("Guestbook.modGlobal")
+
+    Private Shared Function GlobalVar(ByVal sName As String) As Object
+        Return tGlobal.GetField(sName).GetValue(Nothing)
+    End Function
+
+    Private Shared Sub SetGlobal(ByVal sName As String, ByVal oValue As Object)
+        tGlobal.GetField(sName).SetValue(Nothing, oValue)
+    End Sub
+
+    ''' <summary>
+    ''' A company at location "1" and a checked-in visit there, saved through the program's DAC.
+    ''' </summary>
+    Private Shared Function AddVisit(ByVal sName As String, ByVal dIn As Date) As String
+        Dim colCompanies As Collections.CompanyHolder = CType(GlobalVar("colCompanies"), Collections.CompanyHolder)
+        If colCompanies.LoadCompanies().Count = 0 Then
+            Dim c As New Types.Company
+            c.ID = Guid.NewGuid.ToString
+            c.Name = "Fjord AS"
+            c.Location = "1"
+            colCompanies.Save(c)
+            colCompanies.LoadCompanies()
+        End If
+        Dim en As New Types.Entry
+        en.Id = Guid.NewGuid.ToString
+        en.VisitStatus = 1
+        en.InDate = dIn
+        en.CompanyId = colCompanies.Keys.First()
+        en.Value1 = sName
+        Assert.True(VisitsDAC.SaveEntry(en))
+        Return en.Id
+    End Function
+
+    Private Shared Function VisitStatus(ByVal sId As String) As Integer
+        Using cmd As New SqlClient.SqlCommand("select Status from VisitInfo where Id = @Id", ConnectionManager.GetConnection)
+            cmd.Parameters.AddWithValue("@Id", sId)
+            Dim o As Object = cmd.ExecuteScalar()
+            cmd.Connection.Close()
+            Return If(o Is Nothing OrElse o Is DBNull.Value, -1, CInt(o))
+        End Using
+    End Function
+
+    Private Shared Function Count(ByVal sSql As String, ByVal sValue As String) As Integer
+        Using cmd As New SqlClient.SqlCommand(sSql, ConnectionManager.GetConnection)
+            cmd.Parameters.AddWithValue("@V", sValue)
+            Dim i As Integer = CInt(cmd.ExecuteScalar())
+            cmd.Connection.Close()
+            Return i
+        End Using
+    End Function
+
+    Private Shared Function ListIds(ByVal frm As subfrmIn) As List(Of String)
+        Return (From rw As DataGridViewRow In frm.ListDataGridView.Rows Select CStr(rw.Cells("Id").Value)).ToList()
+    End Function
+
+    ''' <summary>
+    ''' Fresh field and language holders read from the database, as MDIMain_Load reads them.
+    ''' </summary>
+    Private Shared Function LoadFields() As Collections.FieldHolder
+        Dim fh As New Collections.FieldHolder
+        Assert.True(fh.LoadFields())
+        Assert.True(fh.LoadLocalCultures())
+        SetGlobal("fh", fh)
+        Dim lngH As New Collections.LanguageHolder
+        Assert.True(lngH.LoadLocalCultures())
+        SetGlobal("lngH", lngH)
+        Return fh
+    End Function
+
+    <Fact>
+    Public Sub InList_ShowsCheckedInVisitorAndChecksItOut()
+        LoadFields()
+        Dim sId As String = AddVisit("Kari Nordmann", Now)
+        Dim frm As New subfrmIn
+        Try
+            frm.Show()
+            Assert.Contains(sId, ListIds(frm))
+            Dim rw As DataGridViewRow = frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Id").Value) = sId)
+            Assert.Equal("Kari Nordmann", rw.Cells("Value1").Value)
+
+            frm.ListDataGridView.ClearSelection()
+            rw.Selected = True
+            frm.btnCheckOut.PerformClick()
+
+            Assert.Equal(2, VisitStatus(sId))
+            Assert.DoesNotContain(sId, ListIds(frm))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InList_CheckOutTimer_ChecksOutVisitsOlderThanTheSetting()
+        LoadFields()
+        Dim settings As Types.Settings = CType(GlobalVar("globalsettings"), Types.Settings)
+        settings.AutoCheckOut = True
+        settings.AutoCheckoutValue = 2
+        settings.AutoDelete = False
+        Dim sOld As String = AddVisit("Ola Gammel", Now.AddHours(-3))
+        Dim sNew As String = AddVisit("Per Ny", Now.AddMinutes(-10))
+        Dim frm As New subfrmIn
+        Try
+            frm.Show()
+            frm.tmrCheckOut.Interval = 100
+            frm.tmrCheckOut.Start()
+            Dim dEnd As Date = Now.AddSeconds(15)
+            Do While VisitStatus(sOld) <> 2 AndAlso Now < dEnd
+                Application.DoEvents()
+                Threading.Thread.Sleep(50)
+            Loop
+            frm.tmrCheckOut.Stop()
+            Application.DoEvents()
+
+            Assert.Equal(2, VisitStatus(sOld))
+            Assert.Equal(1, VisitStatus(sNew))
+            Assert.DoesNotContain(sOld, ListIds(frm))
+            Assert.Contains(sNew, ListIds(frm))
+        Finally
+            frm.Dispose()
+            settings.AutoCheckOut = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Fields_TextSavedAndReadBack()
+        Dim fh As Collections.FieldHolder = LoadFields()
+        Dim frm As New subfrmField
+        Try
+            frm.Show()
+            Dim lst As ListBox = CType(frm.Controls("lstFields"), ListBox)
+            Dim cbo As ComboBox = CType(frm.Controls("cboLanguage"), ComboBox)
+            lst.SelectedIndex = fh.Fields.IndexOf(fh.Fields.First(Function(f) f.StoreIndex = 2))
+            cbo.SelectedIndex = fh.LanguageIndexAt("en")
+            CType(frm.Controls("txtText"), TextBox).Text = "Your company"
+            CType(frm.Controls("chkObligatory"), CheckBox).Checked = True
+            CType(frm.Controls("btnSave"), Button).PerformClick()
+            Assert.True(subfrmField.bFieldAddedOrChanged)
+        Finally
+            frm.Dispose()
+        End Try
+
+        Dim fhRead As New Collections.FieldHolder
+        Assert.True(fhRead.LoadFields())
+        Dim fld As Types.Field = fhRead.Fields.First(Function(f) f.StoreIndex = 2)
+        Assert.True(fld.IsObligatory)
+        Assert.Equal("Your company", fld.Text(fld.TextIndexAt("en")).Text)
+        Assert.Equal("Firma", fld.Text(fld.TextIndexAt("no")).Text)
+    End Sub
+
+    <Fact>
+    Public Sub Languages_AddedWithItsFieldTexts()
+        Dim fh As Collections.FieldHolder = LoadFields()
+        Dim frm As New subfrmLanguage
+        Try
+            Assert.True(frm.AddLanguage(New CultureInfo("de")))
+            ' A culture already there is not added twice.
+            Assert.False(frm.AddLanguage(New CultureInfo("de")))
+        Finally
+            frm.Dispose()
+        End Try
+
+        Assert.Equal(1, Count("select count(*) from Culture where CultureId = @V", "de"))
+        Assert.Equal(16, Count("select count(*) from FieldText where Culture = @V", "de"))
+        Dim fhRead As New Collections.FieldHolder
+        Assert.True(fhRead.LoadLocalCultures())
+        Assert.Contains("de", fhRead.Languages.Select(Function(l) l.ID))
+        Dim lngH As Collections.LanguageHolder = CType(GlobalVar("lngH"), Collections.LanguageHolder)
+        Assert.True(lngH.IndexOf("de", Collections.LanguageHolder.LanguageType.UserDefined) >= 0)
+    End Sub
+
+    ''' <summary>
+    ''' Mono 6.8's SerialPort.Open sets DTR through TIOCMGET/TIOCMSET, which a Linux pty refuses
+    ''' (ENOTTY, "Inappropriate ioctl for device"), so no SerialPort opens a socat pty there.
+    ''' </summary>
+    <Fact(Skip:="Mono 6.8 SerialPort cannot open a pty: TIOCMGET gives ENOTTY")>
+    Public Sub Relay_WritesThePulseToTheSerialPort()
+        Dim sA As String = "/tmp/guestbook-relayA", sB As String = "/tmp/guestbook-relayB"
+        Dim socat As Process = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & sA & " pty,raw,echo=0,link=" & sB) With {.UseShellExecute = False})
+        Try
+            Dim dEnd As Date = Now.AddSeconds(10)
+            Do Until (IO.File.Exists(sA) AndAlso IO.File.Exists(sB)) OrElse Now > dEnd
+                Threading.Thread.Sleep(100)
+            Loop
+            Using reader As New IO.Ports.SerialPort(sB, 300, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One)
+                reader.ReadTimeout = 5000
+                reader.Open()
+
+                ' The same calls the kiosk and the barcode handler make on check-in.
+                Dim usbcomm As Communication = Communication.Instance
+                usbcomm.Communication_Set(300, 8)
+                usbcomm.openCOM(sA)
+                Assert.True(usbcomm.serialIsOpen)
+                usbcomm.serialWrite(New Byte() {&HA}, 0, 1)
+                Assert.Equal(&HA, reader.ReadByte())
+                usbcomm.CloseCOM()
+                Assert.False(usbcomm.serialIsOpen)
+            End Using
+        Finally
+            socat.Kill()
+            socat.WaitForExit()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Relay_MissingPortIsReportedNotThrown()
+        Dim usbcomm As Communication = Communication.Instance
+        Dim sResult As String = usbcomm.openCOM("/tmp/guestbook-no-such-port")
+        Assert.False(usbcomm.serialIsOpen)
+        Assert.Contains("Kunne ikke åpne", sResult)
+    End Sub
+
+End Class
