@@ -13,6 +13,7 @@ Imports LANBETEC.Guestbook.Utilities
 ''' Needs the database fixture (ConnectionManager pointing at a fresh database with the program's
 ''' schema, location "1").
 ''' </summary>
+<Collection("Database")>
 Public Class LabelAndLogTests
 
     <Fact>
@@ -66,13 +67,14 @@ Public Class LabelAndLogTests
         Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Firma AS", .Location = "1"}
         colCompanies.Save(oCompany)
         colCompanies.LoadCompanies()
-        CType(GlobalMember("fh"), Collections.FieldHolder).LoadFields()
 
         Dim oVisit As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .InDate = Now,
                                       .CompanyId = oCompany.ID, .Value1 = "Kari Nordmann", .Barcode = Barcodes.CreateBarcode()}
         Assert.True(VisitsDAC.SaveEntry(oVisit))
 
         Dim frm As New subfrmLog()
+        ' A form that is never shown gets no BindingContext under Mono, and its grid no rows.
+        frm.BindingContext = New BindingContext
         ' A message box would wait for a click: any that opens is noted and closed, and fails the
         ' test below.
         Dim lDialogs As New List(Of String)

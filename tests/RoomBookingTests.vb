@@ -7,6 +7,7 @@ Imports Guestbook.DataAccess
 ''' Job 24, booking a meeting room in subfrmRoom. Needs the database fixture (ConnectionManager
 ''' pointing at a fresh database with the program's schema).
 ''' </summary>
+<Collection("Database")>
 Public Class RoomBookingTests
 
     <Fact>

@@ -1,36 +1,21 @@
 Imports System.Globalization
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Guestbook
 Imports Guestbook.DataAccess
 Imports Xunit
 
 ''' <summary>
-''' Jobs 4, 19 and 32 (in-list, automatic check-out, fields and languages) need the database
-''' fixture: ConnectionManager pointing at a fresh database with the program's schema, where
-''' location "1" (My.Settings.Location), the cultures "no" and "en" and 16 fields exist. Job 16
-''' (door relay) needs socat.
+''' Jobs 4, 19 and 32 (in-list, automatic check-out, fields and languages) run on the database
+''' fixture, where location "1" (My.Settings.Location), the cultures "no" and "en" and 16 fields
+''' exist.
 ''' </summary>
+<Collection("Database")>
 Public Class ScreensTests
-
-    ''' <summary>
-    ''' The program's globals live in the Friend module modGlobal.
-    ''' </summary>
-    Private Shared ReadOnly tGlobal As Type = GetType(subfrmIn).Assembly.GetType("Guestbook.modGlobal")
-
-    Private Shared Function GlobalVar(ByVal sName As String) As Object
-        Return tGlobal.GetField(sName).GetValue(Nothing)
-    End Function
-
-    Private Shared Sub SetGlobal(ByVal sName As String, ByVal oValue As Object)
-        tGlobal.GetField(sName).SetValue(Nothing, oValue)
-    End Sub
 
     ''' <summary>
     ''' A company at location "1" and a checked-in visit there, saved through the program's DAC.
     ''' </summary>
     Private Shared Function AddVisit(ByVal sName As String, ByVal dIn As Date) As String
-        Dim colCompanies As Collections.CompanyHolder = CType(GlobalVar("colCompanies"), Collections.CompanyHolder)
         If colCompanies.LoadCompanies().Count = 0 Then
             Dim c As New Types.Company
             c.ID = Guid.NewGuid.ToString
@@ -72,18 +57,16 @@ Public Class ScreensTests
     End Function
 
     ''' <summary>
-    ''' Fresh field and language holders read from the database, as MDIMain_Load reads them.
+    ''' Fresh field and language holders read as MDIMain_Load reads them, since the screens change
+    ''' the shared ones.
     ''' </summary>
-    Private Shared Function LoadFields() As Collections.FieldHolder
-        Dim fh As New Collections.FieldHolder
+    Private Shared Sub LoadFields()
+        fh = New Collections.FieldHolder
         Assert.True(fh.LoadFields())
         Assert.True(fh.LoadLocalCultures())
-        SetGlobal("fh", fh)
-        Dim lngH As New Collections.LanguageHolder
+        lngH = New Collections.LanguageHolder
         Assert.True(lngH.LoadLocalCultures())
-        SetGlobal("lngH", lngH)
-        Return fh
-    End Function
+    End Sub
 
     <Fact>
     Public Sub InList_ShowsCheckedInVisitorAndChecksItOut()
@@ -110,7 +93,7 @@ Public Class ScreensTests
     <Fact>
     Public Sub InList_CheckOutTimer_ChecksOutVisitsOlderThanTheSetting()
         LoadFields()
-        Dim settings As Types.Settings = CType(GlobalVar("globalsettings"), Types.Settings)
+        Dim settings As Types.Settings = globalsettings
         settings.AutoCheckOut = True
         settings.AutoCheckoutValue = 2
         settings.AutoDelete = False
@@ -141,7 +124,7 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub Fields_TextSavedAndReadBack()
-        Dim fh As Collections.FieldHolder = LoadFields()
+        LoadFields()
         Dim frm As New subfrmField
         Try
             frm.Show()
@@ -167,7 +150,7 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub Languages_AddedWithItsFieldTexts()
-        Dim fh As Collections.FieldHolder = LoadFields()
+        LoadFields()
         Dim frm As New subfrmLanguage
         Try
             Assert.True(frm.AddLanguage(New CultureInfo("de")))
@@ -182,41 +165,7 @@ Public Class ScreensTests
         Dim fhRead As New Collections.FieldHolder
         Assert.True(fhRead.LoadLocalCultures())
         Assert.Contains("de", fhRead.Languages.Select(Function(l) l.ID))
-        Dim lngH As Collections.LanguageHolder = CType(GlobalVar("lngH"), Collections.LanguageHolder)
         Assert.True(lngH.IndexOf("de", Collections.LanguageHolder.LanguageType.UserDefined) >= 0)
-    End Sub
-
-    ''' <summary>
-    ''' Mono 6.8's SerialPort.Open sets DTR through TIOCMGET/TIOCMSET, which a Linux pty refuses
-    ''' (ENOTTY, "Inappropriate ioctl for device"), so no SerialPort opens a socat pty there.
-    ''' </summary>
-    <Fact(Skip:="Mono 6.8 SerialPort cannot open a pty: TIOCMGET gives ENOTTY")>
-    Public Sub Relay_WritesThePulseToTheSerialPort()
-        Dim sA As String = "/tmp/guestbook-relayA", sB As String = "/tmp/guestbook-relayB"
-        Dim socat As Process = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & sA & " pty,raw,echo=0,link=" & sB) With {.UseShellExecute = False})
-        Try
-            Dim dEnd As Date = Now.AddSeconds(10)
-            Do Until (IO.File.Exists(sA) AndAlso IO.File.Exists(sB)) OrElse Now > dEnd
-                Threading.Thread.Sleep(100)
-            Loop
-            Using reader As New IO.Ports.SerialPort(sB, 300, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One)
-                reader.ReadTimeout = 5000
-                reader.Open()
-
-                ' The same calls the kiosk and the barcode handler make on check-in.
-                Dim usbcomm As Communication = Communication.Instance
-                usbcomm.Communication_Set(300, 8)
-                usbcomm.openCOM(sA)
-                Assert.True(usbcomm.serialIsOpen)
-                usbcomm.serialWrite(New Byte() {&HA}, 0, 1)
-                Assert.Equal(&HA, reader.ReadByte())
-                usbcomm.CloseCOM()
-                Assert.False(usbcomm.serialIsOpen)
-            End Using
-        Finally
-            socat.Kill()
-            socat.WaitForExit()
-        End Try
     End Sub
 
     <Fact>

@@ -77,7 +77,8 @@ Public Class MDIMain
     '''            Else we show the subfrmIn form.
     ''' </summary>
     ''' <remarks>If there is any error it is reported and bErrorOnLoad is set</remarks>
-    Private Sub MDIMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    ' Shown too: under Mono a main form whose Load shows a dialog is never activated.
+    Private Sub MDIMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
         Try
 
             ' Activated fires every time the window gets focus. bFirstTime makes the startup

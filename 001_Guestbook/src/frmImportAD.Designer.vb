@@ -154,7 +154,7 @@ Partial Class frmImportAD
         'chkSchema
         '
         resources.ApplyResources(Me.chkSchema, "chkSchema")
-        Me.chkSchema.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CompanyBindingSource, "Schema", True))
+        Me.chkSchema.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CompanyBindingSource, "Schema", True))
         Me.chkSchema.Name = "chkSchema"
         Me.chkSchema.UseVisualStyleBackColor = True
         '
@@ -181,7 +181,7 @@ Partial Class frmImportAD
         'chkLogin
         '
         resources.ApplyResources(Me.chkLogin, "chkLogin")
-        Me.chkLogin.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CompanyBindingSource, "Login", True))
+        Me.chkLogin.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CompanyBindingSource, "Login", True))
         Me.chkLogin.Name = "chkLogin"
         Me.chkLogin.UseVisualStyleBackColor = True
         '
@@ -197,7 +197,7 @@ Partial Class frmImportAD
         'chkFilter
         '
         resources.ApplyResources(Me.chkFilter, "chkFilter")
-        Me.chkFilter.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CompanyBindingSource, "ObjectCategory", True))
+        Me.chkFilter.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CompanyBindingSource, "ObjectCategory", True))
         Me.chkFilter.Name = "chkFilter"
         Me.chkFilter.UseVisualStyleBackColor = True
         '

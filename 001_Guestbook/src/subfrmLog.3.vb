@@ -495,13 +495,14 @@ Partial Public Class subfrmLog
             ListDataGridView.Columns("InDate").HeaderText = My.Resources.STATIC_INTIME
             ListDataGridView.Columns("OutDate").HeaderText = My.Resources.STATIC_OUTTIME
             ListDataGridView.Columns("GroupId").HeaderText = My.Resources.STATIC_GROUP
-            ListDataGridView.Columns("BarCode").Visible = False
+            ListDataGridView.Columns("Barcode").Visible = False
             ListDataGridView.Columns("MagnetCode").Visible = False
             ListDataGridView.Columns("Name").HeaderText = My.Resources.STATIC_COMPANY
             ListDataGridView.Columns("Employee").Visible = False
             ListDataGridView.Columns("Company").Visible = False
-            ListDataGridView.Columns("Picture").Visible = False
-            ListDataGridView.Columns("Document").Visible = False
+            ' Mono makes no grid column for a byte() column such as Picture and Document.
+            If ListDataGridView.Columns.Contains("Picture") Then ListDataGridView.Columns("Picture").Visible = False
+            If ListDataGridView.Columns.Contains("Document") Then ListDataGridView.Columns("Document").Visible = False
             ListDataGridView.Columns("Arrangement").Visible = False
             ListDataGridView.Columns("GNUsername").Visible = False
             ListDataGridView.Columns("GNPassword").Visible = False

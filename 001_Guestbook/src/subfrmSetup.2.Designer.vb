@@ -51,7 +51,7 @@ Partial Class subfrmSetup
         'chkSendOnCheckIn
         '
         resources.ApplyResources(Me.chkSendOnCheckIn, "chkSendOnCheckIn")
-        Me.chkSendOnCheckIn.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.AlertsBindingSource, "SendMailOnCheckIn", True))
+        Me.chkSendOnCheckIn.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AlertsBindingSource, "SendMailOnCheckIn", True))
         Me.chkSendOnCheckIn.Name = "chkSendOnCheckIn"
         Me.chkSendOnCheckIn.UseVisualStyleBackColor = True
         '
@@ -69,7 +69,7 @@ Partial Class subfrmSetup
         'chkSendMail
         '
         resources.ApplyResources(Me.chkSendMail, "chkSendMail")
-        Me.chkSendMail.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.AlertsBindingSource, "SendMailOnRegistration", True))
+        Me.chkSendMail.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AlertsBindingSource, "SendMailOnRegistration", True))
         Me.chkSendMail.Name = "chkSendMail"
         Me.chkSendMail.UseVisualStyleBackColor = True
         '
@@ -217,7 +217,7 @@ Partial Class subfrmSetup
         'CheckBox3
         '
         resources.ApplyResources(Me.CheckBox3, "CheckBox3")
-        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.GuestNetBindingSource, "DeleteByCheckOut", True))
+        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.GuestNetBindingSource, "DeleteByCheckOut", True))
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
@@ -246,14 +246,14 @@ Partial Class subfrmSetup
         'CheckBox2
         '
         resources.ApplyResources(Me.CheckBox2, "CheckBox2")
-        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.GuestNetBindingSource, "DeleteInactive", True))
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.GuestNetBindingSource, "DeleteInactive", True))
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox1
         '
         resources.ApplyResources(Me.CheckBox1, "CheckBox1")
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.GuestNetBindingSource, "DeleteInvalid", True))
+        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.GuestNetBindingSource, "DeleteInvalid", True))
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '

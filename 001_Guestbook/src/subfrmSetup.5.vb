@@ -119,7 +119,8 @@ Partial Public Class subfrmSetup
 
     dgvInfoTemplates.Columns("InfoNavn").DataPropertyName = "Name"
     dgvInfoTemplates.Columns("InfoId").DataPropertyName = "Id"
-    InfoBindingSource.Sort = "DisplayOrder ASC"
+    ' Mono refuses a sort on a list that can't sort; InfoDAC.Load returns it sorted already.
+    Try : InfoBindingSource.Sort = "DisplayOrder ASC" : Catch ex As ArgumentException : End Try
     InfoBindingSource.DataSource = lInfoFields
     dgvInfoFields.DataSource = InfoBindingSource
 

@@ -408,7 +408,8 @@ Partial Public Class subfrmSetup
     Private Sub InfoBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoBindingSource.PositionChanged
         InfoBindingSource.EndEdit()
         ' The combo index is the InfoType value, so the combo item order must match the enum
-        ' order.
+        ' order. Mono raises this while the list is still empty.
+        If InfoBindingSource.Position < 0 OrElse InfoBindingSource.Position >= InfoBindingSource.Count Then Exit Sub
         cboInfoType.SelectedIndex = CType(InfoBindingSource.Current, Info).Type
     End Sub
 

@@ -324,7 +324,8 @@ Partial Public Class subfrmSetup
 
     Private Sub LocationBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LocationBindingSource.PositionChanged
         ' Switching location rebinds the company grid to that location's own Companies list.
-        ' Company edits then go into that location.
+        ' Company edits then go into that location. Mono raises this while the list is still empty.
+        If LocationBindingSource.Position < 0 OrElse LocationBindingSource.Position >= LocationBindingSource.Count Then Exit Sub
         CompanyBindingSource.DataSource = CType(LocationBindingSource.Current, Types.Location).Companies
         CompanyBindingSource.ResetBindings(False)
 

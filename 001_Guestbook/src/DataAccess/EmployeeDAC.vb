@@ -246,7 +246,7 @@ Namespace DataAccess
         Private Shared Function MakeInsertSQLString() As String
             Dim sqlstr As New StringBuilder
             'Insert Employees
-            sqlstr.Append("Insert into Employees (Id, UserId, EmployeeNo, Firstname, Lastname, Name, Department, Title Phone, HomePhone, Mobile, MailAddress, WebAddress, InStatus, RegDate, InDate, OutDate, BarCode, CompanyId, RegFunction) values (@Id, @UserId, @EmployeeNo, @fn, @ln, @Name, @dep, @Title @Phone, @HomePhone, @Mobile, @MailAddress, @WebAddress, @InStatus, @RegDate, @InDate, @OutDate, @BarCode, @CompanyId, @RegFunction)")
+            sqlstr.Append("Insert into Employees (Id, UserId, EmployeeNo, Firstname, Lastname, Name, Department, Title, Phone, HomePhone, Mobile, MailAddress, WebAddress, InStatus, RegDate, InDate, OutDate, BarCode, CompanyId, RegFunction) values (@Id, @UserId, @EmployeeNo, @fn, @ln, @Name, @dep, @Title, @Phone, @HomePhone, @Mobile, @MailAddress, @WebAddress, @InStatus, @RegDate, @InDate, @OutDate, @BarCode, @CompanyId, @RegFunction)")
 
             Return sqlstr.ToString
 
@@ -254,7 +254,7 @@ Namespace DataAccess
 
         Private Shared Function MakeUpdateSQLString() As String
             Dim sqlstr As New StringBuilder
-            sqlstr.Append("Update Employees Set Name= @Name, Firstname=@fn, Lastname=@ln, Department=@dep, Title=@Title, Phone=@Phone, HomePhone=@HomePhone,Mobile=@Mobile,MailAddress=@MailAddress, WebAddress=@WebAddress,InStatus=@InStatus, RegDate=@RegDate, InDate=@InDate, OutDate=@OutDate, Barcode=@Barcode, Companyid=@Companyid From Employees RegFunction=@Regfunction Where Id = @Id")
+            sqlstr.Append("Update Employees Set Name= @Name, Firstname=@fn, Lastname=@ln, Department=@dep, Title=@Title, Phone=@Phone, HomePhone=@HomePhone,Mobile=@Mobile,MailAddress=@MailAddress, WebAddress=@WebAddress,InStatus=@InStatus, RegDate=@RegDate, InDate=@InDate, OutDate=@OutDate, Barcode=@Barcode, Companyid=@Companyid, RegFunction=@Regfunction From Employees Where Id = @Id")
 
             Return sqlstr.ToString
         End Function

@@ -451,7 +451,7 @@ Public Class Company
     Public Function GenerateMagnetStripe() As String
         Dim mstrip As New StringBuilder
 
-        Dim sqlCom As New SqlCommand("Select MAGInstallationNo,MAGCardNo,MAGVersionNo,MAGSeparator From Company Where CompanyId = @Company")
+        Dim sqlCom As New SqlCommand("Select MAGInstallationNo,MAGCardNo,MAGVersionNo,MAGSeparator From Company Where ID = @Company")
         sqlCom.Parameters.Add("@Company", SqlDbType.VarChar).Value = Me.ID
 
         ' Errors go to HandleError and are not rethrown; the caller gets whatever was appended so
@@ -498,7 +498,7 @@ Public Class Company
 
             ' Reuses the open connection and the @Company parameter already on the command, so
             ' only @Card is added.
-            sqlCom.CommandText = "Update Company Set MAGCardNo=@Card Where CompanyId=@Company"
+            sqlCom.CommandText = "Update Company Set MAGCardNo=@Card Where ID=@Company"
             sqlCom.Parameters.Add("@Card", SqlDbType.VarChar).Value = sb.ToString()
             sqlCom.ExecuteNonQuery()
 

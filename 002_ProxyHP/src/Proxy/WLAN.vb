@@ -135,6 +135,14 @@ Namespace Global.Proxy
         Private Shared Sub UpdateClearPassUser(username As String, password As String, guest As Types.GuestNet)
             Try
                 Dim session As Aruba.GuestManagerWebServices = New Aruba.GuestManagerWebServices
+                session.Url = guest.TargetUrl
+                If guest.Username = "" Then
+                    session.UseDefaultCredentials = True
+                ElseIf guest.Domain = "" Then
+                    session.Credentials = New System.Net.NetworkCredential(guest.Username, guest.Password)
+                Else
+                    session.Credentials = New System.Net.NetworkCredential(guest.Username, guest.Password, guest.Domain)
+                End If
                 Dim ping1Result As Aruba.ResultType = session.Ping(New Aruba.EmptyType())
                 Dim guestuser As Aruba.UserType = New Aruba.UserType()
                 guestuser.enabled = True
@@ -161,6 +169,14 @@ Namespace Global.Proxy
         Private Shared Sub DeleteClearPassUser(username As String, guest As Types.GuestNet)
             Try
                 Dim session As Aruba.GuestManagerWebServices = New Aruba.GuestManagerWebServices
+                session.Url = guest.TargetUrl
+                If guest.Username = "" Then
+                    session.UseDefaultCredentials = True
+                ElseIf guest.Domain = "" Then
+                    session.Credentials = New System.Net.NetworkCredential(guest.Username, guest.Password)
+                Else
+                    session.Credentials = New System.Net.NetworkCredential(guest.Username, guest.Password, guest.Domain)
+                End If
                 Dim ping1Result As Aruba.ResultType = session.Ping(New Aruba.EmptyType())
                 Dim guestuser As Aruba.UserType = New Aruba.UserType()
                 guestuser.enabled = True
@@ -517,6 +533,9 @@ Namespace Global.Proxy
                 request.Role = "Guest"
                 request.SessionTimeout = guest.ValidFor
                 request.SharedKey = ""
+                ' The guest user is addressed by its id, which a search by user name gives.
+                request.ElementId = username
+                request.ElementId = request.ExecuteISE(Types.ControllerRequest.GetUser).GetElementsByTagName("resource")(0).Attributes("id").Value
                 request.ExecuteISE(Types.ControllerRequest.DeleteUser)
             Catch ex As SoapException
                 Throw
@@ -544,6 +563,9 @@ Namespace Global.Proxy
                 request.Role = "Guest"
                 request.SessionTimeout = guest.ValidFor
                 request.SharedKey = ""
+                ' The guest user is addressed by its id, which a search by user name gives.
+                request.ElementId = username
+                request.ElementId = request.ExecuteISE(Types.ControllerRequest.GetUser).GetElementsByTagName("resource")(0).Attributes("id").Value
                 request.ExecuteISE(Types.ControllerRequest.UpdateUser)
             Catch ex As SoapException
                 Throw

@@ -100,8 +100,8 @@ Public Class ISEXMLRequest
 
         'Create Xml Document
         If xml.InnerXml <> "" Then
-            ' Only AddUser gets a non-empty document from CreateXmlDocument. Every other request
-            ' is sent without a body or a ContentLength.
+            ' Only AddUser and UpdateUser get a non-empty document from CreateXmlDocument. Every
+            ' other request is sent without a body or a ContentLength.
             Dim data As Byte() = Encoding.UTF8.GetBytes(xml.InnerXml)
             myRequest.ContentLength = data.Length
             Using newStream As Stream = myRequest.GetRequestStream()
@@ -138,8 +138,8 @@ Public Class ISEXMLRequest
         Dim myRequest As HttpWebRequest
         Dim myResponse As HttpWebResponse
         Dim xml As New Xml.XmlDocument
-        ' The body always comes from CreateXmlDocument, so for anything but AddUser an empty
-        ' string is posted with ContentLength 0.
+        ' The body always comes from CreateXmlDocument, so for anything but AddUser and
+        ' UpdateUser an empty string is posted with ContentLength 0.
         xml = CreateXmlDocument(method)
         'Initialize
         myRequest = DirectCast(WebRequest.Create(String.Format("https://{0}/auth/command.xml", ControllerIP)), HttpWebRequest)
@@ -219,11 +219,11 @@ Public Class ISEXMLRequest
     ''' <returns>XmlDocument</returns>
     ''' <remarks></remarks>
     Private Function CreateXmlDocument(ByVal method As ControllerRequest) As XmlDocument
-        ' Only AddUser fills this document. Other request types get an empty XmlDocument whose
-        ' InnerXml is "".
+        ' Only AddUser and UpdateUser fill this document. Other request types get an empty
+        ' XmlDocument whose InnerXml is "".
         Dim xmlDoc = New XmlDocument()
         ' The declaration goes in first so it stays the first node ahead of the root element.
-        If method = ControllerRequest.AddUser Then
+        If method = ControllerRequest.AddUser Or method = ControllerRequest.UpdateUser Then
             Dim xmlDeclaration As XmlNode
             xmlDeclaration = xmlDoc.CreateXmlDeclaration("1.0", "UTF-8", "yes")
             xmlDoc.AppendChild(xmlDeclaration)
@@ -286,7 +286,7 @@ Public Class ISEXMLRequest
             guestUser.AppendChild(reasonForVisitUser)
         End If
 
-        xmlDoc.Save("C:\Learning\CiscoISE.xml")
+        'xmlDoc.Save("C:\Learning\CiscoISE.xml")
         Return xmlDoc
     End Function
 
