@@ -96,7 +96,11 @@ Public Class CapturePic
     ''' Drivers are enumerated here, so CamList is filled before any preview opens.
     ''' </summary>
     Public Sub New()
-        Me.LoadDeviceList()
+        Try
+            Me.LoadDeviceList()
+        Catch ex As DllNotFoundException
+            ' No avicap32 (Mono on Linux): no capture drivers, so CamList stays empty.
+        End Try
     End Sub
 #End Region
 

@@ -740,7 +740,7 @@ Public Class MDIMain
                 Try
                     'Save in Excel
                     If My.Settings.SaveEvacFile Then
-                        res = SaveToExcel(globalsettings.EvakFilePath, inH)
+                        res = SaveToExcel(globalsettings.EvakFilePath, inH, True, False)
 
                         If My.Settings.UploadFtp Then
                             If Not My.Settings.UploadFtp Then
@@ -927,9 +927,8 @@ Public Class MDIMain
     Public Sub UploadFileUsingFTP()
         Try
 
-            ' The source path comes from My.Settings.EvacFilePath, not from the
-            ' globalsettings.EvakFilePath used when the file is saved.
-            Dim evacPath As String = My.Settings.EvacFilePath
+            ' The file saved at globalsettings.EvakFilePath.
+            Dim evacPath As String = globalsettings.EvakFilePath
             Dim fi As IO.FileInfo = New IO.FileInfo(evacPath)
 
             Dim sFtpPath As String = My.Application.Info.DirectoryPath & "\tmp"

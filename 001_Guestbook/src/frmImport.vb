@@ -539,7 +539,7 @@ Friend Class frmImport
 
             If System.IO.File.Exists(txtFilePath.Text) Then
 
-                Dim rdvRows As System.Data.DataView = ReadFromExcel(txtFilePath.Text).AsDataView
+                Dim rdvRows As System.Data.DataView = ReadFromExcel(txtFilePath.Text).DefaultView
 
                 For Each rowView As System.Data.DataRowView In rdvRows
 

@@ -348,7 +348,7 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
 
       Dim xlData As DataView
 
-      xlData = ReadFromExcel(txtFilePath.Text).AsDataView()
+      xlData = ReadFromExcel(txtFilePath.Text).DefaultView
 
       For Each drv As DataRowView In xlData
         intpct = (cnt) * (100 / xlData.Count)

@@ -751,7 +751,7 @@ Public Class frmInfo
             Dim oEntry As New Entry
 
             Select Case barcodeAction
-                Case CStr(barcodeActions.SelfCheckIn) 'SelfCheckIn
+                Case CStr(BARCODE_ACTION_CHECKIN) 'SelfCheckIn
                     If myEntry.VisitStatus = Entry.entrystatus.Registered Then
                         myEntry.CopyTo(oEntry)
                         oEntry.VisitStatus = Entry.entrystatus.CheckedIn
@@ -807,7 +807,7 @@ Public Class frmInfo
                     End Try
 
 
-                Case CStr(barcodeActions.SelfCheckOut) 'Self checkOut
+                Case CStr(BARCODE_ACTION_CHECKOUT) 'Self checkOut
                     lCheckOutID.Add(myEntry.Id)
 
                     ' Check-out changes the stored state of the existing visit; no new entry is
@@ -827,7 +827,7 @@ Public Class frmInfo
                 Case CStr(barcodeActions.EmployeeActive)
                     'Do not do anything
 
-                Case CStr(barcodeActions.SelfPreChecked)
+                Case CStr(BARCODE_ACTION_CHECKINAGAIN)
                     'do four in one
                     'CHECKIN: (Ei sjekket inn og ny pågår og NB Gjelder ikke for forhåndsregistrerte)
                     myEntry.CopyToNewVisit(oEntry)

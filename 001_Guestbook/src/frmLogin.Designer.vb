@@ -78,7 +78,7 @@ Partial Class frmLogin
         'OK
         '
         resources.ApplyResources(Me.OK, "OK")
-        Me.OK.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.OK.DialogResult = System.Windows.Forms.DialogResult.None
         Me.OK.Name = "OK"
         '
         'Cancel

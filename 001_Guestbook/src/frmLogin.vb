@@ -71,12 +71,12 @@ Public Class frmLogin
             Dim cn As SqlConnection = DataAccess.ConnectionManager.GetConnection
             cn.Close() 'close database
             Me.Cursor = Cursors.Default
-            Close()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             MsgBox(My.Resources.ERR_DB_UNABLETO_OPEN & Environment.NewLine & ex.Message)
-            ' OK has DialogResult OK, so resetting it to None keeps the form open after the click.
+            ' Only a working connection sets DialogResult OK (which closes the dialog), so it stays open.
             Me.DialogResult = Windows.Forms.DialogResult.None
             If count > 3 Then
                 Me.DialogResult = Windows.Forms.DialogResult.Cancel

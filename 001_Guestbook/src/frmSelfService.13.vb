@@ -85,7 +85,7 @@ Inherits System.Windows.Forms.Form
 
         Select Case sA
 
-          Case barcodeActions.SelfCheckIn
+          Case BARCODE_ACTION_CHECKIN
 
             If ovisit.VisitStatus = VisitStates.deleted Then
 
@@ -193,7 +193,7 @@ Inherits System.Windows.Forms.Form
             End If
 
 
-          Case barcodeActions.SelfCheckOut
+          Case BARCODE_ACTION_CHECKOUT
 
             itemList.Add(ovisit.Id)
 
@@ -249,7 +249,7 @@ Inherits System.Windows.Forms.Form
           ' No action here. The flow falls through to the success sound below.
           Case barcodeActions.SelfDelete
 
-          Case barcodeActions.SelfPreChecked
+          Case BARCODE_ACTION_CHECKINAGAIN
 
             ' A pre-checked visit always gets a new record with fresh check-in and registration
             ' times.

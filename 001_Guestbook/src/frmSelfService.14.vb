@@ -226,7 +226,7 @@ Partial Public Class frmSelfService
     ''' </summary>
     Sub UploadFileUsingFTP()
         Try
-            Dim SourceFilePath As String = My.Settings.EvacFilePath
+            Dim SourceFilePath As String = globalsettings.EvakFilePath
             Dim SourceFileInfo As New IO.FileInfo(SourceFilePath)
             Dim TmpFolderPath As String = My.Application.Info.DirectoryPath & "\tmp"
             Try

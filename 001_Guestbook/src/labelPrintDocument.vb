@@ -219,9 +219,9 @@ Public Class labelPrintDocument
     Dim drawingCanvas As RectangleF
     Dim grfx As Graphics
     Dim ImageHeight As Single
-    ' VisibleClipBounds of the printer measurement graphics gives the printable area that all
-    ' positions are laid out in, and it measures text; drawing goes to e.Graphics.
-    grfx = Me.PrinterSettings.CreateMeasurementGraphics ' measure the canvas 
+    ' VisibleClipBounds of the page graphics gives the printable area that all positions are
+    ' laid out in, and it measures text (Mono has no PrinterSettings.CreateMeasurementGraphics).
+    grfx = e.Graphics ' measure the canvas 
     Try
       ' Image precedence: on the visitor label with LabelImgVisitor, the guest photo, then the
       ' company's label logo, then the template image; otherwise the logo, then the template

@@ -73,10 +73,12 @@ Module modAppTools
             pd.ListIndex = 0
 
             ' The paper size is checked before anything is printed or previewed. Any other size
-            ' shows the format message and prints nothing.
+            ' shows the format message and prints nothing. Mono gives the A sizes of a CUPS
+            ' printer as Custom, so their names count too.
             If pd.DefaultPageSettings.PaperSize.Kind = Drawing.Printing.PaperKind.A4 Or _
             pd.DefaultPageSettings.PaperSize.Kind = Drawing.Printing.PaperKind.A3 Or _
-            pd.DefaultPageSettings.PaperSize.Kind = Drawing.Printing.PaperKind.A5 Then
+            pd.DefaultPageSettings.PaperSize.Kind = Drawing.Printing.PaperKind.A5 Or _
+            New String() {"A4", "A3", "A5"}.Contains(pd.DefaultPageSettings.PaperSize.PaperName) Then
                 If f = 0 Then
 
                     If preview Then

@@ -490,8 +490,9 @@ Public Class subfrmEmployee
 		ListDataGridView.Columns("UserId").Visible = False
 		ListDataGridView.Columns("EmployeeNo").Visible = False
 		ListDataGridView.Columns("RegFunction").Visible = False
-		ListDataGridView.Columns("BarCode").Visible = False
-		ListDataGridView.Columns("img").Visible = False
+		ListDataGridView.Columns("Barcode").Visible = False
+		' Mono sizes columns from every cell, a hidden one too, and cannot format an empty image cell.
+		ListDataGridView.Columns.Remove("img")
 		ListDataGridView.Columns("CompanyId").Visible = False
 		ListDataGridView.Columns("InStatus").Visible = False
 		ListDataGridView.Columns("InDate").Visible = False

@@ -1206,7 +1206,8 @@ Partial Class subfrmSetup
         '
         'SynchronizeAtDateTimePicker
         '
-        Me.SynchronizeAtDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.CompanyBindingSource, "SynchronizeAt", True))
+        ' Mono's Binding drops the formattingEnabled argument, so a new company's empty time would throw.
+        Me.SynchronizeAtDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.CompanyBindingSource, "SynchronizeAt", True) With {.FormattingEnabled = True})
         Me.SynchronizeAtDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Time
         Me.SynchronizeAtDateTimePicker.Location = New System.Drawing.Point(320, 228)
         Me.SynchronizeAtDateTimePicker.Name = "SynchronizeAtDateTimePicker"

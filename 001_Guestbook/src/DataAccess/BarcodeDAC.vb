@@ -104,7 +104,7 @@ Namespace DataAccess
                 Try
                     seek.ValidateKey()
                 Catch
-                    seek.ValidateKey()
+                    CType(seek, LANBETEC.Guestbook.Utilities.License).ValidateKey()
                 End Try
             End If
             If Not seek.HasBarcode Then

@@ -392,7 +392,7 @@ Public NotInheritable Class Barcodes
             Dim oEntryNewVisit As New Entry
 
             Select Case action
-                Case CType(barcodeActions.AdminCheckIn, String)
+                Case CStr(BARCODE_ACTION_CHECKIN)
                     If oEntry.VisitStatus = 0 Then ' existing pre check-in
                         oEntry.CopyTo(oEntryNewVisit)
                         oEntryNewVisit.VisitStatus = 1
@@ -475,7 +475,7 @@ Public NotInheritable Class Barcodes
                         HandleError(ex.Message, 0, "Barcodes.HandleBarcodeInput()", 1)
                     End Try
 
-                Case CType(barcodeActions.AdminCheckOut, String)
+                Case CStr(BARCODE_ACTION_CHECKOUT)
                     lBarcodes.Add(oEntry.Id)
                     ' State 2 is written for the scanned visit's Id. No mail or SMS alerts are
                     ' sent on check-out, and the barrier opens before the message is shown.
@@ -512,7 +512,7 @@ Public NotInheritable Class Barcodes
                         HandleError(ex.Message, 0, "Barcodes.HandleBarcodeInput()", 1)
                     End Try
 
-                Case CType(barcodeActions.AdminManual, String)
+                Case CStr(BARCODE_ACTION_EDIT)
                     frmNewManual.SetupFields(oEntry, False, False)
                     If frmNewManual.ShowDialog(MDIMain) = System.Windows.Forms.DialogResult.OK Then
                         oEntryNewVisit = frmNewManual.GetEntry
@@ -523,7 +523,7 @@ Public NotInheritable Class Barcodes
                             subfrmIn.ReloadList()
                         End If
                     End If
-                Case CType(barcodeActions.AdminPreChecked, String)
+                Case CStr(BARCODE_ACTION_CHECKINAGAIN)
                     ' Always creates a new visit checked in now. Unlike the check-in case, no
                     ' barrier is opened.
                     oEntry.CopyToNewVisit(oEntryNewVisit)

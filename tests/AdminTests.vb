@@ -1,0 +1,433 @@
+Imports System.Data.SqlClient
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports Guestbook
+Imports Guestbook.Types
+Imports Guestbook.DataAccess
+Imports LANBETEC.Guestbook.Utilities
+
+''' <summary>
+''' Jobs 1, 3, 21, 22 and 25: the sign-in dialog, the licence screen, the employee register, the
+''' import of employees from the directory and the info screen, on the database fixture. The
+''' directory is Debian's slapd, which the test of job 22 starts on a free port of 127.0.0.1.
+''' </summary>
+<Collection("Database")>
+Public Class AdminTests
+
+#Region " Helpers "
+
+    ''' <summary>
+    ''' Runs action while a timer answers each modal form it opens. A message box is noted and
+    ''' answered Yes where it asks, else closed. The program's own dialogs go to fill once no message
+    ''' box is open (a dialog still loading may wait on one), posted to the form so the timer goes
+    ''' on answering the boxes fill opens, and not again while fill runs.
+    ''' </summary>
+    Private Shared Function Answering(ByVal action As Action, ByVal fill As Action(Of Form)) As List(Of String)
+        Dim lMessages As New List(Of String)
+        Dim hBusy As New HashSet(Of Form)
+        Dim tmr As New Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 Dim lModal As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
+                                 Dim lBoxes As List(Of Form) = lModal.Where(Function(f) f.GetType.Assembly IsNot GetType(MDIMain).Assembly).ToList
+                                 For Each f As Form In lBoxes
+                                     ' Mono's message box draws its text, kept in a field of its own.
+                                     Dim fiText As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                     lMessages.Add(If(fiText Is Nothing, f.Text, CStr(fiText.GetValue(f))))
+                                     Dim fiButtons As FieldInfo = f.GetType.GetField("msgbox_buttons", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                     Dim oButtons As Object = If(fiButtons Is Nothing, Nothing, fiButtons.GetValue(f))
+                                     If {MessageBoxButtons.YesNo, MessageBoxButtons.YesNoCancel}.Contains(If(oButtons, MessageBoxButtons.OK)) Then f.DialogResult = DialogResult.Yes Else f.Close()
+                                 Next
+                                 If lBoxes.Count > 0 Then Return
+                                 For Each f As Form In lModal.Where(Function(d) Not hBusy.Contains(d))
+                                     hBusy.Add(f)
+                                     f.BeginInvoke(New MethodInvoker(Sub()
+                                                                         Try
+                                                                             fill(f)
+                                                                         Finally
+                                                                             hBusy.Remove(f)
+                                                                         End Try
+                                                                     End Sub))
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            action()
+        Finally
+            tmr.Stop()
+            tmr.Dispose()
+        End Try
+        Return lMessages
+    End Function
+
+    ''' <summary>Calls a form's Private event handler, as a click on the control would.</summary>
+    Private Shared Sub Click(ByVal frm As Form, ByVal sHandler As String)
+        frm.GetType.GetMethod(sHandler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' The program's main window. Its Load is the start-up the fixture has already done (sign-in,
+    ''' database update, loading), so it is taken off before the window is first shown.
+    ''' </summary>
+    Private Shared Function MainWindow() As MDIMain
+        Dim main As MDIMain = Global.Guestbook.My.MyProject.Forms.MDIMain
+        GetType(Form).GetEvent("Load").RemoveEventHandler(main, [Delegate].CreateDelegate(GetType(EventHandler), main, "MDIMain_Load"))
+        Return main
+    End Function
+
+    ''' <summary>The state a valid licence with the info screen leaves, on a key of the test's own.</summary>
+    Private Shared Function InfoLicence() As LicenceKey
+        Dim lk As New LicenceKey
+        GetType(License).GetField("iStatus", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(lk, License.KeyStatus.Valid)
+        GetType(License).GetField("oInfo", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(lk, True)
+        Return lk
+    End Function
+
+    Private Shared Function NewCompany(ByVal sName As String) As Company
+        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = sName, .Location = "1"}
+        colCompanies.Save(oCompany)
+        colCompanies.LoadCompanies()
+        Return oCompany
+    End Function
+
+    Private Shared Function Unique() As String
+        Return Guid.NewGuid.ToString("N").Substring(0, 8)
+    End Function
+
+#End Region
+
+#Region " Job 1: sign in "
+
+    ''' <summary>The ini as an earlier sign-in with a SQL login leaves it beside the fixture's.</summary>
+    Private Shared Sub SqlLoginIni()
+        Dim sIni As String = My.Application.Info.DirectoryPath & "\Guestbook.ini"
+        Ini.WriteIni(sIni, "Data", "DontShowLogin", "False")
+        Ini.WriteIni(sIni, "Data", "Remember", "False")
+    End Sub
+
+    ''' <summary>
+    ''' Signs in through the login dialog as MDIMain_Load shows it: SQL login from the ini, name
+    ''' and password typed, and the program's connection then opens the database.
+    ''' </summary>
+    <Fact>
+    Public Sub SignIn_TypedLoginConnects()
+        SqlLoginIni()
+        Dim res As DialogResult
+        Dim frm As New frmLogin
+        Try
+            Dim lMessages As List(Of String) = Answering(Sub() res = frm.ShowDialog(),
+                                                         Sub(f)
+                                                             Assert.True(frm.chkTrusted.Checked)
+                                                             frm.UsernameTextBox.Text = "sa"
+                                                             frm.PasswordTextBox.Text = "Passw0rd"
+                                                             frm.OK.PerformClick()
+                                                         End Sub)
+            Assert.Empty(lMessages)
+            Assert.Equal(DialogResult.OK, res)
+            Using con As SqlConnection = ConnectionManager.GetConnection()
+                Assert.Equal(ConnectionState.Open, con.State)
+                Assert.Equal("Guestbook", con.Database)
+            End Using
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A wrong password keeps the dialog open with the program's message and the server's reason;
+    ''' the fourth failure cancels the dialog (and so the start).
+    ''' </summary>
+    <Fact>
+    Public Sub SignIn_WrongPasswordIsRefusedAndTheFourthTryCancels()
+        SqlLoginIni()
+        Dim iTries As Integer = 0
+        Dim res As DialogResult
+        Dim frm As New frmLogin
+        Try
+            Dim lMessages As List(Of String) = Answering(Sub() res = frm.ShowDialog(),
+                                                         Sub(f)
+                                                             iTries += 1
+                                                             If iTries > 6 Then f.Close() : Return
+                                                             frm.UsernameTextBox.Text = "sa"
+                                                             frm.PasswordTextBox.Text = "Feil" & Unique()
+                                                             frm.OK.PerformClick()
+                                                         End Sub)
+            Assert.Equal(DialogResult.Cancel, res)
+            Assert.Equal(4, iTries)
+            Assert.Equal(4, lMessages.Count)
+            Assert.All(lMessages, Sub(s) Assert.StartsWith(Global.Guestbook.My.Resources.ERR_DB_UNABLETO_OPEN & Environment.NewLine & "Login failed for user 'sa'.", s))
+        Finally
+            frm.Dispose()
+            ConnectionManager.Password = "Passw0rd"
+            ConnectionManager.MakeConnectionString()
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Job 3: licence "
+
+    ''' <summary>
+    ''' A key that is not valid for the company is not taken: the screen shows it as invalid, keeps
+    ''' Continue off and the main window locked, and the stored licence does not validate.
+    ''' </summary>
+    <Fact>
+    Public Sub Licence_InvalidKeyIsRefusedAndTheProgramStaysLocked()
+        Dim main As MDIMain = MainWindow()
+        Dim frm As New subfrmLicence
+        Try
+            ' The screen validates the stored (empty) licence, which may say so in a message box.
+            CloseDialogs(Sub() frm.Show())
+            frm.txtLicence.Text = "ABCDE-FGHIJ-KLMNO-PQRST-UVWXY"
+            frm.txtCompany.Text = "Lisens AS"
+            Dim lMessages As List(Of String) = CloseDialogs(Sub() Click(frm, "btnUseLicence_Click"))
+
+            Assert.Empty(lMessages)
+            Assert.StartsWith(PMSG(Global.Guestbook.My.Resources.LICENSE_INVALID, ""), frm.lblLicence.Text)
+            Assert.False(frm.btnContinue.Enabled)
+            Assert.All(main.Controls.Cast(Of Control).Where(Function(c) Not TypeOf c Is MdiClient), Sub(c) Assert.False(c.Enabled))
+
+            Dim lk As LicenceKey = LicenseDAC.GetLicense()
+            CloseDialogs(Sub() Assert.ThrowsAny(Of Exception)(Sub() lk.ValidateKey()))
+            Assert.NotEqual(License.KeyStatus.Valid, lk.Status)
+        Finally
+            frm.Dispose()
+            UnLockApplication()
+            LicenseDAC.RegisterLicense(New LicenceKey("") With {.Company = ""})
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Job 21: employee register "
+
+    ''' <summary>
+    ''' A new employee through the register's New button and its dialog, found again by the search
+    ''' and deleted from the list after the question is answered Yes.
+    ''' </summary>
+    <Fact>
+    Public Sub Employees_NewSearchDelete()
+        Dim oCompany As Company = NewCompany("Ansatt AS")
+        Dim sLast As String = "Hansen" & Unique()
+        Dim frm As New subfrmEmployee
+        Try
+            Assert.Empty(Answering(Sub() frm.Show(), Nothing))
+            Dim lMessages As List(Of String) = Answering(Sub() Click(frm, "btnNew_Click"),
+                                                         Sub(f)
+                                                             Dim dlg As frmNewEmployee = CType(f, frmNewEmployee)
+                                                             dlg.cboCompany.SelectedItem = colCompanies(oCompany.ID)
+                                                             ' Typed as a user types: each box has the focus while it is filled.
+                                                             For Each kv In {Tuple.Create(dlg.txtFirstName, "Per"), Tuple.Create(dlg.txtLastName, sLast),
+                                                                             Tuple.Create(dlg.txtTitle, "Daglig leder"), Tuple.Create(dlg.txtMobile, "90000002")}
+                                                                 kv.Item1.Focus()
+                                                                 kv.Item1.Text = kv.Item2
+                                                             Next
+                                                             dlg.btnOk.Focus()
+                                                             dlg.btnOk.PerformClick()
+                                                         End Sub)
+            ' The stored licence is the empty one (none may be made): the dialog's validations of
+            ' it say so, and nothing else is shown.
+            Assert.All(lMessages, Sub(sMsg) Assert.Equal("Invalid options string entered", sMsg))
+            Dim oSaved As Employee = Assert.Single(EmployeeDAC.GetList(oCompany.ID))
+            Assert.Equal("Per " & sLast, oSaved.Name)
+            Assert.Equal("Daglig leder", oSaved.Title)
+            Assert.Equal("90000002", oSaved.Mobile)
+
+            frm.txtSearchText.Text = sLast
+            Click(frm, "btnSearch_Click")
+            Dim rw As DataGridViewRow = Assert.Single(frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
+            Assert.Equal(oSaved.Id, CStr(rw.Cells("Id").Value))
+            Assert.Equal("Ansatt AS", CStr(rw.Cells("CompanyName").Value))
+
+            frm.ListDataGridView.ClearSelection()
+            rw.Selected = True
+            lMessages = Answering(Sub() Click(frm, "btnDelete_Click"), Nothing)
+            Assert.Single(lMessages)
+            Assert.Empty(EmployeeDAC.GetList(oCompany.ID))
+            Assert.Empty(frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
+        Finally
+            frm.Dispose()
+            Global.Guestbook.My.MyProject.Forms.frmNewEmployee = Nothing
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Job 22: employees from the directory "
+
+    ''' <summary>
+    ''' Starts Debian's slapd on a free port of 127.0.0.1 in its own folder, with the directory
+    ''' attributes the program reads that are not in the standard schemas (the Active Directory
+    ''' ones, with their AD OIDs) and the given entries under dc=guestbook,dc=test. The caller
+    ''' ends the process.
+    ''' </summary>
+    Private Shared Function StartDirectory(ByVal sFolder As String, ByVal sEntries As String, ByRef iPort As Integer) As Process
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        iPort = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Directory.CreateDirectory(Path.Combine(sFolder, "db"))
+        Dim sSchema As String = Path.Combine(sFolder, "ad.schema")
+        File.WriteAllText(sSchema, String.Join(vbLf,
+            "attributetype ( 1.2.840.113556.1.4.221 NAME 'sAMAccountName' SYNTAX 1.3.6.1.4.1.1466.115.121.1.15 SINGLE-VALUE )",
+            "attributetype ( 1.2.840.113556.1.4.656 NAME 'userPrincipalName' SYNTAX 1.3.6.1.4.1.1466.115.121.1.15 SINGLE-VALUE )",
+            "attributetype ( 1.2.840.113556.1.4.35 NAME 'employeeID' SYNTAX 1.3.6.1.4.1.1466.115.121.1.15 SINGLE-VALUE )",
+            "attributetype ( 1.2.840.113556.1.2.141 NAME 'department' SYNTAX 1.3.6.1.4.1.1466.115.121.1.15 SINGLE-VALUE )",
+            "attributetype ( 1.2.840.113556.1.2.464 NAME 'wWWHomePage' SYNTAX 1.3.6.1.4.1.1466.115.121.1.15 SINGLE-VALUE )",
+            "objectclass ( 1.3.6.1.4.1.4203.666.100.1 NAME 'adUser' AUXILIARY MAY ( sAMAccountName $ userPrincipalName $ employeeID $ department $ wWWHomePage ) )", ""))
+        Dim sConf As String = Path.Combine(sFolder, "slapd.conf")
+        File.WriteAllText(sConf, String.Join(vbLf,
+            "include /etc/ldap/schema/core.schema", "include /etc/ldap/schema/cosine.schema",
+            "include /etc/ldap/schema/inetorgperson.schema", "include " & sSchema,
+            "pidfile " & Path.Combine(sFolder, "slapd.pid"), "modulepath /usr/lib/ldap", "moduleload back_mdb",
+            "database mdb", "suffix ""dc=guestbook,dc=test""", "rootdn ""cn=admin,dc=guestbook,dc=test""",
+            "rootpw Hemmelig1", "directory " & Path.Combine(sFolder, "db"), ""))
+        Dim sLdif As String = Path.Combine(sFolder, "entries.ldif")
+        File.WriteAllText(sLdif, "dn: dc=guestbook,dc=test" & vbLf & "objectClass: dcObject" & vbLf & "objectClass: organization" & vbLf &
+                                 "o: Guestbook" & vbLf & "dc: guestbook" & vbLf & vbLf & sEntries)
+        Using pAdd As Process = Process.Start(New ProcessStartInfo("/usr/sbin/slapadd", "-f " & sConf & " -l " & sLdif) With {.UseShellExecute = False})
+            pAdd.WaitForExit()
+            Assert.Equal(0, pAdd.ExitCode)
+        End Using
+        Dim p As Process = Process.Start(New ProcessStartInfo("/usr/sbin/slapd", "-d 0 -f " & sConf & " -h ldap://127.0.0.1:" & iPort & "/") With {.UseShellExecute = False})
+        For i As Integer = 1 To 100
+            Try
+                Using c As New TcpClient("127.0.0.1", iPort)
+                End Using
+                Return p
+            Catch ex As SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        p.Kill()
+        Throw New Exception("slapd did not start")
+    End Function
+
+    Private Shared Function Person(ByVal sCn As String, ParamArray sValues() As String) As String
+        Return "dn: cn=" & sCn & ",dc=guestbook,dc=test" & vbLf & "objectClass: inetOrgPerson" & vbLf & "objectClass: adUser" & vbLf &
+               "cn: " & sCn & vbLf & String.Join(vbLf, sValues) & vbLf & vbLf
+    End Function
+
+    ''' <summary>
+    ''' The synchronisation MDIMain_Load runs for a company set to synchronise: the people of the
+    ''' directory become its employees (by account name, else principal name), a skipped account
+    ''' is left out, an employee whose account left the directory is deleted, a manual one kept.
+    ''' </summary>
+    <Fact>
+    Public Sub Directory_SynchronizeMakesEmployeesOfThePeople()
+        Dim sFolder As String = Path.Combine(Path.GetTempPath(), "guestbook-ldap-" & Unique())
+        Dim iPort As Integer
+        Dim pSlapd As Process = StartDirectory(sFolder,
+            Person("Kari Nordmann", "sn: Nordmann", "givenName: Kari", "displayName: Kari Nordmann", "sAMAccountName: kari",
+                   "employeeID: 1001", "department: Resepsjon", "title: Leder", "telephoneNumber: 22000001", "mobile: 90000001",
+                   "mail: kari@guestbook.test", "wWWHomePage: http://guestbook.test/kari") &
+            Person("Ola Hansen", "sn: Hansen", "givenName: Ola", "displayName: Ola Hansen", "userPrincipalName: ola@guestbook.test") &
+            Person("Skjult Person", "sn: Person", "sAMAccountName: skjult"), iPort)
+        Try
+            Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Katalog AS", .Location = "1",
+                                              .Synchronize = True, .Schema = True, .SchemaPath = "127.0.0.1:" & iPort & "/dc=guestbook,dc=test",
+                                              .Login = True, .UserName = "cn=admin,dc=guestbook,dc=test", .Password = "Hemmelig1",
+                                              .ObjectCategory = True, .ObjectCategoryName = "(objectClass=person)"}
+            colCompanies.Save(oCompany)
+            EmployeeDAC.Save(New Employee With {.Id = Guid.NewGuid.ToString, .UserName = "sluttet", .Name = "Sluttet Ansatt", .CompanyId = oCompany.ID})
+            EmployeeDAC.Save(New Employee With {.Id = Guid.NewGuid.ToString, .Name = "Manuell Ansatt", .CompanyId = oCompany.ID})
+            Using cmd As New SqlCommand("Insert into EmployeeSkip (UserId, Company, Name) Values (@Id, @Company, @Name)", ConnectionManager.GetConnection)
+                cmd.Parameters.AddWithValue("@Id", "skjult")
+                cmd.Parameters.AddWithValue("@Company", oCompany.ID)
+                cmd.Parameters.AddWithValue("@Name", "Skjult Person")
+                cmd.ExecuteNonQuery()
+                cmd.Connection.Close()
+            End Using
+
+            ' As MDIMain_Load: each company read from the database that is set to synchronise.
+            Dim oLoaded As Company = colCompanies.LoadCompanies()(oCompany.ID)
+            Assert.True(oLoaded.Synchronize)
+            Dim adSync As New ADSynchronizer()
+            adSync.Synchronize(oLoaded)
+
+            Dim lEmployees As List(Of Employee) = EmployeeDAC.GetList(oCompany.ID)
+            Assert.Equal({"", "kari", "ola@guestbook.test"}, lEmployees.Select(Function(e) e.UserName).OrderBy(Function(s) s).ToArray())
+            Dim oKari As Employee = lEmployees.Single(Function(e) e.UserName = "kari")
+            Assert.Equal("Kari Nordmann", oKari.Name)
+            Assert.Equal("Kari", oKari.FirstName)
+            Assert.Equal("Nordmann", oKari.LastName)
+            Assert.Equal("1001", oKari.EmployeeNo)
+            Assert.Equal("Resepsjon", oKari.Department)
+            Assert.Equal("Leder", oKari.Title)
+            Assert.Equal("22000001", oKari.Phone)
+            Assert.Equal("90000001", oKari.Mobile)
+            Assert.Equal("kari@guestbook.test", oKari.MailAddress)
+            Assert.Equal("http://guestbook.test/kari", oKari.WebAddress)
+            Assert.Equal("Manuell Ansatt", lEmployees.Single(Function(e) e.UserName = "").Name)
+
+            ' A second run updates the same rows rather than adding new ones.
+            adSync.Synchronize(oLoaded)
+            Assert.Equal(3, EmployeeDAC.GetList(oCompany.ID).Count)
+
+            ' A directory that refuses the login stops the run with the program's message, and no
+            ' employee is removed.
+            oLoaded.Password = "Feil"
+            Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Sub() adSync.Synchronize(oLoaded))
+            Assert.StartsWith(Global.Guestbook.My.Resources.ERR_AD_COULDNOTCONNECT, ex.Message)
+            Assert.Equal(3, EmployeeDAC.GetList(oCompany.ID).Count)
+        Finally
+            pSlapd.Kill()
+            pSlapd.WaitForExit()
+            Directory.Delete(sFolder, True)
+        End Try
+    End Sub
+
+#End Region
+
+#Region " Job 25: info screen "
+
+    ''' <summary>
+    ''' The info screen opened from the main window's Info button with a licence that has the info
+    ''' screen: its scrolling text holds the public message and the in-list message once for the
+    ''' visitor on site, with the visitor's name put in. A second click closes it.
+    ''' </summary>
+    <Fact>
+    Public Sub Info_ScrollingTextShowsMessagesAndVisitors()
+        Dim sName As String = "Kari " & Unique()
+        Dim oCompany As Company = NewCompany("Info AS")
+        Dim oVisit As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .InDate = Now,
+                                      .CompanyId = oCompany.ID, .Value1 = sName}
+        Assert.True(VisitsDAC.SaveEntry(oVisit))
+        Dim sField As String = fh.Fields.First(Function(f) f.StoreIndex = 1).Name
+        Dim lInfo As New List(Of Info) From {
+            New Info With {.Id = Guid.NewGuid.ToString, .Name = "Velkommen", .Type = Info.InfoType.PublicInfo, .DisplayOrder = 1, .Message = "Velkommen til Info AS"},
+            New Info With {.Id = Guid.NewGuid.ToString, .Name = "Besøkende", .Type = Info.InfoType.InListInfo, .DisplayOrder = 2, .Message = "Hei [" & sField & "]!"},
+            New Info With {.Id = Guid.NewGuid.ToString, .Name = "Av", .Type = Info.InfoType.None, .DisplayOrder = 3, .Message = "Ikke vist"}}
+        InfoDAC.Save(lInfo)
+        Dim bScroll As Boolean = Global.Guestbook.My.MySettings.Default.InfoScroll
+        Global.Guestbook.My.MySettings.Default.InfoScroll = True
+        Dim main As MDIMain = MainWindow()
+        Try
+            main.Show()
+            Dim lk As LicenceKey = InfoLicence()
+            GetType(MDIMain).GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(main, lk)
+            ' As MDIMain_Load leaves the button for the licence.
+            main.btnInfo.Enabled = lk.HasInfo
+            CloseDialogs(Sub() main.btnInfo.PerformClick())
+            Dim frm As frmInfo = Application.OpenForms.OfType(Of frmInfo).Single()
+            Assert.Equal("Stop Info", main.btnInfo.Text)
+            Dim sText As String = frm.lblInfo.Text
+            Assert.Contains("Velkommen til Info AS", sText)
+            Assert.Contains("Hei " & sName & "!", sText)
+            Assert.DoesNotContain("Ikke vist", sText)
+
+            main.btnInfo.PerformClick()
+            Assert.Empty(Application.OpenForms.OfType(Of frmInfo))
+            Assert.Equal("Start Info", main.btnInfo.Text)
+        Finally
+            Global.Guestbook.My.MySettings.Default.InfoScroll = bScroll
+            For Each inf As Info In lInfo
+                InfoDAC.Delete(inf)
+            Next
+            VisitsDAC.ChangeCheckState(New List(Of String) From {oVisit.Id}, Entry.State.Deleted)
+        End Try
+    End Sub
+
+#End Region
+
+End Class

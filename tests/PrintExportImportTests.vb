@@ -1,0 +1,472 @@
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Guestbook
+Imports Guestbook.DataAccess
+Imports LANBETEC.Guestbook.Utilities.Excel
+
+''' <summary>
+''' Jobs 10 (labels, parking permit, visitor list and Wi-Fi slip printed on the CUPS PDF printer
+''' GuestbookPDF), 9 (export of the log to Excel), 11 (visitor import), 23 (employee import) and
+''' 7 (changing the check-in time on the log screen). Needs the database fixture and a CUPS
+''' printer GuestbookPDF made with printer-driver-cups-pdf, set as the default destination.
+''' </summary>
+<Collection("Database")>
+Public Class PrintExportImportTests
+
+    Private Const PDF_PRINTER As String = "GuestbookPDF"
+
+#Region " Helpers "
+
+    ''' <summary>
+    ''' A company of its own at location "1", read again as MDIMain_Load reads companies and
+    ''' locations.
+    ''' </summary>
+    Private Shared Function AddCompany(ByVal sName As String) As Types.Company
+        Dim oCompany As New Types.Company With {.ID = Guid.NewGuid.ToString, .Name = sName, .Location = "1"}
+        colCompanies.Save(oCompany)
+        colCompanies.LoadCompanies()
+        LocationDAC.Load()
+        Return oCompany
+    End Function
+
+    ''' <summary>
+    ''' A company of its own at location "1" and a checked-in visitor there.
+    ''' </summary>
+    Private Shared Function AddVisit(ByVal sName As String) As Types.Entry
+        Dim oCompany As Types.Company = AddCompany("Trykk AS")
+        ' Whole seconds, as the export writes them.
+        Dim dIn As Date = Now
+        dIn = dIn.AddTicks(-(dIn.Ticks Mod TimeSpan.TicksPerSecond))
+        Dim oVisit As New Types.Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Types.Entry.State.OnSite, .InDate = dIn,
+                                            .CompanyId = oCompany.ID, .Value1 = sName, .Barcode = Types.Barcodes.CreateBarcode()}
+        Assert.True(VisitsDAC.SaveEntry(oVisit))
+        Return oVisit
+    End Function
+
+    ''' <summary>
+    ''' The log screen loaded as the program loads it, listing every visit, with one visit selected.
+    ''' </summary>
+    Private Shared Function OpenLog(ByVal sId As String) As subfrmLog
+        Dim frm As New subfrmLog()
+        ' A form that is never shown gets no BindingContext under Mono, and its grid no rows.
+        frm.BindingContext = New BindingContext
+        Invoke(frm, "subfrmLog_Load")
+        frm.ReloadList(New Types.Search)
+        frm.ListDataGridView.ClearSelection()
+        frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Id").Value) = sId).Selected = True
+        Return frm
+    End Function
+
+    ''' <summary>
+    ''' The label and parking printers and their margins, as the set-up screen stores them.
+    ''' </summary>
+    Private Shared Sub UsePdfPrinter()
+        With Global.Guestbook.My.MySettings.Default
+            .LabelPrinter = PDF_PRINTER
+            .ParkingPrinter = PDF_PRINTER
+            .LabelLeftMarg = "10"
+            .LabelTopMarg = "10"
+            .ParkingLeftMarg = "10"
+            .ParkingTopMarg = "10"
+        End With
+    End Sub
+
+    Private Shared Sub Invoke(ByVal frm As Object, ByVal sHandler As String)
+        frm.GetType().GetMethod(sHandler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(frm, New Object() {frm, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs a print action and returns the text of each new PDF that cups-pdf writes (in the
+    ''' user's ~/PDF, or the ANONYMOUS spool folder) holding sMark, waiting until iCount have come;
+    ''' other tests' jobs may come out meanwhile. The PDFs taken are removed.
+    ''' </summary>
+    Private Shared Function PrintedPdfTexts(ByVal iCount As Integer, ByVal sMark As String, ByVal action As Action, ByRef lDialogs As List(Of String)) As List(Of String)
+        Dim lFolders As String() = {IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"), "/var/spool/cups-pdf/ANONYMOUS"}
+        Dim lSeen As New HashSet(Of String)(PdfFiles(lFolders))
+        Dim lTexts As New List(Of String)
+        lDialogs = CloseMessages(action)
+        Dim dEnd As Date = Now.AddSeconds(60)
+        Do While lTexts.Count < iCount AndAlso Now < dEnd
+            Threading.Thread.Sleep(500)
+            For Each sFile As String In PdfFiles(lFolders).Where(Function(f) Not lSeen.Contains(f)).ToList
+                ' Ghostscript writes the file as it goes: one pdftotext cannot read yet is tried again.
+                Dim sText As String = PdfText(sFile)
+                If sText Is Nothing Then Continue For
+                lSeen.Add(sFile)
+                If sText.Contains(sMark) Then
+                    lTexts.Add(sText)
+                    IO.File.Delete(sFile)
+                End If
+            Next
+        Loop
+        Return lTexts
+    End Function
+
+    ''' <summary>
+    ''' As TestSupport.CloseDialogs, but notes the message text too (Mono's message box keeps it in
+    ''' a field, not in a control).
+    ''' </summary>
+    Private Shared Function CloseMessages(ByVal action As Action) As List(Of String)
+        Dim lDialogs As New List(Of String)
+        Dim tmrDialogs As New Timer With {.Interval = 200}
+        AddHandler tmrDialogs.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                            If f.Modal Then
+                                                Dim sText As String = String.Join(" ", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f))))
+                                                lDialogs.Add(f.Text & ": " & sText)
+                                                f.Close()
+                                            End If
+                                        Next
+                                    End Sub
+        tmrDialogs.Start()
+        Try
+            action()
+        Finally
+            tmrDialogs.Stop()
+            tmrDialogs.Dispose()
+        End Try
+        Return lDialogs
+    End Function
+
+    Private Shared Function PdfFiles(ByVal lFolders As String()) As List(Of String)
+        Return lFolders.Where(Function(d) IO.Directory.Exists(d)).SelectMany(Function(d) IO.Directory.GetFiles(d, "*.pdf")).ToList
+    End Function
+
+    ''' <summary>
+    ''' The PDF's text, or Nothing while the file is not a whole PDF yet.
+    ''' </summary>
+    Private Shared Function PdfText(ByVal sFile As String) As String
+        Dim psi As New ProcessStartInfo("pdftotext", """" & sFile & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        Using p As Process = Process.Start(psi)
+            Dim sText As String = p.StandardOutput.ReadToEnd()
+            p.StandardError.ReadToEnd()
+            p.WaitForExit()
+            Return If(p.ExitCode = 0, sText, Nothing)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' A company of its own at location "1" with one employee, for the imports.
+    ''' </summary>
+    Private Shared Function AddCompanyWithEmployee(ByRef oEmployee As Types.Employee) As Types.Company
+        Dim oCompany As Types.Company = AddCompany("Import AS")
+        oEmployee = New Types.Employee With {.Id = Guid.NewGuid.ToString, .Name = "Ingrid Vert", .CompanyId = oCompany.ID}
+        EmployeeDAC.Save(oEmployee)
+        Return oCompany
+    End Function
+
+    ''' <summary>
+    ''' frmImport as the log screen opens it: company and host chosen, the separator typed, the file
+    ''' picked, the columns connected by name and OK pressed.
+    ''' </summary>
+    Private Shared Function ImportVisitors(ByVal sFile As String, ByVal oCompany As Types.Company, ByVal oEmployee As Types.Employee) As List(Of String)
+        Dim frm As New frmImport
+        Try
+            Return CloseMessages(Sub()
+                                     frm.Show()
+                                     frm.cboCompany.SelectedValue = oCompany.ID
+                                     frm.cboEmployee.SelectedValue = oEmployee.Id
+                                     frm.txtFieldSep.Text = ";"
+                                     frm.txtFilePath.Text = sFile
+                                     frm.btnConnectByName.PerformClick()
+                                     frm.btnOk.PerformClick()
+                                 End Sub)
+        Finally
+            frm.Dispose()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The visits imported for a company: Value1 (Navn), Value2 (Firma), Status, EmployeeId, Barcode.
+    ''' </summary>
+    Private Shared Function ImportedVisits(ByVal sCompanyId As String) As DataTable
+        Using cmd As New SqlClient.SqlCommand("select Value1, Value2, Status, EmployeeId, Barcode from VisitInfo where CompanyId = @V order by Value1", ConnectionManager.GetConnection)
+            cmd.Parameters.AddWithValue("@V", sCompanyId)
+            Dim dt As New DataTable
+            dt.Load(cmd.ExecuteReader())
+            cmd.Connection.Close()
+            Return dt
+        End Using
+    End Function
+
+#End Region
+
+#Region " Job 10 - printing "
+
+    <Fact>
+    Public Sub LogPrintBoth_PrintsLabelAndParkingPermitAsPdf()
+        Assert.Contains(PDF_PRINTER, PrinterSettings.InstalledPrinters.Cast(Of String))
+        Dim sName As String = "Solveig Skriverud " & Guid.NewGuid.ToString.Substring(0, 6)
+        Dim oVisit As Types.Entry = AddVisit(sName)
+
+        ' Both labels show the visitor's name on a text line.
+        Assert.True(lbls.LoadLabelSettings())
+        lbls(0).Lines(1).Value = Collections.LabelFields.VALUE1
+        lbls(1).Lines(0).Value = Collections.LabelFields.VALUE1
+        UsePdfPrinter()
+
+        Dim frm As subfrmLog = OpenLog(oVisit.Id)
+        Dim lDialogs As List(Of String) = Nothing
+        Dim lTexts As List(Of String)
+        Try
+            lTexts = PrintedPdfTexts(2, sName, Sub() Invoke(frm, "PrintBoth_Click"), lDialogs)
+        Finally
+            frm.Dispose()
+            lbls.LoadLabelSettings()
+        End Try
+
+        ' The only boxes are the licence check's own, for the installer's licence row; none
+        ' reports a print error.
+        Assert.DoesNotContain(lDialogs, Function(s) s.StartsWith("Guestbook:"))
+        ' One visitor label and one parking permit, each with the name.
+        Assert.Equal(2, lTexts.Count)
+    End Sub
+
+    <Fact>
+    Public Sub LogPrintList_PrintsTheVisitorListAsPdf()
+        ' The list goes to the default printer, which must be A4, A3 or A5.
+        Assert.Equal(PDF_PRINTER, New PrinterSettings().PrinterName)
+        Dim sName As String = "Liv Listerud " & Guid.NewGuid.ToString.Substring(0, 6)
+        Dim oVisit As Types.Entry = AddVisit(sName)
+
+        Dim frm As subfrmLog = OpenLog(oVisit.Id)
+        Dim lDialogs As List(Of String) = Nothing
+        Dim lTexts As List(Of String)
+        Try
+            lTexts = PrintedPdfTexts(1, sName, Sub() Invoke(frm, "PrintList_Click"), lDialogs)
+        Finally
+            frm.Dispose()
+        End Try
+
+        Assert.Empty(lDialogs)
+        Assert.Single(lTexts)
+        Assert.Contains("Besøksliste", lTexts(0))
+        ' PrintListByIds empties the log's holder when it is done.
+        Assert.Equal(0, logH.Entries.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GuestLogin_PrintsTheWifiSlipAsPdf()
+        UsePdfPrinter()
+        Dim oVisit As Types.Entry = AddVisit("Gunn Gjest")
+        Dim sUser As String = "gjest" & Guid.NewGuid.ToString.Substring(0, 6)
+        oVisit.Username = sUser
+        oVisit.Password = "Hemmelig42"
+        Dim oHolder As New Collections.EntryHolder
+        oHolder.SetEntry(oVisit)
+        Dim lIds As New List(Of String) From {oVisit.Id}
+
+        Dim lDialogs As List(Of String) = Nothing
+        Dim lTexts As List(Of String) = PrintedPdfTexts(1, sUser, Sub() PrintGuestLogin(lIds, oHolder), lDialogs)
+
+        Assert.Empty(lDialogs)
+        Assert.Single(lTexts)
+        Assert.Contains("Gjestenett", lTexts(0))
+        Assert.Contains("Brukernavn: " & sUser, lTexts(0))
+        Assert.Contains("Passord: Hemmelig42", lTexts(0))
+        ' The caller's lists are emptied once the slips are printed.
+        Assert.Empty(lIds)
+        Assert.Empty(oHolder.Entries)
+    End Sub
+
+#End Region
+
+#Region " Job 9 - export "
+
+    <Fact>
+    Public Sub LogExportToExcel_WritesTheSelectedVisitAndReadsBack()
+        Dim sName As String = "Eva Eksport " & Guid.NewGuid.ToString.Substring(0, 6)
+        Dim oVisit As Types.Entry = AddVisit(sName)
+        AddVisit("Ikke Valgt")
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".xlsx")
+
+        Dim frm As subfrmLog = OpenLog(oVisit.Id)
+        Dim sResult As String
+        Try
+            ' What ExportToExcel_Click does once the save dialog gave an .xlsx name: the log is
+            ' searched again and the selected rows are written.
+            Assert.True(logH.Search(New Types.Search))
+            sResult = SaveToExcel(frm.ListDataGridView, sFile, logH, True, True)
+        Finally
+            frm.Dispose()
+        End Try
+
+        Assert.Equal("", sResult)
+        Dim dt As DataTable = ReadFromExcel(sFile)
+        IO.File.Delete(sFile)
+        ' The in-use fields ("Navn" and "Firma" here), then in, out, group and company; when a
+        ' field is called "Firma" too, the company column is "Firma1".
+        Dim lFields As List(Of String) = fh.Fields.Where(Function(f) f.IsInUse).Select(Function(f) f.Name).ToList
+        Dim lCaptions As List(Of String) = dt.Columns.Cast(Of DataColumn).Select(Function(c) c.Caption).ToList
+        Assert.Equal(lFields.Concat({"Tid inn", "Tid ut", "Gruppe", If(lFields.Contains("Firma"), "Firma1", "Firma")}), lCaptions)
+        Dim row As DataRow = Assert.Single(dt.Rows.Cast(Of DataRow))
+        Assert.Equal(sName, row(lCaptions.IndexOf(fh.Fields.First(Function(f) f.StoreIndex = 1).Name)))
+        Assert.Equal(oVisit.InDate.ToString, row(lCaptions.IndexOf("Tid inn")))
+        Assert.Equal("", row(lCaptions.IndexOf("Tid ut")))
+        Assert.Equal("Trykk AS", row(lCaptions.Count - 1))
+    End Sub
+
+#End Region
+
+#Region " Job 11 - import visitors "
+
+    <Fact>
+    Public Sub ImportVisitorsFromCsv_SavesOnePreRegistrationPerLine()
+        Dim oEmployee As Types.Employee = Nothing
+        Dim oCompany As Types.Company = AddCompanyWithEmployee(oEmployee)
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".csv")
+        IO.File.WriteAllLines(sFile, {"Navn;Firma", "Anne Import;Bedrift A", "", "Bjorn Import;Bedrift B"})
+
+        Dim lDialogs As List(Of String) = ImportVisitors(sFile, oCompany, oEmployee)
+        IO.File.Delete(sFile)
+
+        Assert.DoesNotContain(lDialogs, Function(s) s.StartsWith("Guestbook:"))
+        Dim dt As DataTable = ImportedVisits(oCompany.ID)
+        ' The header line and the blank line are not imported.
+        Assert.Equal({"Anne Import", "Bjorn Import"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value1"))).ToArray)
+        Assert.Equal({"Bedrift A", "Bedrift B"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value2"))).ToArray)
+        For Each r As DataRow In dt.Rows
+            Assert.Equal(0, CInt(r("Status")))
+            Assert.Equal(oEmployee.Id, CStr(r("EmployeeId")))
+            Assert.NotEqual("", CStr(r("Barcode")))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ImportVisitorsFromXlsx_SavesOnePreRegistrationPerRow()
+        Dim oEmployee As Types.Employee = Nothing
+        Dim oCompany As Types.Company = AddCompanyWithEmployee(oEmployee)
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".xlsx")
+        Dim ds As New DataSet
+        Dim dtSheet As DataTable = ds.Tables.Add("Besok")
+        dtSheet.Columns.Add("Firma")
+        dtSheet.Columns.Add("Navn")
+        dtSheet.Rows.Add("Bedrift C", "Cecilie Ark")
+        dtSheet.Rows.Add("Bedrift D", "Dag Ark")
+        Excel2010.ExcelFile.CreateExcelDocument(ds, sFile)
+
+        Dim lDialogs As List(Of String) = ImportVisitors(sFile, oCompany, oEmployee)
+        IO.File.Delete(sFile)
+
+        Assert.DoesNotContain(lDialogs, Function(s) s.StartsWith("Guestbook:"))
+        Dim dt As DataTable = ImportedVisits(oCompany.ID)
+        ' Columns are connected by their header, whatever their order in the sheet.
+        Assert.Equal({"Cecilie Ark", "Dag Ark"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value1"))).ToArray)
+        Assert.Equal({"Bedrift C", "Bedrift D"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value2"))).ToArray)
+        Assert.All(dt.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(oEmployee.Id, CStr(r("EmployeeId"))))
+    End Sub
+
+    <Fact>
+    Public Sub ImportVisitors_WithoutAHost_AsksForOneAndSavesNothing()
+        Dim oCompany As Types.Company = AddCompany("Tom AS")
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".csv")
+        IO.File.WriteAllLines(sFile, {"Navn;Firma", "Uten Vert;Bedrift"})
+
+        ' The company has no employees, so no host can be chosen.
+        Dim lDialogs As List(Of String) = ImportVisitors(sFile, oCompany, New Types.Employee)
+        IO.File.Delete(sFile)
+
+        Assert.Contains(lDialogs, Function(s) s.Contains("Du må velge firma og ansatt"))
+        Assert.Equal(0, ImportedVisits(oCompany.ID).Rows.Count)
+    End Sub
+
+#End Region
+
+#Region " Job 23 - import employees "
+
+    <Fact>
+    Public Sub ImportEmployeesFromCsvThenXlsx_SavesEachAndUpdatesThemOnTheNextImport()
+        Dim oCompany As Types.Company = AddCompany("Ansatte AS")
+        Dim sCsv As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".csv")
+        IO.File.WriteAllLines(sCsv, {"Brukernavn;Navn;E-post;Mobil", "hansen;Hans Hansen;hans@firma.example;40000001", "olsen;Olga Olsen;olga@firma.example;41111111"})
+        ' The same people again from a sheet, with a new mobile number for one of them.
+        Dim sXlsx As String = IO.Path.ChangeExtension(sCsv, ".xlsx")
+        Dim ds As New DataSet
+        Dim dtSheet As DataTable = ds.Tables.Add("Ansatte")
+        For Each sCol As String In {"Brukernavn", "Navn", "E-post", "Mobil"}
+            dtSheet.Columns.Add(sCol)
+        Next
+        dtSheet.Rows.Add("hansen", "Hans Hansen", "hans@firma.example", "40000002")
+        dtSheet.Rows.Add("olsen", "Olga Olsen", "olga@firma.example", "41111111")
+        Excel2010.ExcelFile.CreateExcelDocument(ds, sXlsx)
+
+        For Each sFile As String In {sCsv, sXlsx}
+            Dim frm As New frmImportEmployee
+            Dim lDialogs As List(Of String)
+            Try
+                lDialogs = CloseMessages(Sub()
+                                             frm.Show()
+                                             frm.cboCompany.SelectedValue = oCompany.ID
+                                             frm.txtFieldSep.Text = ";"
+                                             frm.txtFilePath.Text = sFile
+                                             frm.btnConnectByName.PerformClick()
+                                             frm.btnOk.PerformClick()
+                                         End Sub)
+            Finally
+                frm.Dispose()
+                IO.File.Delete(sFile)
+            End Try
+            Assert.Empty(lDialogs)
+        Next
+
+        ' The second import found both by user name and company, and updated them.
+        Dim lEmployees As DataRow() = EmployeeDAC.GetData(oCompany.ID).Tables(0).Select("", "Name")
+        Assert.Equal({"hansen", "olsen"}, lEmployees.Select(Function(r) CStr(r("UserId"))).ToArray)
+        Assert.Equal({"Hans Hansen", "Olga Olsen"}, lEmployees.Select(Function(r) CStr(r("Name"))).ToArray)
+        Assert.Equal("hans@firma.example", lEmployees(0)("MailAddress"))
+        Assert.Equal("40000002", lEmployees(0)("Mobile"))
+    End Sub
+
+#End Region
+
+#Region " Job 7 - change the check-in time "
+
+    <Fact>
+    Public Sub LogSetDateTime_SavesTheNewCheckInTime()
+        Dim oVisit As Types.Entry = AddVisit("Tor Tidlig")
+        Dim dNewIn As New Date(2024, 3, 5, 14, 30, 15)
+
+        Dim frm As subfrmLog = OpenLog(oVisit.Id)
+        Dim lDialogs As New List(Of String)
+        Dim oDialog As frmSetDateTime = Nothing
+        ' The dialog as the receptionist fills it in: check-in ticked, date and time set, OK.
+        Dim tmrDialog As New Timer With {.Interval = 200}
+        AddHandler tmrDialog.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                           If TypeOf f Is frmSetDateTime AndAlso f.Visible Then
+                                               Dim dlg As frmSetDateTime = CType(f, frmSetDateTime)
+                                               oDialog = dlg
+                                               dlg.chkIn.Checked = True
+                                               Invoke(dlg, "chkIn_Click")
+                                               dlg.dtInDate.Value = dNewIn.Date
+                                               dlg.dtInTime.Value = dNewIn
+                                               dlg.btnOk.PerformClick()
+                                           ElseIf f.Modal Then
+                                               lDialogs.Add(f.Text)
+                                               f.Close()
+                                           End If
+                                       Next
+                                   End Sub
+        tmrDialog.Start()
+        Try
+            Invoke(frm, "SetDateTime_Click")
+        Finally
+            tmrDialog.Stop()
+            frm.Dispose()
+            ' The program only hides the dialog; it is disposed here rather than left to the
+            ' finalizer, where Mono's Form.Dispose trips over its owner.
+            If oDialog IsNot Nothing Then oDialog.Dispose()
+        End Try
+
+        Assert.Empty(lDialogs)
+        Dim outH As New Collections.EntryHolder
+        Assert.True(outH.LoadEntries(New List(Of String) From {oVisit.Id}))
+        Assert.Equal(dNewIn, outH.Entries(oVisit.Id).InDate)
+        Assert.Equal("Tor Tidlig", outH.Entries(oVisit.Id).Value1)
+        Assert.Equal(oVisit.Barcode, outH.Entries(oVisit.Id).Barcode)
+    End Sub
+
+#End Region
+
+End Class
