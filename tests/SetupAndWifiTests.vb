@@ -1,0 +1,434 @@
+Imports System.Net
+Imports System.Reflection
+Imports Guestbook
+Imports Guestbook.DataAccess
+Imports Guestbook.Types
+Imports LANBETEC.Guestbook.Utilities
+
+''' <summary>
+''' Job 14 (a guest Wi-Fi account made and removed as the log screen checks a visit in and out,
+''' against the HP controller stand-in) and Jobs 26-34 (the set-up screen's own save handlers).
+''' </summary>
+<Collection("Database")>
+Public Class SetupAndWifiTests
+
+    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+
+    ''' <summary>
+    ''' The state a valid key leaves (the test begins behind the licence check; no key is made).
+    ''' </summary>
+    Private Shared Function Licence(bGuestNet As Boolean, iCompanies As Integer, iLocations As Integer) As LicenceKey
+        Dim lk As New LicenceKey()
+        Dim t As Type = GetType(License)
+        t.GetField("iStatus", Flags).SetValue(lk, License.KeyStatus.Registered)
+        t.GetField("oExpire", Flags).SetValue(lk, Today.AddYears(1))
+        t.GetField("oGuestNet", Flags).SetValue(lk, bGuestNet)
+        t.GetField("oSms", Flags).SetValue(lk, True)
+        t.GetField("oBarcode", Flags).SetValue(lk, True)
+        t.GetField("oInfo", Flags).SetValue(lk, True)
+        t.GetField("oPaths", Flags).SetValue(lk, True)
+        t.GetField("iCompanies", Flags).SetValue(lk, CShort(iCompanies))
+        t.GetField("iLocations", Flags).SetValue(lk, iLocations)
+        Return lk
+    End Function
+
+    Private Shared Sub Invoke(o As Object, sMethod As String)
+        o.GetType().GetMethod(sMethod, Flags).Invoke(o, New Object() {o, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Scalar(sSql As String, Optional sValue As String = Nothing) As Object
+        Using cmd As New SqlClient.SqlCommand(sSql, ConnectionManager.GetConnection)
+            If sValue IsNot Nothing Then cmd.Parameters.AddWithValue("@V", sValue)
+            Dim o As Object = cmd.ExecuteScalar()
+            cmd.Connection.Close()
+            Return o
+        End Using
+    End Function
+
+    Private Shared Function HpAccounts() As String
+        Using wc As New WebClient With {.Encoding = Text.Encoding.UTF8}
+            Return wc.DownloadString("http://127.0.0.1:8090/accounts/hp")
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The values the shared settings object holds now, put back by the returned action, so the
+    ''' other tests on this database find them as the fixture left them.
+    ''' </summary>
+    Private Shared Function Keep(o As Object, ParamArray sProps() As String) As Action
+        Dim lValues As List(Of Object) = sProps.Select(Function(sProp) o.GetType().GetProperty(sProp).GetValue(o, Nothing)).ToList()
+        Return Sub()
+                   For i As Integer = 0 To sProps.Length - 1
+                       o.GetType().GetProperty(sProps(i)).SetValue(o, lValues(i), Nothing)
+                   Next
+               End Sub
+    End Function
+
+#Region " Job 14 "
+
+    ''' <summary>A pre-registered visit of a company at location "1", shown on a log screen.</summary>
+    Private Shared Function LogWithVisit(lk As LicenceKey, ByRef oVisit As Entry) As subfrmLog
+        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Wifi AS", .Location = "1"}
+        colCompanies.Save(oCompany)
+        colCompanies.LoadCompanies()
+        oVisit = New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.PRENotPresent, .RegDate = Now,
+                                 .CompanyId = oCompany.ID, .Value1 = "Gjest Nettsen", .Barcode = Barcodes.CreateBarcode()}
+        Assert.True(VisitsDAC.SaveEntry(oVisit))
+
+        Dim frm As New subfrmLog()
+        frm.BindingContext = New BindingContext
+        Invoke(frm, "subfrmLog_Load")
+        frm.GetType().GetField("lk", Flags).SetValue(frm, lk)
+        frm.ReloadList(New Types.Search)
+        Return frm
+    End Function
+
+    Private Shared Sub SelectVisit(frm As subfrmLog, sId As String)
+        frm.ReloadList(New Types.Search)
+        Dim grid As DataGridView = CType(frm.GetType().GetProperty("ListDataGridView", Flags).GetValue(frm, Nothing), DataGridView)
+        grid.ClearSelection()
+        grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Id").Value) = sId).Selected = True
+    End Sub
+
+    ''' <summary>
+    ''' Checks a pre-registered visit in and then out on the log screen with the HP controller as
+    ''' guest Wi-Fi provider; returns the account the controller listed after each step.
+    ''' </summary>
+    Private Shared Function CheckInAndOut(bDeleteByCheckOut As Boolean) As String()
+        ' The controller is shared: a prefix of its own keeps this test's account apart.
+        Dim sPrefix As String = "gjest" & Guid.NewGuid.ToString("N").Substring(0, 6) & "-"
+        GuestNetDAC.SaveSettings(New Proxy.Types.GuestNetHP With {.Provider = 1, .TargetUrl = "http://127.0.0.1:8090/hp/SOAP",
+            .Username = "admin", .Password = "hemmelig", .PreUsername = sPrefix, .PasswordLength = 8, .ValidFor = 8,
+            .DeleteByCheckOut = bDeleteByCheckOut})
+        Dim oVisit As Entry = Nothing
+        Dim frm As subfrmLog = LogWithVisit(Licence(True, 5, 1), oVisit)
+        Dim lDialogs As List(Of String)
+        Dim sAccounts(1) As String
+        Try
+            SelectVisit(frm, oVisit.Id)
+            lDialogs = CloseDialogs(Sub() Invoke(frm, "mnuCheckIn_Click"))
+
+            ' The visit holds its Wi-Fi login, and the controller has the account.
+            Dim sUser As String = CStr(Scalar("select GNUsername from VisitInfo where Id = @V", oVisit.Id))
+            Dim sPassword As String = CStr(Scalar("select GNPassword from VisitInfo where Id = @V", oVisit.Id))
+            Assert.StartsWith(sPrefix, sUser)
+            Assert.Equal(8, sPassword.Length)
+            sAccounts(0) = HpAccounts().Split(ChrW(10)).SingleOrDefault(Function(l) l.StartsWith(sUser & vbTab))
+            Assert.Contains(vbTab & "password=" & sPassword, sAccounts(0))
+
+            SelectVisit(frm, oVisit.Id)
+            lDialogs.AddRange(CloseDialogs(Sub() Invoke(frm, "CheckOut_Click")))
+            Assert.Equal(2, CInt(Scalar("select Status from VisitInfo where Id = @V", oVisit.Id)))
+            sAccounts(1) = HpAccounts().Split(ChrW(10)).SingleOrDefault(Function(l) l.StartsWith(sUser & vbTab))
+            ' Only the question whether to print the label (WriteLabelManual) was asked.
+            Assert.All(lDialogs, Sub(sDialog) Assert.StartsWith("Utskrift", sDialog))
+        Finally
+            frm.Dispose()
+        End Try
+        Return sAccounts
+    End Function
+
+    <Fact>
+    Public Sub GuestWifiAccount_MadeOnCheckInAndRemovedOnCheckOut()
+        Dim sAccounts As String() = CheckInAndOut(True)
+        Assert.NotNull(sAccounts(0))
+        Assert.Null(sAccounts(1))
+    End Sub
+
+    <Fact>
+    Public Sub GuestWifiAccount_KeptOnCheckOutUnlessSetToDelete()
+        Dim sAccounts As String() = CheckInAndOut(False)
+        Assert.Equal(sAccounts(0), sAccounts(1))
+    End Sub
+
+#End Region
+
+#Region " Jobs 26-34: the set-up screen "
+
+    ''' <summary>The set-up screen opened as the toolbar opens it, on the given licence state.</summary>
+    Private Shared Function OpenSetup(lk As LicenceKey) As subfrmSetup
+        Dim frm As New subfrmSetup
+        frm.GetType().GetField("lk", Flags).SetValue(frm, lk)
+        Assert.Empty(CloseDialogs(Sub() frm.Show()))
+        ' Activated, as the main window's activation of the screen runs it, applies the licence.
+        Invoke(frm, "subfrmSetup_Activated")
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>
+    ''' Runs an action that opens modal dialogs and hands each one to click, which does what a
+    ''' user would do in it. Returns the dialogs' titles.
+    ''' </summary>
+    Private Shared Function Answer(action As Action, click As Action(Of Form)) As List(Of String)
+        Dim lDialogs As New List(Of String)
+        Dim tmr As New Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                     If f.Modal AndAlso f.Visible Then
+                                         lDialogs.Add(f.Text)
+                                         click(f)
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            action()
+        Finally
+            tmr.Stop()
+            tmr.Dispose()
+        End Try
+        Return lDialogs
+    End Function
+
+    ''' <summary>Clicks Yes in a message box (Mono's has English button texts).</summary>
+    Private Shared Sub ClickYes(f As Form)
+        Dim btn As System.Windows.Forms.Button = AllControls(f).OfType(Of System.Windows.Forms.Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text = "Yes")
+        If btn Is Nothing Then f.Close() Else btn.PerformClick()
+    End Sub
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    <Fact>
+    Public Sub Setup_CompaniesAndLocationsSaved()
+        Dim sLoc As String = "Filial " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim sComp As String = "Firma " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 5))
+        Try
+            ' A new location, named in the location grid and saved.
+            Invoke(frm, "btnNewLoc_Click")
+            Dim iLoc As Integer = frm.LocationBindingSource.Count - 1
+            Dim oLoc As Location = CType(frm.LocationBindingSource(iLoc), Location)
+            frm.dgvLocation.Rows(iLoc).Cells.Cast(Of DataGridViewCell).First(Function(c) c.OwningColumn.DataPropertyName = "Name").Value = sLoc
+            Invoke(frm, "btnSaveLoc_Click")
+
+            ' A new company at that location, named and saved.
+            frm.setupTabControl.SelectedTab = frm.companyTabPage
+            frm.LocationBindingSource.Position = iLoc
+            Invoke(frm, "tsbCompNew_Click")
+            frm.txtCompanyName.Text = sComp
+            frm.txtCompanyName.Focus()
+            Invoke(frm, "tsbCompSave_Click")
+
+            Assert.Equal(sLoc, CStr(Scalar("select Navn from Location where ID = @V", oLoc.Id)))
+            Assert.Equal(oLoc.Id, CStr(Scalar("select LocationId from Company where Name = @V", sComp)))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Setup_NoNewCompanyBeyondTheLicence()
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            Dim iCount As Integer = frm.CompanyBindingSource.Count
+            frm.GetType().GetField("lk", Flags).SetValue(frm, Licence(False, iCount + 1, 1))
+            Invoke(frm, "tsbCompNew_Click")
+            Assert.Equal(iCount + 1, frm.CompanyBindingSource.Count)
+            ' The licence's number of companies is reached.
+            Assert.False(frm.tsbNewCompany.Enabled)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Setup_LabelLineSaved()
+        Dim restore As Action = Keep(lbls(0).Lines(1), "Value", "Text", "Prefix")
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.labelTabPage
+            ' The second line of the visitor label shows the company, with its prefix.
+            Dim oItem As ValueDescriptionPair = frm.cboLabel2.Items.Cast(Of ValueDescriptionPair).Single(Function(p) CInt(p.Value) = 204)
+            frm.cboLabel2.SelectedItem = oItem
+            frm.chkPre2.Checked = Not frm.chkPre2.Checked
+            Dim bPrefix As Boolean = frm.chkPre2.Checked
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "SaveSetup")))
+
+            Using cmd As New SqlClient.SqlCommand("select Value, Text, Prefix from LabelLines where Type = 0 and [LineNo] = 1", ConnectionManager.GetConnection)
+                Using rd As SqlClient.SqlDataReader = cmd.ExecuteReader()
+                    Assert.True(rd.Read())
+                    Assert.Equal(204, CInt(rd("Value")))
+                    Assert.Equal(oItem.Description, CStr(rd("Text")))
+                    Assert.Equal(bPrefix, CBool(rd("Prefix")))
+                End Using
+                cmd.Connection.Close()
+            End Using
+        Finally
+            frm.Dispose()
+            restore()
+            lbls.SaveLabelSettings()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Setup_AlertSettingsSaved()
+        Dim sSender As String = "resepsjon-" & Guid.NewGuid.ToString("N").Substring(0, 8) & "@example.org"
+        Dim restore As Action = Keep(alertActions, "SMTPServer", "MailSender", "Provider")
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.alertTabPage
+            frm.txtSMTP.Text = "127.0.0.1"
+            frm.txtMailFromAddress.Text = sSender
+            frm.cboProvider.SelectedItem = "PSWinCom"
+            ' The provider decides what the SMS account field is called.
+            Assert.Equal("Brukernavn", frm.lblCID.Text)
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "SaveSetup")))
+
+            Assert.Equal("127.0.0.1", CStr(Scalar("select MAILSMTPServer from Alerts where MAILSender = @V", sSender)))
+            Assert.Equal("PSWinCom", CStr(Scalar("select SMSProvider from Alerts where MAILSender = @V", sSender)))
+        Finally
+            frm.Dispose()
+            restore()
+            AlertsDAC.SaveAlerts(alertActions)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Setup_BarcodeActionSavedAndCounterReset()
+        Dim restore As Action = Keep(barcodeActions, "AdminCheckIn")
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.barcodeTabPage
+            ' Another action for a scan of a checked-in visitor at the reception (0, none, is kept
+            ' as NULL).
+            Dim oItem As ValueDescriptionPair = frm.cboScannerActionCheckInAdmin.Items.Cast(Of ValueDescriptionPair).First(Function(p) CShort(p.Value) <> 0 AndAlso CShort(p.Value) <> barcodeActions.AdminCheckIn)
+            frm.cboScannerActionCheckInAdmin.SelectedItem = oItem
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "SaveSetup")))
+            Assert.Equal(CInt(oItem.Value), CInt(Scalar("select AdminCheckin from Barcode where ID = @V", "1")))
+
+            ' Resetting renumbers every visit from 1001 and goes on from the last.
+            Dim lDialogs As List(Of String) = Answer(Sub() Invoke(frm, "btnResetBarcodes_Click"), AddressOf ClickYes)
+            Assert.Equal({"Nullstille strekkoder"}, lDialogs)
+        Finally
+            frm.Dispose()
+            restore()
+            BarcodeDAC.SaveSettings(barcodeActions)
+        End Try
+
+        Dim iVisits As Integer = CInt(Scalar("select count(*) from VisitInfo"))
+        Assert.Equal(1000 + iVisits, CLng(Scalar("select nextId from Barcode where ID = @V", "1")))
+        Assert.Equal(1000 + iVisits, CLng(Scalar("select max(cast(Barcode as bigint)) from VisitInfo")))
+    End Sub
+
+    <Fact>
+    Public Sub Setup_ArrangementSavedAndDeleted()
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Dim oArr As Arrangement = Nothing
+        Try
+            ' The arrangement tab is taken off the screen at activation; its toolbar still works.
+            Assert.False(frm.setupTabControl.TabPages.Contains(frm.arrangementTabPage))
+            Invoke(frm, "tsbArrNew_Click")
+            oArr = CType(frm.ArrangementBindingSource.Current, Arrangement)
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "tsbArrSave_Click")))
+            Assert.Equal("Nytt arrangement", CStr(Scalar("select Name from Arrangements where Id = @V", oArr.Id)))
+            Assert.Equal(Today, CDate(Scalar("select StartDate from Arrangements where Id = @V", oArr.Id)).Date)
+
+            Assert.Equal({"Slette arrangement"}, Answer(Sub() Invoke(frm, "tsbArrDelete_Click"), AddressOf ClickYes))
+        Finally
+            frm.Dispose()
+        End Try
+
+        Assert.Equal(0, CInt(Scalar("select count(*) from Arrangements where Id = @V", oArr.Id)))
+        Assert.False(ArrangementDAC.Arrangements.ContainsKey(oArr.Id))
+    End Sub
+
+    <Fact>
+    Public Sub Setup_KioskSettingsSaved()
+        Dim sPassword As String = New Random().Next(1000, 9999).ToString
+        Dim sTemplate As String = "Fjord " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim restore As Action = Keep(globalsettings, "SelfServicePassword", "SelfServicePasswordValue", "SelfServiceRefreshAfter")
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.selfserviceTabPage
+            ' Leaving the kiosk asks for a password; the kiosk refreshes after 45 seconds.
+            frm.chkGuestbookPwd.Checked = True
+            frm.txtGuestbookPwd.Text = sPassword
+            frm.txtRefreshSeconds.Text = "45"
+            ' The colours saved as a template.
+            frm.txtTemplate.Text = sTemplate
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "btnSaveAsTemplate_Click")))
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "SaveSetup")))
+
+            Assert.True(CBool(Scalar("select SelfServicePassword from Settings where SelfServicePasswordValue = @V", sPassword)))
+            Assert.Equal(45, CInt(Scalar("select SelfServiceRefreshWindow from Settings where SelfServicePasswordValue = @V", sPassword)))
+            Assert.Equal(1, CInt(Scalar("select count(*) from SelfColorTemplates where Name = @V", sTemplate)))
+        Finally
+            frm.Dispose()
+            restore()
+            SettingsDAC.Save(globalsettings)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Setup_GuestWifiProviderSaved()
+        Dim sUrl As String = "http://127.0.0.1:8090/hp/SOAP?" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim oBefore As Proxy.Types.GuestNetHP = GuestNetDAC.LoadSettings()
+        Dim frm As subfrmSetup = OpenSetup(Licence(True, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.radiusTabPage
+            ' Activation shows the stored provider; the other one of "(ingen)" and HP is picked.
+            Assert.Equal(oBefore.Provider, frm.cboGuestNetProvider.SelectedIndex)
+            Dim iProvider As Integer = 1 - oBefore.Provider
+            frm.cboGuestNetProvider.SelectedIndex = iProvider
+            frm.txtUri.Text = sUrl
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "SaveSetup")))
+
+            Assert.Equal(iProvider, CInt(Scalar("select Provider from Wifi where WebServiceUrl = @V", sUrl)))
+            Assert.Equal(sUrl, GuestNetDAC.LoadSettings().TargetUrl)
+        Finally
+            frm.Dispose()
+            GuestNetDAC.SaveSettings(oBefore)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Setup_GuestWifiNotSavedWithoutItsLicence()
+        Dim sUrl As String = GuestNetDAC.LoadSettings().TargetUrl
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.radiusTabPage
+            ' Without the licence the guest Wi-Fi settings can't be edited, and saving leaves them.
+            Assert.False(frm.grpGuestNet.Enabled)
+            frm.txtUri.Text = "http://127.0.0.1:8090/hp/SOAP?ulisensiert"
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "SaveSetup")))
+        Finally
+            frm.Dispose()
+        End Try
+
+        Assert.Equal(sUrl, GuestNetDAC.LoadSettings().TargetUrl)
+    End Sub
+
+    <Fact>
+    Public Sub Setup_SmsProxySaved()
+        Dim sPort As String = New Random().Next(1024, 65000).ToString
+        Dim restore As Action = Keep(globalsettings, "ProxyAddress", "ProxyPort")
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.alertTabPage
+            ' Only SolmeRa goes through the proxy, and only then is the button there.
+            frm.cboProvider.SelectedItem = "SolmeRa"
+            Assert.True(frm.btnProxy.Visible)
+            Dim lDialogs As List(Of String) = Answer(Sub() Invoke(frm, "btnProxy_Click"),
+                                                     Sub(f)
+                                                         Dim prf As frmProxy = CType(f, frmProxy)
+                                                         prf.txtAddress.Text = "127.0.0.1"
+                                                         prf.txtPort.Text = sPort
+                                                         prf.btnOk.PerformClick()
+                                                     End Sub)
+            Assert.Single(lDialogs)
+
+            Assert.Equal("127.0.0.1", CStr(Scalar("select ProxyAddress from Settings where ProxyPort = @V", sPort)))
+            Assert.Equal("127.0.0.1", SettingsDAC.Load().ProxyAddress)
+        Finally
+            frm.Dispose()
+            restore()
+            SettingsDAC.Save(globalsettings)
+        End Try
+    End Sub
+
+#End Region
+
+End Class
