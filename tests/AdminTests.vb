@@ -31,9 +31,7 @@ Public Class AdminTests
                                  Dim lModal As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
                                  Dim lBoxes As List(Of Form) = lModal.Where(Function(f) f.GetType.Assembly IsNot GetType(MDIMain).Assembly).ToList
                                  For Each f As Form In lBoxes
-                                     ' Mono's message box draws its text, kept in a field of its own.
-                                     Dim fiText As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                                     lMessages.Add(If(fiText Is Nothing, f.Text, CStr(fiText.GetValue(f))))
+                                     lMessages.Add(If(BoxText(f), f.Text))
                                      Dim fiButtons As FieldInfo = f.GetType.GetField("msgbox_buttons", BindingFlags.Instance Or BindingFlags.NonPublic)
                                      Dim oButtons As Object = If(fiButtons Is Nothing, Nothing, fiButtons.GetValue(f))
                                      If {MessageBoxButtons.YesNo, MessageBoxButtons.YesNoCancel}.Contains(If(oButtons, MessageBoxButtons.OK)) Then f.DialogResult = DialogResult.Yes Else f.Close()
@@ -73,21 +71,6 @@ Public Class AdminTests
         Dim main As MDIMain = Global.Guestbook.My.MyProject.Forms.MDIMain
         GetType(Form).GetEvent("Load").RemoveEventHandler(main, [Delegate].CreateDelegate(GetType(EventHandler), main, "MDIMain_Load"))
         Return main
-    End Function
-
-    ''' <summary>The state a valid licence with the info screen leaves, on a key of the test's own.</summary>
-    Private Shared Function InfoLicence() As LicenceKey
-        Dim lk As New LicenceKey
-        GetType(License).GetField("iStatus", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(lk, License.KeyStatus.Valid)
-        GetType(License).GetField("oInfo", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(lk, True)
-        Return lk
-    End Function
-
-    Private Shared Function NewCompany(ByVal sName As String) As Company
-        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = sName, .Location = "1"}
-        colCompanies.Save(oCompany)
-        colCompanies.LoadCompanies()
-        Return oCompany
     End Function
 
     Private Shared Function Unique() As String
@@ -404,7 +387,7 @@ Public Class AdminTests
         Dim main As MDIMain = MainWindow()
         Try
             main.Show()
-            Dim lk As LicenceKey = InfoLicence()
+            Dim lk As LicenceKey = ValidLicence(bInfo:=True)
             GetType(MDIMain).GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(main, lk)
             ' As MDIMain_Load leaves the button for the licence.
             main.btnInfo.Enabled = lk.HasInfo

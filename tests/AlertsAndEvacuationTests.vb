@@ -52,10 +52,10 @@ Public Class AlertsAndEvacuationTests
                                       .Value1 = "Kari Nordmann", .EmployeeId = oHost.Id}
         oVisit.VisitEmployee = EmployeeDAC.GetEmployee(oVisit.EmployeeId)
         Dim ap As New AlertProc(oVisit)
-        Dim lDialogs As List(Of String) = AnswerYes(Sub()
-                                                        ap.DoMailAlertsOnRegistration()
-                                                        ap.DoSMSAlertsOnRegistration()
-                                                    End Sub)
+        Dim lDialogs As List(Of String) = CloseDialogs(Sub()
+                                                           ap.DoMailAlertsOnRegistration()
+                                                           ap.DoSMSAlertsOnRegistration()
+                                                       End Sub, DialogResult.Yes)
 
         Assert.Empty(lDialogs)
         Dim lMails As List(Of String) = Mails(oHost.MailAddress)
@@ -73,9 +73,7 @@ Public Class AlertsAndEvacuationTests
         UseAlerts(sTag, 30)
         ' Two visitors of this morning come back to the same host at a company of this location, one
         ' after the other.
-        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Firma " & sTag, .Location = "1"}
-        colCompanies.Save(oCompany)
-        colCompanies.LoadCompanies()
+        Dim oCompany As Company = NewCompany("Firma " & sTag)
         Dim oFirst As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.Departed, .InDate = Now.AddHours(-2), .OutDate = Now.AddHours(-1),
                                       .Value1 = "Ola Først", .CompanyId = oCompany.ID, .EmployeeId = oHost.Id, .Barcode = Barcodes.CreateBarcode()}
         Dim oSecond As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.Departed, .InDate = Now.AddHours(-2), .OutDate = Now.AddHours(-1),
@@ -90,18 +88,18 @@ Public Class AlertsAndEvacuationTests
         Global.Guestbook.My.MySettings.Default.WriteLabelManual = False
         Dim lDialogs As New List(Of String)
         Try
-            lDialogs = AnswerYes(Sub()
-                                     frm.GetType().GetMethod("subfrmLog_Load", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
-                                     ' The licence state a valid key with SMS leaves.
-                                     frm.GetType().GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(frm, Licence("oSms"))
-                                     For Each oVisit As Entry In {oFirst, oSecond}
-                                         frm.ReloadList(New Types.Search)
-                                         Dim grid As DataGridView = CType(frm.GetType().GetProperty("ListDataGridView", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm, Nothing), DataGridView)
-                                         grid.ClearSelection()
-                                         grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Id").Value) = oVisit.Id).Selected = True
-                                         frm.GetType().GetMethod("mnuCheckIn_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
-                                     Next
-                                 End Sub)
+            lDialogs = CloseDialogs(Sub()
+                                        frm.GetType().GetMethod("subfrmLog_Load", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
+                                        ' The licence state a valid key with SMS leaves.
+                                        frm.GetType().GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(frm, ValidLicence(bSms:=True))
+                                        For Each oVisit As Entry In {oFirst, oSecond}
+                                            frm.ReloadList(New Types.Search)
+                                            Dim grid As DataGridView = CType(frm.GetType().GetProperty("ListDataGridView", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm, Nothing), DataGridView)
+                                            grid.ClearSelection()
+                                            grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Id").Value) = oVisit.Id).Selected = True
+                                            frm.GetType().GetMethod("mnuCheckIn_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
+                                        Next
+                                    End Sub, DialogResult.Yes)
         Finally
             Global.Guestbook.My.MySettings.Default.WriteLabelManual = bAskPrint
             frm.Dispose()
@@ -161,9 +159,7 @@ Public Class AlertsAndEvacuationTests
         oMobileField.IsInUse = True
 
         Dim oEmployee As Employee = NewHost(sTag, "98765432")
-        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Firma " & sTag, .Location = "1"}
-        colCompanies.Save(oCompany)
-        colCompanies.LoadCompanies()
+        Dim oCompany As Company = NewCompany("Firma " & sTag)
         Dim sOnSite As String = "Kari " & sTag, sLandline As String = "Lise " & sTag, sLeft As String = "Ola " & sTag
         Assert.True(VisitsDAC.SaveEntry(New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .InDate = Now, .CompanyId = oCompany.ID, .Value1 = sOnSite, .Value3 = "+47 912 00 001"}))
         Assert.True(VisitsDAC.SaveEntry(New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .InDate = Now, .CompanyId = oCompany.ID, .Value1 = sLandline, .Value3 = "22 00 00 01"}))
@@ -173,11 +169,11 @@ Public Class AlertsAndEvacuationTests
         Dim lDialogs As List(Of String)
         Try
             WaitForPort(iPort)
-            lDialogs = AnswerYes(Sub()
-                                     frm.GetType().GetMethod("btnEvacuate_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
-                                     Dim oUpload As Threading.Thread = CType(frm.GetType().GetField("ftpThread", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), Threading.Thread)
-                                     If oUpload IsNot Nothing Then oUpload.Join(30000)
-                                 End Sub)
+            lDialogs = CloseDialogs(Sub()
+                                        frm.GetType().GetMethod("btnEvacuate_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
+                                        Dim oUpload As Threading.Thread = CType(frm.GetType().GetField("ftpThread", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), Threading.Thread)
+                                        If oUpload IsNot Nothing Then oUpload.Join(30000)
+                                    End Sub, DialogResult.Yes)
         Finally
             oMobileField.FieldType = iType
             oMobileField.IsInUse = bInUse
@@ -223,7 +219,7 @@ Public Class AlertsAndEvacuationTests
         Dim oVisit As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.PRENotPresent, .Value1 = "Kari Nordmann", .EmployeeId = oHost.Id}
         oVisit.VisitEmployee = EmployeeDAC.GetEmployee(oVisit.EmployeeId)
 
-        Dim lDialogs As List(Of String) = AnswerYes(Sub() Call New AlertProc(oVisit).DoMailAlertsOnRegistration())
+        Dim lDialogs As List(Of String) = CloseDialogs(Sub() Call New AlertProc(oVisit).DoMailAlertsOnRegistration(), DialogResult.Yes)
 
         Assert.Empty(lDialogs)
         Assert.Empty(Mails(oHost.MailAddress))
@@ -240,10 +236,10 @@ Public Class AlertsAndEvacuationTests
         oVisit.VisitEmployee = EmployeeDAC.GetEmployee(oVisit.EmployeeId)
         Dim ap As New AlertProc(oVisit)
 
-        Dim lDialogs As List(Of String) = AnswerYes(Sub()
-                                                        ap.DoMailAlertsOnCheckIn()
-                                                        ap.DoSMSAlertsOnCheckIn()
-                                                    End Sub)
+        Dim lDialogs As List(Of String) = CloseDialogs(Sub()
+                                                           ap.DoMailAlertsOnCheckIn()
+                                                           ap.DoSMSAlertsOnCheckIn()
+                                                       End Sub, DialogResult.Yes)
 
         Assert.Single(lDialogs)
         Assert.Contains(Global.Guestbook.My.Resources.ERR_MAIL_SEND, lDialogs(0))
@@ -291,12 +287,6 @@ Public Class AlertsAndEvacuationTests
         AlertsDAC.SaveAlerts(alertActions)
         Assert.True(AlertsDAC.LoadSettings())
     End Sub
-
-    Private Shared Function Licence(ByVal sOption As String) As LicenceKey
-        Dim lk As New LicenceKey()
-        GetType(License).GetField(sOption, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(lk, True)
-        Return lk
-    End Function
 
     ''' <summary>The mail files delivered to sTo.</summary>
     Private Shared Function Mails(ByVal sTo As String) As List(Of String)
@@ -353,32 +343,6 @@ Public Class AlertsAndEvacuationTests
         Next
         Throw New TimeoutException("FTP server on port " & iPort & " did not start")
     End Sub
-
-    ''' <summary>
-    ''' Like CloseDialogs, but answers Yes to each message box and returns its text, which Mono keeps
-    ''' in the box's field msgbox_text rather than in a control.
-    ''' </summary>
-    Private Shared Function AnswerYes(ByVal action As Action) As List(Of String)
-        Dim lDialogs As New List(Of String)
-        Dim tmrDialogs As New Timer With {.Interval = 200}
-        AddHandler tmrDialogs.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                            If f.Modal Then
-                                                Dim oText As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                                                lDialogs.Add(f.Text & ": " & If(oText Is Nothing, "", CStr(oText.GetValue(f))))
-                                                f.DialogResult = DialogResult.Yes
-                                            End If
-                                        Next
-                                    End Sub
-        tmrDialogs.Start()
-        Try
-            action()
-        Finally
-            tmrDialogs.Stop()
-            tmrDialogs.Dispose()
-        End Try
-        Return lDialogs
-    End Function
 
 #End Region
 

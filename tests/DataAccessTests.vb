@@ -13,14 +13,6 @@ Imports LANBETEC.Guestbook.Utilities
 <Collection("Database")>
 Public Class DataAccessTests
 
-    ''' <summary>A company at the program's location, saved as the company setup saves it.</summary>
-    Private Shared Function NewCompany(ByVal sName As String) As Company
-        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = sName, .Location = "1"}
-        colCompanies.Save(oCompany)
-        colCompanies.LoadCompanies()
-        Return oCompany
-    End Function
-
     <Fact>
     Public Sub Visits_SaveSearchCheckOutDelete()
         Dim oCompany As Company = NewCompany("Besøk AS")

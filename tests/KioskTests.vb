@@ -18,44 +18,12 @@ Public Class KioskTests
 #Region " Helpers "
 
     ''' <summary>
-    ''' The state a valid licence leaves after ValidateKey, built in the test (no key is made).
-    ''' </summary>
-    Private Shared Function Licence(Optional bBarcode As Boolean = False, Optional bSms As Boolean = False,
-                                    Optional bPaths As Boolean = False) As LicenceKey
-        Dim lk As New LicenceKey
-        Dim t As Type = GetType(License)
-        t.GetField("iStatus", Flags).SetValue(lk, License.KeyStatus.Registered)
-        t.GetField("oExpire", Flags).SetValue(lk, Today.AddYears(1))
-        t.GetField("iCompanies", Flags).SetValue(lk, 5S)
-        t.GetField("iLocations", Flags).SetValue(lk, 1)
-        t.GetField("oBarcode", Flags).SetValue(lk, bBarcode)
-        t.GetField("oSms", Flags).SetValue(lk, bSms)
-        t.GetField("oPaths", Flags).SetValue(lk, bPaths)
-        Return lk
-    End Function
-
-    ''' <summary>
-    ''' Fresh field and language holders read as MDIMain_Load reads them, since the kiosk writes
-    ''' the answers into the shared fields.
-    ''' </summary>
-    Private Shared Sub LoadFields()
-        fh = New Collections.FieldHolder
-        Assert.True(fh.LoadFields())
-        Assert.True(fh.LoadLocalCultures())
-        lngH = New Collections.LanguageHolder
-        Assert.True(lngH.LoadLocalCultures())
-    End Sub
-
-    ''' <summary>
     ''' A company of its own at the kiosk's location "1", with at least one other beside it so the
     ''' kiosk asks the visitor to choose.
     ''' </summary>
     Private Shared Function KioskCompany() As Company
         Guestbook.My.MySettings.Default.Location = "1"
-        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Kiosk " & Guid.NewGuid.ToString("N").Substring(0, 6), .Location = "1"}
-        colCompanies.Save(oCompany)
-        colCompanies.LoadCompanies()
-        LocationDAC.Load()
+        Dim oCompany As Company = NewCompany("Kiosk " & Guid.NewGuid.ToString("N").Substring(0, 6))
         If LocationDAC.Location("1").Companies.Count < 2 Then
             colCompanies.Save(New Company With {.ID = Guid.NewGuid.ToString, .Name = "Nabo AS", .Location = "1"})
             colCompanies.LoadCompanies()
@@ -170,7 +138,7 @@ Public Class KioskTests
         Dim sFirm As String = "Firma " & Guid.NewGuid.ToString("N")
         Dim frm As frmSelfService = Nothing
         Try
-            frm = OpenKiosk(Licence())
+            frm = OpenKiosk(ValidLicence())
             ' English, then the company's button, then the name on the screen keyboard.
             CType(frm.hbbBottom.Controls("en"), System.Windows.Forms.Button).PerformClick()
             Assert.Equal("en", frmSelfService.CurrentLanguage)
@@ -209,7 +177,7 @@ Public Class KioskTests
         Dim oSettings As New KioskSettings(bRecognize:=True)
         Dim frm As frmSelfService = Nothing
         Try
-            frm = OpenKiosk(Licence())
+            frm = OpenKiosk(ValidLicence())
             CType(frm.pnlMain.Controls("CompanyPanel").Controls(oCompany.ID), System.Windows.Forms.Button).PerformClick()
             frm.CoolText1.txt.Text = sName
             frm.NextButton.PerformClick()
@@ -251,7 +219,7 @@ Public Class KioskTests
         Dim frm As New frmInfo
         Try
             Assert.True(BarcodeDAC.LoadSettings())
-            GetType(frmInfo).GetField("lk", Flags).SetValue(frm, Licence(bBarcode:=True))
+            GetType(frmInfo).GetField("lk", Flags).SetValue(frm, ValidLicence(bBarcode:=True))
             Assert.True(frm.HandleBarcodeInput(oVisit.Barcode))
         Finally
             frm.Dispose()
@@ -276,7 +244,7 @@ Public Class KioskTests
         Assert.False(bResult)
         Assert.NotEmpty(lDialogs)
 
-        Dim frm As frmSelfService = OpenKiosk(Licence(bBarcode:=True))
+        Dim frm As frmSelfService = OpenKiosk(ValidLicence(bBarcode:=True))
         Try
             CloseDialogs(Sub() bResult = frm.HandleBarcodeInput(oVisit.Barcode))
             Assert.False(bResult)
@@ -313,7 +281,7 @@ Public Class KioskTests
         alertActions.Provider = "Sendega" : alertActions.CID = "1234" : alertActions.Password = "passord" : alertActions.SMSSender = "Kiosk"
         Dim frm As frmSelfService = Nothing
         Try
-            frm = OpenKiosk(Licence(bSms:=True, bPaths:=True))
+            frm = OpenKiosk(ValidLicence(bSms:=True, bPaths:=True))
             Dim btn As Control = frm.pnlMain.Controls("PathPanel").Controls(oButton.Id)
             Assert.Equal("Ring resepsjonen", btn.Text)
             CloseDialogs(Sub() CType(btn, System.Windows.Forms.Button).PerformClick())

@@ -20,7 +20,6 @@ Public Class LabelAndLogTests
     Public Sub LabelBarcode_ScansBackToTheVisitsBarcode()
         ' The visitor label's first line made a standing Code 128 barcode, as the setup screen
         ' stores it, and read back.
-        Dim lbls As LabelSetting = CType(GlobalMember("lbls"), LabelSetting)
         Assert.True(lbls.LoadLabelSettings())
         lbls(0).BarcodeVertical = True
         lbls(0).BarcodeAlignment = False
@@ -63,10 +62,7 @@ Public Class LabelAndLogTests
     <Fact>
     Public Sub LogCheckOut_MovesTheSelectedVisitToOut()
         ' A company at the location and a visitor checked in there.
-        Dim colCompanies As Collections.CompanyHolder = CType(GlobalMember("colCompanies"), Collections.CompanyHolder)
-        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Firma AS", .Location = "1"}
-        colCompanies.Save(oCompany)
-        colCompanies.LoadCompanies()
+        Dim oCompany As Company = NewCompany("Firma AS")
 
         Dim oVisit As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .InDate = Now,
                                       .CompanyId = oCompany.ID, .Value1 = "Kari Nordmann", .Barcode = Barcodes.CreateBarcode()}
@@ -77,31 +73,22 @@ Public Class LabelAndLogTests
         frm.BindingContext = New BindingContext
         ' A message box would wait for a click: any that opens is noted and closed, and fails the
         ' test below.
-        Dim lDialogs As New List(Of String)
-        Dim tmrDialogs As New Timer With {.Interval = 300}
-        AddHandler tmrDialogs.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                            If f IsNot frm AndAlso f.Modal Then
-                                                lDialogs.Add(f.Text)
-                                                f.Close()
-                                            End If
-                                        Next
-                                    End Sub
-        tmrDialogs.Start()
+        Dim lDialogs As List(Of String)
         Try
-            frm.GetType().GetMethod("subfrmLog_Load", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
-            ' The licence state a valid key without guest network leaves (Activated reads it).
-            frm.GetType().GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(frm, New LicenceKey())
+            lDialogs = CloseDialogs(Sub()
+                                        frm.GetType().GetMethod("subfrmLog_Load", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
+                                        ' The licence state a valid key without guest network leaves (Activated reads it).
+                                        frm.GetType().GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(frm, New LicenceKey())
 
-            frm.ReloadList(New Types.Search)
-            Dim grid As DataGridView = CType(frm.GetType().GetProperty("ListDataGridView", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm, Nothing), DataGridView)
-            grid.ClearSelection()
-            grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Id").Value) = oVisit.Id).Selected = True
+                                        frm.ReloadList(New Types.Search)
+                                        Dim grid As DataGridView = CType(frm.GetType().GetProperty("ListDataGridView", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm, Nothing), DataGridView)
+                                        grid.ClearSelection()
+                                        grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Id").Value) = oVisit.Id).Selected = True
 
-            ' Check out from the menu.
-            frm.GetType().GetMethod("CheckOut_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
+                                        ' Check out from the menu.
+                                        frm.GetType().GetMethod("CheckOut_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, EventArgs.Empty})
+                                    End Sub)
         Finally
-            tmrDialogs.Stop()
             frm.Dispose()
         End Try
 
@@ -111,12 +98,5 @@ Public Class LabelAndLogTests
         Assert.NotEqual(Date.MinValue, outH.Entries(oVisit.Id).OutDate)
         Assert.Empty(lDialogs)
     End Sub
-
-    ''' <summary>
-    ''' The program's shared state lives in modGlobal, which is Friend.
-    ''' </summary>
-    Private Shared Function GlobalMember(ByVal name As String) As Object
-        Return GetType(labelPrintDocument).Assembly.GetType("Guestbook.modGlobal").GetField(name).GetValue(Nothing)
-    End Function
 
 End Class

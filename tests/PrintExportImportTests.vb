@@ -19,22 +19,10 @@ Public Class PrintExportImportTests
 #Region " Helpers "
 
     ''' <summary>
-    ''' A company of its own at location "1", read again as MDIMain_Load reads companies and
-    ''' locations.
-    ''' </summary>
-    Private Shared Function AddCompany(ByVal sName As String) As Types.Company
-        Dim oCompany As New Types.Company With {.ID = Guid.NewGuid.ToString, .Name = sName, .Location = "1"}
-        colCompanies.Save(oCompany)
-        colCompanies.LoadCompanies()
-        LocationDAC.Load()
-        Return oCompany
-    End Function
-
-    ''' <summary>
     ''' A company of its own at location "1" and a checked-in visitor there.
     ''' </summary>
     Private Shared Function AddVisit(ByVal sName As String) As Types.Entry
-        Dim oCompany As Types.Company = AddCompany("Trykk AS")
+        Dim oCompany As Types.Company = NewCompany("Trykk AS")
         ' Whole seconds, as the export writes them.
         Dim dIn As Date = Now
         dIn = dIn.AddTicks(-(dIn.Ticks Mod TimeSpan.TicksPerSecond))
@@ -85,7 +73,7 @@ Public Class PrintExportImportTests
         Dim lFolders As String() = {IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"), "/var/spool/cups-pdf/ANONYMOUS"}
         Dim lSeen As New HashSet(Of String)(PdfFiles(lFolders))
         Dim lTexts As New List(Of String)
-        lDialogs = CloseMessages(action)
+        lDialogs = CloseDialogs(action)
         Dim dEnd As Date = Now.AddSeconds(60)
         Do While lTexts.Count < iCount AndAlso Now < dEnd
             Threading.Thread.Sleep(500)
@@ -101,32 +89,6 @@ Public Class PrintExportImportTests
             Next
         Loop
         Return lTexts
-    End Function
-
-    ''' <summary>
-    ''' As TestSupport.CloseDialogs, but notes the message text too (Mono's message box keeps it in
-    ''' a field, not in a control).
-    ''' </summary>
-    Private Shared Function CloseMessages(ByVal action As Action) As List(Of String)
-        Dim lDialogs As New List(Of String)
-        Dim tmrDialogs As New Timer With {.Interval = 200}
-        AddHandler tmrDialogs.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                            If f.Modal Then
-                                                Dim sText As String = String.Join(" ", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(f))))
-                                                lDialogs.Add(f.Text & ": " & sText)
-                                                f.Close()
-                                            End If
-                                        Next
-                                    End Sub
-        tmrDialogs.Start()
-        Try
-            action()
-        Finally
-            tmrDialogs.Stop()
-            tmrDialogs.Dispose()
-        End Try
-        Return lDialogs
     End Function
 
     Private Shared Function PdfFiles(ByVal lFolders As String()) As List(Of String)
@@ -150,7 +112,7 @@ Public Class PrintExportImportTests
     ''' A company of its own at location "1" with one employee, for the imports.
     ''' </summary>
     Private Shared Function AddCompanyWithEmployee(ByRef oEmployee As Types.Employee) As Types.Company
-        Dim oCompany As Types.Company = AddCompany("Import AS")
+        Dim oCompany As Types.Company = NewCompany("Import AS")
         oEmployee = New Types.Employee With {.Id = Guid.NewGuid.ToString, .Name = "Ingrid Vert", .CompanyId = oCompany.ID}
         EmployeeDAC.Save(oEmployee)
         Return oCompany
@@ -163,7 +125,7 @@ Public Class PrintExportImportTests
     Private Shared Function ImportVisitors(ByVal sFile As String, ByVal oCompany As Types.Company, ByVal oEmployee As Types.Employee) As List(Of String)
         Dim frm As New frmImport
         Try
-            Return CloseMessages(Sub()
+            Return CloseDialogs(Sub()
                                      frm.Show()
                                      frm.cboCompany.SelectedValue = oCompany.ID
                                      frm.cboEmployee.SelectedValue = oEmployee.Id
@@ -359,7 +321,7 @@ Public Class PrintExportImportTests
 
     <Fact>
     Public Sub ImportVisitors_WithoutAHost_AsksForOneAndSavesNothing()
-        Dim oCompany As Types.Company = AddCompany("Tom AS")
+        Dim oCompany As Types.Company = NewCompany("Tom AS")
         Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".csv")
         IO.File.WriteAllLines(sFile, {"Navn;Firma", "Uten Vert;Bedrift"})
 
@@ -377,7 +339,7 @@ Public Class PrintExportImportTests
 
     <Fact>
     Public Sub ImportEmployeesFromCsvThenXlsx_SavesEachAndUpdatesThemOnTheNextImport()
-        Dim oCompany As Types.Company = AddCompany("Ansatte AS")
+        Dim oCompany As Types.Company = NewCompany("Ansatte AS")
         Dim sCsv As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".csv")
         IO.File.WriteAllLines(sCsv, {"Brukernavn;Navn;E-post;Mobil", "hansen;Hans Hansen;hans@firma.example;40000001", "olsen;Olga Olsen;olga@firma.example;41111111"})
         ' The same people again from a sheet, with a new mobile number for one of them.
@@ -395,7 +357,7 @@ Public Class PrintExportImportTests
             Dim frm As New frmImportEmployee
             Dim lDialogs As List(Of String)
             Try
-                lDialogs = CloseMessages(Sub()
+                lDialogs = CloseDialogs(Sub()
                                              frm.Show()
                                              frm.cboCompany.SelectedValue = oCompany.ID
                                              frm.txtFieldSep.Text = ";"

@@ -56,18 +56,6 @@ Public Class ScreensTests
         Return (From rw As DataGridViewRow In frm.ListDataGridView.Rows Select CStr(rw.Cells("Id").Value)).ToList()
     End Function
 
-    ''' <summary>
-    ''' Fresh field and language holders read as MDIMain_Load reads them, since the screens change
-    ''' the shared ones.
-    ''' </summary>
-    Private Shared Sub LoadFields()
-        fh = New Collections.FieldHolder
-        Assert.True(fh.LoadFields())
-        Assert.True(fh.LoadLocalCultures())
-        lngH = New Collections.LanguageHolder
-        Assert.True(lngH.LoadLocalCultures())
-    End Sub
-
     <Fact>
     Public Sub InList_ShowsCheckedInVisitorAndChecksItOut()
         LoadFields()

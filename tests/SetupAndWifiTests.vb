@@ -14,22 +14,9 @@ Public Class SetupAndWifiTests
 
     Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
 
-    ''' <summary>
-    ''' The state a valid key leaves (the test begins behind the licence check; no key is made).
-    ''' </summary>
+    ''' <summary>A valid key's state: SMS, barcode, info and paths, guest Wi-Fi as given.</summary>
     Private Shared Function Licence(bGuestNet As Boolean, iCompanies As Integer, iLocations As Integer) As LicenceKey
-        Dim lk As New LicenceKey()
-        Dim t As Type = GetType(License)
-        t.GetField("iStatus", Flags).SetValue(lk, License.KeyStatus.Registered)
-        t.GetField("oExpire", Flags).SetValue(lk, Today.AddYears(1))
-        t.GetField("oGuestNet", Flags).SetValue(lk, bGuestNet)
-        t.GetField("oSms", Flags).SetValue(lk, True)
-        t.GetField("oBarcode", Flags).SetValue(lk, True)
-        t.GetField("oInfo", Flags).SetValue(lk, True)
-        t.GetField("oPaths", Flags).SetValue(lk, True)
-        t.GetField("iCompanies", Flags).SetValue(lk, CShort(iCompanies))
-        t.GetField("iLocations", Flags).SetValue(lk, iLocations)
-        Return lk
+        Return ValidLicence(True, True, True, True, bGuestNet, CShort(iCompanies), iLocations)
     End Function
 
     Private Shared Sub Invoke(o As Object, sMethod As String)
@@ -68,9 +55,7 @@ Public Class SetupAndWifiTests
 
     ''' <summary>A pre-registered visit of a company at location "1", shown on a log screen.</summary>
     Private Shared Function LogWithVisit(lk As LicenceKey, ByRef oVisit As Entry) As subfrmLog
-        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Wifi AS", .Location = "1"}
-        colCompanies.Save(oCompany)
-        colCompanies.LoadCompanies()
+        Dim oCompany As Company = NewCompany("Wifi AS")
         oVisit = New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.PRENotPresent, .RegDate = Now,
                                  .CompanyId = oCompany.ID, .Value1 = "Gjest Nettsen", .Barcode = Barcodes.CreateBarcode()}
         Assert.True(VisitsDAC.SaveEntry(oVisit))

@@ -1,0 +1,233 @@
+Imports System.Reflection
+Imports System.Runtime.Serialization
+Imports System.Windows.Forms
+Imports Guestbook
+Imports Guestbook.Types
+Imports Guestbook.DataAccess
+Imports LANBETEC.Guestbook.Utilities
+
+''' <summary>
+''' Job 5 (registering and editing a visit by hand at the reception) and Job 8 (searching the visit
+''' log, saving, running and deleting a search), driven through the log screen subfrmLog and its
+''' dialog frmNewManual on the database fixture.
+''' </summary>
+<Collection("Database")>
+Public Class LogScreenTests
+
+    Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
+#Region " Helpers "
+
+    ''' <summary>
+    ''' The state a valid licence without guest network leaves after ValidateKey (no key is made).
+    ''' </summary>
+    Private Shared Function Licence() As LicenceKey
+        Dim lk As New LicenceKey
+        Dim t As Type = GetType(License)
+        t.GetField("iStatus", Flags).SetValue(lk, License.KeyStatus.Registered)
+        t.GetField("oExpire", Flags).SetValue(lk, Today.AddYears(1))
+        t.GetField("iCompanies", Flags).SetValue(lk, 5S)
+        t.GetField("iLocations", Flags).SetValue(lk, 1)
+        t.GetField("oBarcode", Flags).SetValue(lk, True)
+        Return lk
+    End Function
+
+    ''' <summary>
+    ''' The log screen as the toolbar opens it, with the licence state on its own field.
+    ''' </summary>
+    Private Shared Function OpenLog() As subfrmLog
+        Dim frm As New subfrmLog()
+        frm.BindingContext = New BindingContext
+        Assert.Empty(CloseDialogs(Sub() Invoke(frm, "subfrmLog_Load", frm, EventArgs.Empty)))
+        GetType(subfrmLog).GetField("lk", Flags).SetValue(frm, Licence())
+        Return frm
+    End Function
+
+    ''' <summary>
+    ''' frmNewManual as its constructor (e, bNew) builds it, but behind the licence check: the
+    ''' check needs a valid key in the database, so the test puts the state a valid licence leaves
+    ''' on the form's lk field and runs the rest of the constructor's body.
+    ''' </summary>
+    Private Shared Function NewManual(ByVal e As Entry, ByVal bNew As Boolean) As frmNewManual
+        Dim frm As frmNewManual = CType(FormatterServices.GetUninitializedObject(GetType(frmNewManual)), frmNewManual)
+        GetType(Form).GetConstructor(Type.EmptyTypes).Invoke(frm, Nothing)
+        GetType(frmNewManual).GetField("bNewEntry", Flags).SetValue(frm, True)
+        GetType(frmNewManual).GetField("IsValid", Flags).SetValue(frm, True)
+        Invoke(frm, "InitializeComponent")
+        GetType(frmNewManual).GetField("lk", Flags).SetValue(frm, Licence())
+        frm.SetupFields(e, bNew, False)
+        GetType(frmNewManual).GetField("bLoading", Flags).SetValue(frm, False)
+        GetType(frmNewManual).GetField("dt", Flags).SetValue(frm, New DataTable)
+        Return frm
+    End Function
+
+    Private Shared Function Invoke(ByVal o As Object, ByVal sName As String, ByVal ParamArray args As Object()) As Object
+        Return o.GetType().GetMethod(sName, Flags Or BindingFlags.Public).Invoke(o, args)
+    End Function
+
+    ''' <summary>
+    ''' Runs an action that opens a modal box and answers it: types sText into its text box if it
+    ''' has one, then clicks the button with one of the given captions.
+    ''' </summary>
+    Private Shared Function Answer(ByVal action As Action, ByVal sText As String, ByVal ParamArray sButtons As String()) As List(Of String)
+        Dim lSeen As New List(Of String)
+        Dim tmr As New Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                     If f.Modal Then
+                                         Dim ctrls As List(Of Control) = AllControls(f)
+                                         lSeen.Add(f.Text & ": " & String.Join(" ", ctrls.Select(Function(c) c.Text)))
+                                         For Each t As TextBox In ctrls.OfType(Of TextBox)()
+                                             t.Text = sText
+                                         Next
+                                         Dim btn As System.Windows.Forms.Button = ctrls.OfType(Of System.Windows.Forms.Button)().FirstOrDefault(Function(b) sButtons.Contains(b.Text.Replace("&", "")))
+                                         If btn IsNot Nothing Then btn.PerformClick() Else f.Close()
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            action()
+        Finally
+            tmr.Stop()
+            tmr.Dispose()
+        End Try
+        Return lSeen
+    End Function
+
+    Private Shared Function AllControls(ByVal c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each child As Control In c.Controls
+            l.Add(child)
+            l.AddRange(AllControls(child))
+        Next
+        Return l
+    End Function
+
+    Private Shared Function Company() As Company
+        Guestbook.My.MySettings.Default.Location = "1"
+        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Logg " & Guid.NewGuid.ToString("N").Substring(0, 6), .Location = "1"}
+        colCompanies.Save(oCompany)
+        colCompanies.LoadCompanies()
+        LocationDAC.Load()
+        Return colCompanies(oCompany.ID)
+    End Function
+
+    Private Shared Function GridIds(ByVal frm As subfrmLog) As List(Of String)
+        Return frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Id").Value)).ToList
+    End Function
+
+    Private Shared Function FirstFieldBox(ByVal frm As frmNewManual) As TextBox
+        Return frm.pnlControls.Controls.OfType(Of TextBox)().First(Function(t) DirectCast(t.Tag, Field).StoreIndex = 1)
+    End Function
+
+#End Region
+
+    <Fact>
+    Public Sub ManualVisit_IsSavedCheckedInWithBarcode_AndEditIsSaved()
+        Dim oCompany As Company = Company()
+        Dim oHost As New Employee With {.Id = Guid.NewGuid.ToString, .Name = "Vert Hansen", .CompanyId = oCompany.ID}
+        EmployeeDAC.Save(oHost)
+        Dim sName As String = "Manuell " & Guid.NewGuid.ToString("N").Substring(0, 8)
+
+        ' New visit: fill in the first field, pick the company and OK.
+        Dim frm As frmNewManual = NewManual(Nothing, True)
+        Dim lDialogs As List(Of String)
+        Try
+            CloseDialogs(Sub() frm.Show())
+            Dim txt As TextBox = FirstFieldBox(frm)
+            txt.Text = sName
+            txt.DataBindings(0).WriteValue()
+            frm.cboCompany.SelectedItem = frm.cboCompany.Items.Cast(Of Object).First(Function(o) CType(o, Company).ID = oCompany.ID)
+            ' The one question after saving is whether to print the label: no.
+            lDialogs = Answer(Sub() Invoke(frm, "btnOk_Click", frm, EventArgs.Empty), "", "Ikke skriv ut")
+        Finally
+            frm.Dispose()
+        End Try
+
+        Dim inH As New Collections.EntryHolder
+        Assert.True(inH.LoadEntries(Entry.State.OnSite))
+        Dim oVisit As Entry = inH.Entries.Values.Single(Function(v) v.Value1 = sName)
+        Assert.Equal(oCompany.ID, oVisit.VisitCompany.ID)
+        Assert.NotEqual("", oVisit.Barcode)
+
+        ' Edit it from the log screen: the selected row's visit, changed and saved.
+        Dim log As subfrmLog = OpenLog()
+        Try
+            log.ReloadList(New Types.Search)
+            log.ListDataGridView.ClearSelection()
+            Dim row As DataGridViewRow = log.ListDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Id").Value) = oVisit.Id)
+            row.Selected = True
+            CType(log.BindingContext(log.ListDataGridView.DataSource), CurrencyManager).Position = row.Index
+            Invoke(log, "oCurrencymanager_PositionChanged", log, EventArgs.Empty)
+            Dim oSelected As Entry = CType(GetType(subfrmLog).GetProperty("oEntry", Flags).GetValue(log, Nothing), Entry)
+            Assert.Equal(oVisit.Id, oSelected.Id)
+
+            Dim frmEdit As frmNewManual = NewManual(oSelected, False)
+            Try
+                CloseDialogs(Sub() frmEdit.Show())
+                Dim txt As TextBox = FirstFieldBox(frmEdit)
+                Assert.Equal(sName, txt.Text)
+                txt.Text = sName & " endret"
+                txt.DataBindings(0).WriteValue()
+                lDialogs.AddRange(Answer(Sub() Invoke(frmEdit, "btnOk_Click", frmEdit, EventArgs.Empty), "", "Ikke skriv ut"))
+            Finally
+                frmEdit.Dispose()
+            End Try
+        Finally
+            log.Dispose()
+        End Try
+
+        inH = New Collections.EntryHolder
+        Assert.True(inH.LoadEntries(Entry.State.OnSite))
+        Assert.Equal(sName & " endret", inH.Entries(oVisit.Id).Value1)
+        Assert.Equal(oVisit.Barcode, inH.Entries(oVisit.Id).Barcode)
+        Assert.Equal(2, lDialogs.Count)
+        Assert.All(lDialogs, Sub(d) Assert.StartsWith("Utskrift", d))
+    End Sub
+
+    <Fact>
+    Public Sub LogSearch_ShowsOnlyMatches_IsSavedAndRun()
+        Dim oCompany As Company = Company()
+        Dim sKey As String = "Sok" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim oHit As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .InDate = Now, .RegDate = Now,
+                                    .CompanyId = oCompany.ID, .Value1 = "Kari " & sKey, .Barcode = Barcodes.CreateBarcode()}
+        Dim oMiss As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .InDate = Now, .RegDate = Now,
+                                     .CompanyId = oCompany.ID, .Value1 = "Ola Nordmann", .Barcode = Barcodes.CreateBarcode()}
+        Assert.True(VisitsDAC.SaveEntry(oHit))
+        Assert.True(VisitsDAC.SaveEntry(oMiss))
+        Dim sSearch As String = "Lagret " & sKey
+
+        Dim log As subfrmLog = OpenLog()
+        Try
+            ' Search the first field for the key.
+            log.optNoDate.Checked = True
+            log.txtFieldText.Text = sKey
+            Assert.Empty(CloseDialogs(Sub() Invoke(log, "btnSearch_Click", log, EventArgs.Empty)))
+            Assert.Equal({oHit.Id}, GridIds(log))
+
+            ' Save it under a name typed into the prompt.
+            Dim lAsked As List(Of String) = Answer(Sub() Invoke(log, "btnSaveSearch_Click", log, EventArgs.Empty), sSearch, "OK")
+            Assert.Single(lAsked)
+            Dim colSearches As New List(Of Types.Search)
+            Assert.True(SearchDAC.LoadSearches(colSearches))
+            Assert.Contains(colSearches, Function(s) s.Name = sSearch)
+
+            ' Run it from the saved list, after showing everything.
+            log.ReloadList(New Types.Search)
+            Assert.Contains(oMiss.Id, GridIds(log))
+            Dim row As DataGridViewRow = log.SearchDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(r) CType(r.DataBoundItem, Types.Search).Name = sSearch)
+            log.SearchDataGridView.ClearSelection()
+            row.Selected = True
+            log.SearchBindingSource.Position = row.Index
+            Assert.Empty(CloseDialogs(Sub() Invoke(log, "btnRunSearch_Click", log, EventArgs.Empty)))
+            Assert.Equal({oHit.Id}, GridIds(log))
+
+            ' btnDeleteSearch_Click is not driven: DeleteSelectedSearch reads the grid's SearchName and
+            ' SearchId cells, which Mono leaves empty for this BindingSource-bound list.
+        Finally
+            log.Dispose()
+        End Try
+    End Sub
+
+End Class
