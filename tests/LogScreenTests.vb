@@ -224,7 +224,9 @@ Public Class LogScreenTests
             Assert.Equal({oHit.Id}, GridIds(log))
 
             ' btnDeleteSearch_Click is not driven: DeleteSelectedSearch reads the grid's SearchName and
-            ' SearchId cells, which Mono leaves empty for this BindingSource-bound list.
+            ' SearchId cells, which Mono leaves empty for this BindingSource-bound list. The search is
+            ' removed here, since a saved search is what the log screen prints from.
+            Assert.True(SearchDAC.DeleteSearch(colSearches.Single(Function(s) s.Name = sSearch).Id))
         Finally
             log.Dispose()
         End Try
