@@ -216,6 +216,9 @@ Public Class LogScreenTests
             ' Run it from the saved list, after showing everything.
             log.ReloadList(New Types.Search)
             Assert.Contains(oMiss.Id, GridIds(log))
+            ' The grid's handle, made when the screen is shown, is what binds its columns to Id and Name
+            ' under Mono (the designer sets DataPropertyName after DataSource); until then its cells read empty.
+            Assert.NotEqual(IntPtr.Zero, log.SearchDataGridView.Handle)
             Dim row As DataGridViewRow = log.SearchDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(r) CType(r.DataBoundItem, Types.Search).Name = sSearch)
             log.SearchDataGridView.ClearSelection()
             row.Selected = True
@@ -223,10 +226,13 @@ Public Class LogScreenTests
             Assert.Empty(CloseDialogs(Sub() Invoke(log, "btnRunSearch_Click", log, EventArgs.Empty)))
             Assert.Equal({oHit.Id}, GridIds(log))
 
-            ' btnDeleteSearch_Click is not driven: DeleteSelectedSearch reads the grid's SearchName and
-            ' SearchId cells, which Mono leaves empty for this BindingSource-bound list. The search is
-            ' removed here, since a saved search is what the log screen prints from.
-            Assert.True(SearchDAC.DeleteSearch(colSearches.Single(Function(s) s.Name = sSearch).Id))
+            ' Delete it through the button, answering Yes to the question that names it.
+            Dim lDeleted As List(Of String) = CloseDialogs(Sub() Invoke(log, "btnDeleteSearch_Click", log, EventArgs.Empty), DialogResult.Yes)
+            Assert.Single(lDeleted)
+            Assert.Contains(sSearch, lDeleted(0))
+            Assert.True(SearchDAC.LoadSearches(colSearches))
+            Assert.DoesNotContain(colSearches, Function(s) s.Name = sSearch)
+            Assert.DoesNotContain(log.SearchDataGridView.Rows.Cast(Of DataGridViewRow), Function(r) CType(r.DataBoundItem, Types.Search).Name = sSearch)
         Finally
             log.Dispose()
         End Try

@@ -242,7 +242,7 @@ Partial Public Class subfrmLog
                 If Not DataAccess.SearchDAC.DeleteSearch(CStr(SearchDataGridView.SelectedRows(0).Cells("SearchId").Value)) Then
                     MsgBox(PMSG(My.Resources.ERR_DB_LOG_DELETSEARCHERROR, "") & Environment.NewLine & DataAccess.SearchDAC.LastError)
                 Else
-                    SearchDataGridView.Rows.Remove(SearchDataGridView.SelectedRows(0))
+                    SearchBindingSource.Remove(SearchDataGridView.SelectedRows(0).DataBoundItem)
                 End If
             End If
 
