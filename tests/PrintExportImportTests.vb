@@ -104,7 +104,8 @@ Public Class PrintExportImportTests
             Dim sText As String = p.StandardOutput.ReadToEnd()
             p.StandardError.ReadToEnd()
             p.WaitForExit()
-            Return If(p.ExitCode = 0, sText, Nothing)
+            ' Ghostscript sets "ff" as one ligature glyph, which pdftotext gives as U+FB00.
+            Return If(p.ExitCode = 0, sText.Replace(ChrW(&HFB00), "ff"), Nothing)
         End Using
     End Function
 
