@@ -117,11 +117,15 @@ Public MustInherit Class License
 #End Region
 
     ''' <summary>
-    ''' The plain check: a missing key leaves the licence unregistered.
+    ''' The plain check: a missing key leaves the licence unregistered; a key that is not valid
+    ''' (missing, locked or expired) fails as LicenceKey fails, keeping the status it holds.
     ''' </summary>
     Public Overridable Sub ValidateKey()
         If String.IsNullOrEmpty(oKey) Then
             iStatus = KeyStatus.UNREGISTERED
+        End If
+        If iStatus = KeyStatus.UNREGISTERED Or iStatus = KeyStatus.Expired Then
+            Throw New LicenseKeyException("Feil i lisensnøkkel!", iStatus = KeyStatus.Expired, False)
         End If
     End Sub
 

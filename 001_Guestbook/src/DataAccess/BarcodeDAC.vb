@@ -104,7 +104,7 @@ Namespace DataAccess
                 Try
                     seek.ValidateKey()
                 Catch
-                    CType(seek, LANBETEC.Guestbook.Utilities.License).ValidateKey()
+                    seek.ValidateKey()
                 End Try
             End If
             If Not seek.HasBarcode Then
