@@ -120,7 +120,10 @@ Partial Public Class subfrmSetup
     dgvInfoTemplates.Columns("InfoNavn").DataPropertyName = "Name"
     dgvInfoTemplates.Columns("InfoId").DataPropertyName = "Id"
     ' Mono refuses a sort on a list that can't sort; InfoDAC.Load returns it sorted already.
-    Try : InfoBindingSource.Sort = "DisplayOrder ASC" : Catch ex As ArgumentException : End Try
+    Try
+      InfoBindingSource.Sort = "DisplayOrder ASC"
+    Catch ex As ArgumentException
+    End Try
     InfoBindingSource.DataSource = lInfoFields
     dgvInfoFields.DataSource = InfoBindingSource
 

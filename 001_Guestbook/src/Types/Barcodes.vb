@@ -88,7 +88,6 @@ Public NotInheritable Class Barcodes
         End Set
     End Property
 
-    Public Property AdminManual As Short
     Public Property EmployeeActive As Short
     Public Property NoActions As Short
     Public Property SelfDelete As Short

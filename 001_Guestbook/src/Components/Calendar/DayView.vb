@@ -123,13 +123,6 @@ Namespace Components.Calendar
             End Set
         End Property
 
-        <Browsable(False)> _
-        Public ReadOnly Property Selection() As SelectionType
-            Get
-                Return m_Selection
-            End Get
-        End Property
-
         ''' <summary>
         ''' The appointment last clicked, or Nothing while a time span is selected.
         ''' </summary>
