@@ -45,6 +45,22 @@ Partial Class subfrmField
         Me.lblNo = New System.Windows.Forms.Label
         Me.txtNo = New System.Windows.Forms.TextBox
         Me.btnSave = New System.Windows.Forms.Button
+        Me.lblFieldType = New System.Windows.Forms.Label
+        Me.cboFieldType = New System.Windows.Forms.ComboBox
+        Me.chkEmployee = New System.Windows.Forms.CheckBox
+        Me.lblListMode = New System.Windows.Forms.Label
+        Me.cboListMode = New System.Windows.Forms.ComboBox
+        Me.lblListText = New System.Windows.Forms.Label
+        Me.txtListText = New System.Windows.Forms.TextBox
+        Me.lblListFile = New System.Windows.Forms.Label
+        Me.txtListFile = New System.Windows.Forms.TextBox
+        Me.lblListFileFields = New System.Windows.Forms.Label
+        Me.txtListFileFields = New System.Windows.Forms.TextBox
+        Me.lblListFileFieldSep = New System.Windows.Forms.Label
+        Me.txtListFileFieldSep = New System.Windows.Forms.TextBox
+        Me.lblListFileFieldStart = New System.Windows.Forms.Label
+        Me.numListFileFieldStart = New System.Windows.Forms.NumericUpDown
+        CType(Me.numListFileFieldStart, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'lstFields
@@ -233,12 +249,148 @@ Partial Class subfrmField
         Me.btnSave.UseVisualStyleBackColor = True
         Me.btnSave.TabIndex = 22
         '
+        'lblFieldType
+        '
+        Me.lblFieldType.Location = New System.Drawing.Point(610, 15)
+        Me.lblFieldType.Name = "lblFieldType"
+        Me.lblFieldType.Size = New System.Drawing.Size(100, 20)
+        Me.lblFieldType.Text = "Felttype"
+        Me.lblFieldType.TabIndex = 23
+        '
+        'cboFieldType
+        '
+        Me.cboFieldType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboFieldType.Items.AddRange(New Object() {"Tekst", "Liste", "Dato", "Notat", "Ja/Nei", "Info (melding)", "Bilde", "Skannet dokument", "Taushetserklæring", "Mobiltelefon"})
+        Me.cboFieldType.Location = New System.Drawing.Point(720, 12)
+        Me.cboFieldType.Name = "cboFieldType"
+        Me.cboFieldType.Size = New System.Drawing.Size(150, 21)
+        Me.cboFieldType.TabIndex = 24
+        '
+        'chkEmployee
+        '
+        Me.chkEmployee.Location = New System.Drawing.Point(720, 40)
+        Me.chkEmployee.Name = "chkEmployee"
+        Me.chkEmployee.Size = New System.Drawing.Size(150, 20)
+        Me.chkEmployee.Text = "Vertsfelt (ansatte)"
+        Me.chkEmployee.UseVisualStyleBackColor = True
+        Me.chkEmployee.TabIndex = 25
+        '
+        'lblListMode
+        '
+        Me.lblListMode.Location = New System.Drawing.Point(610, 71)
+        Me.lblListMode.Name = "lblListMode"
+        Me.lblListMode.Size = New System.Drawing.Size(100, 20)
+        Me.lblListMode.Text = "Liste fra"
+        Me.lblListMode.TabIndex = 26
+        '
+        'cboListMode
+        '
+        Me.cboListMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboListMode.Items.AddRange(New Object() {"Listeverdier", "Listefil"})
+        Me.cboListMode.Location = New System.Drawing.Point(720, 68)
+        Me.cboListMode.Name = "cboListMode"
+        Me.cboListMode.Size = New System.Drawing.Size(150, 21)
+        Me.cboListMode.TabIndex = 27
+        '
+        'lblListText
+        '
+        Me.lblListText.Location = New System.Drawing.Point(610, 99)
+        Me.lblListText.Name = "lblListText"
+        Me.lblListText.Size = New System.Drawing.Size(100, 20)
+        Me.lblListText.Text = "Listeverdier"
+        Me.lblListText.TabIndex = 28
+        '
+        'txtListText
+        '
+        Me.txtListText.Location = New System.Drawing.Point(720, 96)
+        Me.txtListText.Multiline = True
+        Me.txtListText.Name = "txtListText"
+        Me.txtListText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtListText.Size = New System.Drawing.Size(250, 140)
+        Me.txtListText.TabIndex = 29
+        '
+        'lblListFile
+        '
+        Me.lblListFile.Location = New System.Drawing.Point(610, 245)
+        Me.lblListFile.Name = "lblListFile"
+        Me.lblListFile.Size = New System.Drawing.Size(100, 20)
+        Me.lblListFile.Text = "Listefil"
+        Me.lblListFile.TabIndex = 30
+        '
+        'txtListFile
+        '
+        Me.txtListFile.Location = New System.Drawing.Point(720, 242)
+        Me.txtListFile.Name = "txtListFile"
+        Me.txtListFile.Size = New System.Drawing.Size(250, 20)
+        Me.txtListFile.TabIndex = 31
+        '
+        'lblListFileFields
+        '
+        Me.lblListFileFields.Location = New System.Drawing.Point(610, 271)
+        Me.lblListFileFields.Name = "lblListFileFields"
+        Me.lblListFileFields.Size = New System.Drawing.Size(100, 20)
+        Me.lblListFileFields.Text = "Felt i filen"
+        Me.lblListFileFields.TabIndex = 32
+        '
+        'txtListFileFields
+        '
+        Me.txtListFileFields.Location = New System.Drawing.Point(720, 268)
+        Me.txtListFileFields.Name = "txtListFileFields"
+        Me.txtListFileFields.Size = New System.Drawing.Size(250, 20)
+        Me.txtListFileFields.TabIndex = 33
+        '
+        'lblListFileFieldSep
+        '
+        Me.lblListFileFieldSep.Location = New System.Drawing.Point(610, 297)
+        Me.lblListFileFieldSep.Name = "lblListFileFieldSep"
+        Me.lblListFileFieldSep.Size = New System.Drawing.Size(100, 20)
+        Me.lblListFileFieldSep.Text = "Skilletegn"
+        Me.lblListFileFieldSep.TabIndex = 34
+        '
+        'txtListFileFieldSep
+        '
+        Me.txtListFileFieldSep.Location = New System.Drawing.Point(720, 294)
+        Me.txtListFileFieldSep.Name = "txtListFileFieldSep"
+        Me.txtListFileFieldSep.Size = New System.Drawing.Size(50, 20)
+        Me.txtListFileFieldSep.TabIndex = 35
+        '
+        'lblListFileFieldStart
+        '
+        Me.lblListFileFieldStart.Location = New System.Drawing.Point(610, 323)
+        Me.lblListFileFieldStart.Name = "lblListFileFieldStart"
+        Me.lblListFileFieldStart.Size = New System.Drawing.Size(100, 20)
+        Me.lblListFileFieldStart.Text = "Fra linje"
+        Me.lblListFileFieldStart.TabIndex = 36
+        '
+        'numListFileFieldStart
+        '
+        Me.numListFileFieldStart.Location = New System.Drawing.Point(720, 320)
+        Me.numListFileFieldStart.Maximum = New Decimal(New Integer() {32767, 0, 0, 0})
+        Me.numListFileFieldStart.Name = "numListFileFieldStart"
+        Me.numListFileFieldStart.Size = New System.Drawing.Size(50, 20)
+        Me.numListFileFieldStart.TabIndex = 37
+        '
         'subfrmField
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(610, 385)
+        Me.ClientSize = New System.Drawing.Size(990, 385)
         Me.ControlBox = False
+        Me.Controls.Add(Me.numListFileFieldStart)
+        Me.Controls.Add(Me.lblListFileFieldStart)
+        Me.Controls.Add(Me.txtListFileFieldSep)
+        Me.Controls.Add(Me.lblListFileFieldSep)
+        Me.Controls.Add(Me.txtListFileFields)
+        Me.Controls.Add(Me.lblListFileFields)
+        Me.Controls.Add(Me.txtListFile)
+        Me.Controls.Add(Me.lblListFile)
+        Me.Controls.Add(Me.txtListText)
+        Me.Controls.Add(Me.lblListText)
+        Me.Controls.Add(Me.cboListMode)
+        Me.Controls.Add(Me.lblListMode)
+        Me.Controls.Add(Me.chkEmployee)
+        Me.Controls.Add(Me.cboFieldType)
+        Me.Controls.Add(Me.lblFieldType)
         Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.txtNo)
         Me.Controls.Add(Me.lblNo)
@@ -266,6 +418,7 @@ Partial Class subfrmField
         Me.Name = "subfrmField"
         Me.ShowInTaskbar = False
         Me.Text = "Felt"
+        CType(Me.numListFileFieldStart, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -293,5 +446,20 @@ Partial Class subfrmField
     Friend WithEvents lblNo As System.Windows.Forms.Label
     Friend WithEvents txtNo As System.Windows.Forms.TextBox
     Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents lblFieldType As System.Windows.Forms.Label
+    Friend WithEvents cboFieldType As System.Windows.Forms.ComboBox
+    Friend WithEvents chkEmployee As System.Windows.Forms.CheckBox
+    Friend WithEvents lblListMode As System.Windows.Forms.Label
+    Friend WithEvents cboListMode As System.Windows.Forms.ComboBox
+    Friend WithEvents lblListText As System.Windows.Forms.Label
+    Friend WithEvents txtListText As System.Windows.Forms.TextBox
+    Friend WithEvents lblListFile As System.Windows.Forms.Label
+    Friend WithEvents txtListFile As System.Windows.Forms.TextBox
+    Friend WithEvents lblListFileFields As System.Windows.Forms.Label
+    Friend WithEvents txtListFileFields As System.Windows.Forms.TextBox
+    Friend WithEvents lblListFileFieldSep As System.Windows.Forms.Label
+    Friend WithEvents txtListFileFieldSep As System.Windows.Forms.TextBox
+    Friend WithEvents lblListFileFieldStart As System.Windows.Forms.Label
+    Friend WithEvents numListFileFieldStart As System.Windows.Forms.NumericUpDown
 
 End Class

@@ -10,6 +10,10 @@ Public Class subfrmField
     ''' </summary>
     Public Shared bFieldAddedOrChanged As Boolean
     Private bLoading As Boolean
+    ''' <summary>
+    ''' Field.FieldType of each item of cboFieldType, in the order of its items.
+    ''' </summary>
+    Private ReadOnly iFieldTypes() As Short = {FieldDataTypes.Str, FieldDataTypes.Table, FieldDataTypes.Date, FieldDataTypes.Notes, FieldDataTypes.YesNo, FieType.input_text, FieldDataTypes.CapturedImage, FieldDataTypes.ScannedImage, FieldDataTypes.NDA, EC_FIELDTYPE.Mobilephonenumber}
 
     Private Sub subfrmField_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         bLoading = True
@@ -67,6 +71,15 @@ Public Class subfrmField
         chkSearchField.Checked = fld.IsSearchField
         chkAdministration.Checked = fld.IsAdministration
         chkEvacuation.Checked = fld.IsEvacuation
+        ' A type with no item (the static text) shows none and is kept.
+        cboFieldType.SelectedIndex = Array.IndexOf(iFieldTypes, fld.FieldType)
+        chkEmployee.Checked = fld.IsEmployee
+        cboListMode.SelectedIndex = fld.ListMode
+        txtListText.Text = fld.ListText
+        txtListFile.Text = fld.ListFile
+        txtListFileFields.Text = fld.ListFileFields
+        txtListFileFieldSep.Text = fld.ListFileFieldSep
+        numListFileFieldStart.Value = fld.ListFileFieldStart
         Dim ft As Types.FieldText = CurrentText(False)
         If ft Is Nothing Then ft = New Types.FieldText
         txtText.Text = ft.Text
@@ -79,7 +92,8 @@ Public Class subfrmField
 #End Region
 
 #Region "Change"
-    Private Sub Field_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtName.TextChanged, chkInUse.CheckedChanged, chkObligatory.CheckedChanged, chkSearchField.CheckedChanged, chkAdministration.CheckedChanged, chkEvacuation.CheckedChanged
+    Private Sub Field_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtName.TextChanged, chkInUse.CheckedChanged, chkObligatory.CheckedChanged, chkSearchField.CheckedChanged, chkAdministration.CheckedChanged, chkEvacuation.CheckedChanged,
+            cboFieldType.SelectedIndexChanged, chkEmployee.CheckedChanged, cboListMode.SelectedIndexChanged, txtListText.TextChanged, txtListFile.TextChanged, txtListFileFields.TextChanged, txtListFileFieldSep.TextChanged, numListFileFieldStart.ValueChanged
         If bLoading OrElse CurrentField() Is Nothing Then Exit Sub
         With CurrentField()
             .Name = txtName.Text
@@ -88,6 +102,14 @@ Public Class subfrmField
             .IsSearchField = chkSearchField.Checked
             .IsAdministration = chkAdministration.Checked
             .IsEvacuation = chkEvacuation.Checked
+            If cboFieldType.SelectedIndex >= 0 Then .FieldType = iFieldTypes(cboFieldType.SelectedIndex)
+            .IsEmployee = chkEmployee.Checked
+            .ListMode = cboListMode.SelectedIndex
+            .ListText = txtListText.Text
+            .ListFile = txtListFile.Text
+            .ListFileFields = txtListFileFields.Text
+            .ListFileFieldSep = txtListFileFieldSep.Text
+            .ListFileFieldStart = numListFileFieldStart.Value
         End With
     End Sub
 
