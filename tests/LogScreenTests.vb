@@ -35,7 +35,7 @@ Public Class LogScreenTests
     ''' <summary>
     ''' The log screen as the toolbar opens it, with the licence state on its own field.
     ''' </summary>
-    Private Shared Function OpenLog() As subfrmLog
+    Friend Shared Function OpenLog() As subfrmLog
         Dim frm As New subfrmLog()
         frm.BindingContext = New BindingContext
         Assert.Empty(CloseDialogs(Sub() Invoke(frm, "subfrmLog_Load", frm, EventArgs.Empty)))
@@ -48,7 +48,7 @@ Public Class LogScreenTests
     ''' check needs a valid key in the database, so the test puts the state a valid licence leaves
     ''' on the form's lk field and runs the rest of the constructor's body.
     ''' </summary>
-    Private Shared Function NewManual(ByVal e As Entry, ByVal bNew As Boolean) As frmNewManual
+    Friend Shared Function NewManual(ByVal e As Entry, ByVal bNew As Boolean) As frmNewManual
         Dim frm As frmNewManual = CType(FormatterServices.GetUninitializedObject(GetType(frmNewManual)), frmNewManual)
         GetType(Form).GetConstructor(Type.EmptyTypes).Invoke(frm, Nothing)
         GetType(frmNewManual).GetField("bNewEntry", Flags).SetValue(frm, True)
@@ -61,7 +61,7 @@ Public Class LogScreenTests
         Return frm
     End Function
 
-    Private Shared Function Invoke(ByVal o As Object, ByVal sName As String, ByVal ParamArray args As Object()) As Object
+    Friend Shared Function Invoke(ByVal o As Object, ByVal sName As String, ByVal ParamArray args As Object()) As Object
         Return o.GetType().GetMethod(sName, Flags Or BindingFlags.Public).Invoke(o, args)
     End Function
 

@@ -137,6 +137,76 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
+    Public Sub Fields_HostFieldSetOnTheScreenBringsTheHostTheAlerts()
+        Dim sTag As String = Guid.NewGuid.ToString("N")
+        Dim oCompany As Types.Company = NewCompany("Vertskap " & sTag)
+        Dim oHost As New Types.Employee With {.Id = Guid.NewGuid.ToString, .Name = "Vert " & sTag, .CompanyId = oCompany.ID,
+                                              .Mobile = "912 34 570", .MailAddress = "vert-" & sTag & "@example.com"}
+        EmployeeDAC.Save(oHost)
+        LoadFields()
+        ' The alert tests' Dispose turns the alerts off again.
+        Using New AlertsAndEvacuationTests()
+            Try
+                ' Felt 3 made the host field on the fields screen: in use, a list of the company's employees.
+                Dim frm As New subfrmField
+                Try
+                    frm.Show()
+                    CType(frm.Controls("lstFields"), ListBox).SelectedItem = fh.Fields.First(Function(f) f.StoreIndex = 3)
+                    CType(frm.Controls("chkInUse"), CheckBox).Checked = True
+                    CType(frm.Controls("cboFieldType"), ComboBox).SelectedItem = "Liste"
+                    CType(frm.Controls("chkEmployee"), CheckBox).Checked = True
+                    CType(frm.Controls("btnSave"), Button).PerformClick()
+                Finally
+                    frm.Dispose()
+                End Try
+                LoadFields()
+                AlertsAndEvacuationTests.UseAlerts(sTag, 0)
+
+                ' At the reception: the visitor, the company, the host picked from its employees, pre-registered.
+                Dim frmNew As frmNewManual = LogScreenTests.NewManual(Nothing, True)
+                Try
+                    CloseDialogs(Sub() frmNew.Show())
+                    For Each txt As TextBox In frmNew.pnlControls.Controls.OfType(Of TextBox)()
+                        txt.Text = If(DirectCast(txt.Tag, Types.Field).StoreIndex = 1, "Kari " & sTag, oCompany.Name)
+                        txt.DataBindings(0).WriteValue()
+                    Next
+                    frmNew.cboCompany.SelectedItem = frmNew.cboCompany.Items.Cast(Of Types.Company).First(Function(c) c.ID = oCompany.ID)
+                    Dim cboHost As ComboBox = frmNew.pnlControls.Controls.OfType(Of ComboBox)().Single(Function(c) DirectCast(c.Tag, Types.Field).StoreIndex = 3)
+                    cboHost.SelectedItem = cboHost.Items.Cast(Of Types.Employee).Single(Function(emp) emp.Id = oHost.Id)
+                    LogScreenTests.Invoke(cboHost, "OnSelectionChangeCommitted", EventArgs.Empty)
+                    frmNew.optPre.PerformClick()
+                    CloseDialogs(Sub() LogScreenTests.Invoke(frmNew, "btnOk_Click", frmNew, EventArgs.Empty))
+                Finally
+                    frmNew.Dispose()
+                End Try
+
+                ' Checked in on the log screen, with a licence that has SMS.
+                Dim log As subfrmLog = LogScreenTests.OpenLog()
+                Try
+                    GetType(subfrmLog).GetField("lk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(log, ValidLicence(bSms:=True))
+                    log.ReloadList(New Types.Search)
+                    log.ListDataGridView.ClearSelection()
+                    log.ListDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Value1").Value) = "Kari " & sTag).Selected = True
+                    CloseDialogs(Sub() LogScreenTests.Invoke(log, "mnuCheckIn_Click", log, EventArgs.Empty))
+                Finally
+                    log.Dispose()
+                End Try
+            Finally
+                ' Felt 3 as the new database has it, for the other tests.
+                Dim fld As Types.Field = fh.Fields.First(Function(f) f.StoreIndex = 3)
+                fld.IsInUse = False
+                fld.FieldType = 0
+                fld.IsEmployee = False
+                Assert.True(fh.SaveFields())
+            End Try
+        End Using
+
+        Assert.Single(AlertsAndEvacuationTests.Mails(oHost.MailAddress))
+        Assert.Equal({String.Join(vbTab, "Sendega", "4791234570", "Resepsjon", "Kari " & sTag & " venter i resepsjonen " & sTag)},
+                     AlertsAndEvacuationTests.Sms(sTag))
+    End Sub
+
+    <Fact>
     Public Sub Languages_AddedWithItsFieldTexts()
         LoadFields()
         Dim frm As New subfrmLanguage
