@@ -207,6 +207,51 @@ Public Class AlertsAndEvacuationTests
         Directory.Delete(sDir, True)
     End Sub
 
+    ''' <summary>
+    ''' The kiosk's evacuation button (shown by "Vis evakueringsknappen"), the kiosk password and
+    ''' Next: each employee gets the SMS once and the evacuation mail goes out once.
+    ''' </summary>
+    <Fact>
+    Public Sub Evacuation_AtTheKioskTextsAndMailsOnce()
+        Dim sTag As String = Guid.NewGuid.ToString("N")
+        UseAlerts(sTag, 0)
+        alertActions.SendEvacuationSMSToEmployee = True
+        alertActions.SMSEvacuationMessage = "Forlat bygningen " & sTag
+        Dim sMailTo As String = "beredskap-" & sTag & "@example.com"
+        With globalsettings
+            .EvakFilePath = Path.Combine(Path.GetTempPath, "kevac-" & sTag & ".xlsx")
+            .EvacuationMailTo = sMailTo
+            .EvacuationMailFrom = "kiosk@example.com"
+            .EvacuationSMTP = "127.0.0.1"
+        End With
+        Dim oSettings = Global.Guestbook.My.MySettings.Default
+        With oSettings
+            .DisplayEvacButton = True
+            .EvakPrint = False
+            .SaveEvacFile = True
+            .UploadFtp = False
+            .EvakSendMail = True
+        End With
+        NewHost(sTag, "98765433")
+
+        Dim frm As New frmSelfService
+        Try
+            ' With no valid key in the database the kiosk's licence check says so in a message box.
+            CloseDialogs(Sub() frm.Show())
+            frm.btnEvacuate.PerformClick()
+            frm.CoolPass1.txt.Text = globalsettings.SelfServicePasswordValue
+            frm.NextButton.PerformClick()
+            CType(GetType(frmSelfService).GetField("EvacuationThread", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), Threading.Thread).Join(30000)
+        Finally
+            oSettings.Reload()
+            frm.Dispose()
+        End Try
+
+        Assert.Single(Mails(sMailTo))
+        Assert.Single(Sms(sTag), Function(l) l.Contains("4798765433"))
+        File.Delete(globalsettings.EvakFilePath)
+    End Sub
+
 #End Region
 
 #Region " Rules "

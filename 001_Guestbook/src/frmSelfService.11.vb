@@ -94,42 +94,6 @@ Partial Public Class frmSelfService
             HandleError(ex.Message, 0, ex.TargetSite.ToString, 1, False)
             DisplayMessage(ex.Message, True, False, IIf(globalsettings.SelfServiceMessageLength > 0, globalsettings.SelfServiceMessageLength, 5))
         End Try
-
-        Try
-            Dim alertProc As New Types.AlertProc
-            If alertActions.SendEvacuationSMSToVisitor Then
-                ' Send message to visitors not yet checked out
-                alertProc.SendSMSEvacuationMessageToVisitors(inH.EntryList, False)
-            End If
-            If alertActions.SendEvacuationSMSToEmployee Then
-                ' Send message to all employees
-                Dim listEmployees As List(Of Guestbook.Types.Employee)
-                listEmployees = DataAccess.EmployeeDAC.GetList
-                alertProc.SendEvacuationSMSToEmployees(listEmployees, False)
-            End If
-        Catch ex As Exception
-            HandleError(ex.Message, 0, ex.TargetSite.ToString, 1, False)
-        End Try
-
-        Try
-            If My.MySettings.Default.EvakSendMail = True Then
-                Dim Mail As New Mail.MailClient _
-                    (globalsettings.EvacuationMailTo, _
-                    globalsettings.EvacuationMailFrom, _
-                    globalsettings.EvacuationMailSubject, _
-                    globalsettings.EvacuationMailMessage, _
-                    globalsettings.EvacuationSMTP)
-
-                Mail.AttachmentPath = globalsettings.EvakFilePath
-                Mail.Username = alertActions.MailUsername
-                Mail.Password = alertActions.MailPassword
-                Mail.Domain = alertActions.MailDomain
-                Mail.SendMailWithAttachment(Mail)
-            End If
-        Catch ex As Exception
-            HandleError(ex.Message, 0, ex.TargetSite.ToString, 1, False)
-            DisplayMessage(ex.Message, True, False, IIf(globalsettings.SelfServiceMessageLength > 0, globalsettings.SelfServiceMessageLength, 5))
-        End Try
     End Sub
 
 #End Region
