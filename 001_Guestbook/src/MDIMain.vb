@@ -33,7 +33,7 @@ Public Class MDIMain
     Public Shared Sub Main()
     End Sub
 
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ToolStripMenuItem30.Click
         Me.Close()
     End Sub
     Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
@@ -44,12 +44,12 @@ Public Class MDIMain
     End Sub
     Private Sub ToolBarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolBarToolStripMenuItem.Click, ToolStripMenuItem16.Click, ToolStripMenuItem39.Click
 
-        MainToolStrip.Visible = ToolBarToolStripMenuItem.Checked
+        MainToolStrip.Visible = CType(sender, ToolStripMenuItem).Checked
 
     End Sub
     Private Sub StatusBarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusBarToolStripMenuItem.Click, ToolStripMenuItem17.Click, ToolStripMenuItem40.Click
 
-        MainStatusStrip.Visible = StatusBarToolStripMenuItem.Checked
+        MainStatusStrip.Visible = CType(sender, ToolStripMenuItem).Checked
 
     End Sub
     Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseAllToolStripMenuItem.Click, ToolStripMenuItem21.Click, ToolStripMenuItem44.Click
