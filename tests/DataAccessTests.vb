@@ -124,6 +124,28 @@ Public Class DataAccessTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A setting kept in the ini file beside the program: written as the main window closes, read
+    ''' again as the next start loads that file.
+    ''' </summary>
+    <Fact>
+    Public Sub SettingsIni_WrittenOnClosingIsReadAtTheNextStart()
+        Dim oSettings = Global.Guestbook.My.MySettings.Default
+        Dim bShown As Boolean = oSettings.DisplayEvacButton
+        Dim frm As New MDIMain()
+        Try
+            oSettings.DisplayEvacButton = Not bShown
+            GetType(MDIMain).GetMethod("MDIMain_FormClosing", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, New FormClosingEventArgs(CloseReason.UserClosing, False)})
+            oSettings.DisplayEvacButton = bShown
+            Types.Settings.Load()
+            Assert.Equal(Not bShown, oSettings.DisplayEvacButton)
+        Finally
+            oSettings.DisplayEvacButton = bShown
+            oSettings.Save()
+            frm.Dispose()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Alerts_SaveLoad()
         Assert.True(AlertsDAC.LoadSettings())

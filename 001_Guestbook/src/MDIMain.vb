@@ -240,7 +240,7 @@ Public Class MDIMain
 
             Main()
             ' settings.ini is optional. A read error is logged and startup goes on.
-            If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\settings.ini") Then
+            If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Settings.ini") Then
                 Try
                     Types.Settings.Load()
                 Catch ex As Exception

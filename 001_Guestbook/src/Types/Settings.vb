@@ -633,9 +633,7 @@ Public Class Settings
         Try
             ' General settings
             My.Settings.Culture = Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Culture")
-            ' The path differs from the others only in case. Windows file names are
-            ' case-insensitive, so this is the same Settings.ini.
-            My.Settings.UpdateList = CBool(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\settings.ini", "Settings", "Update"))
+            My.Settings.UpdateList = CBool(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Update"))
             My.Settings.UpdateListValue = CInt(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "UpdateValue"))
             My.Settings.WriteLabelManual = CBool(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "AskForPrint"))
             My.Settings.SaveEvacFile = CBool(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "EvacuationSaveToExcel"))
