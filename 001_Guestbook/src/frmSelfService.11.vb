@@ -42,53 +42,51 @@ Partial Public Class frmSelfService
                     End If
                 End If
             End If
-
-            ' Alert failures are caught here so the mail step still runs.
-            Try
-                Dim alertProc As New Types.AlertProc
-                If alertActions.SendEvacuationSMSToVisitor Then
-                    ' Send message to visitors not yet checked out
-                    alertProc.SendSMSEvacuationMessageToVisitors(inH.EntryList, False)
-                End If
-                If alertActions.SendEvacuationSMSToEmployee Then
-                    ' Send message to all employees
-                    Dim listEmployees As List(Of Guestbook.Types.Employee)
-                    ' The employee list is read fresh from the database for each evacuation.
-                    listEmployees = DataAccess.EmployeeDAC.GetList
-                    alertProc.SendEvacuationSMSToEmployees(listEmployees, False)
-                End If
-            Catch ex As Exception
-                HandleError(ex.Message, 0, ex.TargetSite.ToString, 1, False)
-            End Try
-            Try
-                If My.MySettings.Default.EvakSendMail = True Then
-                    Dim Mail As New Mail.MailClient _
-                        (globalsettings.EvacuationMailTo, _
-                        globalsettings.EvacuationMailFrom, _
-                        globalsettings.EvacuationMailSubject, _
-                        globalsettings.EvacuationMailMessage, _
-                        globalsettings.EvacuationSMTP)
-
-                    ' The mail carries the file at EvakFilePath, the same path the export writes
-                    ' to.
-                    Mail.AttachmentPath = globalsettings.EvakFilePath
-                    Mail.Username = alertActions.MailUsername
-                    Mail.Password = alertActions.MailPassword
-                    Mail.Domain = alertActions.MailDomain
-                    Mail.SendMailWithAttachment(Mail)
-                End If
-            Catch ex As Exception
-                HandleError(ex.Message, 0, ex.TargetSite.ToString, 1, False)
-            End Try
         Catch ex As Exception
             HandleError(ex.Message, 0, ex.TargetSite.ToString, 1, False)
         End Try
 
-        ' Printing is outside the first Try, so it still runs after an exception in export,
-        ' upload, alerts or mail.
+        ' Printing, alerts and mail are outside the first Try, so they still run after an
+        ' exception in export or upload.
         Try
             If My.MySettings.Default.EvakPrint Then
                 PrintListByIds(New List(Of String), inH, 0, False)
+            End If
+        Catch ex As Exception
+            HandleError(ex.Message, 0, ex.TargetSite.ToString, 1, False)
+            DisplayMessage(ex.Message, True, False, IIf(globalsettings.SelfServiceMessageLength > 0, globalsettings.SelfServiceMessageLength, 5))
+        End Try
+
+        Try
+            Dim alertProc As New Types.AlertProc
+            If alertActions.SendEvacuationSMSToVisitor Then
+                ' Send message to visitors not yet checked out
+                alertProc.SendSMSEvacuationMessageToVisitors(inH.EntryList, False)
+            End If
+            If alertActions.SendEvacuationSMSToEmployee Then
+                ' Send message to all employees
+                Dim listEmployees As List(Of Guestbook.Types.Employee)
+                listEmployees = DataAccess.EmployeeDAC.GetList
+                alertProc.SendEvacuationSMSToEmployees(listEmployees, False)
+            End If
+        Catch ex As Exception
+            HandleError(ex.Message, 0, ex.TargetSite.ToString, 1, False)
+        End Try
+
+        Try
+            If My.MySettings.Default.EvakSendMail = True Then
+                Dim Mail As New Mail.MailClient _
+                    (globalsettings.EvacuationMailTo, _
+                    globalsettings.EvacuationMailFrom, _
+                    globalsettings.EvacuationMailSubject, _
+                    globalsettings.EvacuationMailMessage, _
+                    globalsettings.EvacuationSMTP)
+
+                Mail.AttachmentPath = globalsettings.EvakFilePath
+                Mail.Username = alertActions.MailUsername
+                Mail.Password = alertActions.MailPassword
+                Mail.Domain = alertActions.MailDomain
+                Mail.SendMailWithAttachment(Mail)
             End If
         Catch ex As Exception
             HandleError(ex.Message, 0, ex.TargetSite.ToString, 1, False)
