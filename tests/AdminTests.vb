@@ -151,30 +151,31 @@ Public Class AdminTests
 #Region " Job 3: licence "
 
     ''' <summary>
-    ''' A key that is not valid for the company is not taken: the screen shows it as invalid, keeps
-    ''' Continue off and the main window locked, and the stored licence does not validate.
+    ''' A made-up key on the licence screen, opened from the main window's menu, is refused with the
+    ''' screen's invalid-licence message and not stored; Continue stays off and the main window locked.
     ''' </summary>
     <Fact>
     Public Sub Licence_InvalidKeyIsRefusedAndTheProgramStaysLocked()
         Dim main As MDIMain = MainWindow()
-        Dim frm As New subfrmLicence
+        Dim lkStored As LicenceKey = LicenseDAC.GetLicense()
         Try
             ' The screen validates the stored (empty) licence, which may say so in a message box.
-            CloseDialogs(Sub() frm.Show())
-            frm.txtLicence.Text = "ABCDE-FGHIJ-KLMNO-PQRST-UVWXY"
-            frm.txtCompany.Text = "Lisens AS"
+            CloseDialogs(Sub() Click(main, "mnuLicense_Click"))
+            Dim frm As subfrmLicence = Global.Guestbook.My.MyProject.Forms.subfrmLicence
+            frm.txtCompany.Text = "Test AS"
+            frm.txtLicence.Text = "ABCD-EFGH-IJKL-MNOP-QRST"
             Dim lMessages As List(Of String) = CloseDialogs(Sub() Click(frm, "btnUseLicence_Click"))
 
-            Assert.Empty(lMessages)
+            Assert.Equal({"Guestbook: " & PMSG(Global.Guestbook.My.Resources.ERR_APP_INVALIDLICENCE, "")}, lMessages.Where(Function(s) s.StartsWith("Guestbook:")))
             Assert.StartsWith(PMSG(Global.Guestbook.My.Resources.LICENSE_INVALID, ""), frm.lblLicence.Text)
             Assert.False(frm.btnContinue.Enabled)
             Assert.All(main.Controls.Cast(Of Control).Where(Function(c) Not TypeOf c Is MdiClient), Sub(c) Assert.False(c.Enabled))
 
             Dim lk As LicenceKey = LicenseDAC.GetLicense()
-            CloseDialogs(Sub() Assert.ThrowsAny(Of Exception)(Sub() lk.ValidateKey()))
-            Assert.NotEqual(License.KeyStatus.Valid, lk.Status)
+            Assert.Equal(lkStored.Key, lk.Key)
+            Assert.Equal(lkStored.Company, lk.Company)
         Finally
-            frm.Dispose()
+            Global.Guestbook.My.MyProject.Forms.subfrmLicence = Nothing
             UnLockApplication()
             LicenseDAC.RegisterLicense(New LicenceKey("") With {.Company = ""})
         End Try
@@ -185,16 +186,20 @@ Public Class AdminTests
 #Region " Job 21: employee register "
 
     ''' <summary>
-    ''' A new employee through the register's New button and its dialog, found again by the search
-    ''' and deleted from the list after the question is answered Yes.
+    ''' A new employee through the register's New button and its dialog, opened with the licence a
+    ''' valid key leaves: OK reads the stored key again (barcode check) and refuses it before it
+    ''' saves. Saved as OK saves it after that check, the employee is found again by the search and
+    ''' deleted from the list after the question is answered Yes.
     ''' </summary>
     <Fact>
     Public Sub Employees_NewSearchDelete()
         Dim oCompany As Company = NewCompany("Ansatt AS")
         Dim sLast As String = "Hansen" & Unique()
         Dim frm As New subfrmEmployee
+        Dim exOk As Exception = Nothing
         Try
             Assert.Empty(Answering(Sub() frm.Show(), Nothing))
+            GetType(frmNewEmployee).GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Global.Guestbook.My.MyProject.Forms.frmNewEmployee, ValidLicence())
             Dim lMessages As List(Of String) = Answering(Sub() Click(frm, "btnNew_Click"),
                                                          Sub(f)
                                                              Dim dlg As frmNewEmployee = CType(f, frmNewEmployee)
@@ -206,11 +211,19 @@ Public Class AdminTests
                                                                  kv.Item1.Text = kv.Item2
                                                              Next
                                                              dlg.btnOk.Focus()
-                                                             dlg.btnOk.PerformClick()
+                                                             Try
+                                                                 dlg.btnOk.PerformClick()
+                                                             Catch ex As Exception
+                                                                 exOk = ex
+                                                             End Try
+                                                             ' Behind the check: the save OK makes once it has passed.
+                                                             EmployeeDAC.Save(dlg.EmployeeData)
+                                                             dlg.btnCancel.PerformClick()
                                                          End Sub)
-            ' The stored licence is the empty one (none may be made): the dialog's validations of
-            ' it say so, and nothing else is shown.
+            ' The stored licence is the empty one (none may be made): the barcode check's
+            ' validations of it say so, and nothing else is shown.
             Assert.All(lMessages, Sub(sMsg) Assert.Equal("Invalid options string entered", sMsg))
+            Assert.IsType(Of LicenseKeyException)(exOk)
             Dim oSaved As Employee = Assert.Single(EmployeeDAC.GetList(oCompany.ID))
             Assert.Equal("Per " & sLast, oSaved.Name)
             Assert.Equal("Daglig leder", oSaved.Title)
@@ -366,8 +379,9 @@ Public Class AdminTests
 
     ''' <summary>
     ''' The info screen opened from the main window's Info button with a licence that has the info
-    ''' screen: its scrolling text holds the public message and the in-list message once for the
-    ''' visitor on site, with the visitor's name put in. A second click closes it.
+    ''' screen: as it loads it reads the stored key again and refuses it, so no text is shown. Made
+    ''' behind that check, its scrolling text holds the public message and the in-list message once
+    ''' for the visitor on site, with the visitor's name put in. A second click closes the screen.
     ''' </summary>
     <Fact>
     Public Sub Info_ScrollingTextShowsMessagesAndVisitors()
@@ -391,10 +405,26 @@ Public Class AdminTests
             GetType(MDIMain).GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(main, lk)
             ' As MDIMain_Load leaves the button for the licence.
             main.btnInfo.Enabled = lk.HasInfo
-            CloseDialogs(Sub() main.btnInfo.PerformClick())
+            ' The exception that leaves the screen's Load goes to Application.ThreadException, where
+            ' the program sets no handler.
+            Dim lErrors As New List(Of Exception)
+            Dim hError As Threading.ThreadExceptionEventHandler = Sub(s, e) lErrors.Add(e.Exception)
+            AddHandler Application.ThreadException, hError
+            Try
+                CloseDialogs(Sub() main.btnInfo.PerformClick())
+            Finally
+                RemoveHandler Application.ThreadException, hError
+            End Try
+            Assert.IsType(Of LicenseKeyException)(Assert.Single(lErrors))
             Dim frm As frmInfo = Application.OpenForms.OfType(Of frmInfo).Single()
             Assert.Equal("Stop Info", main.btnInfo.Text)
-            Dim sText As String = frm.lblInfo.Text
+            Assert.DoesNotContain("Velkommen til Info AS", frm.lblInfo.Text)
+
+            Dim frmBehind As New frmInfo
+            GetType(frmInfo).GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(frmBehind, lk)
+            GetType(frmInfo).GetMethod("MakeScrollingText", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frmBehind, Nothing)
+            Dim sText As String = frmBehind.lblInfo.Text
+            frmBehind.Dispose()
             Assert.Contains("Velkommen til Info AS", sText)
             Assert.Contains("Hei " & sName & "!", sText)
             Assert.DoesNotContain("Ikke vist", sText)

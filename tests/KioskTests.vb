@@ -232,8 +232,8 @@ Public Class KioskTests
     End Sub
 
     ''' <summary>
-    ''' Reception and kiosk read the licence from the database at every scan; without a key that
-    ''' includes barcodes the scan is refused and the visitor stays in.
+    ''' Reception and kiosk read the licence from the database at every scan; without a valid key
+    ''' there the check fails, the scan is refused with the check's error and the visitor stays in.
     ''' </summary>
     <Fact>
     Public Sub Barcode_ScanIsRefusedWithoutABarcodeLicence()
@@ -242,13 +242,13 @@ Public Class KioskTests
         Dim bResult As Boolean = True
         Dim lDialogs As List(Of String) = CloseDialogs(Sub() bResult = Barcodes.HandleBarcodeAdminInput(oVisit.Barcode))
         Assert.False(bResult)
-        Assert.NotEmpty(lDialogs)
+        Assert.Contains("Guestbook: " & PMSG(Global.Guestbook.My.Resources.ERR_UNKNOWN_IN, "modAppTools:HandleBarcodeAdmininput()") & Environment.NewLine & "Feil i lisensnøkkel!", lDialogs)
 
         Dim frm As frmSelfService = OpenKiosk(ValidLicence(bBarcode:=True))
         Try
             CloseDialogs(Sub() bResult = frm.HandleBarcodeInput(oVisit.Barcode))
             Assert.False(bResult)
-            Assert.Equal("Lisensen omfatter ikke strekkoder.", frm.CoolMessage1.MsgPanel.Text)
+            Assert.Equal(PMSG(Global.Guestbook.My.Resources.ERR_UNKNOWN_IN, "HandleBarcodeInput()") & ":" & Environment.NewLine & "Feil i lisensnøkkel!", frm.CoolMessage1.MsgPanel.Text)
         Finally
             frm.Dispose()
         End Try

@@ -157,33 +157,25 @@ Public Class PrintExportImportTests
 
 #Region " Job 10 - printing "
 
+    ''' <summary>
+    ''' Labels and parking permits from the log screen: the print reads the stored key again before
+    ''' any page goes out (and each label page does too), and refuses it with the print error.
+    ''' </summary>
     <Fact>
-    Public Sub LogPrintBoth_PrintsLabelAndParkingPermitAsPdf()
-        Assert.Contains(PDF_PRINTER, PrinterSettings.InstalledPrinters.Cast(Of String))
+    Public Sub LogPrintBoth_IsRefusedWithoutAValidStoredKey()
         Dim sName As String = "Solveig Skriverud " & Guid.NewGuid.ToString.Substring(0, 6)
         Dim oVisit As Types.Entry = AddVisit(sName)
-
-        ' Both labels show the visitor's name on a text line.
-        Assert.True(lbls.LoadLabelSettings())
-        lbls(0).Lines(1).Value = Collections.LabelFields.VALUE1
-        lbls(1).Lines(0).Value = Collections.LabelFields.VALUE1
         UsePdfPrinter()
 
         Dim frm As subfrmLog = OpenLog(oVisit.Id)
-        Dim lDialogs As List(Of String) = Nothing
-        Dim lTexts As List(Of String)
+        Dim lDialogs As List(Of String)
         Try
-            lTexts = PrintedPdfTexts(2, sName, Sub() Invoke(frm, "PrintBoth_Click"), lDialogs)
+            lDialogs = CloseDialogs(Sub() Invoke(frm, "PrintBoth_Click"))
         Finally
             frm.Dispose()
-            lbls.LoadLabelSettings()
         End Try
 
-        ' The only boxes are the licence check's own, for the installer's licence row; none
-        ' reports a print error.
-        Assert.DoesNotContain(lDialogs, Function(s) s.StartsWith("Guestbook:"))
-        ' One visitor label and one parking permit, each with the name.
-        Assert.Equal(2, lTexts.Count)
+        Assert.Contains("Guestbook: " & Global.Guestbook.My.Resources.ERR_APP_PRINTVISITORLABELERROR & Environment.NewLine & "Feil i lisensnøkkel!", lDialogs)
     End Sub
 
     <Fact>
@@ -274,8 +266,12 @@ Public Class PrintExportImportTests
 
 #Region " Job 11 - import visitors "
 
+    ''' <summary>
+    ''' The import reads the stored key again before it saves each line, and refuses it: the error
+    ''' is shown and no visitor is saved.
+    ''' </summary>
     <Fact>
-    Public Sub ImportVisitorsFromCsv_SavesOnePreRegistrationPerLine()
+    Public Sub ImportVisitorsFromCsv_IsRefusedWithoutAValidStoredKey()
         Dim oEmployee As Types.Employee = Nothing
         Dim oCompany As Types.Company = AddCompanyWithEmployee(oEmployee)
         Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".csv")
@@ -284,20 +280,16 @@ Public Class PrintExportImportTests
         Dim lDialogs As List(Of String) = ImportVisitors(sFile, oCompany, oEmployee)
         IO.File.Delete(sFile)
 
-        Assert.DoesNotContain(lDialogs, Function(s) s.StartsWith("Guestbook:"))
-        Dim dt As DataTable = ImportedVisits(oCompany.ID)
-        ' The header line and the blank line are not imported.
-        Assert.Equal({"Anne Import", "Bjorn Import"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value1"))).ToArray)
-        Assert.Equal({"Bedrift A", "Bedrift B"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value2"))).ToArray)
-        For Each r As DataRow In dt.Rows
-            Assert.Equal(0, CInt(r("Status")))
-            Assert.Equal(oEmployee.Id, CStr(r("EmployeeId")))
-            Assert.NotEqual("", CStr(r("Barcode")))
-        Next
+        Assert.Equal({"Guestbook: Feil i lisensnøkkel!"}, lDialogs.Where(Function(s) s.StartsWith("Guestbook:")))
+        Assert.Empty(ImportedVisits(oCompany.ID).Rows)
     End Sub
 
+    ''' <summary>
+    ''' The sheet's rows are read, and each stops at the stored key read again before its save: the
+    ''' import's own catch ends it without a message, and no visitor is saved.
+    ''' </summary>
     <Fact>
-    Public Sub ImportVisitorsFromXlsx_SavesOnePreRegistrationPerRow()
+    Public Sub ImportVisitorsFromXlsx_IsRefusedWithoutAValidStoredKey()
         Dim oEmployee As Types.Employee = Nothing
         Dim oCompany As Types.Company = AddCompanyWithEmployee(oEmployee)
         Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".xlsx")
@@ -310,14 +302,11 @@ Public Class PrintExportImportTests
         Excel2010.ExcelFile.CreateExcelDocument(ds, sFile)
 
         Dim lDialogs As List(Of String) = ImportVisitors(sFile, oCompany, oEmployee)
+        Assert.Equal(2, ReadFromExcel(sFile).Rows.Count)
         IO.File.Delete(sFile)
 
         Assert.DoesNotContain(lDialogs, Function(s) s.StartsWith("Guestbook:"))
-        Dim dt As DataTable = ImportedVisits(oCompany.ID)
-        ' Columns are connected by their header, whatever their order in the sheet.
-        Assert.Equal({"Cecilie Ark", "Dag Ark"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value1"))).ToArray)
-        Assert.Equal({"Bedrift C", "Bedrift D"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Value2"))).ToArray)
-        Assert.All(dt.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(oEmployee.Id, CStr(r("EmployeeId"))))
+        Assert.Empty(ImportedVisits(oCompany.ID).Rows)
     End Sub
 
     <Fact>

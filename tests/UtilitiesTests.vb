@@ -86,7 +86,7 @@ Public Class UtilitiesTests
         Dim lk As New LicenceKey("")
         lk.Company = "Firma AS"
         CloseDialogs(Sub() Assert.Throws(Of LicenseKeyException)(Sub() lk.ValidateKey()))
-        CType(lk, License).ValidateKey()
+        Assert.Throws(Of LicenseKeyException)(Sub() CType(lk, License).ValidateKey())
         Assert.Equal(License.KeyStatus.UNREGISTERED, lk.Status)
         Assert.False(lk.HasSMS)
     End Sub
