@@ -373,7 +373,7 @@ Partial Class subfrmSetup
         '
         resources.ApplyResources(Me.cboGuestNetProvider, "cboGuestNetProvider")
         Me.cboGuestNetProvider.FormattingEnabled = True
-        Me.cboGuestNetProvider.Items.AddRange(New Object() {resources.GetString("cboGuestNetProvider.Items"), resources.GetString("cboGuestNetProvider.Items1")})
+        Me.cboGuestNetProvider.Items.AddRange(New Object() {resources.GetString("cboGuestNetProvider.Items"), resources.GetString("cboGuestNetProvider.Items1"), resources.GetString("cboGuestNetProvider.Items2"), resources.GetString("cboGuestNetProvider.Items3")})
         Me.cboGuestNetProvider.Name = "cboGuestNetProvider"
         '
         'Label4
