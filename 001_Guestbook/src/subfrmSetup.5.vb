@@ -594,7 +594,7 @@ Partial Public Class subfrmSetup
       HandleError(ex.Message, ex.ErrorCode, ex.Source, 1)
       Return False
     Catch ex As Exception
-      transaction.Rollback()
+      If transaction.Connection IsNot Nothing Then transaction.Rollback()
       HandleError(ex.Message, 0, ex.Source)
       Return False
     Finally

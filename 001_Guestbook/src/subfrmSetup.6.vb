@@ -56,7 +56,7 @@ Partial Public Class subfrmSetup
     End Sub
 
     Private Sub ColorTemplateBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorTemplatesBindingSource.PositionChanged
-        If bLoadingTemplates = False AndAlso globalsettings.SelfServiceOwnColor = True Then
+        If bLoadingTemplates = False AndAlso globalsettings.SelfServiceOwnColor = True AndAlso ColorTemplatesBindingSource.Current IsNot Nothing Then
             pnlDark.BackColor = System.Drawing.Color.FromArgb(CType(ColorTemplatesBindingSource.Current, ColorTemplates).DarkColor)
             pnlMid.BackColor = System.Drawing.Color.FromArgb(CType(ColorTemplatesBindingSource.Current, ColorTemplates).MidColor)
             pnlLight.BackColor = System.Drawing.Color.FromArgb(CType(ColorTemplatesBindingSource.Current, ColorTemplates).LightColor)
@@ -241,7 +241,7 @@ Partial Public Class subfrmSetup
     End Sub
 
     Private Sub InfoTemplateBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoTemplateBindingSource.PositionChanged
-        If bLoadingTemplates = False AndAlso globalsettings.InfoSelfColor = True Then
+        If bLoadingTemplates = False AndAlso globalsettings.InfoSelfColor = True AndAlso InfoTemplateBindingSource.Current IsNot Nothing Then
             pnlInfoDark.BackColor = System.Drawing.Color.FromArgb(CType(InfoTemplateBindingSource.Current, ColorTemplates).DarkColor)
             pnlInfoMid.BackColor = System.Drawing.Color.FromArgb(CType(InfoTemplateBindingSource.Current, ColorTemplates).MidColor)
             pnlInfoLight.BackColor = System.Drawing.Color.FromArgb(CType(InfoTemplateBindingSource.Current, ColorTemplates).LightColor)
