@@ -796,7 +796,7 @@ Public Class MDIMain
                             New LANBETEC.Guestbook.Utilities.Mail.MailClient(globalsettings.EvacuationMailTo, _
                                               globalsettings.EvacuationMailFrom, _
                                               globalsettings.EvacuationMailSubject, _
-                                              globalsettings.EvacuationMailMessage, alertActions.SMTPServer)
+                                              globalsettings.EvacuationMailMessage, globalsettings.EvacuationSMTP)
 
                         anEmailClient.Username = alertActions.MailUsername()
                         anEmailClient.Password = alertActions.MailPassword()

@@ -359,7 +359,7 @@ Partial Public Class subfrmSetup
     End Try
   End Sub
 
-  Private Sub SaveToExcel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub SaveToExcel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSaveToExcel.CheckedChanged
     If chkSaveToExcel.Checked = True Then
       chkUploadFTP.Enabled = True
       txtFtpAddress.Enabled = True
