@@ -42,7 +42,7 @@ Public NotInheritable Class GuestNetHelper
             labelPrint.SSID = guest.SSID
             labelPrint.Username = en.Username
             labelPrint.Password = en.Password
-            labelPrint.PrinterSettings.PrinterName = My.Settings.LabelPrinter
+            If My.Settings.LabelPrinter <> "" Then labelPrint.PrinterSettings.PrinterName = My.Settings.LabelPrinter
             labelPrint.PrintController = standardController
 
             'Printing start

@@ -192,7 +192,7 @@ Module modAppTools
                     ' the remaining labels are not printed.
                     pdVisitorLabel.Entry = entries.Entries.Item(sId)
                     pdVisitorLabel.GuestHelp = DataAccess.GuestNetDAC.LoadSettings
-                    pdVisitorLabel.PrinterSettings.PrinterName = My.Settings.LabelPrinter
+                    If My.Settings.LabelPrinter <> "" Then pdVisitorLabel.PrinterSettings.PrinterName = My.Settings.LabelPrinter
                     ' StandardPrintController sends the job without the page progress dialog that
                     ' WinForms otherwise shows.
                     pdVisitorLabel.PrintController = pcVisitorLabel
@@ -224,7 +224,7 @@ Module modAppTools
                     pdParkingLabel.Top = Single.Parse(My.Settings.ParkingTopMarg)
                     pdParkingLabel.GuestHelp = DataAccess.GuestNetDAC.LoadSettings
                     pdParkingLabel.Entry = entries.Entries.Item(sId)
-                    pdParkingLabel.PrinterSettings.PrinterName = My.Settings.ParkingPrinter
+                    If My.Settings.ParkingPrinter <> "" Then pdParkingLabel.PrinterSettings.PrinterName = My.Settings.ParkingPrinter
                     pdParkingLabel.PrintController = pcCarLabel
 
                     If bPreview = True Then
@@ -294,7 +294,7 @@ Module modAppTools
                 ' slips after it are not printed.
                 pdGuestnetLabel.Username = entries.Entries.Item(sId).Username
                 pdGuestnetLabel.Password = entries.Entries.Item(sId).Password
-                pdGuestnetLabel.PrinterSettings.PrinterName = My.Settings.LabelPrinter
+                If My.Settings.LabelPrinter <> "" Then pdGuestnetLabel.PrinterSettings.PrinterName = My.Settings.LabelPrinter
                 pdGuestnetLabel.PrintController = pcGuestnetLabel
 
                 If bPreview = True Then
