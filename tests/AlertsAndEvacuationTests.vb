@@ -144,6 +144,7 @@ Public Class AlertsAndEvacuationTests
         globalsettings.EvacuationMailFrom = "resepsjon@example.com"
         globalsettings.EvacuationMailSubject = "Evakuering"
         globalsettings.EvacuationMailMessage = "Listen over alle i bygningen er vedlagt."
+        globalsettings.EvacuationSMTP = "127.0.0.1"
         Dim oSettings = Global.Guestbook.My.MySettings.Default
         oSettings.EvakPrint = False
         oSettings.SaveEvacFile = True

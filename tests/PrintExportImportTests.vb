@@ -69,7 +69,7 @@ Public Class PrintExportImportTests
     ''' user's ~/PDF, or the ANONYMOUS spool folder) holding sMark, waiting until iCount have come;
     ''' other tests' jobs may come out meanwhile. The PDFs taken are removed.
     ''' </summary>
-    Private Shared Function PrintedPdfTexts(ByVal iCount As Integer, ByVal sMark As String, ByVal action As Action, ByRef lDialogs As List(Of String)) As List(Of String)
+    Friend Shared Function PrintedPdfTexts(ByVal iCount As Integer, ByVal sMark As String, ByVal action As Action, ByRef lDialogs As List(Of String)) As List(Of String)
         Dim lFolders As String() = {IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"), "/var/spool/cups-pdf/ANONYMOUS"}
         Dim lSeen As New HashSet(Of String)(PdfFiles(lFolders))
         Dim lTexts As New List(Of String)

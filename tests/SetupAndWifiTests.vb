@@ -32,9 +32,9 @@ Public Class SetupAndWifiTests
         End Using
     End Function
 
-    Private Shared Function HpAccounts() As String
+    Private Shared Function Accounts(sController As String) As String
         Using wc As New WebClient With {.Encoding = Text.Encoding.UTF8}
-            Return wc.DownloadString("http://127.0.0.1:8090/accounts/hp")
+            Return wc.DownloadString("http://127.0.0.1:8090/accounts/" & sController)
         End Using
     End Function
 
@@ -85,6 +85,15 @@ Public Class SetupAndWifiTests
         GuestNetDAC.SaveSettings(New Proxy.Types.GuestNetHP With {.Provider = 1, .TargetUrl = "http://127.0.0.1:8090/hp/SOAP",
             .Username = "admin", .Password = "hemmelig", .PreUsername = sPrefix, .PasswordLength = 8, .ValidFor = 8,
             .DeleteByCheckOut = bDeleteByCheckOut})
+        Return CheckInAndOut(sPrefix, "hp")
+    End Function
+
+    ''' <summary>
+    ''' Checks a pre-registered visit in and then out on the log screen with the stored guest Wi-Fi
+    ''' settings, whose user names begin with sPrefix; returns the account the controller
+    ''' (sController, as the stand-in names it) listed after each step.
+    ''' </summary>
+    Private Shared Function CheckInAndOut(sPrefix As String, sController As String) As String()
         Dim oVisit As Entry = Nothing
         Dim frm As subfrmLog = LogWithVisit(Licence(True, 5, 1), oVisit)
         Dim lDialogs As List(Of String)
@@ -98,15 +107,16 @@ Public Class SetupAndWifiTests
             Dim sPassword As String = CStr(Scalar("select GNPassword from VisitInfo where Id = @V", oVisit.Id))
             Assert.StartsWith(sPrefix, sUser)
             Assert.Equal(8, sPassword.Length)
-            sAccounts(0) = HpAccounts().Split(ChrW(10)).SingleOrDefault(Function(l) l.StartsWith(sUser & vbTab))
+            sAccounts(0) = Accounts(sController).Split(ChrW(10)).SingleOrDefault(Function(l) l.StartsWith(sUser & vbTab))
             Assert.Contains(vbTab & "password=" & sPassword, sAccounts(0))
 
             SelectVisit(frm, oVisit.Id)
             lDialogs.AddRange(CloseDialogs(Sub() Invoke(frm, "CheckOut_Click")))
             Assert.Equal(2, CInt(Scalar("select Status from VisitInfo where Id = @V", oVisit.Id)))
-            sAccounts(1) = HpAccounts().Split(ChrW(10)).SingleOrDefault(Function(l) l.StartsWith(sUser & vbTab))
-            ' Only the question whether to print the label (WriteLabelManual) was asked.
-            Assert.All(lDialogs, Sub(sDialog) Assert.StartsWith("Utskrift", sDialog))
+            sAccounts(1) = Accounts(sController).Split(ChrW(10)).SingleOrDefault(Function(l) l.StartsWith(sUser & vbTab))
+            ' Only the question whether to print the label (WriteLabelManual) was asked; the Cisco ISE
+            ' client shows each reply it gets.
+            Assert.All(lDialogs, Sub(sDialog) Assert.True(sDialog.StartsWith("Utskrift") OrElse sDialog.StartsWith("Proxy.HP: Response from Cisco ISE"), sDialog))
         Finally
             frm.Dispose()
         End Try
@@ -124,6 +134,73 @@ Public Class SetupAndWifiTests
     Public Sub GuestWifiAccount_KeptOnCheckOutUnlessSetToDelete()
         Dim sAccounts As String() = CheckInAndOut(False)
         Assert.Equal(sAccounts(0), sAccounts(1))
+    End Sub
+
+    ''' <summary>
+    ''' Aruba ClearPass and Cisco ISE chosen in the set-up screen's provider list (with deletion at
+    ''' check-out ticked while the HP choices show it): check-in makes the account, check-out
+    ''' removes it.
+    ''' </summary>
+    <Theory>
+    <InlineData(2, "http://127.0.0.1:8090/clearpass/soap", "clearpass")>
+    <InlineData(3, "127.0.0.1:8443", "ise")>
+    Public Sub GuestWifiAccount_ClearPassAndIseChosenOnTheSetupScreen(iProvider As Integer, sUrl As String, sController As String)
+        Dim sPrefix As String = "gjest" & Guid.NewGuid.ToString("N").Substring(0, 6) & "-"
+        Dim oBefore As Proxy.Types.GuestNetHP = GuestNetDAC.LoadSettings()
+        Dim sAccounts As String()
+        Dim frm As subfrmSetup = OpenSetup(Licence(True, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.radiusTabPage
+            frm.cboGuestNetProvider.SelectedIndex = 1
+            frm.CheckBox3.Checked = True
+            frm.cboGuestNetProvider.SelectedIndex = iProvider
+            frm.txtUri.Text = sUrl
+            frm.txtUsername.Text = "admin"
+            frm.txtPassword.Text = "hemmelig"
+            frm.txtUNPre.Text = sPrefix
+            frm.txtPWLength.Text = "8"
+            frm.txtValidFor.Text = "8"
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "SaveSetup")))
+            sAccounts = CheckInAndOut(sPrefix, sController)
+        Finally
+            frm.Dispose()
+            GuestNetDAC.SaveSettings(oBefore)
+        End Try
+        Assert.NotNull(sAccounts(0))
+        Assert.Null(sAccounts(1))
+    End Sub
+
+    ''' <summary>
+    ''' With no label printer chosen, the Wi-Fi slip printed from the log screen (on the label
+    ''' printer) goes to the default printer, as the visitor list does. The visitor label and the
+    ''' parking permit take the same choice, but their printing reads the stored licence key first.
+    ''' </summary>
+    <Fact>
+    Public Sub GuestWifiSlip_GoesToTheDefaultPrinterWithNoLabelPrinterChosen()
+        Assert.Equal("GuestbookPDF", New Drawing.Printing.PrinterSettings().PrinterName)
+        Dim oSettings = Global.Guestbook.My.MySettings.Default
+        Dim restore As Action = Keep(oSettings, "LabelPrinter", "LabelLeftMarg", "LabelTopMarg")
+        oSettings.LabelPrinter = ""
+        oSettings.LabelLeftMarg = "10"
+        oSettings.LabelTopMarg = "10"
+        Dim sUser As String = "gjest" & Guid.NewGuid.ToString("N").Substring(0, 6)
+        Dim oVisit As Entry = Nothing
+        Dim frm As subfrmLog = LogWithVisit(Licence(True, 5, 1), oVisit)
+        Dim lDialogs As List(Of String) = Nothing
+        Dim lTexts As List(Of String)
+        Try
+            oVisit.Username = sUser
+            oVisit.Password = "Hemmelig42"
+            Assert.True(VisitsDAC.SaveEntry(oVisit))
+            SelectVisit(frm, oVisit.Id)
+            lTexts = PrintExportImportTests.PrintedPdfTexts(1, sUser, Sub() Invoke(frm, "tsmPrint_Click"), lDialogs)
+        Finally
+            frm.Dispose()
+            restore()
+        End Try
+
+        Assert.Empty(lDialogs)
+        Assert.Contains("Brukernavn: " & sUser, Assert.Single(lTexts))
     End Sub
 
 #End Region
@@ -412,6 +489,71 @@ Public Class SetupAndWifiTests
             restore()
             SettingsDAC.Save(globalsettings)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Own kiosk colours chosen while no colour template exists, and saved: the next start reads
+    ''' the templates as MDIMain_Load does.
+    ''' </summary>
+    <Fact>
+    Public Sub Setup_OwnKioskColoursWithoutATemplate()
+        Dim restore As Action = Keep(globalsettings, "SelfServiceOwnColor", "SelfServiceDefaultColor", "SelfServiceColorTemplate")
+        Scalar("delete from SelfColorTemplates")
+        Using frm As subfrmSetup = OpenSetup(Licence(False, 50, 1)), frmNext As New subfrmSetup
+            Try
+                frm.setupTabControl.SelectedTab = frm.selfserviceTabPage
+                frm.rbUseSelfColor.Checked = True
+                Assert.Empty(CloseDialogs(Sub() Invoke(frm, "SaveSetup")))
+                ' Own colours are stored (0), and the next start reads the templates.
+                Assert.Equal(0, CInt(Scalar("select SelfServiceUseColor from Settings")))
+                Assert.True(frmNext.LoadTemplates())
+            Finally
+                restore()
+                SettingsDAC.Save(globalsettings)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The evacuation tab: without the Excel file there is no upload of it, and the reception's
+    ''' evacuation mail goes through the evacuation tab's mail server, not the alerts' one.
+    ''' </summary>
+    <Fact>
+    Public Sub Setup_EvacuationMailGoesThroughItsOwnServer()
+        Dim sTo As String = "evakuering-" & Guid.NewGuid.ToString("N").Substring(0, 8) & "@example.org"
+        Dim oSettings = Global.Guestbook.My.MySettings.Default
+        Dim restore() As Action = {Keep(globalsettings, "EvacuationSMTP", "EvacuationMailTo", "EvacuationMailFrom"), Keep(alertActions, "SMTPServer"),
+                                   Keep(oSettings, "EvakPrint", "SaveEvacFile", "UploadFtp", "EvakSendMail")}
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            ' The alerts' server takes no mail.
+            frm.setupTabControl.SelectedTab = frm.alertTabPage
+            frm.txtSMTP.Text = "127.0.0.1:1"
+            frm.setupTabControl.SelectedTab = frm.evacuationTabPage
+            frm.chkPrintEvac.Checked = False
+            ' No Excel file, so nothing to upload.
+            frm.chkSaveToExcel.Checked = True
+            frm.chkSaveToExcel.Checked = False
+            Assert.False(frm.chkUploadFTP.Enabled)
+            frm.chkSendEvacMail.Checked = True
+            frm.txtEvacSMTP.Text = "127.0.0.1"
+            frm.txtEvakToMail.Text = sTo
+            frm.txtEvacFromMail.Text = "resepsjon@example.org"
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "SaveSetup")))
+
+            ' The reception evacuates.
+            Using frmMain As New MDIMain()
+                CloseDialogs(Sub() Invoke(frmMain, "btnEvacuate_Click"), DialogResult.Yes)
+            End Using
+        Finally
+            frm.Dispose()
+            Array.ForEach(restore, Sub(r) r())
+            oSettings.Save()
+            SettingsDAC.Save(globalsettings)
+            AlertsDAC.SaveAlerts(alertActions)
+        End Try
+
+        Assert.Single(IO.Directory.GetFiles("/tmp/guestbook-mail/new"), Function(f) IO.File.ReadAllText(f).Contains("X-RcptTo: " & sTo))
     End Sub
 
 #End Region
