@@ -362,7 +362,7 @@ Partial Public Class subfrmSetup
     End Try
   End Sub
 
-  Private Sub SaveToExcel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub SaveToExcel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSaveToExcel.CheckedChanged
     If chkSaveToExcel.Checked = True Then
       chkUploadFTP.Enabled = True
       txtFtpAddress.Enabled = True
@@ -597,7 +597,7 @@ Partial Public Class subfrmSetup
       HandleError(ex.Message, ex.ErrorCode, ex.Source, 1)
       Return False
     Catch ex As Exception
-      transaction.Rollback()
+      If transaction.Connection IsNot Nothing Then transaction.Rollback()
       HandleError(ex.Message, 0, ex.Source)
       Return False
     Finally
