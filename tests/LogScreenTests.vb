@@ -48,7 +48,7 @@ Public Class LogScreenTests
     ''' check needs a valid key in the database, so the test puts the state a valid licence leaves
     ''' on the form's lk field and runs the rest of the constructor's body.
     ''' </summary>
-    Private Shared Function NewManual(ByVal e As Entry, ByVal bNew As Boolean) As frmNewManual
+    Friend Shared Function NewManual(ByVal e As Entry, ByVal bNew As Boolean) As frmNewManual
         Dim frm As frmNewManual = CType(FormatterServices.GetUninitializedObject(GetType(frmNewManual)), frmNewManual)
         GetType(Form).GetConstructor(Type.EmptyTypes).Invoke(frm, Nothing)
         GetType(frmNewManual).GetField("bNewEntry", Flags).SetValue(frm, True)
@@ -59,6 +59,36 @@ Public Class LogScreenTests
         GetType(frmNewManual).GetField("bLoading", Flags).SetValue(frm, False)
         GetType(frmNewManual).GetField("dt", Flags).SetValue(frm, New DataTable)
         Return frm
+    End Function
+
+    ''' <summary>
+    ''' Runs code that shows dlg as a modal dialog: each time dlg is up, the next of fills does what
+    ''' the user does in it (ending with a button); once they are used up, dlg is closed. Every other
+    ''' box that opens is closed; returns "title: text" of each.
+    ''' </summary>
+    Friend Shared Function AnswerDialog(ByVal dlg As Form, ByVal action As Action, ByVal ParamArray fills As Action()) As List(Of String)
+        Dim lBoxes As New List(Of String)
+        Dim iNext As Integer
+        Dim bBusy As Boolean
+        SetupAndWifiTests.Answer(action, Sub(f)
+                                             If f IsNot dlg Then
+                                                 lBoxes.Add(f.Text & ": " & BoxText(f))
+                                                 f.Close()
+                                             ElseIf Not bBusy AndAlso iNext < fills.Length Then
+                                                 ' Run from the dialog's own loop, since a tick does not come
+                                                 ' again while one runs: a box the fill opens is then answered.
+                                                 bBusy = True
+                                                 Dim fill As Action = fills(iNext)
+                                                 iNext += 1
+                                                 f.BeginInvoke(Sub()
+                                                                   fill()
+                                                                   bBusy = False
+                                                               End Sub)
+                                             ElseIf Not bBusy Then
+                                                 f.Close()
+                                             End If
+                                         End Sub)
+        Return lBoxes
     End Function
 
     Private Shared Function Invoke(ByVal o As Object, ByVal sName As String, ByVal ParamArray args As Object()) As Object
@@ -236,6 +266,45 @@ Public Class LogScreenTests
         Finally
             log.Dispose()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ManualVisit_RequiredFieldEmpty_DialogStaysOpenWithTheInput()
+        Company()
+        Dim sName As String = "Påkrevd " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim oName As Field = fh.Fields.Cast(Of Field).First(Function(f) f.StoreIndex = 1)
+        Dim bObligatory As Boolean = oName.IsObligatory
+        oName.IsObligatory = True
+        Dim frm As frmNewManual = NewManual(Nothing, True)
+        Dim eResult As DialogResult
+        Dim lBoxes As List(Of String)
+        Try
+            Dim txtOther As TextBox = frm.pnlControls.Controls.OfType(Of TextBox)().First(Function(t) TypeOf t.Tag Is Field AndAlso DirectCast(t.Tag, Field).StoreIndex = 2)
+            ' OK with the second field filled in and the name, a required field, empty; after the
+            ' message the name is typed into the same dialog and OK pressed again.
+            lBoxes = AnswerDialog(frm, Sub() eResult = frm.ShowDialog(),
+                                  Sub()
+                                      txtOther.Text = sName & " AS"
+                                      txtOther.DataBindings(0).WriteValue()
+                                      frm.btnOk.PerformClick()
+                                  End Sub,
+                                  Sub()
+                                      FirstFieldBox(frm).Text = sName
+                                      FirstFieldBox(frm).DataBindings(0).WriteValue()
+                                      frm.btnOk.PerformClick()
+                                  End Sub)
+        Finally
+            oName.IsObligatory = bObligatory
+            frm.Dispose()
+        End Try
+
+        Assert.EndsWith(Global.Guestbook.My.Resources.ERR_ENTRY_OBLIGATORY, lBoxes(0))
+        Assert.All(lBoxes.Skip(1), Sub(d) Assert.StartsWith("Utskrift", d))
+        Assert.Equal(DialogResult.OK, eResult)
+        Dim inH As New Collections.EntryHolder
+        Assert.True(inH.LoadEntries(Entry.State.OnSite))
+        Assert.Equal(sName, inH.Entries(frm.GetEntry.Id).Value1)
+        Assert.Equal(sName & " AS", inH.Entries(frm.GetEntry.Id).Value2)
     End Sub
 
 End Class

@@ -145,7 +145,7 @@ Public Class SetupAndWifiTests
     ''' Runs an action that opens modal dialogs and hands each one to click, which does what a
     ''' user would do in it. Returns the dialogs' titles.
     ''' </summary>
-    Private Shared Function Answer(action As Action, click As Action(Of Form)) As List(Of String)
+    Friend Shared Function Answer(action As Action, click As Action(Of Form)) As List(Of String)
         Dim lDialogs As New List(Of String)
         Dim tmr As New Timer With {.Interval = 200}
         AddHandler tmr.Tick, Sub()

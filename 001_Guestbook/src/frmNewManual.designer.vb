@@ -228,7 +228,6 @@ Partial Class frmNewManual
         'btnOk
         '
         resources.ApplyResources(Me.btnOk, "btnOk")
-        Me.btnOk.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOk.Name = "btnOk"
         Me.btnOk.UseVisualStyleBackColor = True
         '

@@ -178,6 +178,8 @@ Public Class frmNewManual
                 'If a document to print is available, ask user if they want to print.
                 modAppTools.WannaPrint(myEntry)
                 'If visit is saved, close the form.
+                ' OK is set only here (btnOk sets no DialogResult), so a visit not saved keeps the form open.
+                Me.DialogResult = DialogResult.OK
                 Me.Close()
             End If
         Else
