@@ -307,4 +307,26 @@ Public Class LogScreenTests
         Assert.Equal(sName & " AS", inH.Entries(frm.GetEntry.Id).Value2)
     End Sub
 
+    <Fact>
+    Public Sub LogCopyToClipboard_RightAfterASearch_CopiesTheSelectedVisit()
+        Dim sKey As String = "Kopi" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim oVisit As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .InDate = Now, .RegDate = Now,
+                                      .CompanyId = Company().ID, .Value1 = "Kari " & sKey, .Barcode = Barcodes.CreateBarcode()}
+        Assert.True(VisitsDAC.SaveEntry(oVisit))
+
+        Dim log As subfrmLog = OpenLog()
+        Try
+            ' Search on the fields tab, select the one visit found and copy it.
+            log.TabControl1.SelectedTab = log.TabPage2
+            log.optNoDate.Checked = True
+            log.txtFieldText.Text = sKey
+            Assert.Empty(CloseDialogs(Sub() Invoke(log, "btnSearch_Click", log, EventArgs.Empty)))
+            log.ListDataGridView.Rows(0).Selected = True
+            Assert.Empty(CloseDialogs(Sub() Invoke(log, "ExportToClipboard_Click", log, EventArgs.Empty)))
+            Assert.Contains("Kari " & sKey, Clipboard.GetText())
+        Finally
+            log.Dispose()
+        End Try
+    End Sub
+
 End Class

@@ -65,10 +65,14 @@ Partial Public Class subfrmLog
                     End If
                 End If
                 ' SaveToExcel returns "" on success, and the file is then opened with its
-                ' associated program.
+                ' associated program; where none opens it, that goes to the error log.
                 sResult = modAppTools.SaveToExcel(ListDataGridView, sfdExcel.FileName, logH, True, True)
                 If sResult = "" Then
-                    Process.Start(sfdExcel.FileName)
+                    Try
+                        Process.Start(sfdExcel.FileName)
+                    Catch ex As System.ComponentModel.Win32Exception
+                        HandleError(ex.Message, 0, "subfrmLog.ExportToExcel()", 1, False)
+                    End Try
                 Else
                     MsgBox(sResult, MsgBoxStyle.Exclamation)
                 End If

@@ -514,6 +514,10 @@ Partial Public Class subfrmLog
         Dim count As Short = 0
         Dim rw As DataGridViewRow
 
+        ' logH is searched first, as the print path does, so it holds the selected visits.
+        If Not logH.Search(If(Me.TabControl1.SelectedIndex = 0, currentSearch, currentSelfSearch)) Then
+            If MsgBox(PMSG(My.Resources.ERR_DB_LOG_SEARCHFAILED, logH.LastError), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No Then Exit Sub
+        End If
         For Each rw In Me.ListDataGridView.SelectedRows
             ' Rows whose id is not in the loaded log are skipped, so the clipboard can hold fewer
             ' visitors than were selected.
