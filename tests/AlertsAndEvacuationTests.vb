@@ -264,7 +264,7 @@ Public Class AlertsAndEvacuationTests
     ''' Mail and SMS on registration and check-in, stored in the Alerts row and read back as
     ''' MDIMain_Load reads it. The texts carry the tag so each test finds its own messages.
     ''' </summary>
-    Private Shared Sub UseAlerts(ByVal sTag As String, ByVal iExcludeMinutes As Integer)
+    Friend Shared Sub UseAlerts(ByVal sTag As String, ByVal iExcludeMinutes As Integer)
         Dim sName As String = fh.Fields.Cast(Of Field).Single(Function(f) f.StoreIndex = 1).Name
         With alertActions
             .SMTPServer = "127.0.0.1"
@@ -289,7 +289,7 @@ Public Class AlertsAndEvacuationTests
     End Sub
 
     ''' <summary>The mail files delivered to sTo.</summary>
-    Private Shared Function Mails(ByVal sTo As String) As List(Of String)
+    Friend Shared Function Mails(ByVal sTo As String) As List(Of String)
         Return Directory.GetFiles(MailDir).Select(Function(f) File.ReadAllText(f).Replace(vbCrLf, vbLf)).
             Where(Function(m) m.Contains(vbLf & "X-RcptTo: " & sTo & vbLf)).ToList
     End Function
@@ -317,7 +317,7 @@ Public Class AlertsAndEvacuationTests
     End Function
 
     ''' <summary>The SMS the gateway stand-ins took whose text carries the tag.</summary>
-    Private Shared Function Sms(ByVal sTag As String) As String()
+    Friend Shared Function Sms(ByVal sTag As String) As String()
         Using wc As New WebClient With {.Encoding = Encoding.UTF8}
             Return wc.DownloadString("http://127.0.0.1:8090/sms").Split(ChrW(10)).Where(Function(l) l.Contains(sTag)).ToArray
         End Using

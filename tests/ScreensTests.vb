@@ -1,4 +1,5 @@
 Imports System.Globalization
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports Guestbook
 Imports Guestbook.DataAccess
@@ -56,13 +57,23 @@ Public Class ScreensTests
         Return (From rw As DataGridViewRow In frm.ListDataGridView.Rows Select CStr(rw.Cells("Id").Value)).ToList()
     End Function
 
+    ''' <summary>
+    ''' The in-list shown, with the state a valid licence leaves where its first activation reads
+    ''' the stored key.
+    ''' </summary>
+    Private Shared Function OpenInList(ByVal lk As LANBETEC.Guestbook.Utilities.LicenceKey) As subfrmIn
+        Dim frm As New subfrmIn
+        GetType(subfrmIn).GetField("lk", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(frm, lk)
+        frm.Show()
+        Return frm
+    End Function
+
     <Fact>
     Public Sub InList_ShowsCheckedInVisitorAndChecksItOut()
         LoadFields()
         Dim sId As String = AddVisit("Kari Nordmann", Now)
-        Dim frm As New subfrmIn
+        Dim frm As subfrmIn = OpenInList(ValidLicence())
         Try
-            frm.Show()
             Assert.Contains(sId, ListIds(frm))
             Dim rw As DataGridViewRow = frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Id").Value) = sId)
             Assert.Equal("Kari Nordmann", rw.Cells("Value1").Value)
@@ -107,6 +118,103 @@ Public Class ScreensTests
         Finally
             frm.Dispose()
             settings.AutoCheckOut = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InList_RegisteringAlertsTheHost()
+        LoadFields()
+        Dim sTag As String = Guid.NewGuid.ToString("N")
+        Dim oCompany As Types.Company = NewCompany("Inne " & sTag)
+        Dim oHost As New Types.Employee With {.Id = Guid.NewGuid.ToString, .Name = "Vert " & sTag, .CompanyId = oCompany.ID,
+                                              .Mobile = "912 34 572", .MailAddress = "vert-" & sTag & "@example.com"}
+        EmployeeDAC.Save(oHost)
+        ' Field 3 is the host field, the one field required.
+        For Each f As Types.Field In fh.Fields
+            f.IsObligatory = (f.StoreIndex = 3)
+        Next
+        Dim oHostField As Types.Field = fh.Fields.Cast(Of Types.Field).Single(Function(f) f.StoreIndex = 3)
+        oHostField.IsInUse = True
+        oHostField.IsEmployee = True
+        oHostField.FieldType = 0
+        Dim frm As subfrmIn = OpenInList(ValidLicence(bSms:=True))
+        Dim dlg As frmNewManual = LogScreenTests.NewManual(Nothing, True)
+        Dim FieldBox As Func(Of Integer, TextBox) = Function(i) dlg.pnlControls.Controls.OfType(Of TextBox)().First(Function(t) TypeOf t.Tag Is Types.Field AndAlso CType(t.Tag, Types.Field).StoreIndex = i)
+        Try
+            ' The alert tests' settings, switched off again by their Dispose.
+            Using New AlertsAndEvacuationTests()
+                AlertsAndEvacuationTests.UseAlerts(sTag, 0)
+                ' Registrer besøkende: name, company and host filled in, then OK.
+                Dim lBoxes As List(Of String) = LogScreenTests.AnswerDialog(dlg, Sub() GetType(subfrmIn).GetMethod("Register", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {dlg}),
+                                                                            Sub()
+                                                                                FieldBox(1).Text = "Kari Nordmann"
+                                                                                FieldBox(1).DataBindings(0).WriteValue()
+                                                                                dlg.cboCompany.SelectedItem = dlg.cboCompany.Items.Cast(Of Types.Company).First(Function(c) c.ID = oCompany.ID)
+                                                                                FieldBox(3).Text = oHost.Name
+                                                                                dlg.btnOk.PerformClick()
+                                                                            End Sub)
+                Assert.All(lBoxes, Sub(d) Assert.StartsWith("Utskrift", d))
+                Assert.Single(AlertsAndEvacuationTests.Mails(oHost.MailAddress))
+                Assert.Equal({String.Join(vbTab, "Sendega", "4791234572", "Resepsjon", "Kari Nordmann venter i resepsjonen " & sTag)},
+                             AlertsAndEvacuationTests.Sms(sTag))
+            End Using
+            Assert.Contains(dlg.GetEntry.Id, ListIds(frm))
+        Finally
+            dlg.Dispose()
+            frm.Dispose()
+            LoadFields()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InList_CheckOutRemovesTheGuestWifiAccount()
+        LoadFields()
+        Dim oBefore As Proxy.Types.GuestNetHP = GuestNetDAC.LoadSettings()
+        ' The HP controller stand-in, set to delete accounts on check-out; a prefix of its own.
+        GuestNetDAC.SaveSettings(New Proxy.Types.GuestNetHP With {.Provider = 1, .TargetUrl = "http://127.0.0.1:8090/hp/SOAP",
+            .Username = "admin", .Password = "hemmelig", .PreUsername = "inne" & Guid.NewGuid.ToString("N").Substring(0, 6) & "-",
+            .PasswordLength = 8, .ValidFor = 8, .DeleteByCheckOut = True})
+        Dim oSettings As Proxy.Types.GuestNetHP = GuestNetDAC.LoadSettings()
+        ' A visitor checked in with a guest Wi-Fi account, made as the check-in makes it.
+        Dim en As New Types.Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = 1, .InDate = Now, .CompanyId = NewCompany("Wifi Inne").ID,
+                                        .Value1 = "Gjest Inne", .Barcode = Types.Barcodes.CreateBarcode()}
+        en.Username = oSettings.CreateUsername(en.Barcode)
+        en.Password = oSettings.CreatePassword()
+        Assert.True(VisitsDAC.SaveEntry(en))
+        GuestNetHelper.AddUser(oSettings, en)
+        Dim HasAccount As Func(Of Boolean) = Function() SetupAndWifiTests.HpAccounts().Split(ChrW(10)).Any(Function(l) l.StartsWith(en.Username & vbTab))
+        Assert.True(HasAccount())
+
+        Dim frm As subfrmIn = OpenInList(ValidLicence(bGuestNet:=True))
+        Try
+            frm.ListDataGridView.ClearSelection()
+            frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Id").Value) = en.Id).Selected = True
+            Assert.Empty(CloseDialogs(Sub() frm.btnCheckOut.PerformClick()))
+        Finally
+            frm.Dispose()
+            GuestNetDAC.SaveSettings(oBefore)
+        End Try
+        Assert.Equal(2, VisitStatus(en.Id))
+        Assert.False(HasAccount())
+    End Sub
+
+    <Fact>
+    Public Sub InList_OpenTakesTheSelectedVisitAfterTheReload()
+        LoadFields()
+        Dim lIds As New List(Of String) From {AddVisit("Anne Først", Now), AddVisit("Berit Andre", Now)}
+        Dim frm As subfrmIn = OpenInList(ValidLicence())
+        Try
+            ' The later of the two rows is picked; the timer's reload keeps it selected.
+            Dim rw As DataGridViewRow = frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Last(Function(r) lIds.Contains(CStr(r.Cells("Id").Value)))
+            Dim sId As String = CStr(rw.Cells("Id").Value)
+            frm.ListDataGridView.CurrentCell = rw.Cells("InDate")
+            frm.ReloadList()
+            Assert.Equal({sId}, frm.ListDataGridView.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Id").Value)))
+            ' Åpne and Ny kopi open the visit CurrentEntry gives.
+            Dim oEntry As Types.Entry = CType(GetType(subfrmIn).GetMethod("CurrentEntry", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, Nothing), Types.Entry)
+            Assert.Equal(sId, oEntry.Id)
+        Finally
+            frm.Dispose()
         End Try
     End Sub
 

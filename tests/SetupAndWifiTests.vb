@@ -32,7 +32,7 @@ Public Class SetupAndWifiTests
         End Using
     End Function
 
-    Private Shared Function HpAccounts() As String
+    Friend Shared Function HpAccounts() As String
         Using wc As New WebClient With {.Encoding = Text.Encoding.UTF8}
             Return wc.DownloadString("http://127.0.0.1:8090/accounts/hp")
         End Using

@@ -6,7 +6,10 @@
 ''' </summary>
 Public Class subfrmIn
 
+    Private lk As LANBETEC.Guestbook.Utilities.LicenceKey
+
     Private Sub subfrmIn_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If ExcludeAlertList Is Nothing Then ExcludeAlertList = New Types.ExcludedEmployeeList
         tmrCheckOut.Interval = 1000 * My.Settings.UpdateListValue
         tmrCheckOut.Enabled = My.Settings.UpdateList
         tmrSecond.Start()
@@ -14,6 +17,11 @@ Public Class subfrmIn
     End Sub
 
     Private Sub subfrmIn_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        ' The licence is read once, on the first activation, as on the log screen.
+        If lk Is Nothing Then
+            lk = DataAccess.LicenseDAC.GetLicense
+            lk.ValidateKey()
+        End If
         ' Same rule as the log screen: without a company nothing can be registered or imported.
         Dim bCompanies As Boolean = colCompanies.Count > 0
         btnCheckInManually.Enabled = bCompanies
@@ -70,15 +78,35 @@ Public Class subfrmIn
     End Function
 
     Private Function CurrentEntry() As Types.Entry
-        If ListDataGridView.CurrentRow Is Nothing Then Return Nothing
-        Return CType(ListDataGridView.CurrentRow.Tag, Types.Entry)
+        If ListDataGridView.SelectedRows.Count = 0 Then Return Nothing
+        Return CType(ListDataGridView.SelectedRows(0).Tag, Types.Entry)
     End Function
 #End Region
 
 #Region "Actions"
     Private Sub New_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCheckInManually.Click, mnuNew.Click
-        Dim addEntry As New frmNewManual()
-        addEntry.ShowDialog(Me)
+        Register(New frmNewManual())
+    End Sub
+
+    ''' <summary>
+    ''' Shows the registration dialog; after an OK the host is alerted as the log screen does it
+    ''' (subfrmLog.DoNewEmptyCopy).
+    ''' </summary>
+    Private Sub Register(ByVal addEntry As frmNewManual)
+        If addEntry.ShowDialog(Me) = DialogResult.OK Then
+            Dim entry As Types.Entry = addEntry.GetEntry
+            Try
+                entry.VisitEmployee = DataAccess.EmployeeDAC.GetEmployee(entry.EmployeeId)
+                If Not ExcludeAlertList.Contains(entry.VisitEmployee) Then
+                    Dim Mailer As New Types.AlertProc(entry)
+                    Mailer.DoMailAlertsOnRegistration()
+                    If lk.HasSMS Then Mailer.DoSMSAlertsOnRegistration()
+                    If alertActions.AlertExcludeMinutes > 0 Then ExcludeAlertList.Add(entry.VisitEmployee)
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Information)
+            End Try
+        End If
         ReloadList()
     End Sub
 
@@ -104,8 +132,18 @@ Public Class subfrmIn
     Private Sub CheckOut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCheckOut.Click, mnuCheckOut.Click
         Dim ids As List(Of String) = SelectedIds()
         If ids.Count = 0 Then Exit Sub
+        Dim GuestNetSettings As Proxy.Types.GuestNetHP = DataAccess.GuestNetDAC.LoadSettings()
         If Not DataAccess.VisitsDAC.ChangeCheckState(ids, SQL_STATUS_OUT) Then
             MsgBox(PMSG(My.Resources.ERR_DB_INLIST_CHECKOUTERROR, "") & Environment.NewLine & DataAccess.VisitsDAC.LastError, MsgBoxStyle.Exclamation)
+        ElseIf lk.HasGuestNet AndAlso GuestNetSettings.DeleteByCheckOut AndAlso inH.LoadEntries(ids) Then
+            ' As on the log screen: the checked-out visits' guest Wi-Fi accounts are deleted.
+            For Each item As Types.Entry In inH.EntryList
+                Try
+                    GuestNetHelper.DeleteUser(GuestNetSettings, item)
+                Catch ex As Exception
+                    HandleError(ex.Message, enumMessageIDs.MSGID_NOMSG, "In.CheckOut", Types.Entry.State.EXProgramError, False)
+                End Try
+            Next
         End If
         ReloadList()
     End Sub
