@@ -32,7 +32,7 @@ Public Class SetupAndWifiTests
         End Using
     End Function
 
-    Private Shared Function Accounts(sController As String) As String
+    Friend Shared Function Accounts(sController As String) As String
         Using wc As New WebClient With {.Encoding = Text.Encoding.UTF8}
             Return wc.DownloadString("http://127.0.0.1:8090/accounts/" & sController)
         End Using
@@ -222,7 +222,7 @@ Public Class SetupAndWifiTests
     ''' Runs an action that opens modal dialogs and hands each one to click, which does what a
     ''' user would do in it. Returns the dialogs' titles.
     ''' </summary>
-    Private Shared Function Answer(action As Action, click As Action(Of Form)) As List(Of String)
+    Friend Shared Function Answer(action As Action, click As Action(Of Form)) As List(Of String)
         Dim lDialogs As New List(Of String)
         Dim tmr As New Timer With {.Interval = 200}
         AddHandler tmr.Tick, Sub()
