@@ -8,9 +8,9 @@ Imports Guestbook.DataAccess
 Imports LANBETEC.Guestbook.Utilities
 
 ''' <summary>
-''' Jobs 1, 3, 21, 22 and 25: the sign-in dialog, the licence screen, the employee register, the
+''' The sign-in dialog, the licence screen, the employee register, the
 ''' import of employees from the directory and the info screen, on the database fixture. The
-''' directory is Debian's slapd, which the test of job 22 starts on a free port of 127.0.0.1.
+''' directory is Debian's slapd, which the directory test starts on a free port of 127.0.0.1.
 ''' </summary>
 <Collection("Database")>
 Public Class AdminTests
@@ -79,7 +79,7 @@ Public Class AdminTests
 
 #End Region
 
-#Region " Job 1: sign in "
+#Region " Sign-in "
 
     ''' <summary>The ini as an earlier sign-in with a SQL login leaves it beside the fixture's.</summary>
     Private Shared Sub SqlLoginIni()
@@ -148,7 +148,7 @@ Public Class AdminTests
 
 #End Region
 
-#Region " Job 3: licence "
+#Region " Licence screen "
 
     ''' <summary>
     ''' A made-up key on the licence screen, opened from the main window's menu, is refused with the
@@ -183,7 +183,7 @@ Public Class AdminTests
 
 #End Region
 
-#Region " Job 21: employee register "
+#Region " Employee register "
 
     ''' <summary>
     ''' A new employee through the register's New button and its dialog, opened with the licence a
@@ -249,7 +249,7 @@ Public Class AdminTests
 
 #End Region
 
-#Region " Job 22: employees from the directory "
+#Region " Employees from the directory "
 
     ''' <summary>
     ''' Starts Debian's slapd on a free port of 127.0.0.1 in its own folder, with the directory
@@ -375,7 +375,7 @@ Public Class AdminTests
 
 #End Region
 
-#Region " Job 25: info screen "
+#Region " Info screen "
 
     ''' <summary>
     ''' The info screen opened from the main window's Info button with a licence that has the info

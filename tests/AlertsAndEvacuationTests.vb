@@ -9,8 +9,8 @@ Imports Guestbook.DataAccess
 Imports LANBETEC.Guestbook.Utilities
 
 ''' <summary>
-''' Job 12 (mail and SMS to the host employee on registration and on check-in, and the exclusion
-''' list that stops a repeated alert) and Job 18 (evacuation from the reception toolbar: list of
+''' Alerts (mail and SMS to the host employee on registration and on check-in, and the exclusion
+''' list that stops a repeated alert) and evacuation (from the reception toolbar: list of
 ''' visitors on site, Excel file, FTP upload, SMS to visitors and employees, mail with the file).
 ''' Mail goes to the SMTP server on 127.0.0.1:25 (files in /tmp/guestbook-mail/new), SMS to the
 ''' Sendega stand-in on 127.0.0.1:8090 (GET /sms); the FTP server is a pyftpdlib
@@ -39,7 +39,7 @@ Public Class AlertsAndEvacuationTests
         AlertsDAC.LoadSettings()
     End Sub
 
-#Region " Jobs "
+#Region " Alerts and evacuation "
 
     <Fact>
     Public Sub Registration_AlertsTheHostByMailAndSms()

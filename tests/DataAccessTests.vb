@@ -7,7 +7,7 @@ Imports LANBETEC.Guestbook.Utilities
 
 ''' <summary>
 ''' The program's data access classes against the SQL Server stand-in, one test per family that a
-''' job rests on. Needs the database fixture (signed in as sa, schema at version 20, the fields and
+''' screen rests on. Needs the database fixture (signed in as sa, schema at version 20, the fields and
 ''' companies loaded, location "1").
 ''' </summary>
 <Collection("Database")>
@@ -256,7 +256,7 @@ Public Class DataAccessTests
 
     <Fact>
     Public Sub AddUser_SqlLoginSignsIn()
-        ' Job 35: a new SQL login through the add-user form, then a sign-in with it.
+        ' A new SQL login through the add-user form, then a sign-in with it.
         Dim sLogin As String = "gjest" & Guid.NewGuid.ToString("N").Substring(0, 6)
         ' A mistyped confirmation is refused with a message, and no user is made.
         Assert.Single(CloseDialogs(Sub() AddUser(sLogin, "Hemmelig1", "Feil")))

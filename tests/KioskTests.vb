@@ -6,8 +6,8 @@ Imports Guestbook.DataAccess
 Imports LANBETEC.Guestbook.Utilities
 
 ''' <summary>
-''' Jobs 13 (visitor self-registration at the kiosk), 15 (checking in/out by scanning the label
-''' barcode) and 17 (kiosk function buttons that text someone), driven through the program's own
+''' Visitor self-registration at the kiosk, checking in/out by scanning the label
+''' barcode and the kiosk function buttons that text someone, driven through the program's own
 ''' handlers on the database fixture. The SMS goes to the gateway stand-in on 127.0.0.1:8090.
 ''' </summary>
 <Collection("Database")>
@@ -128,7 +128,7 @@ Public Class KioskTests
 
 #End Region
 
-#Region " Job 13 "
+#Region " Kiosk registration "
 
     <Fact>
     Public Sub Kiosk_VisitorRegistersThemselves()
@@ -204,7 +204,7 @@ Public Class KioskTests
 
 #End Region
 
-#Region " Job 15 "
+#Region " Barcode scan "
 
     ''' <summary>
     ''' The info screen keeps the licence it loaded (here the state a valid one with barcodes
@@ -257,7 +257,7 @@ Public Class KioskTests
 
 #End Region
 
-#Region " Job 17 "
+#Region " Function buttons "
 
     ''' <summary>
     ''' A function button on the kiosk's path screen, saved as the set-up screen saves it, with a

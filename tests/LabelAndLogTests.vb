@@ -9,7 +9,7 @@ Imports Guestbook.DataAccess
 Imports LANBETEC.Guestbook.Utilities
 
 ''' <summary>
-''' Job 10 (the barcode on a visitor label) and Job 6 (checking visits out on the log screen).
+''' The barcode on a visitor label, and checking visits out on the log screen.
 ''' Needs the database fixture (ConnectionManager pointing at a fresh database with the program's
 ''' schema, location "1").
 ''' </summary>

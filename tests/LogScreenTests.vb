@@ -7,8 +7,8 @@ Imports Guestbook.DataAccess
 Imports LANBETEC.Guestbook.Utilities
 
 ''' <summary>
-''' Job 5 (registering and editing a visit by hand at the reception) and Job 8 (searching the visit
-''' log, saving, running and deleting a search), driven through the log screen subfrmLog and its
+''' Registering and editing a visit by hand at the reception, and searching the visit
+''' log (saving, running and deleting a search), driven through the log screen subfrmLog and its
 ''' dialog frmNewManual on the database fixture.
 ''' </summary>
 <Collection("Database")>
@@ -19,27 +19,13 @@ Public Class LogScreenTests
 #Region " Helpers "
 
     ''' <summary>
-    ''' The state a valid licence without guest network leaves after ValidateKey (no key is made).
-    ''' </summary>
-    Private Shared Function Licence() As LicenceKey
-        Dim lk As New LicenceKey
-        Dim t As Type = GetType(License)
-        t.GetField("iStatus", Flags).SetValue(lk, License.KeyStatus.Registered)
-        t.GetField("oExpire", Flags).SetValue(lk, Today.AddYears(1))
-        t.GetField("iCompanies", Flags).SetValue(lk, 5S)
-        t.GetField("iLocations", Flags).SetValue(lk, 1)
-        t.GetField("oBarcode", Flags).SetValue(lk, True)
-        Return lk
-    End Function
-
-    ''' <summary>
     ''' The log screen as the toolbar opens it, with the licence state on its own field.
     ''' </summary>
     Friend Shared Function OpenLog() As subfrmLog
         Dim frm As New subfrmLog()
         frm.BindingContext = New BindingContext
         Assert.Empty(CloseDialogs(Sub() Invoke(frm, "subfrmLog_Load", frm, EventArgs.Empty)))
-        GetType(subfrmLog).GetField("lk", Flags).SetValue(frm, Licence())
+        GetType(subfrmLog).GetField("lk", Flags).SetValue(frm, ValidLicence(bBarcode:=True))
         Return frm
     End Function
 
@@ -54,7 +40,7 @@ Public Class LogScreenTests
         GetType(frmNewManual).GetField("bNewEntry", Flags).SetValue(frm, True)
         GetType(frmNewManual).GetField("IsValid", Flags).SetValue(frm, True)
         Invoke(frm, "InitializeComponent")
-        GetType(frmNewManual).GetField("lk", Flags).SetValue(frm, Licence())
+        GetType(frmNewManual).GetField("lk", Flags).SetValue(frm, ValidLicence(bBarcode:=True))
         frm.SetupFields(e, bNew, False)
         GetType(frmNewManual).GetField("bLoading", Flags).SetValue(frm, False)
         GetType(frmNewManual).GetField("dt", Flags).SetValue(frm, New DataTable)

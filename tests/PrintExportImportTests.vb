@@ -6,9 +6,9 @@ Imports Guestbook.DataAccess
 Imports LANBETEC.Guestbook.Utilities.Excel
 
 ''' <summary>
-''' Jobs 10 (labels, parking permit, visitor list and Wi-Fi slip printed on the CUPS PDF printer
-''' GuestbookPDF), 9 (export of the log to Excel), 11 (visitor import), 23 (employee import) and
-''' 7 (changing the check-in time on the log screen). Needs the database fixture and a CUPS
+''' Printing (labels, parking permit, visitor list and Wi-Fi slip on the CUPS PDF printer
+''' GuestbookPDF), export of the log to Excel, visitor import, employee import and
+''' changing the check-in time on the log screen. Needs the database fixture and a CUPS
 ''' printer GuestbookPDF made with printer-driver-cups-pdf, set as the default destination.
 ''' </summary>
 <Collection("Database")>
@@ -155,7 +155,7 @@ Public Class PrintExportImportTests
 
 #End Region
 
-#Region " Job 10 - printing "
+#Region " Printing "
 
     ''' <summary>
     ''' Labels and parking permits from the log screen: the print reads the stored key again before
@@ -227,7 +227,7 @@ Public Class PrintExportImportTests
 
 #End Region
 
-#Region " Job 9 - export "
+#Region " Export "
 
     <Fact>
     Public Sub LogExportToExcel_WritesTheSelectedVisitAndReadsBack()
@@ -264,7 +264,7 @@ Public Class PrintExportImportTests
 
 #End Region
 
-#Region " Job 11 - import visitors "
+#Region " Import visitors "
 
     ''' <summary>
     ''' The import reads the stored key again before it saves each line, and refuses it: the error
@@ -325,7 +325,7 @@ Public Class PrintExportImportTests
 
 #End Region
 
-#Region " Job 23 - import employees "
+#Region " Import employees "
 
     <Fact>
     Public Sub ImportEmployeesFromCsvThenXlsx_SavesEachAndUpdatesThemOnTheNextImport()
@@ -372,7 +372,7 @@ Public Class PrintExportImportTests
 
 #End Region
 
-#Region " Job 7 - change the check-in time "
+#Region " Change the check-in time "
 
     <Fact>
     Public Sub LogSetDateTime_SavesTheNewCheckInTime()

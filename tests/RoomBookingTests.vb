@@ -4,7 +4,7 @@ Imports Guestbook.Components.Calendar
 Imports Guestbook.DataAccess
 
 ''' <summary>
-''' Job 24, booking a meeting room in subfrmRoom. Needs the database fixture (ConnectionManager
+''' Booking a meeting room in subfrmRoom. Needs the database fixture (ConnectionManager
 ''' pointing at a fresh database with the program's schema).
 ''' </summary>
 <Collection("Database")>

@@ -6,7 +6,7 @@ Imports Guestbook.DataAccess
 Imports Xunit
 
 ''' <summary>
-''' Jobs 4, 19 and 32 (in-list, automatic check-out, fields and languages) run on the database
+''' The in-list, automatic check-out, the fields screen and languages, run on the database
 ''' fixture, where location "1" (My.Settings.Location), the cultures "no" and "en" and 16 fields
 ''' exist.
 ''' </summary>

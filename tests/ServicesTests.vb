@@ -4,7 +4,7 @@ Imports LANBETEC.Guestbook.Utilities
 Imports Proxy
 
 ''' <summary>
-''' Jobs 12 (SMS alert) and 14 (guest Wi-Fi account) and the licence refresh at start, against the
+''' The SMS alert, the guest Wi-Fi account and the licence refresh at start, against the
 ''' stand-ins of stubs/Services (started by tools/services), which tell what they were sent.
 ''' </summary>
 Public Class ServicesTests

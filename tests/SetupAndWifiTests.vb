@@ -6,8 +6,8 @@ Imports Guestbook.Types
 Imports LANBETEC.Guestbook.Utilities
 
 ''' <summary>
-''' Job 14 (a guest Wi-Fi account made and removed as the log screen checks a visit in and out,
-''' against the HP controller stand-in) and Jobs 26-34 (the set-up screen's own save handlers).
+''' Guest Wi-Fi (an account made and removed as the log screen checks a visit in and out,
+''' against the controller stand-ins) and the set-up screen's own save handlers.
 ''' </summary>
 <Collection("Database")>
 Public Class SetupAndWifiTests
@@ -51,7 +51,7 @@ Public Class SetupAndWifiTests
                End Sub
     End Function
 
-#Region " Job 14 "
+#Region " Guest Wi-Fi "
 
     ''' <summary>A pre-registered visit of a company at location "1", shown on a log screen.</summary>
     Private Shared Function LogWithVisit(lk As LicenceKey, ByRef oVisit As Entry) As subfrmLog
@@ -205,7 +205,7 @@ Public Class SetupAndWifiTests
 
 #End Region
 
-#Region " Jobs 26-34: the set-up screen "
+#Region " The set-up screen "
 
     ''' <summary>The set-up screen opened as the toolbar opens it, on the given licence state.</summary>
     Private Shared Function OpenSetup(lk As LicenceKey) As subfrmSetup
