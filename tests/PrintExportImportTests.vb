@@ -334,6 +334,39 @@ Public Class PrintExportImportTests
         Assert.Equal(0, ImportedVisits(oCompany.ID).Rows.Count)
     End Sub
 
+    ''' <summary>
+    ''' OK with no file chosen, on the visitor import and on the employee import: each asks for a
+    ''' file, stays open and imports nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportWithoutAFile_BothImportsAskForOneAndStayOpen()
+        Dim oEmployee As Types.Employee = Nothing
+        Dim oCompany As Types.Company = AddCompanyWithEmployee(oEmployee)
+        Dim frmVisitors As New frmImport
+        Dim frmEmployees As New frmImportEmployee
+        Try
+            Dim lDialogs As List(Of String) = CloseDialogs(Sub()
+                                                               frmVisitors.Show()
+                                                               frmVisitors.cboCompany.SelectedValue = oCompany.ID
+                                                               frmVisitors.cboEmployee.SelectedValue = oEmployee.Id
+                                                               frmVisitors.btnOk.PerformClick()
+                                                               frmEmployees.Show()
+                                                               frmEmployees.cboCompany.SelectedValue = oCompany.ID
+                                                               frmEmployees.btnOk.PerformClick()
+                                                           End Sub)
+
+            Assert.Equal(2, lDialogs.Count)
+            Assert.All(lDialogs, Sub(s) Assert.Contains("Du må velge fil du vil hente data fra!", s))
+            Assert.True(frmVisitors.Visible)
+            Assert.True(frmEmployees.Visible)
+            Assert.Equal(0, ImportedVisits(oCompany.ID).Rows.Count)
+            Assert.Equal(oEmployee.Id, Assert.Single(EmployeeDAC.GetList(oCompany.ID)).Id)
+        Finally
+            frmVisitors.Dispose()
+            frmEmployees.Dispose()
+        End Try
+    End Sub
+
 #End Region
 
 #Region " Job 23 - import employees "

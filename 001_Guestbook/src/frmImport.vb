@@ -157,6 +157,11 @@ Friend Class frmImport
     ''' </summary>
     Private Sub cmdOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnOk.Click
         If cboCompany.SelectedIndex <> -1 AndAlso cboEmployee.SelectedIndex <> -1 Then
+            ' No file chosen: GetListFromFile asks for one and sets bAbort2, so the form stays open.
+            If txtFilePath.Text = "" Then
+                GetListFromFile(txtFilePath.Text)
+                Exit Sub
+            End If
             Me.Cursor = Cursors.WaitCursor
             pbImport.Visible = True
 

@@ -108,6 +108,11 @@ Friend Class frmImportEmployee
     Dim FileExt As String
     ' A company is required because every imported row takes its CompanyId from the selected item.
     If cboCompany.SelectedItem IsNot Nothing Then
+      ' No file chosen: GetListFromFile asks for one and sets bAbort2, so the form stays open.
+      If txtFilePath.Text = "" Then
+        GetListFromFile(txtFilePath.Text)
+        Exit Sub
+      End If
       Me.Cursor = Cursors.WaitCursor
       pbImport.Visible = True
       If txtFilePath.Text <> "" Then
