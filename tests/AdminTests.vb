@@ -360,6 +360,64 @@ Public Class AdminTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The register's directory import for the company the dialog shows first, one of several: the
+    ''' people are listed, one skipped with "Hopp over" moves to the skip grid, "&lt; Ta med" brings
+    ''' that one back, and Importer saves both as the company's employees.
+    ''' </summary>
+    <Fact>
+    Public Sub Directory_ImportDialogSkipsAPersonAndTakesItBack()
+        Dim sFolder As String = Path.Combine(Path.GetTempPath(), "guestbook-ldap-" & Unique())
+        Dim iPort As Integer
+        Dim pSlapd As Process = StartDirectory(sFolder, Person("Kari Nordmann", "sn: Nordmann", "displayName: Kari Nordmann", "sAMAccountName: kari") &
+                                                        Person("Ola Hansen", "sn: Hansen", "displayName: Ola Hansen", "sAMAccountName: ola"), iPort)
+        Dim frm As New subfrmEmployee
+        Try
+            ' Placed before every other company, so the dialog shows it first.
+            Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Katalog AS", .Location = "1", .SCRPlassering = -1,
+                                              .Schema = True, .SchemaPath = "127.0.0.1:" & iPort & "/dc=guestbook,dc=test",
+                                              .Login = True, .UserName = "cn=admin,dc=guestbook,dc=test", .Password = "Hemmelig1",
+                                              .ObjectCategory = True, .ObjectCategoryName = "(objectClass=person)"}
+            colCompanies.Save(oCompany)
+            NewCompany("Annen AS")
+            ' The user names a grid shows, joined.
+            Dim Names = Function(g As DataGridView, sCol As String) String.Join(",", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(sCol).Value)))
+            Dim lSeen As New List(Of String)
+            Answering(Sub() frm.Show(), Nothing)
+            Dim lMessages As List(Of String) = Answering(Sub() Click(frm, "btnImportAD_Click"),
+                Sub(f)
+                    Dim dlg As frmImportAD = CType(f, frmImportAD)
+                    Try
+                        Click(dlg, "btnLoadFromAD_Click")
+                        lSeen.Add(Names(dlg.ADDataGridView, "UserNameDataGridViewTextBoxColumn"))
+                        dlg.ADDataGridView.ClearSelection()
+                        dlg.ADDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("UserNameDataGridViewTextBoxColumn").Value) = "ola").Selected = True
+                        Click(dlg, "btnAdd_Click")
+                        dlg.Refresh()
+                        lSeen.Add(Names(dlg.ADDataGridView, "UserNameDataGridViewTextBoxColumn"))
+                        lSeen.Add(Names(dlg.SkipDataGridView, "UserName"))
+                        dlg.SkipDataGridView.Rows(0).Selected = True
+                        Click(dlg, "btnRemove_Click")
+                        lSeen.Add(Names(dlg.ADDataGridView, "UserNameDataGridViewTextBoxColumn"))
+                        lSeen.Add(Names(dlg.SkipDataGridView, "UserName"))
+                        dlg.btnOk.PerformClick()
+                    Finally
+                        ' Once only, also where a step fails.
+                        dlg.Close()
+                    End Try
+                End Sub)
+
+            Assert.Empty(lMessages)
+            Assert.Equal({"kari,ola", "kari", "ola", "kari,ola", ""}, lSeen)
+            Assert.Equal({"kari", "ola"}, EmployeeDAC.GetList(oCompany.ID).Select(Function(e) e.UserName).OrderBy(Function(s) s).ToArray())
+        Finally
+            frm.Dispose()
+            pSlapd.Kill()
+            pSlapd.WaitForExit()
+            Directory.Delete(sFolder, True)
+        End Try
+    End Sub
+
 #End Region
 
 #Region " Job 25: info screen "

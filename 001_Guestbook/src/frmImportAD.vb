@@ -19,9 +19,16 @@ Public Class frmImportAD
         ' SelectionChangeCommitted fires only on a user's choice, so the skip list for the company
         ' first shown must be loaded here.
         CompanyBindingSource.DataSource = DataAccess.LocationDAC.Location(My.Settings.Location).Companies
+        ' Under Mono a combo listing several companies shows the first but selects none; the one
+        ' shown is made the selected one.
+        cboCompany.SelectedIndex = CompanyBindingSource.Position
         If cboCompany.SelectedItem IsNot Nothing Then
             ds = GetData(DirectCast(cboCompany.SelectedItem, Types.Company).ID)
             EmployeeSkipBindingSource.DataSource = ds.Tables(0)
+            ' Bound again, the grid lays its columns out for the skip table rather than for the
+            ' Employee type it was bound to at design time.
+            SkipDataGridView.DataSource = Nothing
+            SkipDataGridView.DataSource = EmployeeSkipBindingSource
         End If
     End Sub
 
