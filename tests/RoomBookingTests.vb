@@ -10,17 +10,18 @@ Imports Guestbook.DataAccess
 <Collection("Database")>
 Public Class RoomBookingTests
 
+    ''' <summary>
+    ''' A booking on the meeting room a new database holds.
+    ''' </summary>
     <Fact>
     Public Sub BookRoom_DrawSaveReloadDelete()
-        RoomBookingDAC.Save(New Room With {.Id = "", .Name = "Møterom Fjord", .Description = "2. etg", .Capasity = 8})
-
         Dim frm As New subfrmRoom()
         Try
             Handler(frm, "subfrmRoom_Load")
             Dim cbo As ComboBox = CType(Member(frm, "cboRoom"), ComboBox)
             ' The form is not shown, so the combo gets its binding context here.
             cbo.BindingContext = New BindingContext()
-            cbo.SelectedIndex = cbo.FindStringExact("Møterom Fjord")
+            cbo.SelectedIndex = cbo.FindStringExact("Møterom")
             Assert.True(cbo.SelectedIndex > 0)
             Handler(frm, "cboRoom_SelectionChangeCommitted")
 
@@ -40,7 +41,7 @@ Public Class RoomBookingTests
             Assert.Equal(dStart, booking.StartDate)
             Assert.Equal(dStart.AddMinutes(90), booking.EndDate)
             Assert.Equal("Ny reservasjon", booking.Title)
-            Assert.Equal("Møterom Fjord", booking.Rom.Name)
+            Assert.Equal("Møterom", booking.Rom.Name)
 
             ' btnDeleteReservation_Click asks with a MsgBox first, so the test deletes as it does.
             Assert.True(RoomBookingDAC.DeleteBooking(CStr(booking.Id)))
