@@ -377,6 +377,8 @@ create table Rooms (
     Capasity smallint
 );
 GO
+insert into Rooms (Id, Name, Description, Capasity) values ('1', 'Møterom', '', 0);
+GO
 create table RoomBooking (
     Id int IDENTITY(1,1) not null,
     RoomId varchar(50),

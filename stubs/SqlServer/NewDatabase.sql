@@ -13,8 +13,3 @@ create table License (
 );
 GO
 insert into License (userid, License, CompanyName) values ('Default', '', '');
-GO
--- One meeting room, for booking on a new install. Its table Rooms comes with the first update
--- (UpdateDB.sql), so the room goes in as that update records version 2, while Rooms is still empty.
-create trigger MeetingRoom on DBVersion after insert as
-insert into Rooms (Id, Name, Description, Capasity) select '1', 'Møterom', '', 0 where not exists (select * from Rooms);

@@ -1,8 +1,7 @@
 ' Stands in for SQL Server's T-SQL dialect: splits a T-SQL batch into statements and rewrites the
 ' T-SQL forms that the Guestbook program and its UpdateDB*.sql scripts use into SQLite SQL
 ' (TOP n, DatePart/DateDiff parts, + between strings, N'...', dbo. and master.. prefixes,
-' IDENTITY, CLUSTERED, (max), case-insensitive text columns as SQL Server's default collation,
-' and NewDatabase.sql's CREATE TRIGGER ... AFTER ... AS).
+' IDENTITY, CLUSTERED, (max), case-insensitive text columns as SQL Server's default collation).
 Imports System.Text
 
 Public Class Tok
@@ -98,8 +97,7 @@ Public Module SqlRewriter
                     Not {"GRANT", "DENY", "REVOKE"}.Contains(sFirst) AndAlso
                     Not (t.Up = "SET" AndAlso sFirst = "UPDATE") AndAlso
                     Not (t.Up = "SELECT" AndAlso {"INSERT", "CREATE", "ALTER"}.Contains(sFirst)) AndAlso
-                    Not (sFirst = "BEGIN" AndAlso cur.Where(Function(x) x.Kind <> " "c).Count() = 1) AndAlso
-                    Not (sFirst = "CREATE" AndAlso cur.Any(Function(x) x.IsWord("TRIGGER")))
+                    Not (sFirst = "BEGIN" AndAlso cur.Where(Function(x) x.Kind <> " "c).Count() = 1)
             End If
             If bSplit Then AddStatement(oAll, cur) : cur = New List(Of Tok)
             cur.Add(t)
@@ -182,9 +180,7 @@ Public Module SqlRewriter
         End While
         Dim s As String = String.Concat(l.Select(Function(x) x.Text))
         If sLimit IsNot Nothing Then s &= " LIMIT " & sLimit
-        ' CREATE TRIGGER t ON table AFTER event AS statement, in SQLite's order with the statement in BEGIN ... END.
-        Return RegularExpressions.Regex.Replace(s, "^CREATE\s+TRIGGER\s+(\S+)\s+ON\s+(\S+)\s+(AFTER\s+\w+)\s+AS\s+(.*)$",
-            "CREATE TRIGGER $1 $3 ON $2 BEGIN $4; END", RegularExpressions.RegexOptions.IgnoreCase Or RegularExpressions.RegexOptions.Singleline)
+        Return s
     End Function
 
     ''' <summary>CREATE/ALTER TABLE forms SQLite lacks. True when tokens at i were removed.</summary>
