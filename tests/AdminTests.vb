@@ -26,35 +26,24 @@ Public Class AdminTests
     Private Shared Function Answering(ByVal action As Action, ByVal fill As Action(Of Form)) As List(Of String)
         Dim lMessages As New List(Of String)
         Dim hBusy As New HashSet(Of Form)
-        Dim tmr As New Timer With {.Interval = 200}
-        AddHandler tmr.Tick, Sub()
-                                 Dim lModal As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
-                                 Dim lBoxes As List(Of Form) = lModal.Where(Function(f) f.GetType.Assembly IsNot GetType(MDIMain).Assembly).ToList
-                                 For Each f As Form In lBoxes
-                                     lMessages.Add(If(BoxText(f), f.Text))
-                                     Dim fiButtons As FieldInfo = f.GetType.GetField("msgbox_buttons", BindingFlags.Instance Or BindingFlags.NonPublic)
-                                     Dim oButtons As Object = If(fiButtons Is Nothing, Nothing, fiButtons.GetValue(f))
-                                     If {MessageBoxButtons.YesNo, MessageBoxButtons.YesNoCancel}.Contains(If(oButtons, MessageBoxButtons.OK)) Then f.DialogResult = DialogResult.Yes Else f.Close()
-                                 Next
-                                 If lBoxes.Count > 0 Then Return
-                                 For Each f As Form In lModal.Where(Function(d) Not hBusy.Contains(d))
-                                     hBusy.Add(f)
-                                     f.BeginInvoke(New MethodInvoker(Sub()
-                                                                         Try
-                                                                             fill(f)
-                                                                         Finally
-                                                                             hBusy.Remove(f)
-                                                                         End Try
-                                                                     End Sub))
-                                 Next
-                             End Sub
-        tmr.Start()
-        Try
-            action()
-        Finally
-            tmr.Stop()
-            tmr.Dispose()
-        End Try
+        Dim IsBox As Func(Of Form, Boolean) = Function(f) f.GetType.Assembly IsNot GetType(MDIMain).Assembly
+        Answer(action, Sub(f)
+                           If IsBox(f) Then
+                               lMessages.Add(If(BoxText(f), f.Text))
+                               Dim fiButtons As FieldInfo = f.GetType.GetField("msgbox_buttons", BindingFlags.Instance Or BindingFlags.NonPublic)
+                               Dim oButtons As Object = If(fiButtons Is Nothing, Nothing, fiButtons.GetValue(f))
+                               If {MessageBoxButtons.YesNo, MessageBoxButtons.YesNoCancel}.Contains(If(oButtons, MessageBoxButtons.OK)) Then f.DialogResult = DialogResult.Yes Else f.Close()
+                           ElseIf Not hBusy.Contains(f) AndAlso Not Application.OpenForms.Cast(Of Form).Any(Function(o) o.Modal AndAlso IsBox(o)) Then
+                               hBusy.Add(f)
+                               f.BeginInvoke(New MethodInvoker(Sub()
+                                                                   Try
+                                                                       fill(f)
+                                                                   Finally
+                                                                       hBusy.Remove(f)
+                                                                   End Try
+                                                               End Sub))
+                           End If
+                       End Sub)
         Return lMessages
     End Function
 

@@ -56,7 +56,7 @@ Public Class LogScreenTests
         Dim lBoxes As New List(Of String)
         Dim iNext As Integer
         Dim bBusy As Boolean
-        SetupAndWifiTests.Answer(action, Sub(f)
+        TestSupport.Answer(action, Sub(f)
                                              If f IsNot dlg Then
                                                  lBoxes.Add(f.Text & ": " & BoxText(f))
                                                  f.Close()
@@ -87,37 +87,16 @@ Public Class LogScreenTests
     ''' </summary>
     Private Shared Function Answer(ByVal action As Action, ByVal sText As String, ByVal ParamArray sButtons As String()) As List(Of String)
         Dim lSeen As New List(Of String)
-        Dim tmr As New Timer With {.Interval = 200}
-        AddHandler tmr.Tick, Sub()
-                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                     If f.Modal Then
-                                         Dim ctrls As List(Of Control) = AllControls(f)
-                                         lSeen.Add(f.Text & ": " & String.Join(" ", ctrls.Select(Function(c) c.Text)))
-                                         For Each t As TextBox In ctrls.OfType(Of TextBox)()
-                                             t.Text = sText
-                                         Next
-                                         Dim btn As System.Windows.Forms.Button = ctrls.OfType(Of System.Windows.Forms.Button)().FirstOrDefault(Function(b) sButtons.Contains(b.Text.Replace("&", "")))
-                                         If btn IsNot Nothing Then btn.PerformClick() Else f.Close()
-                                     End If
-                                 Next
-                             End Sub
-        tmr.Start()
-        Try
-            action()
-        Finally
-            tmr.Stop()
-            tmr.Dispose()
-        End Try
+        TestSupport.Answer(action, Sub(f)
+                                       Dim ctrls As List(Of Control) = AllControls(f).ToList
+                                       lSeen.Add(f.Text & ": " & String.Join(" ", ctrls.Select(Function(c) c.Text)))
+                                       For Each t As TextBox In ctrls.OfType(Of TextBox)()
+                                           t.Text = sText
+                                       Next
+                                       Dim btn As System.Windows.Forms.Button = ctrls.OfType(Of System.Windows.Forms.Button)().FirstOrDefault(Function(b) sButtons.Contains(b.Text.Replace("&", "")))
+                                       If btn IsNot Nothing Then btn.PerformClick() Else f.Close()
+                                   End Sub)
         Return lSeen
-    End Function
-
-    Private Shared Function AllControls(ByVal c As Control) As List(Of Control)
-        Dim l As New List(Of Control)
-        For Each child As Control In c.Controls
-            l.Add(child)
-            l.AddRange(AllControls(child))
-        Next
-        Return l
     End Function
 
     Private Shared Function Company() As Company

@@ -218,40 +218,11 @@ Public Class SetupAndWifiTests
         Return frm
     End Function
 
-    ''' <summary>
-    ''' Runs an action that opens modal dialogs and hands each one to click, which does what a
-    ''' user would do in it. Returns the dialogs' titles.
-    ''' </summary>
-    Friend Shared Function Answer(action As Action, click As Action(Of Form)) As List(Of String)
-        Dim lDialogs As New List(Of String)
-        Dim tmr As New Timer With {.Interval = 200}
-        AddHandler tmr.Tick, Sub()
-                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                     If f.Modal AndAlso f.Visible Then
-                                         lDialogs.Add(f.Text)
-                                         click(f)
-                                     End If
-                                 Next
-                             End Sub
-        tmr.Start()
-        Try
-            action()
-        Finally
-            tmr.Stop()
-            tmr.Dispose()
-        End Try
-        Return lDialogs
-    End Function
-
     ''' <summary>Clicks Yes in a message box (Mono's has English button texts).</summary>
     Private Shared Sub ClickYes(f As Form)
         Dim btn As System.Windows.Forms.Button = AllControls(f).OfType(Of System.Windows.Forms.Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text = "Yes")
         If btn Is Nothing Then f.Close() Else btn.PerformClick()
     End Sub
-
-    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
-    End Function
 
     <Fact>
     Public Sub Setup_CompaniesAndLocationsSaved()

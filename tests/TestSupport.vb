@@ -17,23 +17,41 @@ Public Module TestSupport
     ''' </summary>
     Public Function CloseDialogs(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.None) As List(Of String)
         Dim lDialogs As New List(Of String)
-        Dim tmrDialogs As New Timer With {.Interval = 200}
-        AddHandler tmrDialogs.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                            If f.Modal Then
-                                                lDialogs.Add(f.Text & ": " & If(BoxText(f), String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))))
-                                                If answer = DialogResult.None Then f.Close() Else f.DialogResult = answer
-                                            End If
-                                        Next
-                                    End Sub
-        tmrDialogs.Start()
+        TestSupport.Answer(action, Sub(f)
+                                       lDialogs.Add(f.Text & ": " & If(BoxText(f), String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))))
+                                       If answer = DialogResult.None Then f.Close() Else f.DialogResult = answer
+                                   End Sub)
+        Return lDialogs
+    End Function
+
+    ''' <summary>
+    ''' Runs an action that opens modal dialogs and hands each one to click, which does what a
+    ''' user would do in it. Returns the dialogs' titles.
+    ''' </summary>
+    Public Function Answer(action As Action, click As Action(Of Form)) As List(Of String)
+        Dim lDialogs As New List(Of String)
+        Dim tmr As New Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                     If f.Modal AndAlso f.Visible Then
+                                         lDialogs.Add(f.Text)
+                                         click(f)
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
         Try
             action()
         Finally
-            tmrDialogs.Stop()
-            tmrDialogs.Dispose()
+            tmr.Stop()
+            tmr.Dispose()
         End Try
         Return lDialogs
+    End Function
+
+    ''' <summary>Every control on c, at any depth.</summary>
+    Public Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
     ''' <summary>The text of Mono's message box, which it keeps in a field of its own; else Nothing.</summary>
