@@ -56,7 +56,7 @@ Public Class AdminTests
     ''' The program's main window. Its Load is the start-up the fixture has already done (sign-in,
     ''' database update, loading), so it is taken off before the window is first shown.
     ''' </summary>
-    Private Shared Function MainWindow() As MDIMain
+    Friend Shared Function MainWindow() As MDIMain
         Dim main As MDIMain = Global.Guestbook.My.MyProject.Forms.MDIMain
         GetType(Form).GetEvent("Load").RemoveEventHandler(main, [Delegate].CreateDelegate(GetType(EventHandler), main, "MDIMain_Load"))
         Return main

@@ -166,6 +166,41 @@ Public Class KioskTests
         Assert.False(IsDBNull(row("Barcode")))
     End Sub
 
+    ''' <summary>
+    ''' A field in use as Ja/Nei asks its question at the kiosk: the question's box shows the
+    ''' field's text in dark letters on its white ground.
+    ''' </summary>
+    <Fact>
+    Public Sub Kiosk_YesNoFieldShowsItsQuestion()
+        LoadFields()
+        With fh.Fields.First(Function(f) f.StoreIndex = 5)
+            .IsInUse = True
+            .FieldType = FieldDataTypes.YesNo
+        End With
+        Dim oCompany As Company = KioskCompany()
+        Dim oSettings As New KioskSettings
+        Dim frm As frmSelfService = Nothing
+        Try
+            frm = OpenKiosk(ValidLicence())
+            CType(frm.pnlMain.Controls("CompanyPanel").Controls(oCompany.ID), System.Windows.Forms.Button).PerformClick()
+            For Each sValue As String In {"Kari", "Firma"}
+                frm.CoolText1.txt.Text = sValue
+                frm.CoolText1_Finished()
+            Next
+            Assert.True(frm.CoolQuest1.Visible)
+            Dim pnl As CustomPanel = frm.CoolQuest1.QuestPanel
+            Assert.Equal("Felt 5", pnl.Text)
+            Using bmp As New Drawing.Bitmap(pnl.Width, pnl.Height)
+                pnl.DrawToBitmap(bmp, pnl.ClientRectangle)
+                Assert.Contains(Enumerable.Range(0, bmp.Width * bmp.Height), Function(i) bmp.GetPixel(i Mod bmp.Width, i \ bmp.Width).GetBrightness() < 0.3)
+            End Using
+        Finally
+            If frm IsNot Nothing Then frm.Dispose()
+            oSettings.Restore()
+            LoadFields()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Kiosk_ReturningVisitorIsFoundAndRegisteredAgain()
         LoadFields()

@@ -244,6 +244,26 @@ Public Class ScreensTests
         Assert.Equal("Firma", fld.Text(fld.TextIndexAt("no")).Text)
     End Sub
 
+    ''' <summary>
+    ''' The fields screen, opened from the main window's toolbar at the window's size after the
+    ''' start, has every control inside the window.
+    ''' </summary>
+    <Fact>
+    Public Sub Fields_ScreenFitsTheMainWindow()
+        LoadFields()
+        Dim main As MDIMain = AdminTests.MainWindow()
+        Try
+            main.Show()
+            main.tsbShowFields.PerformClick()
+            Dim frm As subfrmField = Global.Guestbook.My.MyProject.Forms.subfrmField
+            ' The screen fills the main window's inner area.
+            Dim rScreen As Drawing.Rectangle = frm.RectangleToScreen(frm.ClientRectangle)
+            Assert.All(AllControls(frm), Sub(c) Assert.True(rScreen.Contains(c.Parent.RectangleToScreen(c.Bounds)), c.Name))
+        Finally
+            Global.Guestbook.My.MyProject.Forms.subfrmField = Nothing
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Fields_HostFieldSetOnTheScreenBringsTheHostTheAlerts()
         Dim sTag As String = Guid.NewGuid.ToString("N")

@@ -153,7 +153,10 @@ Public Class SetupAndWifiTests
             frm.setupTabControl.SelectedTab = frm.radiusTabPage
             frm.cboGuestNetProvider.SelectedIndex = 1
             frm.CheckBox3.Checked = True
+            frm.cboGuestNetProvider.SelectedIndex = 2
             frm.cboGuestNetProvider.SelectedIndex = iProvider
+            ' The account-removal settings hide for ClearPass only.
+            Assert.Equal(iProvider = 3, frm.gbAccountRemoval.Visible)
             frm.txtUri.Text = sUrl
             frm.txtUsername.Text = "admin"
             frm.txtPassword.Text = "hemmelig"

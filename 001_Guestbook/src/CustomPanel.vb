@@ -174,6 +174,7 @@ Public Class CustomPanel
             Case BorderStyle.Fixed3D
                 KeyButton.DrawBorder3D(e.Graphics, Me.ClientRectangle)
         End Select
+        TextRenderer.DrawText(e.Graphics, Me.Text, Me.Font, Rectangle.Inflate(Me.ClientRectangle, -mCurvature, -mCurvature), Me.ForeColor, TextFormatFlags.WordBreak Or TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
         MyBase.OnPaint(e)
     End Sub
 

@@ -253,7 +253,7 @@ Partial Class subfrmField
         '
         Me.lblFieldType.Location = New System.Drawing.Point(610, 15)
         Me.lblFieldType.Name = "lblFieldType"
-        Me.lblFieldType.Size = New System.Drawing.Size(100, 20)
+        Me.lblFieldType.Size = New System.Drawing.Size(75, 20)
         Me.lblFieldType.Text = "Felttype"
         Me.lblFieldType.TabIndex = 23
         '
@@ -261,14 +261,14 @@ Partial Class subfrmField
         '
         Me.cboFieldType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboFieldType.Items.AddRange(New Object() {"Tekst", "Liste", "Dato", "Notat", "Ja/Nei", "Info (melding)", "Bilde", "Skannet dokument", "Taushetserklæring", "Mobiltelefon"})
-        Me.cboFieldType.Location = New System.Drawing.Point(720, 12)
+        Me.cboFieldType.Location = New System.Drawing.Point(690, 12)
         Me.cboFieldType.Name = "cboFieldType"
         Me.cboFieldType.Size = New System.Drawing.Size(150, 21)
         Me.cboFieldType.TabIndex = 24
         '
         'chkEmployee
         '
-        Me.chkEmployee.Location = New System.Drawing.Point(720, 40)
+        Me.chkEmployee.Location = New System.Drawing.Point(690, 40)
         Me.chkEmployee.Name = "chkEmployee"
         Me.chkEmployee.Size = New System.Drawing.Size(150, 20)
         Me.chkEmployee.Text = "Vertsfelt (ansatte)"
@@ -279,7 +279,7 @@ Partial Class subfrmField
         '
         Me.lblListMode.Location = New System.Drawing.Point(610, 71)
         Me.lblListMode.Name = "lblListMode"
-        Me.lblListMode.Size = New System.Drawing.Size(100, 20)
+        Me.lblListMode.Size = New System.Drawing.Size(75, 20)
         Me.lblListMode.Text = "Liste fra"
         Me.lblListMode.TabIndex = 26
         '
@@ -287,7 +287,7 @@ Partial Class subfrmField
         '
         Me.cboListMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboListMode.Items.AddRange(New Object() {"Listeverdier", "Listefil"})
-        Me.cboListMode.Location = New System.Drawing.Point(720, 68)
+        Me.cboListMode.Location = New System.Drawing.Point(690, 68)
         Me.cboListMode.Name = "cboListMode"
         Me.cboListMode.Size = New System.Drawing.Size(150, 21)
         Me.cboListMode.TabIndex = 27
@@ -296,60 +296,60 @@ Partial Class subfrmField
         '
         Me.lblListText.Location = New System.Drawing.Point(610, 99)
         Me.lblListText.Name = "lblListText"
-        Me.lblListText.Size = New System.Drawing.Size(100, 20)
+        Me.lblListText.Size = New System.Drawing.Size(75, 20)
         Me.lblListText.Text = "Listeverdier"
         Me.lblListText.TabIndex = 28
         '
         'txtListText
         '
-        Me.txtListText.Location = New System.Drawing.Point(720, 96)
+        Me.txtListText.Location = New System.Drawing.Point(690, 96)
         Me.txtListText.Multiline = True
         Me.txtListText.Name = "txtListText"
         Me.txtListText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtListText.Size = New System.Drawing.Size(250, 140)
+        Me.txtListText.Size = New System.Drawing.Size(165, 140)
         Me.txtListText.TabIndex = 29
         '
         'lblListFile
         '
         Me.lblListFile.Location = New System.Drawing.Point(610, 245)
         Me.lblListFile.Name = "lblListFile"
-        Me.lblListFile.Size = New System.Drawing.Size(100, 20)
+        Me.lblListFile.Size = New System.Drawing.Size(75, 20)
         Me.lblListFile.Text = "Listefil"
         Me.lblListFile.TabIndex = 30
         '
         'txtListFile
         '
-        Me.txtListFile.Location = New System.Drawing.Point(720, 242)
+        Me.txtListFile.Location = New System.Drawing.Point(690, 242)
         Me.txtListFile.Name = "txtListFile"
-        Me.txtListFile.Size = New System.Drawing.Size(250, 20)
+        Me.txtListFile.Size = New System.Drawing.Size(165, 20)
         Me.txtListFile.TabIndex = 31
         '
         'lblListFileFields
         '
         Me.lblListFileFields.Location = New System.Drawing.Point(610, 271)
         Me.lblListFileFields.Name = "lblListFileFields"
-        Me.lblListFileFields.Size = New System.Drawing.Size(100, 20)
+        Me.lblListFileFields.Size = New System.Drawing.Size(75, 20)
         Me.lblListFileFields.Text = "Felt i filen"
         Me.lblListFileFields.TabIndex = 32
         '
         'txtListFileFields
         '
-        Me.txtListFileFields.Location = New System.Drawing.Point(720, 268)
+        Me.txtListFileFields.Location = New System.Drawing.Point(690, 268)
         Me.txtListFileFields.Name = "txtListFileFields"
-        Me.txtListFileFields.Size = New System.Drawing.Size(250, 20)
+        Me.txtListFileFields.Size = New System.Drawing.Size(165, 20)
         Me.txtListFileFields.TabIndex = 33
         '
         'lblListFileFieldSep
         '
         Me.lblListFileFieldSep.Location = New System.Drawing.Point(610, 297)
         Me.lblListFileFieldSep.Name = "lblListFileFieldSep"
-        Me.lblListFileFieldSep.Size = New System.Drawing.Size(100, 20)
+        Me.lblListFileFieldSep.Size = New System.Drawing.Size(75, 20)
         Me.lblListFileFieldSep.Text = "Skilletegn"
         Me.lblListFileFieldSep.TabIndex = 34
         '
         'txtListFileFieldSep
         '
-        Me.txtListFileFieldSep.Location = New System.Drawing.Point(720, 294)
+        Me.txtListFileFieldSep.Location = New System.Drawing.Point(690, 294)
         Me.txtListFileFieldSep.Name = "txtListFileFieldSep"
         Me.txtListFileFieldSep.Size = New System.Drawing.Size(50, 20)
         Me.txtListFileFieldSep.TabIndex = 35
@@ -358,13 +358,13 @@ Partial Class subfrmField
         '
         Me.lblListFileFieldStart.Location = New System.Drawing.Point(610, 323)
         Me.lblListFileFieldStart.Name = "lblListFileFieldStart"
-        Me.lblListFileFieldStart.Size = New System.Drawing.Size(100, 20)
+        Me.lblListFileFieldStart.Size = New System.Drawing.Size(75, 20)
         Me.lblListFileFieldStart.Text = "Fra linje"
         Me.lblListFileFieldStart.TabIndex = 36
         '
         'numListFileFieldStart
         '
-        Me.numListFileFieldStart.Location = New System.Drawing.Point(720, 320)
+        Me.numListFileFieldStart.Location = New System.Drawing.Point(690, 320)
         Me.numListFileFieldStart.Maximum = New Decimal(New Integer() {32767, 0, 0, 0})
         Me.numListFileFieldStart.Name = "numListFileFieldStart"
         Me.numListFileFieldStart.Size = New System.Drawing.Size(50, 20)
@@ -374,7 +374,7 @@ Partial Class subfrmField
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(990, 385)
+        Me.ClientSize = New System.Drawing.Size(870, 385)
         Me.ControlBox = False
         Me.Controls.Add(Me.numListFileFieldStart)
         Me.Controls.Add(Me.lblListFileFieldStart)

@@ -332,7 +332,7 @@ Partial Public Class subfrmSetup
         Select Case cboGuestNetProvider.SelectedIndex
             Case 0
                 Me.gbAccountRemoval.Visible = True
-            Case 1
+            Case 1, 3
                 Me.gbAccountRemoval.Visible = True
             Case 2
                 Me.gbAccountRemoval.Visible = False
