@@ -33,16 +33,18 @@ Public Class PrintExportImportTests
     End Function
 
     ''' <summary>
-    ''' The log screen loaded as the program loads it, listing every visit, with one visit selected.
+    ''' The log screen loaded as the program loads it, listing every visit, with the given visits selected.
     ''' </summary>
-    Private Shared Function OpenLog(ByVal sId As String) As subfrmLog
+    Private Shared Function OpenLog(ByVal ParamArray sIds As String()) As subfrmLog
         Dim frm As New subfrmLog()
         ' A form that is never shown gets no BindingContext under Mono, and its grid no rows.
         frm.BindingContext = New BindingContext
         Invoke(frm, "subfrmLog_Load")
         frm.ReloadList(New Types.Search)
         frm.ListDataGridView.ClearSelection()
-        frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("Id").Value) = sId).Selected = True
+        For Each r As DataGridViewRow In frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(w) sIds.Contains(CStr(w.Cells("Id").Value)))
+            r.Selected = True
+        Next
         Return frm
     End Function
 
@@ -67,13 +69,14 @@ Public Class PrintExportImportTests
     ''' <summary>
     ''' Runs a print action and returns the text of each new PDF that cups-pdf writes (in the
     ''' user's ~/PDF, or the ANONYMOUS spool folder) holding sMark, waiting until iCount have come;
-    ''' other tests' jobs may come out meanwhile. The PDFs taken are removed.
+    ''' other tests' jobs may come out meanwhile. The PDFs taken are removed. Message boxes get answer.
     ''' </summary>
-    Friend Shared Function PrintedPdfTexts(ByVal iCount As Integer, ByVal sMark As String, ByVal action As Action, ByRef lDialogs As List(Of String)) As List(Of String)
+    Friend Shared Function PrintedPdfTexts(ByVal iCount As Integer, ByVal sMark As String, ByVal action As Action, ByRef lDialogs As List(Of String),
+                                           Optional ByVal answer As DialogResult = DialogResult.None) As List(Of String)
         Dim lFolders As String() = {IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"), "/var/spool/cups-pdf/ANONYMOUS"}
         Dim lSeen As New HashSet(Of String)(PdfFiles(lFolders))
         Dim lTexts As New List(Of String)
-        lDialogs = CloseDialogs(action)
+        lDialogs = CloseDialogs(action, answer)
         Dim dEnd As Date = Now.AddSeconds(60)
         Do While lTexts.Count < iCount AndAlso Now < dEnd
             Threading.Thread.Sleep(500)
@@ -108,6 +111,20 @@ Public Class PrintExportImportTests
             Return If(p.ExitCode = 0, sText.Replace(ChrW(&HFB00), "ff"), Nothing)
         End Using
     End Function
+
+    ''' <summary>
+    ''' A printed list on more than one page with each visit whole: its title line and, in the same
+    ''' block, its last line, the company.
+    ''' </summary>
+    Private Shared Sub AssertEveryVisitWhole(ByVal sText As String, ByVal lVisits As List(Of Types.Entry))
+        Assert.True(sText.Count(Function(c) c = ChrW(12)) > 1, "one page")
+        Dim lLines As String() = sText.Split(ChrW(10))
+        For Each oVisit As Types.Entry In lVisits
+            Dim i As Integer = Array.FindIndex(lLines, Function(l) l.StartsWith(oVisit.Value1 & " "))
+            Assert.True(i >= 0, oVisit.Value1 & " is on no page")
+            Assert.Contains("Firma: Trykk AS", lLines.Skip(i + 1).TakeWhile(Function(l) l <> ""))
+        Next
+    End Sub
 
     ''' <summary>
     ''' A company of its own at location "1" with one employee, for the imports.
@@ -178,18 +195,21 @@ Public Class PrintExportImportTests
         Assert.Contains("Guestbook: " & Global.Guestbook.My.Resources.ERR_APP_PRINTVISITORLABELERROR & Environment.NewLine & "Feil i lisensnøkkel!", lDialogs)
     End Sub
 
+    ''' <summary>
+    ''' "Skriv ut liste" with more visits selected than one page holds.
+    ''' </summary>
     <Fact>
     Public Sub LogPrintList_PrintsTheVisitorListAsPdf()
         ' The list goes to the default printer, which must be A4, A3 or A5.
         Assert.Equal(PDF_PRINTER, New PrinterSettings().PrinterName)
-        Dim sName As String = "Liv Listerud " & Guid.NewGuid.ToString.Substring(0, 6)
-        Dim oVisit As Types.Entry = AddVisit(sName)
+        Dim sTag As String = Guid.NewGuid.ToString.Substring(0, 6)
+        Dim lVisits As List(Of Types.Entry) = Enumerable.Range(1, 18).Select(Function(i) AddVisit("Liv Listerud " & sTag & "-" & i)).ToList
 
-        Dim frm As subfrmLog = OpenLog(oVisit.Id)
+        Dim frm As subfrmLog = OpenLog(lVisits.Select(Function(v) v.Id).ToArray)
         Dim lDialogs As List(Of String) = Nothing
         Dim lTexts As List(Of String)
         Try
-            lTexts = PrintedPdfTexts(1, sName, Sub() Invoke(frm, "PrintList_Click"), lDialogs)
+            lTexts = PrintedPdfTexts(1, sTag, Sub() Invoke(frm, "PrintList_Click"), lDialogs)
         Finally
             frm.Dispose()
         End Try
@@ -197,8 +217,33 @@ Public Class PrintExportImportTests
         Assert.Empty(lDialogs)
         Assert.Single(lTexts)
         Assert.Contains("Besøksliste", lTexts(0))
+        AssertEveryVisitWhole(lTexts(0), lVisits)
         ' PrintListByIds empties the log's holder when it is done.
         Assert.Equal(0, logH.Entries.Count)
+    End Sub
+
+    ''' <summary>
+    ''' The reception's evacuation prints everyone on site, over as many pages as it takes.
+    ''' </summary>
+    <Fact>
+    Public Sub Evacuation_PrintsEveryoneOnSiteAsPdf()
+        Dim sTag As String = Guid.NewGuid.ToString.Substring(0, 6)
+        Dim lVisits As List(Of Types.Entry) = Enumerable.Range(1, 18).Select(Function(i) AddVisit("Eli Evakuert " & sTag & "-" & i)).ToList
+        Global.Guestbook.My.MySettings.Default.EvakPrint = True
+
+        Dim frm As New MDIMain()
+        Dim lDialogs As List(Of String) = Nothing
+        Dim lTexts As List(Of String)
+        Try
+            lTexts = PrintedPdfTexts(1, sTag, Sub() Invoke(frm, "btnEvacuate_Click"), lDialogs, DialogResult.Yes)
+        Finally
+            Global.Guestbook.My.MySettings.Default.Reload()
+            frm.Dispose()
+        End Try
+
+        Assert.Single(lTexts)
+        Assert.Contains("Evakueringsliste", lTexts(0))
+        AssertEveryVisitWhole(lTexts(0), lVisits)
     End Sub
 
     <Fact>

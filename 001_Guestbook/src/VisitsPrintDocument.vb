@@ -305,6 +305,9 @@ Public Class VisitsPrintDocument
     ' Override the Print event handler OnPrintPage
     Protected Overrides Sub OnPrintPage(ByVal e As PrintPageEventArgs)
         MyBase.OnPrintPage(e)
+        ' Mono draws a printed page in points (1/72 inch) whatever PageUnit says, while PageBounds and
+        ' MarginBounds are in hundredths of an inch, so the page is scaled to them.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintController.IsPreview Then e.Graphics.ScaleTransform(0.72F, 0.72F)
 
         ' Variable declarations
         Dim EntryY As Single
@@ -379,7 +382,7 @@ Public Class VisitsPrintDocument
                 strVisitKey = Ids.Item(X)
 
                 ' Work out whether there is enough room to print this item
-                If EntryY + visitheaderHeight >= e.PageBounds.Height OrElse Ids.Count <= X Then
+                If EntryY + visitheaderHeight >= e.MarginBounds.Bottom OrElse Ids.Count <= X Then
                     ' There is too much to print on this page, so stop here
                     Exit For
                 End If
@@ -596,7 +599,7 @@ Public Class VisitsPrintDocument
             End If
         Else
 
-            While EntryY + visitheaderHeight < e.PageBounds.Height
+            While EntryY + visitheaderHeight < e.MarginBounds.Bottom
 
                 ' The fit test runs before MoveNext, so an entry that will not fit is not
                 ' consumed. The loop only stops after its check, and the next page carries on with
