@@ -13,8 +13,9 @@ Imports LANBETEC.Guestbook.Utilities
 ''' list that stops a repeated alert) and evacuation (from the reception toolbar: list of
 ''' visitors on site, Excel file, FTP upload, SMS to visitors and employees, mail with the file).
 ''' Mail goes to the SMTP server on 127.0.0.1:25 (files in /tmp/guestbook-mail/new), SMS to the
-''' Sendega stand-in on 127.0.0.1:8090 (GET /sms); the FTP server is a pyftpdlib
-''' (/usr/bin/python3 -m pyftpdlib, Debian python3-pyftpdlib) the evacuation test starts itself.
+''' Sendega stand-in on 127.0.0.1:8090 or to the gateway of the provider chosen (GET /sms); the
+''' FTP server is a pyftpdlib (/usr/bin/python3 -m pyftpdlib, Debian python3-pyftpdlib) the
+''' evacuation test starts itself.
 ''' </summary>
 <Collection("Database")>
 Public Class AlertsAndEvacuationTests
@@ -64,6 +65,31 @@ Public Class AlertsAndEvacuationTests
         Assert.Equal("Du har besøk av Kari Nordmann " & sTag, Parts(lMails(0))(0).Value)
         Assert.Equal({String.Join(vbTab, "Sendega", "4791234567", "Resepsjon", "Kari Nordmann venter i resepsjonen " & sTag)},
                      Sms(sTag))
+    End Sub
+
+    ''' <summary>
+    ''' The SMS providers whose gateway address the code writes itself, each stored as the set-up
+    ''' screen stores the chosen provider: the host's alert reaches that gateway and counts as sent.
+    ''' </summary>
+    <Theory>
+    <InlineData("NetCom", "4791234570", "")>
+    <InlineData("Eniro", "91234570", "Resepsjon")>
+    <InlineData("Front", "91234570", "Resepsjon")>
+    <InlineData("SolmeRa", "91234570", "")>
+    Public Sub Registration_AlertsTheHostThroughEachProvider(sProvider As String, sRecipient As String, sSender As String)
+        Dim sTag As String = Guid.NewGuid.ToString("N")
+        Dim oHost As Employee = NewHost(sTag, "91234570")
+        UseAlerts(sTag, 0)
+        alertActions.Provider = sProvider
+        AlertsDAC.SaveAlerts(alertActions)
+        Assert.True(AlertsDAC.LoadSettings())
+        Dim oVisit As New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .Value1 = "Kari Nordmann", .EmployeeId = oHost.Id}
+        oVisit.VisitEmployee = EmployeeDAC.GetEmployee(oVisit.EmployeeId)
+        ' SolmeRa's WCF binding is read from the configuration, as in the program
+        ServicesTests.KeepAppConfig()
+
+        Assert.Empty(CloseDialogs(Sub() Call New AlertProc(oVisit).DoSMSAlertsOnRegistration(), DialogResult.Yes))
+        Assert.Equal({String.Join(vbTab, sProvider, sRecipient, sSender, "Kari Nordmann venter i resepsjonen " & sTag)}, Sms(sTag))
     End Sub
 
     <Fact>

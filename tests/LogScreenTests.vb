@@ -67,8 +67,11 @@ Public Class LogScreenTests
                                                  Dim fill As Action = fills(iNext)
                                                  iNext += 1
                                                  f.BeginInvoke(Sub()
-                                                                   fill()
-                                                                   bBusy = False
+                                                                   Try
+                                                                       fill()
+                                                                   Finally
+                                                                       bBusy = False
+                                                                   End Try
                                                                End Sub)
                                              ElseIf Not bBusy Then
                                                  f.Close()

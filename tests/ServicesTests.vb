@@ -4,8 +4,9 @@ Imports LANBETEC.Guestbook.Utilities
 Imports Proxy
 
 ''' <summary>
-''' The SMS alert, the guest Wi-Fi account and the licence refresh at start, against the
-''' stand-ins of stubs/Services (started by tools/services), which tell what they were sent.
+''' The SMS alert, the guest Wi-Fi account, the licence refresh and the update check at start,
+''' against the stand-ins of stubs/Services (started by tools/services), which tell what they were
+''' sent.
 ''' </summary>
 Public Class ServicesTests
 
@@ -84,7 +85,7 @@ Public Class ServicesTests
     ''' find no endpoint. This gives back the client configuration the AppDomain started with, as
     ''' the program (an entry assembly) keeps it.
     ''' </summary>
-    Private Shared Sub KeepAppConfig()
+    Friend Shared Sub KeepAppConfig()
         Dim tWeb As Type = Type.GetType("System.Web.Configuration.WebConfigurationManager, System.Web, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")
         If Type.GetType("Mono.Runtime") Is Nothing OrElse tWeb Is Nothing Then Exit Sub
         Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Static
@@ -92,6 +93,35 @@ Public Class ServicesTests
         Dim tManager As Type = GetType(System.Configuration.ConfigurationManager)
         Dim oClient As Object = Activator.CreateInstance(tManager.Assembly.GetType("System.Configuration.ClientConfigurationSystem"), True)
         tManager.GetMethod("ChangeConfigurationSystem", Flags).Invoke(Nothing, {oClient})
+    End Sub
+
+    ''' <summary>
+    ''' A version published on the update server (the folder tools/services serves) is offered by
+    ''' the update check at the start: the update form shows its readme, and "not now" goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub UpdateCheckOffersAPublishedVersion()
+        Const Published As String = "/tmp/guestbook-updates/"
+        Dim sReadme As String = "Gjestebok 99.0.0 " & Guid.NewGuid.ToString("N")
+        File.WriteAllText(Published & "versjon.txt", "[Gjestebok]" & vbLf & "Versjon=99.0.0" & vbLf & "Link=http://www.updates.example/filer/setup.exe" & vbLf)
+        File.WriteAllText(Published & "readme.txt", sReadme)
+        Dim sShown As String = Nothing
+        Dim bUpdate As Boolean
+        Dim frm As Global.Guestbook.UpdateForm = Nothing
+        Try
+            Answer(Sub() bUpdate = Global.Guestbook.AutoUpdate.CheckForUpdate(),
+                   Sub(f)
+                       frm = CType(f, Global.Guestbook.UpdateForm)
+                       sShown = frm.rtbVersjon.Text
+                       frm.Button1.PerformClick()
+                   End Sub)
+        Finally
+            If frm IsNot Nothing Then frm.Dispose()
+            File.Delete(Published & "versjon.txt")
+            File.Delete(Published & "readme.txt")
+        End Try
+        Assert.Equal(sReadme, sShown)
+        Assert.False(bUpdate)
     End Sub
 
     <Fact>

@@ -463,6 +463,55 @@ Public Class SetupAndWifiTests
     End Sub
 
     ''' <summary>
+    ''' The SMS account order from the set-up screen: without the address (marked required, not
+    ''' checked by the form) the provider's refusal is shown and the form stays open; with it the
+    ''' account is made from the form's fields and this machine's address, and its number and
+    ''' password are saved as the SMS settings.
+    ''' </summary>
+    <Fact>
+    Public Sub Setup_SmsAccountOrdered()
+        Dim sCompany As String = "Bestiller " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim restore As Action = Keep(alertActions, "CID", "Password", "SMSSender")
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Dim dlg As frmSMSOrder = Global.Guestbook.My.MyProject.Forms.frmSMSOrder
+        dlg.GetType().GetField("lk", Flags).SetValue(dlg, Licence(False, 50, 1))
+        Dim lBoxes As List(Of String)
+        Dim sSaved As String
+        Try
+            lBoxes = LogScreenTests.AnswerDialog(dlg, Sub() Invoke(frm, "btnOrderSMS_Click"),
+                                                 Sub()
+                                                     For Each kv In {Tuple.Create(dlg.txtCompany, sCompany), Tuple.Create(dlg.txtOrgNo, "987654321"), Tuple.Create(dlg.txtAddress, ""),
+                                                                     Tuple.Create(dlg.txtPostCode, "0150"), Tuple.Create(dlg.txtPost, "Oslo"), Tuple.Create(dlg.txtMail, "post@example.com"),
+                                                                     Tuple.Create(dlg.txtMobile, "912 34 567"), Tuple.Create(dlg.txtPassword, "hemmelig"), Tuple.Create(dlg.txtSignature, "Ola Nordmann")}
+                                                         kv.Item1.Text = kv.Item2
+                                                     Next
+                                                     dlg.chkSendToLANBETEC.Checked = False
+                                                     dlg.btnOrder.PerformClick()
+                                                 End Sub,
+                                                 Sub()
+                                                     dlg.txtAddress.Text = "Storgata 1"
+                                                     dlg.btnOrder.PerformClick()
+                                                 End Sub)
+            ' The SMS settings as the next start reads them.
+            Assert.True(AlertsDAC.LoadSettings())
+            sSaved = alertActions.CID & " " & alertActions.Password
+        Finally
+            dlg.Dispose()
+            frm.Dispose()
+            restore()
+            AlertsDAC.SaveAlerts(alertActions)
+        End Try
+
+        Assert.Equal(4, lBoxes.Count)
+        Assert.Equal("Sendega: Feltet Address1 mangler", lBoxes(1))
+        Assert.EndsWith(Global.Guestbook.My.Resources.MSG_REGISTRATION_OK, lBoxes(3))
+        Dim sAccount As String = Accounts("sendega").Split(ChrW(10)).Single(Function(l) l.Contains(vbTab & "Companyname=" & sCompany & vbTab))
+        Assert.Contains(vbTab & "Address1=Storgata 1" & vbTab, sAccount)
+        Assert.Contains(vbTab & "IpAddress=127.0.0.1", sAccount)
+        Assert.Equal(sAccount.Split(ChrW(9))(0) & " hemmelig", sSaved)
+    End Sub
+
+    ''' <summary>
     ''' Own kiosk colours chosen while no colour template exists, and saved: the next start reads
     ''' the templates as MDIMain_Load does.
     ''' </summary>

@@ -1,5 +1,6 @@
-' Part of the stand-in for the outside web services (wireless controllers, SMS gateways, licence
-' service): the HTTP/1.1 server they share, on a TcpListener at 127.0.0.1, plain or over TLS.
+' Part of the stand-in for the outside web services (wireless controllers, SMS gateways and account
+' order, licence service, update server): the HTTP/1.1 server they share, on a TcpListener at
+' 127.0.0.1, plain or over TLS.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Security
@@ -13,6 +14,7 @@ Public Class HttpRequest
     Public Query As String = ""
     Public Headers As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
     Public Body As String = ""
+    Public RemoteAddress As String
 
     Public Function Header(sName As String) As String
         Dim sValue As String = Nothing
@@ -24,6 +26,8 @@ Public Class HttpResponse
     Public Status As Integer = 200
     Public ContentType As String = "text/plain; charset=utf-8"
     Public Body As String = ""
+    ''' <summary>A body of bytes (a file), sent in place of Body.</summary>
+    Public Bytes As Byte()
     Public Headers As New Dictionary(Of String, String)
 
     Public Shared Function Text(iStatus As Integer, sBody As String) As HttpResponse
@@ -70,6 +74,7 @@ Public Class HttpServer
                 Do
                     Dim oRequest As HttpRequest = ReadRequest(oStream)
                     If oRequest Is Nothing Then Exit Do
+                    oRequest.RemoteAddress = CType(oClient.Client.RemoteEndPoint, IPEndPoint).Address.ToString
                     Dim oResponse As HttpResponse
                     Try
                         oResponse = oHandler(oRequest)
@@ -147,7 +152,7 @@ Public Class HttpServer
     End Function
 
     Private Shared Sub WriteResponse(oStream As Stream, oResponse As HttpResponse)
-        Dim bBody() As Byte = Encoding.UTF8.GetBytes(oResponse.Body)
+        Dim bBody() As Byte = If(oResponse.Bytes, Encoding.UTF8.GetBytes(oResponse.Body))
         Dim sHead As New StringBuilder
         sHead.Append("HTTP/1.1 " & oResponse.Status & " " & CType(oResponse.Status, HttpStatusCode).ToString & vbCrLf)
         sHead.Append("Content-Type: " & oResponse.ContentType & vbCrLf)
