@@ -324,35 +324,56 @@ Public Class PrintExportImportTests
     End Sub
 
     ''' <summary>
-    ''' OK with no file chosen, on the visitor import and on the employee import: each asks for a
-    ''' file, stays open and imports nothing.
+    ''' OK with no file chosen, on the visitor import and on the employee import (opened from the
+    ''' employee screen's Import as a modal dialog): each asks for a file, stays open and imports
+    ''' nothing.
     ''' </summary>
     <Fact>
     Public Sub ImportWithoutAFile_BothImportsAskForOneAndStayOpen()
         Dim oEmployee As Types.Employee = Nothing
         Dim oCompany As Types.Company = AddCompanyWithEmployee(oEmployee)
         Dim frmVisitors As New frmImport
-        Dim frmEmployees As New frmImportEmployee
+        Dim frmList As New subfrmEmployee
+        Dim dlg As frmImportEmployee = Nothing
+        Dim bAnswered, bStayedOpen As Boolean
         Try
             Dim lDialogs As List(Of String) = CloseDialogs(Sub()
                                                                frmVisitors.Show()
                                                                frmVisitors.cboCompany.SelectedValue = oCompany.ID
                                                                frmVisitors.cboEmployee.SelectedValue = oEmployee.Id
                                                                frmVisitors.btnOk.PerformClick()
-                                                               frmEmployees.Show()
-                                                               frmEmployees.cboCompany.SelectedValue = oCompany.ID
-                                                               frmEmployees.btnOk.PerformClick()
+                                                               frmList.Show()
                                                            End Sub)
+            Answer(Sub() Invoke(frmList, "btnImport_Click"),
+                   Sub(f)
+                       If TypeOf f IsNot frmImportEmployee Then
+                           lDialogs.Add(BoxText(f))
+                           f.Close()
+                       ElseIf dlg Is Nothing Then
+                           dlg = CType(f, frmImportEmployee)
+                           ' Out of the timer's tick, so the message OK brings up is answered too.
+                           dlg.BeginInvoke(New MethodInvoker(Sub()
+                                                                 dlg.cboCompany.SelectedValue = oCompany.ID
+                                                                 dlg.btnOk.PerformClick()
+                                                                 bAnswered = True
+                                                             End Sub))
+                       ElseIf bAnswered Then
+                           ' Still open once its message is answered: left with Cancel.
+                           bStayedOpen = True
+                           dlg.btnCancel.PerformClick()
+                       End If
+                   End Sub)
 
             Assert.Equal(2, lDialogs.Count)
             Assert.All(lDialogs, Sub(s) Assert.Contains("Du må velge fil du vil hente data fra!", s))
             Assert.True(frmVisitors.Visible)
-            Assert.True(frmEmployees.Visible)
+            Assert.True(bStayedOpen)
             Assert.Equal(0, ImportedVisits(oCompany.ID).Rows.Count)
             Assert.Equal(oEmployee.Id, Assert.Single(EmployeeDAC.GetList(oCompany.ID)).Id)
         Finally
             frmVisitors.Dispose()
-            frmEmployees.Dispose()
+            frmList.Dispose()
+            If dlg IsNot Nothing Then dlg.Dispose()
         End Try
     End Sub
 
@@ -393,6 +414,8 @@ Public Class PrintExportImportTests
                 IO.File.Delete(sFile)
             End Try
             Assert.Empty(lDialogs)
+            ' The import ran, so the dialog closed with the OK the employee screen reloads on.
+            Assert.Equal(DialogResult.OK, frm.DialogResult)
         Next
 
         ' The second import found both by user name and company, and updated them.

@@ -245,7 +245,6 @@ Partial Class frmImportEmployee
     resources.ApplyResources(Me.btnOk, "btnOk")
     Me.btnOk.BackColor = System.Drawing.SystemColors.Control
     Me.btnOk.Cursor = System.Windows.Forms.Cursors.Default
-    Me.btnOk.DialogResult = System.Windows.Forms.DialogResult.OK
     Me.btnOk.ForeColor = System.Drawing.SystemColors.ControlText
     Me.btnOk.Name = "btnOk"
     Me.ImportToolTip.SetToolTip(Me.btnOk, resources.GetString("btnOk.ToolTip"))

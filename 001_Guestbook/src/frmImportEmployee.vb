@@ -140,6 +140,8 @@ Friend Class frmImportEmployee
       ' The form stays open when the user declined barcode generation (bAbort) or no file was
       ' chosen (bAbort2), so the setup can be corrected.
       If bAbort = False And bAbort2 = False Then
+        ' OK is set only here (btnOk sets no DialogResult): the employee screen reloads after an import.
+        Me.DialogResult = DialogResult.OK
         Me.Close()
       End If
     Else
