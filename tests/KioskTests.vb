@@ -204,6 +204,54 @@ Public Class KioskTests
 
 #End Region
 
+#Region " Leaving the kiosk "
+
+    ''' <summary>
+    ''' The kiosk started with -r (bGuestBookOnly, as MDIMain_Load sets it), left with the exit
+    ''' password: its closing calls Application.Exit, which raises the closing once more, and that
+    ''' one calls it no further. The kiosk, put first among the open forms, cancels the exit's
+    ''' closing, so the exit stops there and the runner's other forms stay open; a further exit
+    ''' is stopped by a throw.
+    ''' </summary>
+    <Fact>
+    Public Sub KioskStartedWithR_ExitPasswordEndsTheProgramOnce()
+        LoadFields()
+        KioskCompany()
+        Dim bPassword As Boolean = globalsettings.SelfServicePassword
+        Dim sPassword As String = globalsettings.SelfServicePasswordValue
+        globalsettings.SelfServicePassword = True
+        globalsettings.SelfServicePasswordValue = "Slutt"
+        bGuestBookOnly = True
+        Dim iClosings As Integer
+        Dim frm As frmSelfService = Nothing
+        Try
+            frm = OpenKiosk(ValidLicence())
+            Dim lForms As ArrayList = CType(GetType(ReadOnlyCollectionBase).GetProperty("InnerList", Flags).GetValue(Application.OpenForms), ArrayList)
+            lForms.Remove(frm)
+            lForms.Insert(0, frm)
+            AddHandler frm.Closing, Sub(s, e)
+                                        iClosings += 1
+                                        e.Cancel = (iClosings = 2)
+                                        If iClosings > 2 Then Throw New InvalidOperationException("Application.Exit again")
+                                    End Sub
+            ' Escape asks for the password; it is typed and Next pressed. Each closing reads the
+            ' stored key again, whose check says in a message box that it is not valid.
+            GetType(frmSelfService).GetMethod("frmSelfService_KeyDown", Flags).Invoke(frm, {frm, New KeyEventArgs(Keys.Escape)})
+            frm.CoolPass1.txt.Text = "Slutt"
+            CloseDialogs(Sub() frm.NextButton.PerformClick())
+            ' The password's closing and the one Application.Exit raised.
+            Assert.Equal(2, iClosings)
+            Assert.True(frm.IsDisposed)
+        Finally
+            If frm IsNot Nothing Then frm.Dispose()
+            bGuestBookOnly = False
+            globalsettings.SelfServicePassword = bPassword
+            globalsettings.SelfServicePasswordValue = sPassword
+        End Try
+    End Sub
+
+#End Region
+
 #Region " Barcode scan "
 
     ''' <summary>

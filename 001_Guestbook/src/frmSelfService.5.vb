@@ -339,7 +339,8 @@ Partial Public Class frmSelfService
                 MDIMain.bComesFromSelfService = True
                 MDIMain.Visible = True
                 MDIMain.Show()
-            Else
+            ElseIf e.CloseReason <> CloseReason.ApplicationExitCall Then
+                ' Not again from the closing Application.Exit raises, which Mono would repeat without end.
                 Application.Exit()
             End If
         End If
