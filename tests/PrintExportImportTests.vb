@@ -218,6 +218,9 @@ Public Class PrintExportImportTests
         Assert.Single(lTexts)
         Assert.Contains("Besøksliste", lTexts(0))
         AssertEveryVisitWhole(lTexts(0), lVisits)
+        ' Each page's number stands at its foot.
+        Assert.Contains("Side 1 / 2", lTexts(0))
+        Assert.Contains("Side 2 / 2", lTexts(0))
         ' PrintListByIds empties the log's holder when it is done.
         Assert.Equal(0, logH.Entries.Count)
     End Sub

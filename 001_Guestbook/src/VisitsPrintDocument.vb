@@ -305,9 +305,10 @@ Public Class VisitsPrintDocument
     ' Override the Print event handler OnPrintPage
     Protected Overrides Sub OnPrintPage(ByVal e As PrintPageEventArgs)
         MyBase.OnPrintPage(e)
-        ' Mono draws a printed page in points (1/72 inch) whatever PageUnit says, while PageBounds and
-        ' MarginBounds are in hundredths of an inch, so the page is scaled to them.
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintController.IsPreview Then e.Graphics.ScaleTransform(0.72F, 0.72F)
+        ' Mono draws a printed page's text in points (1/72 inch) whatever PageUnit says, and its lines and
+        ' clip rectangles in PageUnit, while PageBounds and MarginBounds are in hundredths of an inch, so
+        ' the page unit is made points and the page scaled to them.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintController.IsPreview Then e.Graphics.PageUnit = GraphicsUnit.Point : e.Graphics.ScaleTransform(0.72F, 0.72F)
 
         ' Variable declarations
         Dim EntryY As Single
