@@ -114,6 +114,7 @@ Public Class ADSynchronizer
             ' The client gives up on the search after 60 seconds.
             TS = New TimeSpan(0, 0, Convert.ToInt32(60))
             Query.ClientTimeout = TS
+            Query.PageSize = 1000
 
             ' When ObjectCategory is False, the searcher keeps its default filter
             ' "(objectClass=*)".
@@ -130,25 +131,28 @@ Public Class ADSynchronizer
             ' run.
             EmployeesAD.Clear()
             For Each res In Query.FindAll()
+                ' One entry a result. The directory objects are left undisposed: under Mono
+                ' disposing one closes the LDAP connection while its reader thread still reads.
+                Dim resEntry As DirectoryEntry = res.GetDirectoryEntry
                 emp = New Employee
-                emp.UserName = CStr(res.GetDirectoryEntry.Properties("samAccountName").Value)
+                emp.UserName = CStr(resEntry.Properties("samAccountName").Value)
                 ' The VB string = treats Nothing as equal to "", so a missing samAccountName
                 ' also falls back to userPrincipalName.
                 If emp.UserName = "" Then
-                    emp.UserName = CStr(res.GetDirectoryEntry.Properties("userPrincipalName").Value)
+                    emp.UserName = CStr(resEntry.Properties("userPrincipalName").Value)
                 End If
 
-                emp.EmployeeNo = CStr(res.GetDirectoryEntry.Properties("employeeID").Value)
-                emp.Name = CStr(res.GetDirectoryEntry.Properties("displayname").Value)
-                emp.FirstName = CStr(res.GetDirectoryEntry.Properties("givenName").Value)
-                emp.LastName = CStr(res.GetDirectoryEntry.Properties("sn").Value)
-                emp.Department = CStr(res.GetDirectoryEntry.Properties("department").Value)
-                emp.Title = CStr(res.GetDirectoryEntry.Properties("title").Value)
-                emp.Phone = CStr(res.GetDirectoryEntry.Properties("telephonenumber").Value)
-                emp.HomePhone = CStr(res.GetDirectoryEntry.Properties("homephone").Value)
-                emp.Mobile = CStr(res.GetDirectoryEntry.Properties("mobile").Value)
-                emp.MailAddress = CStr(res.GetDirectoryEntry.Properties("mail").Value)
-                emp.WebAddress = CStr(res.GetDirectoryEntry.Properties("wwwHomePage").Value)
+                emp.EmployeeNo = CStr(resEntry.Properties("employeeID").Value)
+                emp.Name = CStr(resEntry.Properties("displayname").Value)
+                emp.FirstName = CStr(resEntry.Properties("givenName").Value)
+                emp.LastName = CStr(resEntry.Properties("sn").Value)
+                emp.Department = CStr(resEntry.Properties("department").Value)
+                emp.Title = CStr(resEntry.Properties("title").Value)
+                emp.Phone = CStr(resEntry.Properties("telephonenumber").Value)
+                emp.HomePhone = CStr(resEntry.Properties("homephone").Value)
+                emp.Mobile = CStr(resEntry.Properties("mobile").Value)
+                emp.MailAddress = CStr(resEntry.Properties("mail").Value)
+                emp.WebAddress = CStr(resEntry.Properties("wwwHomePage").Value)
                 emp.RegFunction = 2
                 ' A new barcode, Id and RegDate are made for every account on every run.
                 emp.Barcode = Barcodes.CreateBarCodeID()
