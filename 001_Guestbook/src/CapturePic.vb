@@ -206,7 +206,9 @@ Public Class CapturePic
             oDataObj.GetData(GetType(System.Drawing.Bitmap)), Image)
             Me.ClosePreviewWindow()
             Me.Mode = PictureMode.Captured
-            Return ConvertImageToByteArray(bitmap, ImageFormat.Jpeg)
+            Dim bytes As Byte() = ConvertImageToByteArray(bitmap, ImageFormat.Jpeg)
+            bitmap.Dispose()
+            Return bytes
         End If
         Return Nothing
     End Function
