@@ -132,19 +132,21 @@ Public Class CompanyHolder
     ' to sit at place iPos + 1. Example: three companies, iPos = 1, iDir = -1 gives current place
     ' 2; l(1) gets 1 and l(0) gets 2, and sorting swaps them. The new places are derived from
     ' indexes, not from the stored SCRPlassering, so this relies on the list already matching its
-    ' placements. l(iPos) is written before l(iPos + iDir) is indexed. An iPos + iDir outside the
-    ' list therefore throws after the chosen element already has its new placement; the message is
+    ' placements. l(iPos + iDir) is indexed before l(iPos) is written. An iPos + iDir outside the
+    ' list therefore throws before any placement changes; the message is
     ' shown and False is returned. List.Sort() without an argument uses the default comparer of
     ' Types.Company, not Compare in this class.
     Try
       ' get origin place
       Dim iCurrentPlace As Integer = iPos + 1
 
+      Dim target As Types.Company = l(iPos + iDir)
+
       ' update scr placement on chosen element
       l(iPos).SCRPlassering = iCurrentPlace + iDir
 
       ' update scr placement on element in the directed position 
-      l(iPos + iDir).SCRPlassering = iCurrentPlace
+      target.SCRPlassering = iCurrentPlace
 
       ' sort the list
       l.Sort()
@@ -276,7 +278,7 @@ Public Class CompanyHolder
       Me.LastError = ex.Message
       Return Nothing
     Finally
-      cmd.Connection.Close()
+      If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
       cmd.Dispose()
     End Try
   End Function
