@@ -54,6 +54,13 @@ Namespace Collections
             End Get
         End Property
 
+        Private Shared Function HasColumn(ByVal dr As SqlDataReader, ByVal sName As String) As Boolean
+            For i As Integer = 0 To dr.FieldCount - 1
+                If String.Equals(dr.GetName(i), sName, StringComparison.OrdinalIgnoreCase) Then Return True
+            Next
+            Return False
+        End Function
+
         ''' <summary>
         ''' Clears the holder before querying, so a failed query leaves it empty or holding only the
         ''' rows read before the error. An iState of -1 loads every status.
@@ -108,7 +115,7 @@ Namespace Collections
                             nEntry.VisitEmployee = EmployeeDAC.GetEmployee(Safe(dr, "EmployeeId"))
                         End If
 
-                        If dr.GetSchemaTable.Columns.Contains("Arrangement") Then
+                        If HasColumn(dr, "Arrangement") Then
                             nEntry.VisitArrangement = Safe(dr, "Arrangement")
                         End If
 
@@ -167,7 +174,7 @@ Namespace Collections
                 Return False
             Finally
                 ' Runs on success and on error, so the connection is closed after every load.
-                command.Connection.Close()
+                If command.Connection IsNot Nothing Then command.Connection.Close()
                 command.Dispose()
             End Try
         End Function
@@ -232,11 +239,15 @@ Namespace Collections
                             nEntry.VisitEmployee = EmployeeDAC.GetEmployee(Safe(dr, "EmployeeId"))
                         End If
 
-                        If dr.GetSchemaTable.Columns.Contains("Arrangement") Then
+                        If HasColumn(dr, "Arrangement") Then
                             nEntry.VisitArrangement = Safe(dr, "Arrangement")
                         End If
 
-                        nEntry.Location = LocationDAC.Location(nEntry.VisitCompany.Location)
+                        If nEntry.VisitCompany Is Nothing Then
+                            nEntry.Location = Nothing
+                        Else
+                            nEntry.Location = LocationDAC.Location(nEntry.VisitCompany.Location)
+                        End If
                         nEntry.Barcode = Safe(dr, "Barcode")
                         nEntry.MagnetStripe = Safe(dr, "MagnetCode")
                         nEntry.Picture = CType(IIf(dr("Picture") Is DBNull.Value, Nothing, dr("Picture")), Byte())
@@ -277,7 +288,7 @@ Namespace Collections
                 HandleError(ex.Message, 0, "EntryHolder:LoadEntries()", 0, False)
                 Return False
             Finally
-                command.Connection.Close()
+                If command.Connection IsNot Nothing Then command.Connection.Close()
                 command.Dispose()
             End Try
         End Function
@@ -402,7 +413,7 @@ Namespace Collections
                 HandleError(ex.Message, 0, "EntryHolder:SearchForBarcode()", 0, False)
                 Return colEntries
             Finally
-                command.Connection.Close()
+                If command.Connection IsNot Nothing Then command.Connection.Close()
                 command.Dispose()
             End Try
         End Function
@@ -481,7 +492,7 @@ Namespace Collections
                 HandleError(ex.Message, 0, "EntryHolder:Search()", 0, False)
                 Return False
             Finally
-                command.Connection.Close()
+                If command.Connection IsNot Nothing Then command.Connection.Close()
                 command.Dispose()
             End Try
         End Function
