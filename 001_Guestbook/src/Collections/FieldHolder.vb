@@ -241,7 +241,7 @@ Namespace Collections
                 LastError = ex.Message
                 Throw
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
 
@@ -313,7 +313,7 @@ Namespace Collections
                 LastError = ex.Message
                 Return False
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -859,7 +859,7 @@ Namespace Collections
                 Dim sPlaceHolder As String = "%"
                 For i = 0 To Fields.Count - 1
                     With Fields.Item(i)
-                        If .StoreIndex = sField Then s(.StoreIndex) = sValue
+                        If .StoreIndex = sField Then s(.StoreIndex - 1) = sValue
                     End With
                 Next
                 ' Always emits 16 slots (indexes 0 to 15). The slot sField - 1 gets sPrefix &
@@ -940,7 +940,7 @@ Namespace Collections
                 HandleError(ex.Message, 0, "DeleteLanguage()", 1, False)
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Feil")
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Sub
@@ -1094,14 +1094,15 @@ Namespace Collections
                 iInUseCount = 0
                 iVisibleCount = 0
                 For Each dr As DataRow In ds.Tables("Fields").Rows
-                    m_Field.Add(New Types.Field(dr))
+                    Dim fld As New Types.Field(dr)
+                    m_Field.Add(fld)
                     m_Field.Sort(Me)
-                    ' Counts in-use fields, and non-administration ones as visible. This filter
-                    ' does not exclude FieldType 5, while ResetValues does.
-                    If Fields.Item(i).IsInUse Then
+                    ' Counts in-use fields, and non-administration ones of FieldType other than 5
+                    ' as visible, the same test ResetValues uses.
+                    If fld.IsInUse Then
                         iInUseCount += 1
-                        If Not Fields.Item(i).IsAdministration Then
-                            iVisibleCount += 1
+                        If Not fld.IsAdministration Then
+                            If fld.FieldType <> 5 Then iVisibleCount += 1
                             ' A second Field object is built from the same row. FieldsInUse
                             ' therefore does not share instances with Fields here, and edits made
                             ' through one list do not show in the other.
@@ -1138,6 +1139,7 @@ Namespace Collections
                 MsgBox(ex.Message, MsgBoxStyle.Information, "LoadFields()")
                 Return False
             Finally
+                If cmd.SelectCommand.Connection IsNot Nothing Then cmd.SelectCommand.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -1180,6 +1182,7 @@ Namespace Collections
                 MsgBox(ex.Message, MsgBoxStyle.Information, "LoadEmpFields()")
                 Return Nothing
             Finally
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
 
@@ -1282,7 +1285,7 @@ Namespace Collections
                 HandleError(ex.Message, 0, ex.Source, 0, False)
                 Return False
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
