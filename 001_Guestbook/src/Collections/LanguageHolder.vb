@@ -96,9 +96,9 @@ Public Class LanguageHolder
             HandleError(excep.Message, 0, excep.Source, 0, False)
             Return False
         Finally
-            ' Runs on success and on both error paths, so the connection is closed whatever the
-            ' outcome.
-            cmdLanguages.Connection.Close()
+            ' Runs on success and on both error paths, so the connection, when one was obtained, is
+            ' closed whatever the outcome.
+            If cmdLanguages.Connection IsNot Nothing Then cmdLanguages.Connection.Close()
             cmdLanguages.Dispose()
         End Try
 
