@@ -53,7 +53,13 @@ Public Class CoolNDA
                 Else
                     picNDA.Visible = True
                     rtbNDA.Visible = False
-                    picNDA.Image = Image.FromFile(FilePath)
+                    Dim oldImage As Image = picNDA.Image
+                    Using fs As New FileStream(FilePath, FileMode.Open, FileAccess.Read)
+                        Using img As Image = Image.FromStream(fs)
+                            picNDA.Image = New Bitmap(img)
+                        End Using
+                    End Using
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                     picNDA.Refresh()
                 End If
             End If
