@@ -78,6 +78,7 @@ Partial Class CoolPass
         Me.txt.Name = "txt"
         Me.txt.Size = New System.Drawing.Size(698, 23)
         Me.txt.TabIndex = 0
+        Me.txt.UseSystemPasswordChar = True
         '
         'lblHelpText
         '
