@@ -60,7 +60,7 @@ Public Class CoolScannedImage
         Try
             origTxt = TextLabel.Text
             ' The heading shows the current field's prompt in the chosen language while scanning,
-            ' and is put back only after a successful scan.
+            ' and is put back after the scan, whether it succeeded or not.
             TextLabel.Text() = fh.Fields(DirectCast(Me.ParentForm, frmSelfService).CurrentField).Text.Item(fh.Fields(DirectCast(Me.ParentForm, frmSelfService).CurrentField).TextIndexAt(frmSelfService.CurrentLanguage)).DefaultText
             ' Repaint now, because the scan call below blocks the UI thread.
             Me.Refresh()
@@ -74,11 +74,14 @@ Public Class CoolScannedImage
             ' This sets the field directly, skipping the Picture setter, so the image is loaded
             ' here instead.
             _pic = WiaScan.ADFScan(DeviceId)
+            Dim oldImage As System.Drawing.Image = pbVisitor.Image
             pbVisitor.Image = Bitmap.FromStream(New System.IO.MemoryStream(Picture))
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             pbVisitor.Refresh()
             TextLabel.Text = origTxt
             Me.Refresh()
         Catch ex As Exception
+            TextLabel.Text = origTxt
             ' Falls back to 5 when the setting is zero or negative.
             DirectCast(Me.ParentForm, frmSelfService).DisplayMessage(ex.Message, True, False, IIf(globalsettings.SelfServiceMessageLength > 0, globalsettings.SelfServiceMessageLength, 5))
         End Try
