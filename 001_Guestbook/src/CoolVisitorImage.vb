@@ -27,7 +27,9 @@ Public Class CoolVisitorImage
             If Not buffer Is Nothing Then
                 ' The stream is left open because an image made by FromStream needs it for the
                 ' image's whole life.
+                Dim oldImage As System.Drawing.Image = pbVisitor.Image
                 pbVisitor.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(buffer))
+                If Not oldImage Is Nothing Then oldImage.Dispose()
             End If
 
         End If
