@@ -53,10 +53,10 @@ Namespace Data.Bind
 		Public Const ByteMinValue As String = "0"
 		Public Const Int16MinValue As String = "-32768"
 		Public Const Int32MinValue As String = "-2147483648"
-		Public Const Int64MinValue As String = "0x8000000000000000"
+		Public Const Int64MinValue As String = "-9223372036854775808"
 		Public Const SingleMinValue As String = "-3.402823e38"
 		Public Const DecimalMinValue As String = "-79228162514264337593543950335"
-		Public Const DoubleMinValue As String = "-1.79769313486232e308"
+		Public Const DoubleMinValue As String = "-1.7976931348623157e308"
 		
 		''' <summary>
 		''' Collection holding the defined Object types
