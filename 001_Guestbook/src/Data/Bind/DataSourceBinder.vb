@@ -95,7 +95,11 @@ Namespace Data.Bind
 			' parameter. Example: IdentityKeyField "Id" writes the "Id" value into "@IdentityKey".
 			If (IdentityKeyField.Length <> 0) Then
 				oVal = Values.Item(IdentityKeyField)
-				oParam = DirectCast(Parameters.Item(IdentityParameterName), IDbDataParameter)
+				If Parameters.Contains(IdentityParameterName) Then
+					oParam = DirectCast(Parameters.Item(IdentityParameterName), IDbDataParameter)
+				Else
+					oParam = Nothing
+				End If
 				' Values.Item returns Nothing for an unknown name, so a missing identity field
 				' leaves the parameter untouched.
 				If ((Not oVal Is Nothing) AndAlso (Not oParam Is Nothing)) Then
