@@ -207,7 +207,7 @@ Namespace Data.Bind
 			' If value is null, consider DefaultValue
 			If ((oValue Is Nothing) AndAlso (Not Me.DefaultValue Is Nothing)) Then
 				If (Me.DefaultValueType Is Nothing) Then
-					oValue = Convert.ChangeType(Me.DefaultValue, oValueType)
+					oValue = Convert.ChangeType(Me.DefaultValue, If(Nullable.GetUnderlyingType(oValueType), oValueType))
 				Else
 					oValue = Convert.ChangeType(Me.DefaultValue, Me.DefaultValueType)
 				End If
@@ -273,7 +273,7 @@ Namespace Data.Bind
 				' consider DefaultValue if Value is Null|Nothing
 				If ((Value Is Nothing) OrElse IsDBNull(Value)) Then
 					If Not Me.DefaultValue Is Nothing Then
-						Value = Convert.ChangeType(Me.DefaultValue, If(Me.DefaultValueType, oValueType))
+						Value = Convert.ChangeType(Me.DefaultValue, If(Me.DefaultValueType, If(Nullable.GetUnderlyingType(oValueType), oValueType)))
 					End If
 				End If
 				
@@ -287,13 +287,13 @@ Namespace Data.Bind
 						' Every non-Nothing value is converted to the member's exact type with
 						' Convert.ChangeType, so a column type that differs from the member type
 						' is converted here.
-						oField.SetValue(obj, Convert.ChangeType(Value, oField.FieldType))
+						oField.SetValue(obj, Convert.ChangeType(Value, If(Nullable.GetUnderlyingType(oField.FieldType), oField.FieldType)))
 					Else
 						oField.SetValue(obj, Nothing)
 					End If
 				ElseIf (Me.Member.MemberType = System.Reflection.MemberTypes.Property) Then
 					If (Not Value Is Nothing) Then
-						oProperty.SetValue(obj, Convert.ChangeType(Value, oProperty.PropertyType), Nothing)
+						oProperty.SetValue(obj, Convert.ChangeType(Value, If(Nullable.GetUnderlyingType(oProperty.PropertyType), oProperty.PropertyType)), Nothing)
 					Else
 						oProperty.SetValue(obj, Nothing, Nothing)
 					End If
