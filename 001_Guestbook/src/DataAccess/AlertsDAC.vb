@@ -60,6 +60,8 @@ Namespace DataAccess
                         alertActions.MailUsername = Tools.Safe(reader, "MailUsername")
                         If Tools.Safe(reader, "MailPassword") <> "" Then
                             alertActions.MailPassword = LANBETEC.Guestbook.Utilities.Crypt.Crypto.Decrypt(Tools.Safe(reader, "MailPassword"))
+                        Else
+                            alertActions.MailPassword = ""
                         End If
                         alertActions.MailDomain = Tools.Safe(reader, "MailDomain")
                         alertActions.EnableSSL = Tools.SafeBool(reader, "MAILSSL")
@@ -78,7 +80,7 @@ Namespace DataAccess
                 LastError = ex.Message
                 Return False
             Finally
-                sqlcmd.Connection.Close()
+                If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
                 sqlcmd.Dispose()
             End Try
         End Function
@@ -105,7 +107,7 @@ Namespace DataAccess
                 ' SMS
                 sqlcmd.Parameters.Add("@Provider", SqlDbType.VarChar).Value = alert.Provider
                 sqlcmd.Parameters.Add("@CID", SqlDbType.VarChar).Value = IIf(alert.CID Is Nothing, DBNull.Value, DirectCast(alert.CID, Object))
-                If alertActions.Password <> "" Then
+                If alert.Password <> "" Then
                     sqlcmd.Parameters.Add("@PWD", SqlDbType.VarChar).Value = LANBETEC.Guestbook.Utilities.Crypt.Crypto.Encrypt(alert.Password)
                 Else
                     sqlcmd.Parameters.Add("@PWD", SqlDbType.VarChar).Value = DBNull.Value
@@ -121,16 +123,16 @@ Namespace DataAccess
 
                 ' These evacuation and wifi settings write False as 0 and an empty message as an
                 ' empty string. They do not use NULL, unlike the mail and SMS settings above.
-                sqlcmd.Parameters.Add("@smsvisit", SqlDbType.Bit).Value = IIf(alertActions.SendEvacuationSMSToVisitor = False, False, DirectCast(alertActions.SendEvacuationSMSToVisitor, Object))
-                sqlcmd.Parameters.Add("@smsemp", SqlDbType.Bit).Value = IIf(alertActions.SendEvacuationSMSToEmployee = False, False, DirectCast(alertActions.SendEvacuationSMSToEmployee, Object))
-                sqlcmd.Parameters.Add("@evacmsg", SqlDbType.Text).Value = IIf(alertActions.SMSEvacuationMessage = "", "", DirectCast(alertActions.SMSEvacuationMessage, Object))
+                sqlcmd.Parameters.Add("@smsvisit", SqlDbType.Bit).Value = IIf(alert.SendEvacuationSMSToVisitor = False, False, DirectCast(alert.SendEvacuationSMSToVisitor, Object))
+                sqlcmd.Parameters.Add("@smsemp", SqlDbType.Bit).Value = IIf(alert.SendEvacuationSMSToEmployee = False, False, DirectCast(alert.SendEvacuationSMSToEmployee, Object))
+                sqlcmd.Parameters.Add("@evacmsg", SqlDbType.Text).Value = IIf(alert.SMSEvacuationMessage = "", "", DirectCast(alert.SMSEvacuationMessage, Object))
 
 
-                sqlcmd.Parameters.Add("@smswifi", SqlDbType.Bit).Value = IIf(alertActions.SMSSendWifi = False, False, DirectCast(alertActions.SMSSendWifi, Object))
-                sqlcmd.Parameters.Add("@wifimsg", SqlDbType.Text).Value = IIf(alertActions.SMSWifiMessage = "", "", DirectCast(alertActions.SMSWifiMessage, Object))
+                sqlcmd.Parameters.Add("@smswifi", SqlDbType.Bit).Value = IIf(alert.SMSSendWifi = False, False, DirectCast(alert.SMSSendWifi, Object))
+                sqlcmd.Parameters.Add("@wifimsg", SqlDbType.Text).Value = IIf(alert.SMSWifiMessage = "", "", DirectCast(alert.SMSWifiMessage, Object))
 
                 sqlcmd.Parameters.Add("@un", SqlDbType.VarChar).Value = alert.MailUsername
-                If alertActions.MailPassword <> "" Then
+                If alert.MailPassword <> "" Then
                     sqlcmd.Parameters.Add("@mpwd", SqlDbType.VarChar).Value = LANBETEC.Guestbook.Utilities.Crypt.Crypto.Encrypt(alert.MailPassword)
                 Else
                     sqlcmd.Parameters.Add("@mpwd", SqlDbType.VarChar).Value = DBNull.Value
@@ -162,7 +164,7 @@ Namespace DataAccess
             Catch ex As Exception
                 HandleError(ex.Message, 0, ex.StackTrace, 0, False)
             Finally
-                sqlcmd.Connection.Close()
+                If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
                 sqlcmd.Dispose()
             End Try
         End Sub
