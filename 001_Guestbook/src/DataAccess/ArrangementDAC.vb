@@ -43,7 +43,7 @@ Namespace DataAccess
                 Lasterror = ex.Message
                 Return False
             Finally
-                sqlcmd.Connection.Close()
+                If sqlcmd.Connection IsNot Nothing Then sqlcmd.Connection.Close()
                 sqlcmd.Dispose()
             End Try
         End Function
