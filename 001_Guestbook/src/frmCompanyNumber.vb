@@ -48,7 +48,14 @@ Public Class frmCompanyNumber
         Me.FunctionName = Me.txtFunctionName.Text
         ' Commits pending edits to the current row before the whole list is saved.
         Me.ButtonCompanyFunctionBindingSource.EndEdit()
-        DataAccess.ButtonDAC.SaveFunctions(_functions)
+        Try
+            DataAccess.ButtonDAC.SaveFunctions(_functions)
+        Catch ex As SqlClient.SqlException
+            ' The numbers were not saved: the form stays open so they can be saved again.
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Me.DialogResult = Windows.Forms.DialogResult.None
+            Exit Sub
+        End Try
 
 
         Me.DialogResult = Windows.Forms.DialogResult.OK

@@ -46,7 +46,7 @@ Namespace DataAccess
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 Return Nothing
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
 
@@ -90,7 +90,7 @@ Namespace DataAccess
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 Return Nothing
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -168,7 +168,7 @@ Namespace DataAccess
             Catch ex As Exception
                 HandleError(ex.Message, 0, "ButtonDAC.Save()", 0, False)
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Sub
@@ -209,7 +209,7 @@ Namespace DataAccess
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 Return Nothing
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -237,10 +237,11 @@ Namespace DataAccess
             Catch ex As SqlException
                 ' The stack trace is passed where the other methods pass the method name.
                 HandleError(ex.Message, ex.ErrorCode, ex.StackTrace, 1, False)
+                Throw
             Catch ex As Exception
                 HandleError(ex.Message, 0, ex.StackTrace, 0, False)
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Sub
@@ -280,7 +281,7 @@ Namespace DataAccess
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 Return Nothing
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -315,7 +316,7 @@ Namespace DataAccess
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 Return Nothing
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -364,7 +365,7 @@ Namespace DataAccess
             Catch ex As Exception
                 HandleError(ex.Message, 0, ex.StackTrace, 0, False)
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Sub
