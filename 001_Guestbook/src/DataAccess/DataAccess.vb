@@ -34,7 +34,10 @@ Namespace DataAccess
                     Dim Db As String = LANBETEC.Guestbook.Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Guestbook.ini", "Data", "Database")
                     Dim User As String = Username
                     Dim Pwd As String = Password
-                    ConnectionString = "Data Source=" & Server & ";Initial Catalog=" & Db & ";User ID=" & User & ";PWD=" & Pwd & ";"
+                    Dim Credentials As New SqlConnectionStringBuilder()
+                    Credentials.UserID = User
+                    Credentials.Password = Pwd
+                    ConnectionString = "Data Source=" & Server & ";Initial Catalog=" & Db & ";" & Credentials.ConnectionString & ";"
                 End If
 
             Catch ex As Exception
