@@ -29,7 +29,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "frmImportAD.GetData()", 0, False)
             Finally
                 ' The Finally block closes the connection whether or not Fill succeeded.
-                da.SelectCommand.Connection.Close()
+                If da.SelectCommand IsNot Nothing AndAlso da.SelectCommand.Connection IsNot Nothing Then da.SelectCommand.Connection.Close()
                 da.Dispose()
             End Try
             Return ds
@@ -54,7 +54,7 @@ Namespace DataAccess
             Catch ex As Exception
                 HandleError(ex.Message, 0, "frmImportAD.GetData()", 0, False)
             Finally
-                da.SelectCommand.Connection.Close()
+                If da.SelectCommand.Connection IsNot Nothing Then da.SelectCommand.Connection.Close()
                 da.Dispose()
             End Try
             Return ds
