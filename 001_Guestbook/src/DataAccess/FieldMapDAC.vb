@@ -66,7 +66,7 @@ Namespace DataAccess
             Catch ex As Exception
                 HandleError(ex.Message, 0, "FieldMap.Load()", 0, False)
             Finally
-                comm.Connection.Close()
+                If comm.Connection IsNot Nothing Then comm.Connection.Close()
                 comm.Dispose()
             End Try
 
@@ -101,7 +101,7 @@ Namespace DataAccess
             Catch ex As Exception
                 HandleError(ex.Message, 0, "FieldMap.Load()", 0, False)
             Finally
-                comm.Connection.Close()
+                If comm.Connection IsNot Nothing Then comm.Connection.Close()
                 comm.Dispose()
             End Try
 
