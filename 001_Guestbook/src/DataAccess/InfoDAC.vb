@@ -151,6 +151,9 @@ Namespace DataAccess
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If comm.Connection IsNot Nothing Then comm.Connection.Close()
+                comm.Dispose()
             End Try
         End Sub
     End Class
