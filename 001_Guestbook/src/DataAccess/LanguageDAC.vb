@@ -64,7 +64,7 @@ Public NotInheritable Class LanguageDAC
             Return Nothing
         Finally
             ' Runs on every path, so the connection is closed even when Nothing is returned.
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
