@@ -22,10 +22,11 @@ Public NotInheritable Class LocationDAC
 
     Public Shared ReadOnly Property LocationList() As List(Of Location)
         Get
+            If dLocations Is Nothing Then Load()
             If lLocations Is Nothing Then lLocations = New List(Of Location)
             lLocations.Clear()
             Dim loc As Location
-            For Each loc In dLocations.Values
+            For Each loc In Locations.Values
                 lLocations.Add(loc)
             Next
             Return lLocations
@@ -81,7 +82,7 @@ Public NotInheritable Class LocationDAC
             LastError = ex.Message
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -116,7 +117,7 @@ Public NotInheritable Class LocationDAC
             LastError = ex.Message
             Return Nothing
         Finally
-            command.Connection.Close()
+            If command.Connection IsNot Nothing Then command.Connection.Close()
             command.Dispose()
         End Try
     End Function
@@ -188,9 +189,13 @@ Public NotInheritable Class LocationDAC
                     oCommand.ExecuteNonQuery()
                 Catch sqlEx As SqlException
                     HandleError(sqlEx.Message, sqlEx.ErrorCode, sqlEx.Source, ErrorLvl.Medium, False)
+                    Throw
                 End Try
             Next
             oTransaction.Commit()
+            For Each locId In lToDelete
+                LocationDAC.Locations.Remove(locId)
+            Next
         Catch sqlEx As SqlException
             oTransaction.Rollback()
             HandleError(sqlEx.Message, sqlEx.ErrorCode, sqlEx.StackTrace, ErrorLvl.Medium, False)
