@@ -161,8 +161,8 @@ Public NotInheritable Class RoomBookingDAC
                     el = New Room
                     el.Id = rs("Id")
                     el.Name = rs("Name")
-                    el.Description = rs("Description")
-                    el.Capasity = rs("Capasity")
+                    el.Description = IIf(rs("Description") Is DBNull.Value, "", rs("Description"))
+                    el.Capasity = IIf(rs("Capasity") Is DBNull.Value, 0, rs("Capasity"))
                     col.Add(el)
                 Loop
             End If
@@ -275,8 +275,8 @@ Public NotInheritable Class RoomBookingDAC
                     ' RoomBooking because "Id" resolves to the booking.
                     rom.Id = rs("RoomId")
                     rom.Name = rs("Name")
-                    rom.Description = rs("Description")
-                    rom.Capasity = rs("Capasity")
+                    rom.Description = IIf(rs("Description") Is DBNull.Value, "", rs("Description"))
+                    rom.Capasity = IIf(rs("Capasity") Is DBNull.Value, 0, rs("Capasity"))
 
                     ' Select * puts the RoomBooking columns before the Rooms columns, and both
                     ' tables have an Id column. rs("Id") returns the first match, which is the
@@ -286,6 +286,7 @@ Public NotInheritable Class RoomBookingDAC
                     el.Title = rs("Subject")
                     el.StartDate = rs("Startdate")
                     el.EndDate = rs("Enddate")
+                    el.Message = IIf(rs("Message") Is DBNull.Value, "", rs("Message"))
                     ' A NULL OwnerId is read as the current user, so a booking without an owner is
                     ' treated as the user's own.
                     el.Owner = IIf(rs("OwnerId") Is DBNull.Value, My.User.Name, rs("OwnerId"))
@@ -332,6 +333,7 @@ Public NotInheritable Class RoomBookingDAC
                     el.Title = rs("Subject")
                     el.StartDate = rs("Startdate")
                     el.EndDate = rs("Enddate")
+                    el.Message = IIf(rs("Message") Is DBNull.Value, "", rs("Message"))
                     el.Owner = IIf(rs("OwnerId") Is DBNull.Value, My.User.Name, rs("OwnerId"))
                     If (el.Owner <> My.User.Name Xor el.Owner = "calendaradmin") Then el.Locked = True
                     col.Add(el)
@@ -375,14 +377,15 @@ Public NotInheritable Class RoomBookingDAC
                     Dim rom As New Room
                     rom.Id = rs("RoomId")
                     rom.Name = rs("Name")
-                    rom.Description = rs("Description")
-                    rom.Capasity = rs("Capasity")
+                    rom.Description = IIf(rs("Description") Is DBNull.Value, "", rs("Description"))
+                    rom.Capasity = IIf(rs("Capasity") Is DBNull.Value, 0, rs("Capasity"))
 
                     el.Id = rs("Id")
                     el.Rom = rom
                     el.Title = rs("Subject")
                     el.StartDate = rs("Startdate")
                     el.EndDate = rs("Enddate")
+                    el.Message = IIf(rs("Message") Is DBNull.Value, "", rs("Message"))
                     el.Owner = IIf(rs("OwnerId") Is DBNull.Value, My.User.Name, rs("OwnerId"))
                     If (el.Owner <> My.User.Name Xor el.Owner = "calendaradmin") Then el.Locked = True
                     col.Add(el)
@@ -424,14 +427,15 @@ Public NotInheritable Class RoomBookingDAC
                     Dim rom As New Room
                     rom.Id = rs("RoomId")
                     rom.Name = rs("Name")
-                    rom.Description = rs("Description")
-                    rom.Capasity = rs("Capasity")
+                    rom.Description = IIf(rs("Description") Is DBNull.Value, "", rs("Description"))
+                    rom.Capasity = IIf(rs("Capasity") Is DBNull.Value, 0, rs("Capasity"))
 
                     el.Id = rs("Id")
                     el.Rom = rom
                     el.Title = rs("Subject")
                     el.StartDate = rs("Startdate")
                     el.EndDate = rs("Enddate")
+                    el.Message = IIf(rs("Message") Is DBNull.Value, "", rs("Message"))
                     el.Owner = IIf(rs("OwnerId") Is DBNull.Value, My.User.Name, rs("OwnerId"))
                     If (el.Owner <> My.User.Name Xor el.Owner = "calendaradmin") Then el.Locked = True
                     col.Add(el)
@@ -474,14 +478,15 @@ Public NotInheritable Class RoomBookingDAC
                     Dim myrom As New Room
                     myrom.Id = rs("RoomId")
                     myrom.Name = rs("Name")
-                    myrom.Description = rs("Description")
-                    myrom.Capasity = rs("Capasity")
+                    myrom.Description = IIf(rs("Description") Is DBNull.Value, "", rs("Description"))
+                    myrom.Capasity = IIf(rs("Capasity") Is DBNull.Value, 0, rs("Capasity"))
 
                     el.Id = rs("Id")
                     el.Rom = myrom
                     el.Title = rs("Subject")
                     el.StartDate = rs("Startdate")
                     el.EndDate = rs("Enddate")
+                    el.Message = IIf(rs("Message") Is DBNull.Value, "", rs("Message"))
                     el.Owner = IIf(rs("OwnerId") Is DBNull.Value, My.User.Name, rs("OwnerId"))
                     If (el.Owner <> My.User.Name Xor el.Owner = "calendaradmin") Then el.Locked = True
                     col.Add(el)
@@ -523,14 +528,15 @@ Public NotInheritable Class RoomBookingDAC
                     Dim myrom As New Room
                     myrom.Id = rs("RoomId")
                     myrom.Name = rs("Name")
-                    myrom.Description = rs("Description")
-                    myrom.Capasity = rs("Capasity")
+                    myrom.Description = IIf(rs("Description") Is DBNull.Value, "", rs("Description"))
+                    myrom.Capasity = IIf(rs("Capasity") Is DBNull.Value, 0, rs("Capasity"))
 
                     el.Id = rs("Id")
                     el.Rom = myrom
                     el.Title = rs("Subject")
                     el.StartDate = rs("Startdate")
                     el.EndDate = rs("Enddate")
+                    el.Message = IIf(rs("Message") Is DBNull.Value, "", rs("Message"))
                     el.Owner = IIf(rs("OwnerId") Is DBNull.Value, My.User.Name, rs("OwnerId"))
                     If (el.Owner <> My.User.Name Xor el.Owner = "calendaradmin") Then el.Locked = True
                     col.Add(el)
