@@ -70,11 +70,15 @@ Namespace DataAccess
             cmd.Parameters.AddWithValue("@Name", If(theSearch.Name, ""))
             cmd.Parameters.AddWithValue("@Options", If(theSearch.OptionsToString, ""))
             cmd.Parameters.AddWithValue("@SQL", If(theSearch.SQLCommandText, ""))
+            Dim tx As SqlClient.SqlTransaction = Nothing
             Try
                 cmd.Connection = ConnectionManager.GetConnection
+                tx = cmd.Connection.BeginTransaction()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
                 cmd.CommandText = sSQL
                 cmd.ExecuteNonQuery()
+                tx.Commit()
                 Return True
             Catch ex As SqlClient.SqlException
                 LastError = ex.Message
@@ -85,6 +89,7 @@ Namespace DataAccess
                 LastError = ex.Message
                 HandleError(ex.Message, 0, "EntryHolder:SaveSearch()", 0, False)
             Finally
+                If tx IsNot Nothing AndAlso tx.Connection IsNot Nothing Then tx.Rollback()
                 cmd.Connection.Close()
                 cmd.Dispose()
             End Try
