@@ -98,9 +98,11 @@ Namespace DataAccess
             Dim myAssembly As Assembly = Assembly.GetExecutingAssembly()
             ' If no resource has this name, the stream is Nothing and the StreamReader constructor
             ' throws ArgumentNullException.
-            Dim s As Stream = myAssembly.GetManifestResourceStream(myAssembly.GetName().Name & "." & name)
-            Dim sr As StreamReader = New StreamReader(s)
-            Return sr.ReadToEnd()
+            Using s As Stream = myAssembly.GetManifestResourceStream(myAssembly.GetName().Name & "." & name)
+                Using sr As StreamReader = New StreamReader(s)
+                    Return sr.ReadToEnd()
+                End Using
+            End Using
         End Function
     End Class
 End Namespace
