@@ -265,7 +265,11 @@ Public NotInheritable Class VisitsDAC
         sb.Append("Update VisitInfo Set Status=@Status, ")
         For Each f As Types.Field In fh.Fields
             If f.IsInUse Then
-                sb.Append("Value" & f.StoreIndex & "=@Value" & f.StoreIndex & ", ")
+                ' Only the field types that get an update parameter are written here.
+                Select Case f.FieldType
+                    Case 0, 1, 3, 4
+                        sb.Append("Value" & f.StoreIndex & "=@Value" & f.StoreIndex & ", ")
+                End Select
             End If
         Next
         sb.Append("RegDate=@RegDate, InDate=@InDate, OutDate=@OutDate, GroupId=@GroupId,BarCode=@Barcode, MagnetCode=@Magnet, Companyid=@Companyid, Picture=@Picture, Document=@Document,GNUsername=@Username, GNPassword=@Password From VisitInfo Where Id = @Id")
@@ -301,7 +305,7 @@ Public NotInheritable Class VisitsDAC
             HandleError(ex.Message, 0, "VisitsDAC.GetData", 0, False)
             Throw
         Finally
-            VisitsDataAdapter.SelectCommand.Connection.Close()
+            If VisitsDataAdapter.SelectCommand.Connection IsNot Nothing Then VisitsDataAdapter.SelectCommand.Connection.Close()
             VisitsDataAdapter.Dispose()
         End Try
         Return ds
@@ -423,7 +427,7 @@ Public NotInheritable Class VisitsDAC
             HandleError(ex.Message, 0, "VisitsDAC.ChangeCheckState()", 0, False)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -511,7 +515,9 @@ Public NotInheritable Class VisitsDAC
                 ' The scanned document is decoded as an image and re-encoded as JPEG before
                 ' storage, so this column always holds JPEG data. Bytes that are not an image
                 ' throw and roll back the save. Picture is stored as given.
-                cmd.Parameters("@Document").Value = TorriVio.Convert.ConvertImageToByteArray(Image.FromStream(New IO.MemoryStream(theEntry.Document)), Imaging.ImageFormat.Jpeg)
+                Using docImg As Image = Image.FromStream(New IO.MemoryStream(theEntry.Document))
+                    cmd.Parameters("@Document").Value = TorriVio.Convert.ConvertImageToByteArray(docImg, Imaging.ImageFormat.Jpeg)
+                End Using
             End If
             ' Only Nothing becomes NULL here; an empty string is stored as an empty string.
             cmd.Parameters.Add("@Magnet", SqlDbType.VarChar, 50, "MagnetCode").Value = IIf(theEntry.MagnetStripe Is Nothing, DBNull.Value, Trim(theEntry.MagnetStripe))
@@ -675,7 +681,9 @@ Public NotInheritable Class VisitsDAC
                 If theEntry.Document Is Nothing Then
                     cmd.Parameters("@Document").Value = DBNull.Value
                 Else
-                    cmd.Parameters("@Document").Value = TorriVio.Convert.ConvertImageToByteArray(Image.FromStream(New IO.MemoryStream(theEntry.Document)), Imaging.ImageFormat.Jpeg)
+                    Using docImg As Image = Image.FromStream(New IO.MemoryStream(theEntry.Document))
+                        cmd.Parameters("@Document").Value = TorriVio.Convert.ConvertImageToByteArray(docImg, Imaging.ImageFormat.Jpeg)
+                    End Using
                 End If
                 cmd.Parameters.Add("@Magnet", SqlDbType.VarChar, 50, "MagnetCode").Value = IIf(theEntry.MagnetStripe Is Nothing, DBNull.Value, theEntry.MagnetStripe)
                 If theEntry.CompanyId = "" Then
