@@ -30,7 +30,7 @@ Public NotInheritable Class GuestNetHelper
             Exit Sub
         End If
         Try
-            Dim labelPrint As New guestnetPrintDocument
+            Using labelPrint As New guestnetPrintDocument
             Dim standardController As PrintController
             ' StandardPrintController prints without showing the per-page progress dialog.
             standardController = New StandardPrintController()
@@ -47,15 +47,16 @@ Public NotInheritable Class GuestNetHelper
 
             'Printing start
             If bPreview Then
-                Dim dialog As New PrintPreviewDialog()
+                Using dialog As New PrintPreviewDialog()
                 Dim result As System.Windows.Forms.DialogResult
                 dialog.Document = labelPrint
                 result = dialog.ShowDialog()
                 If result = System.Windows.Forms.DialogResult.OK Or result = System.Windows.Forms.DialogResult.Yes Then labelPrint.Print() 'Or prints If the result Is yes Or ok.
+                End Using
             Else
                 labelPrint.Print()
             End If
-            labelPrint.Dispose()
+            End Using
         Catch ex As Exception
             sLastError = ex.Message
             HandleError(ex.Message, 0, "modAppTools:PrintLabelsByIds()", 0, False)
