@@ -134,7 +134,7 @@ Public Class KeyButton
 #Region "Properties"
 
     <System.ComponentModel.Category("Appearance"), _
-      System.ComponentModel.DefaultValue(GetType(Integer), "0"), _
+      System.ComponentModel.DefaultValue(GetType(Integer), "12"), _
       System.ComponentModel.Description("The radius of the curve used to paint the corners of the control.")> _
      Public Property Curvature() As Integer
         Get
@@ -767,19 +767,16 @@ Public Class KeyButton
     End Property
 
     Private Sub HoverGradientButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
-        MyBase.OnMouseEnter(e)
         Me.IsMouseOver = True
         Me.ReDrawKeyButton()
     End Sub
 
     Private Sub HoverGradientButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
-        MyBase.OnMouseLeave(e)
         Me.IsMouseOver = False
         Me.ReDrawKeyButton()
     End Sub
 
     Private Sub HoverGradientButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
-        MyBase.OnMouseDown(e)
         ' The key toggles on press instead of simply going down. MouseUp then clears it for
         ' ordinary keys, so they stay down only while held, but modifier and lock keys stay
         ' latched until a second press toggles them off.
@@ -790,7 +787,6 @@ Public Class KeyButton
     End Sub
 
     Private Sub HoverGradientButton_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
-        MyBase.OnMouseUp(e)
         ' Modifier and lock keys are left pressed here so they stay held until pressed again. Any
         ' other key is released on every mouse-up.
         If Not Me.IsModifierKey AndAlso Not Me.IsLockKey Then
@@ -871,7 +867,7 @@ Public Class KeyButton
         If Not mImage Is Nothing Then
             ' While the control is disabled, the image is passed through GS.GetDisabledImage
             ' before drawing.
-            stackImage = CType(IIf(Me.Enabled = True, Me.Image, GS.GetDisabledImage(Me.Image)), Image)
+            stackImage = If(Me.Enabled = True, Me.Image, GS.GetDisabledImage(Me.Image))
             GS.DrawImage(e.Graphics, stackImage, gradArea, Me.Size, Me.ImageAlign)
         End If
 
@@ -884,7 +880,7 @@ Public Class KeyButton
         Select Case mBorderStyle
 
             Case BorderStyle.FixedSingle
-                Dim p As New Pen(New SolidBrush(Me.BorderColor), CSng(Me.mBorderWidth))
+                Dim p As New Pen(Me.BorderColor, CSng(Me.mBorderWidth))
                 e.Graphics.DrawPath(p, stackPath)
                 p.Dispose()
 
