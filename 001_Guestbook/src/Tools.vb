@@ -72,7 +72,7 @@ Module Tools
     Function SafeFontSize(ByRef dr As SqlClient.SqlDataReader, Optional ByRef fld As String = "") As Integer
         Try
             ' A NULL column gives size 8, the same as a failed read.
-            SafeFontSize = IIf(dr(fld) Is DBNull.Value, 8, CType(dr(fld), Int32))
+            If dr(fld) Is DBNull.Value Then SafeFontSize = 8 Else SafeFontSize = CType(dr(fld), Int32)
         Catch ex As Exception
             ' Log the error but swallow it otherwise
             HandleError(ex.Message & " (" & fld & ")", 0, "SafeFontSize", 0, False)
