@@ -134,6 +134,7 @@ Friend Class AlertProc
                 ' pixels high.
                 Dim img As Image = b.Encode(BarcodeLib.TYPE.CODE128, Replace(en.Barcode, "*", ""), Color.Black, Color.White, 0, 50)
                 bytes = LANBETEC.Guestbook.Utilities.TorriVio.Convert.ConvertImageToByteArray(img, System.Drawing.Imaging.ImageFormat.Jpeg)
+                img.Dispose()
 
                 ' The JPEG bytes are Base64-encoded, then URL-encoded. The encoded string is
                 ' passed where the other methods pass the message text.
@@ -401,8 +402,8 @@ Friend Class AlertProc
             Dim sms As New LANBETEC.Guestbook.Utilities.SmsClass
             Dim retval As String = "", val As String = ""
             Dim mobilefieldnum As Integer = 0
-            ' One Try wraps the whole visitor loop, so an exception on one visitor ends sending
-            ' for everyone after it.
+            ' Each visitor has its own Try inside the loop, so an exception on one visitor does
+            ' not stop sending to the rest.
             Try
                 ' The first in-use field of type Mobilephonenumber decides which ValueN column
                 ' holds the visitor's number. If none is found, mobilefieldnum stays 0, every
@@ -415,6 +416,7 @@ Friend Class AlertProc
                 Next
                 Dim isNumber As Boolean
                 For Each e As Entry In entrylist
+                    Try
                     val = ""
                     ' StoreIndex 1 to 16 maps one-to-one onto Value1 to Value16; any other index
                     ' yields an empty number.
@@ -459,7 +461,7 @@ Friend Class AlertProc
                     ' characters starting with 4 or 9. "+47 912 34 567" becomes "91234567" and is
                     ' sent; "0047 41234567" becomes "41234567"; "22123456" is skipped without any
                     ' error.
-                    val = val.Replace(" ", "")
+                    val = If(val, "").Replace(" ", "")
                     ' "+47" is tested before "0047", and the two prefixes cannot both match the
                     ' same start.
                     If val.StartsWith("+47") Then val = val.Substring(3)
@@ -493,6 +495,10 @@ Friend Class AlertProc
                             DoSMSErrorHandling(retval, DisplayMsg)
                         End If
                     End If
+                    Catch ex As Exception
+                        HandleError(ex.Message, 0, "Alerts.SendEvacuationSMS()", 0, False)
+                        DoSMSErrorHandling(ex.Message, DisplayMsg)
+                    End Try
                 Next
             Catch ex As Exception
                 HandleError(ex.Message, 0, "Alerts.SendEvacuationSMS()", 0, False)
