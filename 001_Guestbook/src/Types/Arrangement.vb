@@ -130,6 +130,7 @@ Public Class Arrangement
 
         Dim aList As List(Of Arrangement)    
         aList = GetActiveList()
+        If aList Is Nothing Then Return 0
         For i As Integer = 0 To aList.Count - 1
             If aList(i).Id = key Then
                 Return i
@@ -143,6 +144,7 @@ Public Class Arrangement
 
         Dim aList As List(Of Arrangement)
         aList = GetActiveList()
+        If aList Is Nothing Then Return Nothing
         For i As Integer = 0 To aList.Count - 1
             If aList(i).Id = key Then
                 Return aList(i)
