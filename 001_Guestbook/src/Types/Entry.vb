@@ -137,7 +137,7 @@ Namespace Types
         <DataField("GNPassword", , True)>
         Private m_GNPW As String = ""
 
-        Private m_VisitorInfo As List(Of String)
+        Private m_VisitorInfo As New List(Of String)
         Private m_Employee As Employee
         Private m_VisitCompany As Company
         Private m_Location As Location
@@ -148,14 +148,14 @@ Namespace Types
         ''' </summary>
         Default Public Property VisitorInfo(index As Integer) As String
             Get
-                If index <= m_VisitorInfo.Count Then
+                If index < m_VisitorInfo.Count Then
                     Return m_VisitorInfo(index)
                 Else
                     Throw New ArgumentOutOfRangeException
                 End If
             End Get
             Set(value As String)
-                If index <= m_VisitorInfo.Count Then
+                If index < m_VisitorInfo.Count Then
                     m_VisitorInfo(index) = value
                 Else
                     Throw New ArgumentOutOfRangeException
@@ -655,9 +655,8 @@ Namespace Types
         ''' <remarks></remarks>
         Public Overloads Function ToString(Optional ByVal sSeparator As String = ";",
                                            Optional ByVal bOnlyNonEmpty As Boolean = True) As String
-            ' Any exception is returned as the result text instead of being thrown, so callers
-            ' receive the error message where they expect a printable line. Every appended item
-            ' ends with the separator, so two items give "a;b;".
+            ' Any exception is passed on to the caller rather than returned as the result text.
+            ' Every appended item ends with the separator, so two items give "a;b;".
             Try
 
 
@@ -675,7 +674,7 @@ Namespace Types
                     .Append(Tools.StripIllegals(OutDate.ToString, 0) & sSeparator)
                     .Append(Tools.StripIllegals(GroupId, 0) & sSeparator)
                     ' The constructor supplies a blank Company. If VisitCompany is later set to
-                    ' Nothing, reading Name throws, and the Catch returns the message.
+                    ' Nothing, reading Name throws, and the exception reaches the caller.
                     .Append(Tools.StripIllegals(VisitCompany.Name, 0) & sSeparator)
 
                     'Appends Company, no need to add the date - it's part of the print date at the end
@@ -684,8 +683,8 @@ Namespace Types
                     For i As Integer = 0 To 15
 
                         ' The loop always reads items 0 through 15, whatever the list's Count is.
-                        ' A shorter list raises an exception, and the Catch below returns its
-                        ' message. Output order follows the list, not Value1..Value16: if item 0
+                        ' A shorter list raises an exception, which the Catch below passes on to
+                        ' the caller. Output order follows the list, not Value1..Value16: if item 0
                         ' has StoreIndex 3, Value3 is printed first. A StoreIndex outside 1 to 16
                         ' adds nothing.
                         Select Case fh.Fields.Item(i).StoreIndex
@@ -755,7 +754,7 @@ Namespace Types
 
             Catch ex As Exception
 
-                Return ex.Message
+                Throw
 
             End Try
         End Function
@@ -858,7 +857,7 @@ Namespace Types
                                            Optional ByVal bOnlyNonEmpty As Boolean = False,
                                            Optional ByVal bIncludeCompany As Boolean = False,
                                            Optional ByVal bIncludeBarCode As Boolean = False) As String
-            ' Any exception is returned as the result text rather than thrown.
+            ' Any exception is passed on to the caller rather than returned as the result text.
             Try
 
                 Dim i As Integer
@@ -935,8 +934,8 @@ Namespace Types
                         .Append(My.Resources.STATIC_OUTTIME & ":" & OutDate & sSeparator)
                     End If
 
-                    ' If VisitCompany is Nothing this throws, and the Catch returns the message in
-                    ' place of the line.
+                    ' If VisitCompany is Nothing this throws, and the exception reaches the caller
+                    ' in place of the line.
                     If bIncludeCompany = True Then .Append(My.Resources.STATIC_COMPANY & ":" & VisitCompany.Name & sSeparator)
                     If bIncludeBarCode = True Then .Append(My.Resources.STATIC_BARCODE & ":" & Barcode & sSeparator)
 
@@ -948,7 +947,7 @@ Namespace Types
 
             Catch ex As Exception
 
-                Return ex.Message
+                Throw
 
             End Try
         End Function
