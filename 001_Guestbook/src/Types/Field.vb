@@ -746,7 +746,7 @@ Namespace Types
                     ' -----
                     ' File uses fixed length, ie not separated by seperator
                     ' read lines
-                    Dim sr As New IO.StreamReader(sFile, System.Text.Encoding.UTF7)
+                    Using sr As New IO.StreamReader(sFile, System.Text.Encoding.UTF7)
 
                     Do While sr.EndOfStream = False
                         Try
@@ -757,6 +757,7 @@ Namespace Types
                             HandleError(ex.Message, 0, "Field.GetOptionsFromFile.ReadLine", 1, False)
                         End Try
                     Loop
+                    End Using
 
                 Else
 
