@@ -145,7 +145,7 @@ Public Class LabelLines
             HandleError(ex.Message, 0, "LoadAppSettings()", 0, False)
             Return Nothing
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
