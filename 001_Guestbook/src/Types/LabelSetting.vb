@@ -84,7 +84,7 @@ Public Class LabelSetting
                         l.BarcodeAlignment = Tools.SafeBool(sdtr, "BarcodeAlign")
                         l.BarcodeVertical = Tools.SafeBool(sdtr, "BarcodeVertical")
                         ' Each layout's lines are fetched separately by its Type.
-                        l.Lines = LabelLines.GetLines(l.Type)
+                        l.Lines = If(LabelLines.GetLines(l.Type), New List(Of LabelLines))
                         Me.List.Add(l)
                     End While
                 End If
@@ -99,7 +99,7 @@ Public Class LabelSetting
             HandleError(excep.Message, 0, "LoadAppSettings()", 0, False)
             Return False
         Finally
-            cmdLabel.Connection.Close()
+            If cmdLabel.Connection IsNot Nothing Then cmdLabel.Connection.Close()
             cmdLabel.Dispose()
         End Try
     End Function
