@@ -256,6 +256,7 @@ Public Class Search
 
         Try
             dToday = Now
+            Today = False
 
             ' Parts 0 to 7 are required. A string with fewer parts throws on indexing and the
             ' handler reports it. Properties assigned before that point keep their new values, and
@@ -268,8 +269,8 @@ Public Class Search
                 FromIn = Nothing
             ElseIf sOords(1) = "Now" Then
                 ' "Now" stores the load time and sets Today. With Today set, the query builders
-                ' compare equal From/To bounds against the server's GETDATE(). This method never
-                ' clears Today.
+                ' compare equal From/To bounds against the server's GETDATE(). Today is cleared
+                ' at the start of each load.
                 FromIn = dToday
                 Today = True
             ElseIf Date.TryParse(sOords(1), dCheck) Then
@@ -425,9 +426,8 @@ Public Class Search
                 objSb.Append(" AND ")
             End If
             blankField = False
-            ' With Today set, no date parameters are added; the same-day branches below compare
-            ' with GETDATE() instead.
-            If Today = False Then
+            ' A date parameter is added for every set bound; with Today set, the same-day branches
+            ' below compare with GETDATE() instead.
                 If FromIn <> CDate("#12:00:00 AM#") Then
                     objCmd.Parameters.Add("@FromInDate", SqlDbType.DateTime, 16, "VisitInfo.InDate")
                     objCmd.Parameters("@FromInDate").Value = FromIn
@@ -444,7 +444,6 @@ Public Class Search
                     objCmd.Parameters.Add("@ToOutDate", SqlDbType.DateTime, 16, "OutDate")
                     objCmd.Parameters("@ToOutDate").Value = ToOut
                 End If
-            End If
 
             ' From In Date
             If FromIn <> CDate("#12:00:00 AM#") And ToIn <> CDate("#12:00:00 AM#") Then
@@ -742,7 +741,6 @@ Public Class Search
                 objSb.Append(" AND ")
             End If
             blankField = False
-            If Today = False Then
                 If FromIn <> CDate("#12:00:00 AM#") Then
                     objCmd.Parameters.Add("@FromInDate", SqlDbType.DateTime, 16, "VisitInfo.InDate")
                     objCmd.Parameters("@FromInDate").Value = FromIn
@@ -759,7 +757,6 @@ Public Class Search
                     objCmd.Parameters.Add("@ToOutDate", SqlDbType.DateTime, 16, "OutDate")
                     objCmd.Parameters("@ToOutDate").Value = ToOut
                 End If
-            End If
 
             ' From In Date
             If FromIn <> CDate("#12:00:00 AM#") And ToIn <> CDate("#12:00:00 AM#") Then
