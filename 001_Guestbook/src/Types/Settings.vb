@@ -568,6 +568,7 @@ Public Class Settings
             Utilities.Ini.WriteIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Barcode_SoundMode1", My.Settings.BarcodeSystemSound)
             Utilities.Ini.WriteIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Barcode_SoundMode2", My.Settings.BarcodeUserSound)
             Utilities.Ini.WriteIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "In_optFontSize", My.Settings.GuestListFontSize)
+            Utilities.Ini.WriteIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Emp_optFontSize", My.Settings.EmployeeListFontSize)
             Utilities.Ini.WriteIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Log_optFontSize", My.Settings.SearchListFontSize)
             Utilities.Ini.WriteIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "ActiveArrangement", My.Settings.ActiveArrangement)
             Utilities.Ini.WriteIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "DisplayArrangement", My.Settings.DisplayArrangement)
@@ -648,10 +649,9 @@ Public Class Settings
             My.Settings.BarCodeNoSound = CBool(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Barcode_SoundMode0"))
             My.Settings.BarcodeSystemSound = CBool(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Barcode_SoundMode1"))
             My.Settings.BarcodeUserSound = CBool(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Barcode_SoundMode2"))
-            ' Employee and guest list font sizes both come from In_optFontSize, and Save writes
-            ' only the guest list size to that key. So the employee list size always comes back
-            ' equal to the guest list size.
-            My.Settings.EmployeeListFontSize = CShort(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "In_optFontSize"))
+            ' The employee list font size comes from Emp_optFontSize. Files written without that
+            ' key fall back to the guest list size in In_optFontSize.
+            My.Settings.EmployeeListFontSize = CShort(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Emp_optFontSize", Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "In_optFontSize")))
             My.Settings.GuestListFontSize = CShort(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "In_optFontSize"))
             My.Settings.SearchListFontSize = CShort(Utilities.Ini.ReadIni(My.Application.Info.DirectoryPath & "\Settings.ini", "Settings", "Log_optFontSize"))
             ' Assigned as read, without conversion, unlike the neighbouring typed keys.
