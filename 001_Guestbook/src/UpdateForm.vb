@@ -9,8 +9,8 @@ Public Class UpdateForm
     Private Sub UpdateForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Using client As Object = New WebClient()
-                rtbVersjon.Text = client.DownloadString("http://updates.example/filer/readme.txt")
                 version = Ini.ReadIni(My.Computer.FileSystem.SpecialDirectories.Temp & "/versjon.ini", "Gjestebok", "Versjon")
+                rtbVersjon.Text = client.DownloadString("http://updates.example/filer/readme.txt")
             End Using
         Catch
         End Try
@@ -31,7 +31,11 @@ Public Class UpdateForm
                 AddHandler client.DownloadProgressChanged, AddressOf DownloadProgressChanged
                 client.DownloadFileAsync(uriAddress, My.Computer.FileSystem.SpecialDirectories.Temp & "/setup.exe")
             End Using
-        Catch
+        Catch ex As Exception
+            ProgressBar1.Visible = False
+            Button1.Enabled = True
+            Button2.Enabled = True
+            Label1.Text = "Nedlasting feilet: " & ex.Message
         End Try
 
     End Sub
@@ -65,6 +69,9 @@ Public Class UpdateForm
         Button2.Enabled = True
         If e.Cancelled = True Then
             Label1.Text = "Nedlasting er avbrutt!"
+            Me.DialogResult = Windows.Forms.DialogResult.No
+        ElseIf e.Error IsNot Nothing Then
+            Label1.Text = "Nedlasting feilet: " & e.Error.Message
             Me.DialogResult = Windows.Forms.DialogResult.No
         Else
             Label1.Text = "Nedlasting er ferdig!"
