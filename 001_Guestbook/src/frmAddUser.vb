@@ -39,10 +39,10 @@ Public Class frmAddUser
 
             If rst.HasRows Then
                 While rst.Read
-                    ' Compares the first column with the ID as typed, without trimming, and throws
+                    ' Compares the first column with the trimmed ID, and throws
                     ' on a match so the Catch below shows the message and no login or grant is
                     ' attempted.
-                    If rst(0) = txtUID.Text Then
+                    If rst(0) = Trim(txtUID.Text) Then
                         Throw New Exception("Bruker finnes fra før!")
                     End If
                 End While
@@ -122,7 +122,7 @@ Public Class frmAddUser
                     cmd.Connection.ChangeDatabase("master")
                     cmd.CommandType = CommandType.Text
                     cmd.CommandText = "Select Count(*) from syslogins where loginname = @loginname"
-                    cmd.Parameters.AddWithValue("@loginname", txtUID.Text)
+                    cmd.Parameters.AddWithValue("@loginname", Trim(txtUID.Text))
                     cnt = cmd.ExecuteScalar
                     cmd.Parameters.Clear()
                     logon = Trim(txtUID.Text)
@@ -201,6 +201,7 @@ Public Class frmAddUser
 
             ' Written last, only after every grant above succeeded; the values are positional, so
             ' Users must have exactly the ID and name columns in that order.
+            cmd.Connection.ChangeDatabase(curDB)
             cmd.CommandText = "Insert into Users values(@uid, @name)"
             cmd.Parameters.AddWithValue("@uid", Trim(txtUID.Text))
             cmd.Parameters.AddWithValue("@name", Trim(txtName.Text))
@@ -218,7 +219,7 @@ Public Class frmAddUser
             modError.HandleError(ex.Message, 0, "AddSQLUser()", 0, False)
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Sub
