@@ -157,7 +157,7 @@ Friend Class frmBarcodeResult
   Public Sub HideMessage()
     Try
       tmrMessage.Enabled = False
-      tmrMessage.Start()
+      tmrMessage.Stop()
       bMessageVisible = False
       iMessageTimeCount = 0
       ' Closing a form shown with Show disposes it, along with tmrMessage through components. A
