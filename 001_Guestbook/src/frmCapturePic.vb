@@ -6,6 +6,7 @@ Public Class frmCapturePic
     Private Sub lbCam_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbCam.SelectedIndexChanged
         ' The list index doubles as the device number, so the list must keep the same order as
         ' pic.CamList.
+        pic.ClosePreviewWindow()
         pic.Device = Me.lbCam.SelectedIndex
         ' Height is passed before Width. If the preview cannot open, the user is told and the form
         ' closes.
@@ -39,6 +40,7 @@ Public Class frmCapturePic
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Try
+            pic.ClosePreviewWindow()
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
