@@ -45,6 +45,12 @@ Public Class frmCompanyNumber
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        ' The prompt text is not a function name; keep the form open until one is entered.
+        If Me.txtFunctionName.Enabled AndAlso Me.txtFunctionName.Text = "**Skriv funksjonsnavn her" Then
+            Me.DialogResult = Windows.Forms.DialogResult.None
+            Me.txtFunctionName.Focus()
+            Exit Sub
+        End If
         Me.FunctionName = Me.txtFunctionName.Text
         ' Commits pending edits to the current row before the whole list is saved.
         Me.ButtonCompanyFunctionBindingSource.EndEdit()
