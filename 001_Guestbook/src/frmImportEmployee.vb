@@ -134,11 +134,13 @@ Friend Class frmImportEmployee
           bxlFieldsLoaded = True
         End If
       End If
-      Importer(colOptions)
+      If bAbort2 = False Then
+        Importer(colOptions)
+      End If
       Me.Cursor = Cursors.Default
       pbImport.Visible = False
       ' The form stays open when the user declined barcode generation (bAbort) or no file was
-      ' chosen (bAbort2), so the setup can be corrected.
+      ' chosen or read (bAbort2), so the setup can be corrected.
       If bAbort = False And bAbort2 = False Then
         ' OK is set only here (btnOk sets no DialogResult): the employee screen reloads after an import.
         Me.DialogResult = DialogResult.OK
@@ -233,7 +235,7 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
   End Sub
   Public Sub SetupXLListing(ByRef colOptions As Collection)
 
-    If bxlFieldsLoaded = False Then
+    If bxlFieldsLoaded = False AndAlso colOptions IsNot Nothing Then
 
       lvxl.Columns.Clear()
       lvxl.Columns.Add("feltnavn", PMSG(My.Resources.STATIC_FIELDNAME, "")).Tag = "STRING"
@@ -246,7 +248,7 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
       Dim strExcelColValue As String
 
       ' Collection is 1-based, so Item(1) is the first non-blank line, taken as the header. An
-      ' empty or Nothing collection throws here.
+      ' empty collection throws here.
       strExcelLine = colOptions.Item(1)
 
       ' With an empty separator, Split returns the whole line as one element, so the list shows a
@@ -297,6 +299,7 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
 
     Catch ex As Exception
       HandleError(ex.Message, 0, "frmImport:GetOptionsFromFile()", 0, False)
+      bAbort2 = True
       FileClose(iFile)
       Return Nothing
     End Try
@@ -370,8 +373,9 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
         Else
           For Each li In lvfld.Items
             If li.Name = "Barcode" Then
-              If li.SubItems.Count <> 0 Then
+              If li.SubItems.Count > 1 Then
                 sKoblet = Split(li.SubItems.Item(1).Name, "_")
+                e.Barcode = Trim(Strings.Left(drv(CInt(sKoblet(1))), 8))
               Else
                 If MsgBox("Vil du at programmet skal generere strekkoder for deg?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                   e.Barcode = Barcodes.CreateBarCodeID
@@ -382,7 +386,6 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
               End If
             End If
           Next
-          e.Barcode = Trim(Strings.Left(drv(CShort(sKoblet(0) - 1)), 8))
         End If
         For Each li In lvfld.Items
           If li.Name <> "Barcode" Then
@@ -471,8 +474,9 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
             ' last.
             For Each li In lvfld.Items
               If li.Name = "Barcode" Then
-                If li.SubItems.Count <> 0 Then
+                If li.SubItems.Count > 1 Then
                   sKoblet = Split(li.SubItems.Item(1).Name, "_")
+                  Employee.Barcode = Trim(Strings.Left(sFragment(CInt(sKoblet(1))), 8))
                 Else
                   If MsgBox("Vil du at programmet skal generere strekkoder for deg?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Employee.Barcode = Barcodes.CreateBarCodeID
@@ -483,7 +487,6 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
                 End If
               End If
             Next
-            Employee.Barcode = Trim(Strings.Left(sFragment(CShort(sKoblet(0) - 1)), 8))
           End If
           For Each li In lvfld.Items
             If li.Name <> "Barcode" Then
@@ -529,7 +532,9 @@ Private Sub frmImport_Load(ByVal eventSender As System.Object, ByVal eventArgs A
       Next
       bAbort = False
     Catch ex As Exception
+      MsgBox(PMSG(My.Resources.ERR_UNKNOWN_IN, "frmImport:Importer()") & Environment.NewLine & ex.Message)
       HandleError(ex.Message, 0, "frmImport:Importer()", 0, False)
+      bAbort = True
     End Try
   End Sub
   Private Sub txtFeltSep_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtFieldSep.TextChanged
