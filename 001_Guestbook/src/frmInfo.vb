@@ -502,9 +502,8 @@ Public Class frmInfo
 
                     End If
                 Else
-                    ' The last message resets the entry counter and the reload flag, so the next
-                    ' cycle starts over from freshly loaded data.
-                    iEntry = 0
+                    ' The last message resets the reload flag, and the entry counter once all its
+                    ' visitors are shown, so the next cycle starts over from freshly loaded data.
                     iLoadFields = 0
 
                     If l(iTmr).Type = Info.InfoType.PreListInfo Or l(iTmr).Type = Info.InfoType.InListInfo Then
@@ -514,17 +513,25 @@ Public Class frmInfo
                         DisplayInfo(iTmr)
                     End If
 
-                    ' In background-image mode 5 the template colours are applied again after each
-                    ' full cycle.
-                    If My.Settings.InfoImgFile <> "" Then
-                        If My.Settings.InfoImgAlign = 5 Then
-                            SetColor()
-                        End If
-                    End If
+                    If iEntry > 0 AndAlso iEntry < entryH.Entries.Count Then
+                        iTmr = iTmr - 1
+                    Else
+                        iEntry = 0
 
-                    ' Setting -1 lets the increment below wrap to 0; with three messages the ticks
-                    ' show 0, 1, 2 and then 0 again.
-                    iTmr = -1
+                        ' In background-image mode 5 the template colours are applied again after each
+                        ' full cycle.
+                        If My.Settings.InfoImgFile <> "" Then
+                            If My.Settings.InfoImgAlign = 5 Then
+                                SetColor()
+                                hbbBottom.BackColor = Color.Transparent
+                                pnlMain.BackColor = Color.Transparent
+                            End If
+                        End If
+
+                        ' Setting -1 lets the increment below wrap to 0; with three messages the ticks
+                        ' show 0, 1, 2 and then 0 again.
+                        iTmr = -1
+                    End If
                 End If
 
                 Tools.UnlockWindow()
@@ -532,6 +539,7 @@ Public Class frmInfo
             End If
 
         Catch ex As Exception
+            Tools.UnlockWindow()
             Call HandleError(ex.Message, 0, "Info()", 1)
         End Try
 
