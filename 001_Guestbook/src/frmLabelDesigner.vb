@@ -84,7 +84,7 @@ Public Class frmLabelDesigner
     End Sub
     Private Sub lbFields_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbFields.MouseDown
         ' DoDragDrop blocks until the drop finishes or is cancelled.
-        lbFields.DoDragDrop(lbFields.SelectedItem, DragDropEffects.Copy)
+        lbFields.DoDragDrop(lbFields.GetItemText(lbFields.SelectedItem), DragDropEffects.Copy)
     End Sub
 
     Private Sub cpLabel_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles cpLabel.DragDrop
