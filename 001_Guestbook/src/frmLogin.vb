@@ -185,7 +185,7 @@ Public Class frmLogin
 
             If DontShow Then
                 ' Signs in without user input. On failure the message shows and the dialog stays.
-                Me.OK.PerformClick()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.OK.PerformClick))
             End If
 
 
