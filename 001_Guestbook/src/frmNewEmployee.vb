@@ -101,7 +101,7 @@ Public Class frmNewEmployee
     End Sub
 
     Private Sub cboCompany_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCompany.SelectedIndexChanged
-        oEmployee.CompanyId = CType(cboCompany.SelectedItem, Company).ID
+        If cboCompany.SelectedItem IsNot Nothing Then oEmployee.CompanyId = CType(cboCompany.SelectedItem, Company).ID
     End Sub
 
     Private Sub ClearBindings()
