@@ -44,6 +44,11 @@ Public Class frmNewManual
 
     Private IsValid As Boolean = True
     Private lk As LicenceKey
+    ''' <summary>
+    ''' The barcode a new visit is shown with (the next one, not yet reserved). Still unchanged at
+    ''' OK, it is replaced by a reserved one; a barcode typed or scanned instead is kept.
+    ''' </summary>
+    Private sTempBarcode As String
 
     Public ReadOnly Property GetEntry() As Types.Entry
         Get
@@ -148,7 +153,9 @@ Public Class frmNewManual
             'If new-mode is on, give this entry a barcode, create GuestNet username/password 
             If bNew Then
                 'Adding GUID as Barcode
-                myEntry.Barcode = Types.Barcodes.CreateBarcode
+                If String.IsNullOrEmpty(myEntry.Barcode) OrElse myEntry.Barcode = sTempBarcode Then
+                    myEntry.Barcode = Types.Barcodes.CreateBarcode
+                End If
 
                 'Adding CEN to GuestNet, if needed.
                 If lk.HasGuestNet Then
@@ -321,9 +328,8 @@ Public Class frmNewManual
         Try
             If bLoading = False Then
 
-                myEntry.EmployeeId = DirectCast(DirectCast(sender, ComboBox).SelectedItem, Types.Employee).Id
-
                 If DirectCast(sender, ComboBox).SelectedItem.GetType Is GetType(Types.Employee) Then
+                    myEntry.EmployeeId = DirectCast(DirectCast(sender, ComboBox).SelectedItem, Types.Employee).Id
                     myEntry.VisitEmployee = DirectCast(DirectCast(sender, ComboBox).SelectedItem, Types.Employee)
                 End If
 
@@ -473,9 +479,8 @@ Public Class frmNewManual
 
                                 ' A pre-registered match is edited in place as a check-in: it
                                 ' keeps its Id, and bSetDates makes InDate now. Any other match is
-                                ' copied into a new visit with a new Id and RegDate now. Its
-                                ' InDate and OutDate are not reset here, because bSetDates
-                                ' defaults to False.
+                                ' copied into a new visit with a new Id and RegDate now, and
+                                ' bSetDates makes its InDate now and clears its OutDate.
                                 If retEntry.VisitStatus = 0 Then
                                     retEntry.VisitStatus = 1
                                     ' SetupFields is given an entry here, so the rebuilt first
@@ -484,7 +489,7 @@ Public Class frmNewManual
                                     SetupFields(retEntry, False, True)
                                 Else
                                     retEntry.VisitStatus = 1
-                                    SetupFields(retEntry, True)
+                                    SetupFields(retEntry, True, True)
                                 End If
 
                             Else 'Form was cancelled
@@ -688,15 +693,17 @@ Public Class frmNewManual
         End If
 
         If myEntry.InDate <> Nothing Then
-            dtInDate.Value = myEntry.InDate
-            dtInTime.Value = myEntry.InDate
+            Dim dIn As Date = myEntry.InDate
+            dtInDate.Value = dIn
+            dtInTime.Value = dIn
             dtInDate.Visible = True
             dtInTime.Visible = True
         End If
 
         If myEntry.OutDate <> Nothing Then
-            dtOutDate.Value = myEntry.OutDate
-            dtOutTime.Value = myEntry.OutDate
+            Dim dOut As Date = myEntry.OutDate
+            dtOutDate.Value = dOut
+            dtOutTime.Value = dOut
             dtOutDate.Visible = True
             dtOutTime.Visible = True
         End If
@@ -826,6 +833,7 @@ Public Class frmNewManual
             If bNewGUID Then
                 myEntry.Id = System.Guid.NewGuid.ToString
                 myEntry.Barcode = Types.Barcodes.ReadBarcode
+                sTempBarcode = myEntry.Barcode
                 SetNewCaption()
                 myEntry.RegDate = Now
                 bNew = True
@@ -1118,103 +1126,104 @@ Public Class frmNewManual
                                 pnlControls.Controls.Add(rb2)
                                 pnlControls.Controls.Add(rb)
 
-                                ' A stored Yes is restored only when the slot equals "Ja" exactly;
+                                ' A stored Yes is restored only when the slot equals "Ja" (as the kiosk
+                                ' stores it) or the Yes button text;
                                 ' any other value checks No. A blank form leaves both buttons
                                 ' unchecked.
                                 If Not e Is Nothing Then
                                     Select Case fld.StoreIndex
                                         Case 1
-                                            If myEntry.Value1.Equals("Ja") Then
+                                            If myEntry.Value1 = "Ja" OrElse myEntry.Value1 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 2
-                                            If myEntry.Value2.Equals("Ja") Then
+                                            If myEntry.Value2 = "Ja" OrElse myEntry.Value2 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 3
-                                            If myEntry.Value3.Equals("Ja") Then
+                                            If myEntry.Value3 = "Ja" OrElse myEntry.Value3 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 4
-                                            If myEntry.Value4.Equals("Ja") Then
+                                            If myEntry.Value4 = "Ja" OrElse myEntry.Value4 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 5
-                                            If myEntry.Value5.Equals("Ja") Then
+                                            If myEntry.Value5 = "Ja" OrElse myEntry.Value5 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 6
-                                            If myEntry.Value6.Equals("Ja") Then
+                                            If myEntry.Value6 = "Ja" OrElse myEntry.Value6 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 7
-                                            If myEntry.Value7.Equals("Ja") Then
+                                            If myEntry.Value7 = "Ja" OrElse myEntry.Value7 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 8
-                                            If myEntry.Value8.Equals("Ja") Then
+                                            If myEntry.Value8 = "Ja" OrElse myEntry.Value8 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 9
-                                            If myEntry.Value9.Equals("Ja") Then
+                                            If myEntry.Value9 = "Ja" OrElse myEntry.Value9 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 10
-                                            If myEntry.Value10.Equals("Ja") Then
+                                            If myEntry.Value10 = "Ja" OrElse myEntry.Value10 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 11
-                                            If myEntry.Value11.Equals("Ja") Then
+                                            If myEntry.Value11 = "Ja" OrElse myEntry.Value11 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 12
-                                            If myEntry.Value12.Equals("Ja") Then
+                                            If myEntry.Value12 = "Ja" OrElse myEntry.Value12 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 13
-                                            If myEntry.Value13.Equals("Ja") Then
+                                            If myEntry.Value13 = "Ja" OrElse myEntry.Value13 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 14
-                                            If myEntry.Value14.Equals("Ja") Then
+                                            If myEntry.Value14 = "Ja" OrElse myEntry.Value14 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 15
-                                            If myEntry.Value15.Equals("Ja") Then
+                                            If myEntry.Value15 = "Ja" OrElse myEntry.Value15 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
                                             End If
                                         Case 16
-                                            If myEntry.Value16.Equals("Ja") Then
+                                            If myEntry.Value16 = "Ja" OrElse myEntry.Value16 = rb2.Text Then
                                                 rb2.Checked = True
                                             Else
                                                 rb.Checked = True
