@@ -18,20 +18,29 @@ Public Class frmSMSOrder
             Dim intCID As String = ""
             Dim strPassword As String = ""
 
-            Dim client As System.Net.WebClient = New System.Net.WebClient()
-            ' The public IP is read from the title of this page: the text is split on the title
-            ' tags into at most 3 parts, and the part after the first colon of the title is used.
-            ' It is passed on with the order.
-            Dim stream As System.IO.Stream = client.OpenRead("http://www.findmyipaddress.com/")
-            Dim reader As New System.IO.StreamReader(stream)
-            Dim htmlCode As String = reader.ReadToEnd()
-            Dim seperator As String() = {"<title>", "</title>"}
-            Dim titleSplit As String() = htmlCode.Split(seperator, 3, StringSplitOptions.RemoveEmptyEntries)
-            Dim ip As String = Trim(titleSplit(1).Split(":"c)(1))
+            Dim ip As String = ""
+            Try
+                Using client As System.Net.WebClient = New System.Net.WebClient()
+                    ' The public IP is read from the title of this page: the text is split on the title
+                    ' tags into at most 3 parts, and the part after the first colon of the title is used.
+                    ' It is passed on with the order.
+                    Using stream As System.IO.Stream = client.OpenRead("http://www.findmyipaddress.com/")
+                        Using reader As New System.IO.StreamReader(stream)
+                            Dim htmlCode As String = reader.ReadToEnd()
+                            Dim seperator As String() = {"<title>", "</title>"}
+                            Dim titleSplit As String() = htmlCode.Split(seperator, 3, StringSplitOptions.RemoveEmptyEntries)
+                            ip = Trim(titleSplit(1).Split(":"c)(1))
+                        End Using
+                    End Using
+                End Using
+            Catch ex As Exception
+                ' The address is only passed on with the order, which goes ahead without it.
+                modError.HandleError(ex.Message, 0, "SMSOrder.GetIP()", 0, False)
+            End Try
 
             ' Country code plus mobile number without spaces, e.g. "47" and "912 34 567" give
             ' "4791234567". Load selects the only country, so SelectedItem is set here.
-            Dim SMSSender As String = CStr(CType(cboCountry.SelectedItem, Guestbook.Types.ValueDescriptionPair).Value & txtMobile.Text.Replace(" ", ""))
+            Dim SMSSender As String = CStr(CType(cboCountry.SelectedItem, Guestbook.Types.ValueDescriptionPair).Value & System.Text.RegularExpressions.Regex.Replace(txtMobile.Text.Replace(" ", ""), "^\+47", ""))
             Dim strerr As String = lanbetecSMSClass.OrderSMS(txtCompany.Text, txtOrgNo.Text, txtAddress.Text, txtAddress2.Text, txtMail.Text, _
                                                         txtPostCode.Text, txtPost.Text, txtSignature.Text, SMSSender, txtPassword.Text, ip, intCID, strPassword)
             ' An empty string means the order went through; any other text is the error message to
