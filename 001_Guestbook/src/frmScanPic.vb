@@ -6,6 +6,7 @@ Public Class frmScanPic
     Private Sub lbCam_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbCam.SelectedIndexChanged
         ' Device takes the list position, so lbCam must stay in the same order as CamList, as
         ' filled in Load.
+        pic.ClosePreviewWindow()
         pic.Device = lbCam.SelectedIndex
         ' The preview draws into pbVisitor through its window handle, sized to the box.
         If (Not pic.OpenPreviewWindow(pbVisitor.Height, pbVisitor.Width, pbVisitor.Handle.ToInt32)) Then
@@ -30,6 +31,7 @@ Public Class frmScanPic
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Try
+            pic.ClosePreviewWindow()
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
