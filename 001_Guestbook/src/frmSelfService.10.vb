@@ -276,9 +276,9 @@ Partial Public Class frmSelfService
                         ' Value3 for index 3, so Entry must expose Value1 to Value16.
                         Dim prop = bind.Item(en, "Value" & f.StoreIndex)
 
-                        ' Only the first info field is considered; if it is empty, the prelist
+                        ' Empty info fields are skipped; if all are empty, the prelist
                         ' message is used instead.
-                        If CStr(prop.Current) = "" Then Exit For
+                        If CStr(prop.Current) = "" Then Continue For
 
                         added = True
                         infomessage = Tools.MakeMessage(CStr(prop.Current), en)
