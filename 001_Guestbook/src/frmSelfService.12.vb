@@ -64,7 +64,7 @@ Partial Public Class frmSelfService
                     ' letter, so the list view's type-ahead can match the full prefix. SendKeys
                     ' treats + ^ % ~ and braces as special, so button text with those characters
                     ' would not arrive as typed.
-                    SendKeys.Send(searchString)
+                    SendKeys.SendWait(searchString)
                     ' SelectedItems.Item(0) throws when the typed text selected nothing, and that
                     ' exception is what sends control to the rollback below.
                     CoolChoice1.lvChoice.SelectedItems.Item(0).EnsureVisible()
@@ -104,7 +104,7 @@ Partial Public Class frmSelfService
                 Try
                     CoolSearchList1.lvSearch.Focus()
                     CoolSearchList1.lvSearch.Select()
-                    SendKeys.Send(searchString)
+                    SendKeys.SendWait(searchString)
                     CoolSearchList1.lvSearch.SelectedItems.Item(0).EnsureVisible()
                 Catch
                     'Nothing matched, then rollback the search string to the last character
