@@ -177,7 +177,9 @@ Partial Public Class frmSelfService
                     sql.Connection = DataAccess.ConnectionManager.GetConnection
                     affectedRows = sql.ExecuteNonQuery
                 Catch ex As SqlClient.SqlException
+                    HandleError(ex.Message, 0, "frmSelfService:tmrCheckOutTimer_Timer()", 0, False)
                 Catch ex As Exception
+                    HandleError(ex.Message, 0, "frmSelfService:tmrCheckOutTimer_Timer()", 0, False)
                 Finally
                     sql.Connection.Close()
                     sql.Dispose()
@@ -205,7 +207,9 @@ Partial Public Class frmSelfService
                         sql.Connection = DataAccess.ConnectionManager.GetConnection
                         affectedRows = sql.ExecuteNonQuery
                     Catch ex As SqlClient.SqlException
+                        HandleError(ex.Message, 0, "frmSelfService:tmrCheckOutTimer_Timer()", 0, False)
                     Catch ex As Exception
+                        HandleError(ex.Message, 0, "frmSelfService:tmrCheckOutTimer_Timer()", 0, False)
                     Finally
                         sql.Connection.Close()
                         sql.Dispose()
