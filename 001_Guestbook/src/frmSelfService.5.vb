@@ -242,25 +242,27 @@ Partial Public Class frmSelfService
                         Case 4
                             CoolTopPictureBox.SizeMode = PictureBoxSizeMode.Zoom
                         Case 5
-                            Me.BackgroundImage = Image.FromFile(sFilepath)
+                            SetBackgroundImage(Image.FromFile(sFilepath))
                     End Select
                     If iSizeMode <> 5 Then
-                        Me.BackgroundImage = Nothing
+                        SetBackgroundImage(Nothing)
                         CoolTopPictureBox.Visible = True
+                        Dim oOldImage As Image = CoolTopPictureBox.Image
                         CoolTopPictureBox.Image = Image.FromFile(sFilepath)
+                        If oOldImage IsNot Nothing Then oOldImage.Dispose()
                         CoolTopPictureBox.Refresh()
                         lblWelcomeText.Visible = False
                         lblInstructionText.Visible = False
                     End If
                 Else
                     'no image->use colors and label texts
-                    Me.BackgroundImage = Nothing
+                    SetBackgroundImage(Nothing)
                     lblWelcomeText.Visible = True
                     lblInstructionText.Visible = True
                     CoolTopPictureBox.Visible = False
                 End If
             Else
-                Me.BackgroundImage = Nothing
+                SetBackgroundImage(Nothing)
                 hbbBottom.BackColor = DarkColor
                 Me.BackColor = MidColor
                 pnlTop.BackColor = DarkColor
@@ -281,6 +283,12 @@ Partial Public Class frmSelfService
             HandleError(ex.Message, 0, "frmSelfService.UseImage()", 1, False)
             DisplayMessage(ex.Message, True, False, IIf(globalsettings.SelfServiceMessageLength > 0, globalsettings.SelfServiceMessageLength, 5))
         End Try
+    End Sub
+
+    Private Sub SetBackgroundImage(ByVal oImage As Image)
+        Dim oOld As Image = Me.BackgroundImage
+        Me.BackgroundImage = oImage
+        If oOld IsNot Nothing AndAlso oOld IsNot oImage Then oOld.Dispose()
     End Sub
 
     Private Sub frmSelfService_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
@@ -349,7 +357,7 @@ Partial Public Class frmSelfService
     Private Sub frmSelvbetjening_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'check resolution
-            If My.Computer.Screen.Bounds.Height < 768 And My.Computer.Screen.Bounds.Width < 1024 Then
+            If My.Computer.Screen.Bounds.Height < 768 OrElse My.Computer.Screen.Bounds.Width < 1024 Then
                 MsgBox(My.Resources.MSG_SELF_RESOLUTION, MsgBoxStyle.Critical, Nothing)
                 ' Each failed check closes the form and skips the rest of Load.
                 AllowedClosedown = True
@@ -469,7 +477,7 @@ Partial Public Class frmSelfService
             btnEvacuate.Top = hbbBottom.Top - btnEvacuate.Height - 5
 
             CoolNDA1.Top = pnlTop.Height + 5
-            CoolNDA1.Height = My.Computer.Screen.Bounds.Height - (hbbBottom.Top + 10)
+            CoolNDA1.Height = hbbBottom.Top - (pnlTop.Height + 10)
 
         ElseIf My.Settings.KeyboardTABTIP Then
 
