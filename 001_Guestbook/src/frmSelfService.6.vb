@@ -84,11 +84,9 @@ Partial Public Class frmSelfService
 					If CoolScannedImage1.pbVisitor.Image IsNot Nothing Then
 						CoolScannedImage1_Finished()
 					Else
-						ThreadRX = New Thread(AddressOf CaptureClick)
-						ThreadRX.Start()
-						' Join makes this handler wait until the scan finishes, so the form takes
-						' no input meanwhile.
-						ThreadRX.Join()
+						' The scan runs on the UI thread, so this handler waits until it finishes
+						' and the form takes no input meanwhile.
+						CaptureClick()
 					End If
 				Else
 					CoolScannedImage1_Finished()
@@ -143,9 +141,7 @@ Partial Public Class frmSelfService
 					If CoolScannedImage1.pbVisitor.Image IsNot Nothing Then
 						CoolScannedImage1_Finished()
 					Else
-						ThreadRX = New Thread(AddressOf CaptureClick)
-						ThreadRX.Start()
-						ThreadRX.Join()
+						CaptureClick()
 					End If
 				Else
 					CoolScannedImage1_Finished()
