@@ -66,7 +66,7 @@ Partial Public Class frmSelfService
                     For Each tempButton In ButtonDAC.GetButtons
                         If hgbButton.Name = tempButton.Id Then
                             tempButton.ButtonText = ButtonDAC.GetButtonText(tempButton.Id)
-                            hgbButton.Text = PMSG(tempButton.ButtonText.FirstOrDefault(Function(p) p.LanguageId = _currentLanguageId).Text, "")
+                            hgbButton.Text = PMSG(If(tempButton.ButtonText.Where(Function(p) p.LanguageId = _currentLanguageId).Select(Function(p) p.Text).FirstOrDefault(), ""), "")
 
                         End If
                     Next
@@ -110,7 +110,7 @@ Partial Public Class frmSelfService
             End If
 
             'Check if top < pnlTop.Height
-            If panelTop < pnlTop.Height Then
+            If panelTop < pnlTop.Height AndAlso panelHeight > 360 Then
                 ' The shrink grows with each retry: -5, then -10, and so on. A bottom-band retry
                 ' uses 3 times the same shared counter.
                 numberOfSizeChanges += 1
@@ -119,7 +119,7 @@ Partial Public Class frmSelfService
             End If
 
             'Check if the panel is covered by the bottom band
-            If panelHeight + panelTop > hbbBottom.Top Then
+            If panelHeight + panelTop > hbbBottom.Top AndAlso panelHeight > 360 Then
                 numberOfSizeChanges += 1
                 DisplayRegistrationPaths(-3 * numberOfSizeChanges)
                 Exit Sub
@@ -158,7 +158,7 @@ Partial Public Class frmSelfService
             tlabel.AutoSize = True
             temppanel.Controls.Add(tlabel)
 
-            panelTop = CType((temppanel.Height / 2) - (rows * (86 + sizematters) / 2) + 20, Integer)
+            panelTop = CType((temppanel.Height / 2) - (rows * (186 + sizematters) / 2) + 20, Integer)
             ' Left edge of the grid, so the button columns are centred in the panel. Each row
             ' wraps back to this value.
             rest = CInt(temppanel.Width / 2 - (((252 + sizematters) * columns) / 2))
@@ -186,7 +186,7 @@ Partial Public Class frmSelfService
                 newButton.Location = New Point(12 + panelLeft, 9 + panelTop)
                 newButton.Name = tempButton.Id
                 newButton.Font = New Font(newButton.Font.FontFamily.Name, 16)
-                newButton.Text = PMSG(tempButton.ButtonText.FirstOrDefault(Function(p) p.LanguageId = _currentLanguageId).Text, "")
+                newButton.Text = PMSG(If(tempButton.ButtonText.Where(Function(p) p.LanguageId = _currentLanguageId).Select(Function(p) p.Text).FirstOrDefault(), ""), "")
                 newButton.SelectedColor1 = DarkColor
                 newButton.SelectedColor2 = DarkColor
                 newButton.SelectedHoverColor1 = DarkColor
@@ -293,7 +293,7 @@ Partial Public Class frmSelfService
                     panelLeft = CInt((pnlMain.Width / 2) - (panelWidth / 2))
                 End If
                 'Check if top < pnlTop.Height
-                If panelTop < pnlTop.Height Then
+                If panelTop < pnlTop.Height AndAlso panelHeight > 260 Then
                     ' This shares numberOfSizeChanges with the path selector, so earlier retries
                     ' there make the first shrink here larger.
                     numberOfSizeChanges += 1
@@ -302,7 +302,7 @@ Partial Public Class frmSelfService
                 End If
 
                 'Check if the panel is covered by the bottom band
-                If panelHeight + panelTop > hbbBottom.Top Then
+                If panelHeight + panelTop > hbbBottom.Top AndAlso panelHeight > 260 Then
                     numberOfSizeChanges += 1
                     DisplayCompanySelector(-3 * numberOfSizeChanges)
                     Exit Sub
