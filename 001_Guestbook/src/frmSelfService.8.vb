@@ -36,10 +36,11 @@ Partial Public Class frmSelfService
                     For Each item As Types.Button In ButtonDAC.GetButtons
                         If obj.Name = item.Id Then
                             item.ButtonText = ButtonDAC.GetButtonText(item.Id)
-                            ' Each path button is matched to its stored button by Name = Id. That
-                            ' stored button needs a text for the current language, because
-                            ' FirstOrDefault yields Nothing otherwise.
-                            obj.Text = PMSG(item.ButtonText.FirstOrDefault(Function(x) x.LanguageId = CurrentLanguage).Text, "")
+                            ' Each path button is matched to its stored button by Name = Id. A
+                            ' stored button without a text for the current language keeps its
+                            ' current text, because FirstOrDefault yields Nothing for it.
+                            Dim btnText = item.ButtonText.FirstOrDefault(Function(x) x.LanguageId = CurrentLanguage)
+                            If btnText IsNot Nothing Then obj.Text = PMSG(btnText.Text, "")
                         End If
                     Next
                 End If
