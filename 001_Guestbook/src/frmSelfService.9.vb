@@ -89,7 +89,7 @@ Partial Public Class frmSelfService
                 End If
             End If
         Else
-            If colCompanies.Count > 0 Then
+            If colCompanies.Count > 0 AndAlso sSelectedCompany <> "" Then
                 Dim comp As Company = colCompanies.Item(sSelectedCompany)
                 If fp.IsEmployee Then
                     If comp.EmployeePath = "" Then
