@@ -23,6 +23,7 @@ Public Class labelPrintDocument
   Private TextHeight As Single
   Private m_Entry As Types.Entry
   Private m_Guest As Proxy.Types.GuestNetHP
+  Private m_LoadedImage As Bitmap
 
 
   Public Property PrintFont() As Font
@@ -219,6 +220,7 @@ Public Class labelPrintDocument
     Dim drawingCanvas As RectangleF
     Dim grfx As Graphics
     Dim ImageHeight As Single
+    Dim previousImage As Bitmap = ImageToPrint
     ' VisibleClipBounds of the page graphics gives the printable area that all positions are
     ' laid out in, and it measures text (Mono has no PrinterSettings.CreateMeasurementGraphics).
     grfx = e.Graphics ' measure the canvas 
@@ -238,24 +240,24 @@ Public Class labelPrintDocument
 
             If ImageToPrint Is Nothing Then
               If File.Exists(Entry.VisitCompany.LogoLabel) Then
-                ImageToPrint = Bitmap.FromFile(Entry.VisitCompany.LogoLabel)
+                ImageToPrint = LoadImageFile(Entry.VisitCompany.LogoLabel)
               ElseIf File.Exists(lbls(index).ImagePath) Then
-                ImageToPrint = Bitmap.FromFile(lbls(index).ImagePath)
+                ImageToPrint = LoadImageFile(lbls(index).ImagePath)
               End If
             End If
           Else
             If File.Exists(Entry.VisitCompany.LogoLabel) Then
-              ImageToPrint = Bitmap.FromFile(Entry.VisitCompany.LogoLabel)
+              ImageToPrint = LoadImageFile(Entry.VisitCompany.LogoLabel)
             ElseIf File.Exists(lbls(index).ImagePath) Then
-              ImageToPrint = Bitmap.FromFile(lbls(index).ImagePath)
+              ImageToPrint = LoadImageFile(lbls(index).ImagePath)
             End If
 
           End If
         ElseIf index = 1 Then 'parking label
           If File.Exists(Entry.VisitCompany.LogoParking) Then
-            ImageToPrint = Bitmap.FromFile(Entry.VisitCompany.LogoParking)
+            ImageToPrint = LoadImageFile(Entry.VisitCompany.LogoParking)
           ElseIf File.Exists(lbls(index).ImagePath) Then
-            ImageToPrint = Bitmap.FromFile(lbls(index).ImagePath)
+            ImageToPrint = LoadImageFile(lbls(index).ImagePath)
           End If
         End If
       End If
@@ -264,6 +266,10 @@ Public Class labelPrintDocument
       ' takes the text-only layout.
       ImageToPrint = Nothing
     End Try
+    If Not ImageToPrint Is previousImage Then
+      If Not previousImage Is Nothing AndAlso previousImage Is m_LoadedImage Then previousImage.Dispose()
+      m_LoadedImage = ImageToPrint
+    End If
 
     e.Graphics.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.AntiAlias
     grfx.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.AntiAlias
@@ -731,7 +737,8 @@ Public Class labelPrintDocument
                       Dim iy As Integer = BarcodeRectangle.Top
 
                       Dim bp As New System.Drawing.Pen(System.Drawing.Color.Black, rec.Barcode.Width)
-                      Dim br As Size = TextRenderer.MeasureText(Replace(Replace(fc.ToString, "%", ""), "*", ""), New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Pixel))
+                      Dim labelFont As New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Pixel)
+                      Dim br As Size = TextRenderer.MeasureText(Replace(Replace(fc.ToString, "%", ""), "*", ""), labelFont)
                       ' Each '1' is a bar Barcode.Width wide and each '0' a gap of the same
                       ' width; other characters are skipped. E.g. 100 modules at width 2 span
                       ' 200 units.
@@ -748,7 +755,7 @@ Public Class labelPrintDocument
                       If rec.Prefix Then
                         ' ix has advanced to the right end of the bars, so the caption is
                         ' centred under them.
-                        e.Graphics.DrawString(Replace(Replace(fc.ToString, "%", ""), "*", ""), New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Pixel), Brushes.Black, BarcodeRectangle.Left + (ix - BarcodeRectangle.Left) \ 2 - (br.Width \ 2), iy + rec.Barcode.Height)
+                        e.Graphics.DrawString(Replace(Replace(fc.ToString, "%", ""), "*", ""), labelFont, Brushes.Black, BarcodeRectangle.Left + (ix - BarcodeRectangle.Left) \ 2 - (br.Width \ 2), iy + rec.Barcode.Height)
                       End If
                       ' The caption's height is reserved even when no caption is drawn, since br
                       ' is measured regardless of Prefix.
@@ -757,6 +764,7 @@ Public Class labelPrintDocument
                       returnimage.Dispose()
                       bp.Dispose()
                       lbarcode.Dispose()
+                      labelFont.Dispose()
                     End If
 
                   End If
@@ -775,6 +783,7 @@ Public Class labelPrintDocument
             BarcodeRectangle = New RectangleF(leftStart, Y, iWidth, iHeight)
 
             iHeightPrinted = printText(fc.ToString, sfont, BarcodeRectangle, e)
+            sfont.Dispose()
 
             Y += iHeightPrinted
 
@@ -854,6 +863,7 @@ Public Class labelPrintDocument
                         ' 188); the no-button frame below uses 2 where this uses 8, giving (8,
                         ' 8, 282, 182).
                         gfx.DrawRectangle(mypen, New Rectangle(leftStart - 2, topStart - 8, iWidth - (2 * leftStart) + 2, iHeight - (2 * topStart) + 8))
+                        mypen.Dispose()
                       Case 2 ' line 
                         gfx.DrawLine(Pens.Black, leftStart, Y, iWidth, Y)
                         Y += 4  'by being in a box, the line is bottomline of the box. The image doesnt include margin so move y down with 4
@@ -875,6 +885,7 @@ Public Class labelPrintDocument
                       Case 1 ' box
                         mypen = New Pen(Color.Black, 5)
                         gfx.DrawRectangle(mypen, New Rectangle(leftStart - 2, topStart - 2, iWidth - (2 * leftStart) + 2, iHeight - (2 * topStart) + 2))
+                        mypen.Dispose()
                       Case 2 ' line 
                         gfx.DrawLine(Pens.Black, leftStart, Y, iWidth, Y)
                         Y += 4  'by being in a box, the line is bottomline of the box. The image doesnt include margin so move y down with 4
@@ -952,9 +963,10 @@ Public Class labelPrintDocument
       BarcodeVerticalText = New BarcodeLib.Barcode()
       Dim imgVerticalText As Image
       Dim lBarcodeLabelSize As Size
+      Dim labelFont As New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Pixel)
       If l.Prefix Then 'show the label if wanted 
         BarcodeVerticalText.IncludeLabel = True
-        lBarcodeLabelSize = TextRenderer.MeasureText(Replace(Replace(fc.ToString, "%", ""), "*", ""), New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Pixel)) 'measure the text that is wanted by to position the text correctly
+        lBarcodeLabelSize = TextRenderer.MeasureText(Replace(Replace(fc.ToString, "%", ""), "*", ""), labelFont) 'measure the text that is wanted by to position the text correctly
       Else
         BarcodeVerticalText.IncludeLabel = False
         lBarcodeLabelSize = New Size(0, 0)
@@ -988,12 +1000,13 @@ Public Class labelPrintDocument
       If l.Prefix Then
         ' The caption runs vertically in that strip; iy \ 2 + Top \ 2 is the midpoint of the bar
         ' run, less half the caption length to centre it.
-        e.Graphics.DrawString(Replace(Replace(fc.ToString, "%", ""), "*", ""), New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Pixel), Brushes.Black, BarcodeRectangle.Left, iy \ 2 + BarcodeRectangle.Top \ 2 - lBarcodeLabelSize.Width \ 2, New StringFormat(StringFormatFlags.DirectionVertical))
+        e.Graphics.DrawString(Replace(Replace(fc.ToString, "%", ""), "*", ""), labelFont, Brushes.Black, BarcodeRectangle.Left, iy \ 2 + BarcodeRectangle.Top \ 2 - lBarcodeLabelSize.Width \ 2, New StringFormat(StringFormatFlags.DirectionVertical))
       End If
 
       imgVerticalText.Dispose()
       bp.Dispose()
       BarcodeVerticalText.Dispose()
+      labelFont.Dispose()
     Catch ex As Exception
       Throw
     End Try
@@ -1004,6 +1017,20 @@ Public Class labelPrintDocument
   ''' Substring(0, -1) throws and the whole string comes back trimmed; Nothing also lands in the
   ''' catch, and Trim turns it into an empty string.
   ''' </summary>
+  Private Function LoadImageFile(ByVal path As String) As Bitmap
+    Using img As Image = Image.FromFile(path)
+      Return New Bitmap(img)
+    End Using
+  End Function
+
+  Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+    If disposing AndAlso Not m_LoadedImage Is Nothing Then
+      m_LoadedImage.Dispose()
+      m_LoadedImage = Nothing
+    End If
+    MyBase.Dispose(disposing)
+  End Sub
+
   Private Function RemoveParanteesedText(ByVal str As String)
     Try
       Return Trim(str.Substring(0, str.IndexOf("(")))
