@@ -93,6 +93,7 @@ Module modAppTools
                                 MsgBox(PMSG(My.Resources.ERR_EVACUATION_PRINTER, pd.PrinterSettings.PrinterName), MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1)
                             End If
                         End If
+                        pdlg.Dispose()
                     Else
                         If pd.PrinterSettings.IsValid Then
                             pd.Print()
@@ -113,6 +114,7 @@ Module modAppTools
                                 MsgBox(PMSG(My.Resources.ERR_EVACUATION_PRINTER, pd.PrinterSettings.PrinterName), MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1)
                             End If
                         End If
+                        pdlg.Dispose()
                     Else
                         If pd.PrinterSettings.IsValid Then
                             pd.Print()
@@ -201,6 +203,7 @@ Module modAppTools
                         Dim vdlg As New PrintPreviewDialog
                         vdlg.Document = pdVisitorLabel
                         Dim retVal As System.Windows.Forms.DialogResult = vdlg.ShowDialog
+                        vdlg.Dispose()
                         ' A visitor label prints after a preview closed with OK or Yes. The
                         ' parking label below prints only after OK.
                         If retVal = DialogResult.OK Or retVal = DialogResult.Yes Then
@@ -233,6 +236,7 @@ Module modAppTools
                         If cdlg.ShowDialog = DialogResult.OK Then
                             pdParkingLabel.Print()
                         End If
+                        cdlg.Dispose()
                     Else
                         pdParkingLabel.Print()
                     End If
@@ -301,6 +305,7 @@ Module modAppTools
                     Dim vdlg As New PrintPreviewDialog
                     vdlg.Document = pdGuestnetLabel
                     Dim retVal As System.Windows.Forms.DialogResult = vdlg.ShowDialog
+                    vdlg.Dispose()
                     If retVal = DialogResult.OK Or retVal = DialogResult.Yes Then
                         pdGuestnetLabel.Print()
                     Else
@@ -910,9 +915,8 @@ Module modAppTools
                     Dim ds As New System.Data.DataSet
 
                     ds = CreatePrintableDS(dg, theEntries, bSelected)
-                    ' The path is passed on unchanged. The FileInfo built above is not used to
-                    ' write the file.
-                    Return SaveToExcel(ds, sFilepath)
+                    ' The extended path built above is used to write the file.
+                    Return SaveToExcel(ds, FI.FullName)
 
                 Case ".xlsx"
 
@@ -1292,7 +1296,7 @@ Module modAppTools
             End If
 
             ' As in the grid overload, an empty extension or ".xlsx" goes through
-            ' CreatePrintableDS and the DataSet writer. bSelected is passed on to it unchanged.
+            ' CreatePrintableDS and the DataSet writer, which is always asked for all entries.
             Select Case FI.Extension
                 Case ""
 
@@ -1300,13 +1304,13 @@ Module modAppTools
                     FI = New IO.FileInfo(sFilepath + ".xlsx")
                     Dim ds As New System.Data.DataSet
 
-                    ds = CreatePrintableDS(Nothing, theEntries, bSelected)
+                    ds = CreatePrintableDS(Nothing, theEntries, False)
                     Return SaveToExcel(ds, sFilepath)
 
                 Case ".xlsx"
 
                     Dim ds2010 As New System.Data.DataSet
-                    ds2010 = CreatePrintableDS(Nothing, theEntries, bSelected)
+                    ds2010 = CreatePrintableDS(Nothing, theEntries, False)
                     Return SaveToExcel(ds2010, sFilepath)
                     'Exit writing the file to Excel 2003 and use Excel 2010 methods.
 
@@ -1545,18 +1549,17 @@ Module modAppTools
                 sDate = Mid(sDate, 1, 2) & "/" & Mid(sDate, 3, 2) & "/" & Mid(sDate, 5, 4)
             End If
 
-            ' Only when the parsed time is not midnight is a time part built. ParseExact with
-            ' "HH:mm" accepts a string that is exactly hours and minutes and nothing else. Any
-            ' other input carrying a time throws here and ends in the Catch.
+            ' Only when the parsed time is not midnight is a time part built, formatted as hours
+            ' and minutes.
             If TimeValue(DateTime.Parse(sDate, info)) <> "00:00:00" Then
-                sT = " " & DateTime.ParseExact(sDate, "HH:mm", info)
+                sT = " " & DateTime.Parse(sDate, info).ToString("HH:mm", info)
             Else
                 sT = ""
             End If
             If DateTime.Parse(sDate, info).Year = Year(Now) Then
-                sD = DateTime.Parse(sDate, info)
+                sD = DateTime.Parse(sDate, info).Date
             Else
-                sD = DateTime.Parse(sDate, info)
+                sD = DateTime.Parse(sDate, info).Date
             End If
 
             ' bDateOnly is checked first, so if both flags are set, only the date is returned.
