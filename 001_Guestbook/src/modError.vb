@@ -42,21 +42,22 @@ Module modError
             Dim byLineWithNewLine() As Byte
             ' Append mode adds to the end of the file. The file is opened and closed on every
             ' call, so each entry is written as soon as it is logged.
-            Dim str As FileStream = File.Open(fileref, FileMode.Append)
+            Using str As FileStream = File.Open(fileref, FileMode.Append)
 
             ' These colours match the legend that WriteEmptyPage writes at the top of the log.
             Select Case importance
                 Case 1
-                    byLineWithNewLine = TorriVio.Convert.StringToByteArray("<font color=""#CC9900""><b>&sect; </b></font>" & msg & "<BR>", System.Text.Encoding.UTF8)
+                    byLineWithNewLine = TorriVio.Convert.StringToByteArray("<font color=""#CC9900""><b>&sect; </b></font>" & msg & "<BR>", System.Text.Encoding.GetEncoding(1252))
                 Case 2
-                    byLineWithNewLine = TorriVio.Convert.StringToByteArray("<font color=""#FF0000""><b>&sect; </b></font>" & msg & "<BR>", System.Text.Encoding.UTF8)
+                    byLineWithNewLine = TorriVio.Convert.StringToByteArray("<font color=""#FF0000""><b>&sect; </b></font>" & msg & "<BR>", System.Text.Encoding.GetEncoding(1252))
                 Case Else
-                    byLineWithNewLine = TorriVio.Convert.StringToByteArray("<font color=""#CCCCCC""><b>&sect; </b></font>" & msg & "<BR>", System.Text.Encoding.UTF8)
+                    byLineWithNewLine = TorriVio.Convert.StringToByteArray("<font color=""#CCCCCC""><b>&sect; </b></font>" & msg & "<BR>", System.Text.Encoding.GetEncoding(1252))
             End Select
 
 
             str.Write(byLineWithNewLine, 0, byLineWithNewLine.Length)
             str.Close()
+            End Using
 
         Catch ex As Exception
 
