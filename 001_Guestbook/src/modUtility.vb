@@ -44,7 +44,12 @@ Module modUtility
                 Return ""
             Else
                 ' Letter keys have codes 65-90, so letters come back upper case; digit keys 48-57
-                ' give "0"-"9".
+                ' and number-pad digits give "0"-"9". Arrow keys give nothing.
+                If e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9 Then
+                    Return Chr(48 + CInt(e.KeyCode - Keys.NumPad0))
+                ElseIf e.KeyCode >= Keys.Left AndAlso e.KeyCode <= Keys.Down Then
+                    Return ""
+                End If
                 Return Chr(e.KeyCode)
             End If
         Catch ex As Exception
