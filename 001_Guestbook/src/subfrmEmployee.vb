@@ -275,9 +275,9 @@ Public Class subfrmEmployee
         ListDataGridView.Font = New Font("MS Sans Serif", 8, FontStyle.Regular)
         My.Settings.EmployeeListFontSize = ListDataGridView.Font.Size
         If TabControl1.SelectedTab.Name = "TabPage1" Then
-            ' Index 0 is the all-companies entry. Only index 2 and up reload filtered by company;
-            ' index 0 and 1 reload with the search-tab criteria.
-            If cboCompanySelection.SelectedIndex > 1 Then
+            ' Index 0 is the all-companies entry. Index 1 and up reload filtered by company;
+            ' index 0 reloads with the search-tab criteria.
+            If cboCompanySelection.SelectedIndex > 0 Then
                 LoadEmployees(True)
             Else
                 LoadEmployees(False)
@@ -291,7 +291,7 @@ Public Class subfrmEmployee
         ListDataGridView.Font = New Font("MS Sans Serif", 10, FontStyle.Regular)
         My.Settings.EmployeeListFontSize = ListDataGridView.Font.Size
         If TabControl1.SelectedTab.Name = "TabPage1" Then
-            If cboCompanySelection.SelectedIndex > 1 Then
+            If cboCompanySelection.SelectedIndex > 0 Then
                 LoadEmployees(True)
             Else
                 LoadEmployees(False)
@@ -305,7 +305,7 @@ Public Class subfrmEmployee
         ListDataGridView.Font = New Font("MS Sans Serif", 12, FontStyle.Regular)
         My.Settings.EmployeeListFontSize = ListDataGridView.Font.Size
         If TabControl1.SelectedTab.Name = "TabPage1" Then
-            If cboCompanySelection.SelectedIndex > 1 Then
+            If cboCompanySelection.SelectedIndex > 0 Then
                 LoadEmployees(True)
             Else
                 LoadEmployees(False)
@@ -319,7 +319,7 @@ Public Class subfrmEmployee
         ListDataGridView.Font = New Font("MS Sans Serif", 14, FontStyle.Regular)
         My.Settings.EmployeeListFontSize = ListDataGridView.Font.Size
         If TabControl1.SelectedTab.Name = "TabPage1" Then
-            If cboCompanySelection.SelectedIndex > 1 Then
+            If cboCompanySelection.SelectedIndex > 0 Then
                 LoadEmployees(True)
             Else
                 LoadEmployees(False)
@@ -342,14 +342,12 @@ Public Class subfrmEmployee
 						' SelectedRows order. Trim removes the newlines left at either end.
 						res.Insert(0, Environment.NewLine)
 					End If
-					' dr.Index is used as an index into eList, so eList must be in the same order
-					' as the grid rows.
-					res.Insert(0, eList(dr.Index).ToString)
+					' The text is built from the grid row's own data, so it follows the grid's
+					' order and edits.
+					Dim oRowEmployee As New Employee
+					oBinder.SetValues(oRowEmployee, CType(dr.DataBoundItem, DataRowView).Row, False)
+					res.Insert(0, oRowEmployee.ToString)
 					iCount = CShort(iCount + 1)
-					If iCount <> ListDataGridView.SelectedRows.Count - 1 Then
-						' Not in end of new added
-						res.Insert(0, Environment.NewLine)
-					End If
 				End If
 			Next
 
@@ -372,8 +370,8 @@ Public Class subfrmEmployee
 #Region " Private subs/functions "
 
 	Private Sub LoadCBO()
-		' Both company combos bind this same list in the form's BindingContext, so they share one
-		' position. Changing one moves the other.
+		' Each company combo binds its own copy of this list in the form's BindingContext, so they
+		' keep separate positions.
 		Dim cboCompaniesEnrtries As New ArrayList
 		' The empty value stands for all companies, and MakeSearch and btnNew treat "" as no
 		' company.
@@ -389,7 +387,7 @@ Public Class subfrmEmployee
 		cboCompany.DisplayMember = "Description"
 		cboCompany.ValueMember = "Value"
 
-		cboCompanySelection.DataSource = cboCompaniesEnrtries
+		cboCompanySelection.DataSource = New ArrayList(cboCompaniesEnrtries)
 		cboCompanySelection.DisplayMember = "Description"
 		cboCompanySelection.ValueMember = "Value"
 
@@ -454,8 +452,8 @@ Public Class subfrmEmployee
 
 		oTable = dsEmployees.Tables(0)
 
-		' The grid shows the DataSet while the clipboard export reads eList. Both come from the
-		' same search and must match row for row.
+		' The grid shows the DataSet while eList holds the same search as a list. Both come from
+		' the same search.
 		eList = Guestbook.DataAccess.EmployeeDAC.GetList(sSql)
 
 		If ListDataGridView.DataSource Is Nothing Then
