@@ -412,7 +412,7 @@ Partial Public Class subfrmLog
                 optFontSize4.Checked = True
         End Select
 
-        ' The grid is kept from redrawing until LockWindowUpdate(0) near the end of the Try block.
+        ' The grid is kept from redrawing until LockWindowUpdate(0) in the Try block or its Finally.
         Call Tools.LockWindow(ListDataGridView.Handle)
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         ' The selection is remembered as row index mapped to visit Id, because the new table
@@ -563,7 +563,8 @@ Partial Public Class subfrmLog
         Finally
             ' The connection is closed in Finally so it is released on success and on both error
             ' paths.
-            cmd.Connection.Close()
+            Call LockWindowUpdate(0)
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
 
