@@ -148,7 +148,7 @@ Partial Public Class subfrmLog
                 End If
             Else
                 SearchDataGridView.Rows.Clear()
-                MsgBox(PMSG(My.Resources.ERR_DB_LOG_LOADSEARCHERROR, "") & Environment.NewLine & logH.LastError)
+                MsgBox(PMSG(My.Resources.ERR_DB_LOG_LOADSEARCHERROR, "") & Environment.NewLine & DataAccess.SearchDAC.LastError)
             End If
         Catch ex As Exception
             HandleError(ex.Message, 0, "subfrmLog:ReloadDefaults()", 0, False)
