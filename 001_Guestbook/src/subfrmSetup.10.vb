@@ -152,7 +152,11 @@ Partial Public Class subfrmSetup
     ''' </summary>
     Private Sub txtParkImage_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtParkImage.Validated
         If System.IO.File.Exists(txtParkImage.Text) Then
-            pbParkLogo.Load(txtParkImage.Text)
+            Try
+                pbParkLogo.Load(txtParkImage.Text)
+            Catch ex As Exception
+                pbParkLogo.Image = Nothing
+            End Try
             pbParkLogo.Refresh()
         Else
             pbParkLogo.Image = Nothing
@@ -245,6 +249,7 @@ Partial Public Class subfrmSetup
             If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(1).Lines(0).Barcode = dlg.Barcode
             End If
+            dlg.Dispose()
         Else
             Dim fdlg As New FontDialog
             fdlg.Font = cboParkLabel1.Font
@@ -260,6 +265,7 @@ Partial Public Class subfrmSetup
             If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(1).Lines(1).Barcode = dlg.Barcode
             End If
+            dlg.Dispose()
         Else
             Dim fdlg As New FontDialog
             fdlg.Font = cboParkLabel2.Font
@@ -275,6 +281,7 @@ Partial Public Class subfrmSetup
             If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(1).Lines(2).Barcode = dlg.Barcode
             End If
+            dlg.Dispose()
         Else
             Dim fdlg As New FontDialog
             fdlg.Font = cboParkLabel3.Font
@@ -290,6 +297,7 @@ Partial Public Class subfrmSetup
             If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(1).Lines(3).Barcode = dlg.Barcode
             End If
+            dlg.Dispose()
         Else
             Dim fdlg As New FontDialog
             fdlg.Font = cboParkLabel4.Font
@@ -305,6 +313,7 @@ Partial Public Class subfrmSetup
             If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(1).Lines(4).Barcode = dlg.Barcode
             End If
+            dlg.Dispose()
         Else
             Dim fdlg As New FontDialog
             fdlg.Font = cboParkLabel5.Font
@@ -320,6 +329,7 @@ Partial Public Class subfrmSetup
             If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(1).Lines(5).Barcode = dlg.Barcode
             End If
+            dlg.Dispose()
         Else
             Dim fdlg As New FontDialog
             fdlg.Font = cboParkLabel6.Font
@@ -513,7 +523,13 @@ Partial Public Class subfrmSetup
     End Sub
     Private Sub ShowArrCountAndCurrent()
 
-        ActiveArrangementBindingSource.DataSource = Arrangement.GetActiveList
+        Dim wasLoading As Boolean = bLoadingArrangements
+        bLoadingArrangements = True
+        Try
+            ActiveArrangementBindingSource.DataSource = Arrangement.GetActiveList
+        Finally
+            bLoadingArrangements = wasLoading
+        End Try
         ' One entry of the active list is left out of the count. The selection handler below
         ' accepts an entry whose Id is Nothing without activating anything. Example: a list of 4
         ' shows 3.
@@ -562,6 +578,7 @@ Partial Public Class subfrmSetup
     Private Sub btnProxy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProxy.Click
         Dim prf As New frmProxy
         prf.ShowDialog()
+        prf.Dispose()
     End Sub
     ''' <summary>
     ''' Order a SMS.
