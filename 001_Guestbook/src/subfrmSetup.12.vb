@@ -99,6 +99,7 @@ Partial Public Class subfrmSetup
     End Sub
 
     Private Sub tsbDeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDeleteButton.Click
+        If ButtonBindingSource.Current Is Nothing Then Exit Sub
         _DeletedButtons.Add(CType(ButtonBindingSource.Current, Button).Id)
 
         ButtonBindingSource.RemoveCurrent()
@@ -130,7 +131,7 @@ Partial Public Class subfrmSetup
     End Sub
 
     Private Sub cboRegPath_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboRegPath.SelectedIndexChanged
-        If Not loading Then
+        If Not loading AndAlso ButtonBindingSource.Current IsNot Nothing Then
             CType(ButtonBindingSource.Current, Button).FieldMapping = CStr(cboRegPath.SelectedItem)
             ButtonBindingSource.EndEdit()
         End If
