@@ -220,7 +220,7 @@ Partial Public Class subfrmSetup
     If lk.NumOfCompanies <= CompanyBindingSource.Count Then
       tsbNewCompany.Enabled = False
     End If
-    If colCompanies.Count = 0 Then
+    If colCompanies.Count = 1 Then
       grpCompDetails.Enabled = True
       grpActiveDirectory.Enabled = True
       grpMagnet.Enabled = True
@@ -286,7 +286,7 @@ Partial Public Class subfrmSetup
       ' The extension check is case-sensitive, so a name ending in .XLSX is not created.
       If fi.Extension = ".xls" Or fi.Extension = ".xlsx" Then
         If Not fi.Exists Then
-          fi.Create()
+          fi.Create().Dispose()
         End If
       End If
       txtSaveEvacToExcel.Text = filename
@@ -456,6 +456,7 @@ Partial Public Class subfrmSetup
 
   Private Sub btnSaveAsTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveAsTemplate.Click
     Dim bolNew As Boolean = False
+    Dim ctMatch As Types.ColorTemplates = Nothing
     Try
       If txtTemplate.Text <> "" Then
         For Each ct As Types.ColorTemplates In lSelfColors
@@ -463,6 +464,7 @@ Partial Public Class subfrmSetup
             ' bolNew is True when a template with the typed name already exists. The name
             ' comparison is case-sensitive.
             bolNew = True
+            ctMatch = ct
             Exit For
           End If
         Next
@@ -485,10 +487,10 @@ Partial Public Class subfrmSetup
           ' With rbDefault checked, the panel colours are not copied into the current template
           ' before saving.
           If Not rbDefault.Checked Then
-            CType(ColorTemplatesBindingSource.Current, Types.ColorTemplates).ForeColor = pnlText.BackColor.ToArgb
-            CType(ColorTemplatesBindingSource.Current, Types.ColorTemplates).DarkColor = pnlDark.BackColor.ToArgb
-            CType(ColorTemplatesBindingSource.Current, Types.ColorTemplates).MidColor = pnlMid.BackColor.ToArgb
-            CType(ColorTemplatesBindingSource.Current, Types.ColorTemplates).LightColor = pnlLight.BackColor.ToArgb
+            ctMatch.ForeColor = pnlText.BackColor.ToArgb
+            ctMatch.DarkColor = pnlDark.BackColor.ToArgb
+            ctMatch.MidColor = pnlMid.BackColor.ToArgb
+            ctMatch.LightColor = pnlLight.BackColor.ToArgb
           End If
           SaveColors()
 
