@@ -136,7 +136,7 @@ Partial Public Class subfrmSetup
             Return False
         Finally
             ' The connection is closed on every path, including a failed read.
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -526,14 +526,16 @@ Partial Public Class subfrmSetup
         Try
             Dim ofd As New OpenFileDialog()
             ofd.Filter = My.Resources.STATIC_BROWSEFOR_IMAGE_EXT
-            ' The dialog result is not checked. On cancel FileName is empty, so the text box is
-            ' cleared and, because File.Exists is False, the preview is kept.
-            ofd.ShowDialog()
+            ' On cancel FileName is empty, so the text box is kept and, because File.Exists is
+            ' False, the preview is kept.
+            Dim result As DialogResult = ofd.ShowDialog()
             filename = ofd.FileName
-            txtCompanyLogoSelf.Text = filename
+            If result = DialogResult.OK Then txtCompanyLogoSelf.Text = filename
             If File.Exists(filename) Then
                 ' Image.FromFile keeps the file open for as long as the image exists.
+                Dim oldImage As Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             End If
         Catch exp As FileNotFoundException
@@ -550,7 +552,7 @@ Partial Public Class subfrmSetup
             MsgBox(exp.Message, MsgBoxStyle.Exclamation, exp.Source)
         Catch ex As Exception
             HandleError(ex.Message, 0, ex.Source, 0, False)
-            MsgBox(ex.InnerException.Message, MsgBoxStyle.Exclamation, ex.Source)
+            MsgBox(If(ex.InnerException IsNot Nothing, ex.InnerException.Message, ex.Message), MsgBoxStyle.Exclamation, ex.Source)
         Finally
             ' Validate in Finally pushes the text box value into its binding even after an error.
             Validate()
@@ -567,12 +569,14 @@ Partial Public Class subfrmSetup
     ''' </summary>
     Private Sub txtCompanyLogoSelf_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCompanyLogoSelf.LostFocus
         Try
+            Dim oldImage As Image = logoCompanyPictureBox.Image
             If System.IO.File.Exists(txtCompanyLogoSelf.Text) Then
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoSelf.Text)
                 logoCompanyPictureBox.Refresh()
             Else : logoCompanyPictureBox.Image = Nothing
                 logoCompanyPictureBox.Refresh()
             End If
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         Catch ex As Exception
             HandleError(ex.Message, 0, ex.Source, 0, False)
         Finally
