@@ -10,7 +10,9 @@ Partial Public Class subfrmSetup
         Try
             If (System.IO.File.Exists(txtCompanyLogoParking.Text)) Then
                 ' Image.FromFile keeps the file open for as long as the image is in use.
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoParking.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -45,7 +47,9 @@ Partial Public Class subfrmSetup
         ' Show the file open dialog.
         Dim saveFileDialog1 As New OpenFileDialog
         saveFileDialog1.Filter = My.Resources.STATIC_BROWSEFOR_IMAGE_EXT
-        saveFileDialog1.ShowDialog()
+        If saveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
         ' filename is a form-level field shared by several handlers. It is reset to empty once the
         ' handler finishes.
         filename = saveFileDialog1.FileName
@@ -69,7 +73,7 @@ Partial Public Class subfrmSetup
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Catch ex As System.Exception
             HandleError(ex.Message, 0, ex.Source, 0, False)
-            MsgBox(ex.InnerException.Message, MsgBoxStyle.Exclamation, ex.Source)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Finally
             Me.Validate()
         End Try
@@ -80,7 +84,9 @@ Partial Public Class subfrmSetup
         ' Show the file open dialog.
         Dim saveFileDialog1 As New OpenFileDialog
         saveFileDialog1.Filter = My.Resources.STATIC_BROWSEFOR_IMAGE_EXT
-        saveFileDialog1.ShowDialog()
+        If saveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
         filename = saveFileDialog1.FileName
         Try
             txtCompanyLogoLabel.Text = filename
@@ -102,7 +108,7 @@ Partial Public Class subfrmSetup
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Catch ex As System.Exception
             HandleError(ex.Message, 0, ex.Source, 0, False)
-            MsgBox(ex.InnerException.Message, MsgBoxStyle.Exclamation, ex.Source)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Finally
             Me.Validate()
         End Try
@@ -113,7 +119,9 @@ Partial Public Class subfrmSetup
         ' Show the file open dialog.
         Dim saveFileDialog1 As New OpenFileDialog
         saveFileDialog1.Filter = My.Resources.STATIC_BROWSEFOR_IMAGE_EXT
-        saveFileDialog1.ShowDialog()
+        If saveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
         filename = saveFileDialog1.FileName
         Try
             txtCompanyLogoParking.Text = filename
@@ -135,7 +143,7 @@ Partial Public Class subfrmSetup
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Catch ex As System.Exception
             HandleError(ex.Message, 0, ex.Source, 0, False)
-            MsgBox(ex.InnerException.Message, MsgBoxStyle.Exclamation, ex.Source)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Finally
             Me.Validate()
         End Try
@@ -146,13 +154,17 @@ Partial Public Class subfrmSetup
     ''' This only updates the preview. The path itself reaches the data through binding validation.
     ''' </summary>
     Private Sub txtCompanyLogoSelf_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCompanyLogoSelf.Validated
-        If (System.IO.File.Exists(txtCompanyLogoSelf.Text)) Then
-            logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoSelf.Text)
-            logoCompanyPictureBox.Refresh()
-        Else
-            logoCompanyPictureBox.Image = Nothing
-            logoCompanyPictureBox.Refresh()
-        End If
+        Try
+            If (System.IO.File.Exists(txtCompanyLogoSelf.Text)) Then
+                logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoSelf.Text)
+                logoCompanyPictureBox.Refresh()
+            Else
+                logoCompanyPictureBox.Image = Nothing
+                logoCompanyPictureBox.Refresh()
+            End If
+        Catch ex As Exception
+            HandleError(ex.Message, 0, ex.Source, 0, False)
+        End Try
     End Sub
 
     ''' <summary>
@@ -326,7 +338,9 @@ Partial Public Class subfrmSetup
         ' Switching location rebinds the company grid to that location's own Companies list.
         ' Company edits then go into that location. Mono raises this while the list is still empty.
         If LocationBindingSource.Position < 0 OrElse LocationBindingSource.Position >= LocationBindingSource.Count Then Exit Sub
-        CompanyBindingSource.DataSource = CType(LocationBindingSource.Current, Types.Location).Companies
+        If LocationBindingSource.Current IsNot Nothing Then
+            CompanyBindingSource.DataSource = CType(LocationBindingSource.Current, Types.Location).Companies
+        End If
         CompanyBindingSource.ResetBindings(False)
 
         ' Licence limit on companies per location. New companies are allowed only while the count
