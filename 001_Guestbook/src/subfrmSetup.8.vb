@@ -317,6 +317,7 @@ Partial Public Class subfrmSetup
             If barcode_dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(0).Lines(0).Barcode = barcode_dlg.Barcode
             End If
+            barcode_dlg.Dispose()
         Else
             Dim fd As New System.Windows.Forms.FontDialog()
 
@@ -329,6 +330,7 @@ Partial Public Class subfrmSetup
                 cboLabel1.Font = fd.Font
                 lbls(0).Lines(0).Font = fd.Font
             End If
+            fd.Dispose()
         End If
     End Sub
 
@@ -339,6 +341,7 @@ Partial Public Class subfrmSetup
             If barcode_dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(0).Lines(1).Barcode = barcode_dlg.Barcode
             End If
+            barcode_dlg.Dispose()
         Else
             Dim fd As New System.Windows.Forms.FontDialog()
 
@@ -348,6 +351,7 @@ Partial Public Class subfrmSetup
                 cboLabel2.Font = fd.Font
                 lbls(0).Lines(1).Font = fd.Font
             End If
+            fd.Dispose()
         End If
     End Sub
 
@@ -358,6 +362,7 @@ Partial Public Class subfrmSetup
             If barcode_dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(0).Lines(2).Barcode = barcode_dlg.Barcode
             End If
+            barcode_dlg.Dispose()
         Else
             Dim fd As New System.Windows.Forms.FontDialog()
 
@@ -367,6 +372,7 @@ Partial Public Class subfrmSetup
                 cboLabel3.Font = fd.Font
                 lbls(0).Lines(2).Font = fd.Font
             End If
+            fd.Dispose()
         End If
     End Sub
 
@@ -377,6 +383,7 @@ Partial Public Class subfrmSetup
             If barcode_dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(0).Lines(3).Barcode = barcode_dlg.Barcode
             End If
+            barcode_dlg.Dispose()
         Else
             Dim fd As New System.Windows.Forms.FontDialog()
 
@@ -386,6 +393,7 @@ Partial Public Class subfrmSetup
                 cboLabel4.Font = fd.Font
                 lbls(0).Lines(3).Font = fd.Font
             End If
+            fd.Dispose()
         End If
     End Sub
 
@@ -396,6 +404,7 @@ Partial Public Class subfrmSetup
             If barcode_dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(0).Lines(4).Barcode = barcode_dlg.Barcode
             End If
+            barcode_dlg.Dispose()
         Else
             Dim fd As New System.Windows.Forms.FontDialog()
 
@@ -405,6 +414,7 @@ Partial Public Class subfrmSetup
                 cboLabel5.Font = fd.Font
                 lbls(0).Lines(4).Font = fd.Font
             End If
+            fd.Dispose()
         End If
     End Sub
 
@@ -415,6 +425,7 @@ Partial Public Class subfrmSetup
             If barcode_dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 lbls(0).Lines(5).Barcode = barcode_dlg.Barcode
             End If
+            barcode_dlg.Dispose()
         Else
 
             Dim fd As New System.Windows.Forms.FontDialog()
@@ -425,6 +436,7 @@ Partial Public Class subfrmSetup
                 cboLabel6.Font = fd.Font
                 lbls(0).Lines(5).Font = fd.Font
             End If
+            fd.Dispose()
         End If
     End Sub
 
