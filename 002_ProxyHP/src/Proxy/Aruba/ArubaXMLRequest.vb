@@ -120,7 +120,7 @@ Namespace Global.Proxy.Aruba
                     xmlResponse.Load(reader)
                     reader.Close()
 
-                    MsgBox(String.Format("Response from ClearPass: {0}", sRead.ReadToEnd))
+                    System.Diagnostics.Trace.WriteLine(String.Format("Response from ClearPass: {0}", xmlResponse.OuterXml))
 
                     Return xmlResponse
                 End Using
@@ -298,9 +298,9 @@ Namespace Global.Proxy.Aruba
         ''' <param name="dato"></param>
         Private Function CPDate(dato As DateTime) As String
             ' Times are local and carry no time zone offset; 2:05:09 PM is written with the time
-            ' part 14:05:09. The current culture applies, so ':' becomes that culture's time
-            ' separator and the year follows its calendar.
-            Return dato.ToString("yyyy-MM-dd HH:mm:ss")
+            ' part 14:05:09. The invariant culture applies, so ':' stays as written and the year
+            ' follows the Gregorian calendar.
+            Return dato.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
         End Function
     End Class
 End Namespace
