@@ -14,9 +14,11 @@ Module DocumentExtensions
     <Extension()>
     Public Function ToXmlDocument(ByVal xDocument As XDocument) As XmlDocument
         Dim xmlDocument As New Xml.XmlDocument()
-        ' The declaration is copied up front, so the source XDocument must have a Declaration.
-        ' Otherwise this line throws.
-        Dim xmlDeclaration As XmlDeclaration = xmlDocument.CreateXmlDeclaration(xDocument.Declaration.Version, xDocument.Declaration.Encoding, xDocument.Declaration.Standalone)
+        ' The declaration is copied up front when the source XDocument has one.
+        Dim xmlDeclaration As XmlDeclaration = Nothing
+        If xDocument.Declaration IsNot Nothing Then
+            xmlDeclaration = xmlDocument.CreateXmlDeclaration(xDocument.Declaration.Version, xDocument.Declaration.Encoding, xDocument.Declaration.Standalone)
+        End If
         ' Load or Save with an XDocument saves declaration by default.
         Using xmlReader = xDocument.CreateReader()
             ' The reader from CreateReader does not yield the XDeclaration, so the loaded document
@@ -26,7 +28,9 @@ Module DocumentExtensions
         Dim xmlElement As XmlElement = xmlDocument.DocumentElement
         ' Inserting before DocumentElement puts the declaration first. The source therefore needs
         ' a root element.
-        xmlDocument.InsertBefore(xmlDeclaration, xmlElement)
+        If xmlDeclaration IsNot Nothing Then
+            xmlDocument.InsertBefore(xmlDeclaration, xmlElement)
+        End If
         Return xmlDocument
     End Function
 
@@ -41,10 +45,9 @@ Module DocumentExtensions
     Public Function ToXDocument(ByVal xmlDocument As XmlDocument) As XDocument
         Dim xDocument As XDocument
         Using xmlReader As New XmlNodeReader(xmlDocument)
-            ' MoveToContent skips to the root element, so any declaration, leading comments or
-            ' processing instructions are not copied. The resulting XDocument has no Declaration
-            ' to pass back to ToXmlDocument.
-            xmlReader.MoveToContent()
+            ' Read positions the reader on the first node, so any declaration, leading comments or
+            ' processing instructions are copied into the resulting XDocument.
+            xmlReader.Read()
             xDocument = System.Xml.Linq.XDocument.Load(xmlReader)
         End Using
         Return xDocument
