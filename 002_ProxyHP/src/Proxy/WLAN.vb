@@ -323,6 +323,7 @@ Namespace Global.Proxy
                 session.Dispose()
 
             Catch ex As SoapException
+                If ex.Detail Is Nothing Then Throw
                 Try
                     Dim results As XmlNodeList
                     Dim document As XmlDocument = New XmlDocument()
@@ -381,6 +382,7 @@ Namespace Global.Proxy
                 session.DeleteUserAccount(username)
                 session.Dispose()
             Catch ex As SoapException
+                If ex.Detail Is Nothing Then Throw
                 Try
                     Dim results As XmlNodeList
                     Dim document As XmlDocument = New XmlDocument()
@@ -424,6 +426,7 @@ Namespace Global.Proxy
                 session.UpdateUserAccountValidity(username, HP.ValidityMode.Valid_Until, CreateHPStringDate(guest.ValidFor))
                 session.Dispose()
             Catch ex As SoapException
+                If ex.Detail Is Nothing Then Throw
                 Try
                     Dim results As XmlNodeList
                     Dim document As XmlDocument = New XmlDocument()
@@ -455,7 +458,7 @@ Namespace Global.Proxy
             Dim minute As Integer = (System.Math.Round(current.Minute / 10) * 10)
             ' Shifting by (minute - current.Minute) carries the hour when the minute rounds to 60.
             ' For example, 14:57 plus 2 hours gives 17:00, and only the hour part is taken here.
-            builder.Append(current.AddHours(val).AddMinutes(minute - current.Minute).ToString("yyyy-MM-dd HH"))
+            builder.Append(current.AddHours(val).AddMinutes(minute - current.Minute).ToString("yyyy-MM-dd HH", System.Globalization.CultureInfo.InvariantCulture))
             ' Mod 60 turns a rounded 60 into 0, because the hour has already been carried above.
             ' The minute is written without zero padding. For example, 14:37 with val 2 gives "...
             ' 16:40:00", and 14:57 with val 2 gives "... 17:0:00".
