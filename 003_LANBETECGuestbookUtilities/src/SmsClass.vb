@@ -28,7 +28,7 @@ Public Class SmsClass
         Dim url As String, html As String
         '## Lager URL
         userWithPassword = user + ":" + password
-        url = "https://" + userWithPassword + "@firebolt.netcom.no/sms/send?number=47" + HttpUtility.UrlEncode(recipients) + "&message=" + HttpUtility.UrlEncode(message)
+        url = "https://" + Uri.EscapeDataString(user) + ":" + Uri.EscapeDataString(password) + "@firebolt.netcom.no/sms/send?number=47" + HttpUtility.UrlEncode(recipients) + "&message=" + HttpUtility.UrlEncode(message)
         b = TorriVio.Convert.StringToByteArray(userWithPassword, Encoding.UTF8)
         encodedPassword = Convert.ToBase64String(b)
         strAuthentication = "Basic " & encodedPassword
@@ -249,19 +249,23 @@ Public Class SmsClass
         Dim NodeListRM As XmlNodeList
         Dim NodeListResult As XmlNodeList
 
-        Doc.LoadXml(html)
-        NodeListFound = Doc.GetElementsByTagName("success")
-        If NodeListFound(0).InnerText.Equals("true") Then
+        Try
+            Doc.LoadXml(html)
+            NodeListFound = Doc.GetElementsByTagName("success")
+            If NodeListFound(0).InnerText.Equals("true") Then
 
-            'hente ut info
-            CID = Doc.GetElementsByTagName("cid")(0).InnerText
-            Password = Doc.GetElementsByTagName("password")(0).InnerText
-            strError = ""
-        Else
-            'login failure
-            NodeListResult = Doc.GetElementsByTagName("errormsg")
-            strError = NodeListResult(0).InnerText
-        End If
+                'hente ut info
+                CID = Doc.GetElementsByTagName("cid")(0).InnerText
+                Password = Doc.GetElementsByTagName("password")(0).InnerText
+                strError = ""
+            Else
+                'login failure
+                NodeListResult = Doc.GetElementsByTagName("errormsg")
+                strError = NodeListResult(0).InnerText
+            End If
+        Catch ex As Exception
+            strError = ex.Message
+        End Try
 
         'resultat avgjørelse
         Return strError
@@ -640,7 +644,13 @@ Public Class SmsClass
 
             End If
 
-            rval = client.SendSMS(user, message)
+            Try
+                rval = client.SendSMS(user, message)
+                client.Close()
+            Catch
+                client.Abort()
+                Throw
+            End Try
 
             Dim retVal As String
             If rval.ResponseCode = 200 Then
