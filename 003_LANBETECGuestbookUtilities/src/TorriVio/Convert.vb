@@ -24,11 +24,11 @@ Public Class Convert
     ''' </summary>
     Public Shared Function ConvertByteArrayToImage(ByVal b() As Byte) As System.Drawing.Image
         Try
-            Using memstream As New MemoryStream(b, 0, b.Length)
+            ' The stream is left open because the image reads from it for its whole lifetime.
+            Dim memstream As New MemoryStream(b, 0, b.Length)
                 memstream.Write(b, 0, b.Length)
                 Dim img As System.Drawing.Image = System.Drawing.Image.FromStream(memstream, True)
                 Return img
-            End Using
         Catch ex As Exception
             Return Nothing
         End Try
