@@ -82,9 +82,12 @@ Public Class WiaScan
             Throw
         End Try
         Dim img As WIA.ImageFile = Nothing
-        ' WIA collections are 1-based, so Items(1) is the device's first item.
-        Dim Item1 As WIA.Item = device1.Items(1)
         Try
+            If device1 Is Nothing Then
+                Throw New Exception("Valgt enhet for Scanning er ikke tilkoblet.")
+            End If
+            ' WIA collections are 1-based, so Items(1) is the device's first item.
+            Dim Item1 As WIA.Item = device1.Items(1)
             img = Item1.Transfer("{B96B3CAE-0728-11D3-9D7B-0000F81EF32E}")
             Dim A As Integer
             A = img.ActiveFrame
