@@ -47,7 +47,13 @@ Public Class WsdlReader
             End If
 
 
-            Dim description As ServiceDescription = ServiceDescription.Read(wsdlStream)
+            Dim description As ServiceDescription
+            Try
+                description = ServiceDescription.Read(wsdlStream)
+            Finally
+                wsdlStream.Close()
+                client.Dispose()
+            End Try
 
             ' --- Initialize a service description importer -----
             Dim importer As ServiceDescriptionImporter = New ServiceDescriptionImporter()
@@ -120,8 +126,14 @@ Public Class WsdlReader
             ' First we connect to the Web server and get the WSDL file from the 
             ' server and save it in a file
             Dim objWebRequest As WebRequest = WebRequest.Create(objURI)
-            Dim responseStream As System.IO.Stream = objWebRequest.GetResponse().GetResponseStream
-            Dim wsdlDescription As ServiceDescription = ServiceDescription.Read(responseStream)
+            Dim objWebResponse As WebResponse = objWebRequest.GetResponse()
+            Dim responseStream As System.IO.Stream = objWebResponse.GetResponseStream
+            Dim wsdlDescription As ServiceDescription
+            Try
+                wsdlDescription = ServiceDescription.Read(responseStream)
+            Finally
+                objWebResponse.Close()
+            End Try
             ' Only the first service is used. The generated proxy class carries this name.
             Dim serviceTypeName As String = wsdlDescription.Services(0).Name
 
@@ -148,7 +160,7 @@ Public Class WsdlReader
                 provider.GenerateCodeFromNamespace(nmspace, providerS, New CodeGeneratorOptions())
 
                 ' Compile the assembly proxy with the appropriate references
-                Dim assemblyReferences() As String = {"System.Web.Services.dll", "System.Xml.dll"}
+                Dim assemblyReferences() As String = {"System.dll", "System.Web.Services.dll", "System.Xml.dll"}
 
                 Dim parameters As CompilerParameters = New CompilerParameters(assemblyReferences)
                 parameters.GenerateExecutable = False
@@ -173,7 +185,7 @@ Public Class WsdlReader
 
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -202,7 +214,7 @@ Public Class WsdlReader
                 End If
             Next
         Catch e1 As Exception
-
+            Throw
         End Try
     End Sub
 End Class
