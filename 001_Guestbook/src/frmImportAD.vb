@@ -114,6 +114,7 @@ Public Class frmImportAD
         Try
             Dim timeOut As New TimeSpan(0, 0, System.Convert.ToInt32(60))
             search.ClientTimeout = timeOut
+            search.PageSize = 1000
             ' Without this, DirectorySearcher keeps its default filter and matches every object
             ' under the path.
             If chkFilter.Checked Then
