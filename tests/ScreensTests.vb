@@ -90,6 +90,26 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
+    Public Sub InList_VisitKeepsItsArrangement()
+        LoadFields()
+        Dim sId As String = AddVisit("Kari Kurs", Now)
+        Using cmd As New SqlClient.SqlCommand("update VisitInfo set Arrangement = @V where Id = @Id", ConnectionManager.GetConnection)
+            cmd.Parameters.AddWithValue("@V", "Kurs")
+            cmd.Parameters.AddWithValue("@Id", sId)
+            cmd.ExecuteNonQuery()
+            cmd.Connection.Close()
+        End Using
+        ' The row's visit is the one Edit opens, so its arrangement must be the stored one.
+        Dim frm As subfrmIn = OpenInList(ValidLicence())
+        Try
+            Dim rw As DataGridViewRow = frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Id").Value) = sId)
+            Assert.Equal("Kurs", CType(rw.Tag, Types.Entry).VisitArrangement)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub InList_CheckOutTimer_ChecksOutVisitsOlderThanTheSetting()
         LoadFields()
         Dim settings As Types.Settings = globalsettings
@@ -242,6 +262,35 @@ Public Class ScreensTests
         Assert.True(fld.IsObligatory)
         Assert.Equal("Your company", fld.Text(fld.TextIndexAt("en")).Text)
         Assert.Equal("Firma", fld.Text(fld.TextIndexAt("no")).Text)
+    End Sub
+
+    ''' <summary>
+    ''' Felt 15, in use, moved below Felt 16, not in use, and saved: read back, the fields in use
+    ''' are still those marked in use, whatever order the rows come in.
+    ''' </summary>
+    <Fact>
+    Public Sub Fields_MovedFieldKeepsTheFieldsInUse()
+        LoadFields()
+        Dim f15 As Types.Field = fh.Fields.First(Function(f) f.StoreIndex = "15")
+        Dim f16 As Types.Field = fh.Fields.First(Function(f) f.StoreIndex = "16")
+        Try
+            f15.IsInUse = True
+            f16.IsInUse = False
+            Assert.True(fh.SetDisplayOrder(fh.Fields.IndexOf(f15), 1))
+            Assert.True(fh.SaveFields())
+
+            Dim fhRead As New Collections.FieldHolder
+            Assert.True(fhRead.LoadFields())
+            Dim lInUse As List(Of String) = fhRead.Fields.Where(Function(f) f.IsInUse AndAlso Not f.IsAdministration).Select(Function(f) CStr(f.StoreIndex)).ToList
+            Assert.Equal(lInUse, fhRead.FieldsInUse.Select(Function(f) CStr(f.StoreIndex)).ToList)
+            Assert.Contains("15", lInUse)
+            Assert.DoesNotContain("16", lInUse)
+        Finally
+            f15.IsInUse = False
+            fh.SetDisplayOrder(fh.Fields.IndexOf(f15), -1)
+            fh.SaveFields()
+            LoadFields()
+        End Try
     End Sub
 
     ''' <summary>
