@@ -125,6 +125,28 @@ Public Class DataAccessTests
     End Sub
 
     ''' <summary>
+    ''' A location deleted by a save is gone from the list the set-up screen reads when it opens
+    ''' again, so saving that list goes through and does not bring the location back.
+    ''' </summary>
+    <Fact>
+    Public Sub Locations_DeletedLocationStaysDeleted()
+        LocationDAC.Load()
+        Dim lLocs As New List(Of Location)(LocationDAC.LocationList)
+        Dim oLoc As New Location With {.Name = "Filial " & Guid.NewGuid.ToString("N").Substring(0, 8)}
+        lLocs.Add(oLoc)
+        LocationDAC.Save(lLocs)
+        lLocs.Remove(oLoc)
+        LocationDAC.Save(lLocs)
+
+        LocationDAC.Save(LocationDAC.LocationList)
+        Using con As SqlConnection = ConnectionManager.GetConnection()
+            Dim cmd As New SqlCommand("Select Count(*) From Location Where ID = @ID", con)
+            cmd.Parameters.AddWithValue("@ID", oLoc.Id)
+            Assert.Equal(0, CInt(cmd.ExecuteScalar()))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A setting kept in the ini file beside the program: written as the main window closes, read
     ''' again as the next start loads that file.
     ''' </summary>
