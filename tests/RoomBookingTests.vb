@@ -53,6 +53,35 @@ Public Class RoomBookingTests
     End Sub
 
     ''' <summary>
+    ''' A room saved without description or capacity, and a booking with a message in it that the
+    ''' room screen's Save writes back as it was listed.
+    ''' </summary>
+    <Fact>
+    Public Sub BookRoom_ListedBookingSavedAgainKeepsItsMessage()
+        Dim rom As New Room With {.Id = Guid.NewGuid.ToString, .Name = "Rom " & Guid.NewGuid.ToString("N").Substring(0, 6)}
+        RoomBookingDAC.Save(rom)
+        Dim dStart As Date = Date.Today.AddDays(2).AddHours(9)
+        RoomBookingDAC.Save(New Appointment With {.Rom = rom, .Title = "Styremøte", .Message = "Ta med nøkkelkort",
+                                                  .StartDate = dStart, .EndDate = dStart.AddHours(1), .Owner = "resepsjon"})
+        Try
+            Assert.Contains(RoomBookingDAC.GetList(), Function(r) r.Id = rom.Id)
+            Dim booking As Appointment = Assert.Single(RoomBookingDAC.GetBookingList(rom))
+            RoomBookingDAC.Save(booking)
+
+            Using con As SqlClient.SqlConnection = ConnectionManager.GetConnection()
+                Dim cmd As New SqlClient.SqlCommand("Select Message From RoomBooking Where Id = @Id", con)
+                cmd.Parameters.AddWithValue("@Id", booking.Id)
+                Assert.Equal("Ta med nøkkelkort", cmd.ExecuteScalar())
+            End Using
+        Finally
+            For Each a As Appointment In RoomBookingDAC.GetBookingList(rom)
+                RoomBookingDAC.DeleteBooking(CStr(a.Id))
+            Next
+            RoomBookingDAC.DeleteRoom(rom.Id)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The form's controls are Friend and its handlers Private, so the test reaches them by name.
     ''' </summary>
     Private Shared Function Member(ByVal frm As Form, ByVal name As String) As Object
