@@ -48,7 +48,7 @@ Namespace DataAccess
             Finally
                 ' Finally runs after the Return too, so the connection is closed on success and on
                 ' both error paths.
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -90,7 +90,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "EntryHolder:SaveSearch()", 0, False)
             Finally
                 If tx IsNot Nothing AndAlso tx.Connection IsNot Nothing Then tx.Rollback()
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -114,7 +114,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "EntryHolder:DeleteSearch()", 0, False)
                 Return False
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
