@@ -251,7 +251,7 @@ Public NotInheritable Class RoomBookingDAC
             HandleError(ex1.Message, 0, "Room.Delete()", 0, False)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
@@ -632,7 +632,7 @@ Public NotInheritable Class RoomBookingDAC
             HandleError(ex1.Message, 0, "Appointment.Delete()", 0, False)
             Return False
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
     End Function
