@@ -154,15 +154,24 @@ Public Class DataAccessTests
     Public Sub SettingsIni_WrittenOnClosingIsReadAtTheNextStart()
         Dim oSettings = Global.Guestbook.My.MySettings.Default
         Dim bShown As Boolean = oSettings.DisplayEvacButton
+        Dim iGuestSize As Short = oSettings.GuestListFontSize, iEmployeeSize As Short = oSettings.EmployeeListFontSize
         Dim frm As New MDIMain()
         Try
             oSettings.DisplayEvacButton = Not bShown
+            ' The employee list keeps a font size of its own, apart from the guest list's.
+            oSettings.GuestListFontSize = 9
+            oSettings.EmployeeListFontSize = 12
             GetType(MDIMain).GetMethod("MDIMain_FormClosing", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, New FormClosingEventArgs(CloseReason.UserClosing, False)})
             oSettings.DisplayEvacButton = bShown
+            oSettings.EmployeeListFontSize = iEmployeeSize
             Types.Settings.Load()
             Assert.Equal(Not bShown, oSettings.DisplayEvacButton)
+            Assert.Equal(9S, oSettings.GuestListFontSize)
+            Assert.Equal(12S, oSettings.EmployeeListFontSize)
         Finally
             oSettings.DisplayEvacButton = bShown
+            oSettings.GuestListFontSize = iGuestSize
+            oSettings.EmployeeListFontSize = iEmployeeSize
             oSettings.Save()
             frm.Dispose()
         End Try
