@@ -124,6 +124,34 @@ Public Class ServicesTests
         Assert.False(bUpdate)
     End Sub
 
+    ''' <summary>
+    ''' "Last ned oppdatering" with a setup file the update server does not have: the form says the
+    ''' download failed and the update check starts nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub UpdateDownloadThatFailsIsNotStarted()
+        Const Published As String = "/tmp/guestbook-updates/"
+        File.WriteAllText(Published & "versjon.txt", "[Gjestebok]" & vbLf & "Versjon=99.0.0" & vbLf & "Link=http://www.updates.example/filer/mangler-" & Guid.NewGuid.ToString("N") & ".exe" & vbLf)
+        File.WriteAllText(Published & "readme.txt", "Gjestebok 99.0.0")
+        Dim bUpdate As Boolean = True
+        Dim frm As Global.Guestbook.UpdateForm = Nothing
+        Try
+            Answer(Sub() bUpdate = Global.Guestbook.AutoUpdate.CheckForUpdate(),
+                   Sub(f)
+                       If frm IsNot Nothing Then Exit Sub
+                       frm = CType(f, Global.Guestbook.UpdateForm)
+                       frm.Button2.PerformClick()
+                   End Sub)
+            Assert.Equal(DialogResult.No, frm.DialogResult)
+            Assert.StartsWith("Nedlasting feilet: ", frm.Label1.Text)
+        Finally
+            If frm IsNot Nothing Then frm.Dispose()
+            File.Delete(Published & "versjon.txt")
+            File.Delete(Published & "readme.txt")
+        End Try
+        Assert.False(bUpdate)
+    End Sub
+
     <Fact>
     Public Sub LicenceServiceRefusesANewKey()
         KeepAppConfig()
