@@ -474,6 +474,42 @@ Public Class PrintExportImportTests
         Assert.Equal("40000002", lEmployees(0)("Mobile"))
     End Sub
 
+    ''' <summary>
+    ''' Own barcodes ticked and the file's barcode column connected: each employee is saved with the
+    ''' barcode from the file.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportEmployeesFromCsv_OwnBarcodeColumnIsSaved()
+        Dim oCompany As Types.Company = NewCompany("Strekkoder AS")
+        Dim sCsv As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".csv")
+        IO.File.WriteAllLines(sCsv, {"Brukernavn;Navn;Strekkode", "berg;Bodil Berg;70000011", "dahl;Dag Dahl;70000012"})
+        Dim frm As New frmImportEmployee
+        Dim lDialogs As List(Of String)
+        Try
+            ' Ticked before the form is shown, so its list of fields has the Barcode row.
+            frm.chkOwnBarCode.Checked = True
+            lDialogs = CloseDialogs(Sub()
+                                         frm.Show()
+                                         frm.cboCompany.SelectedValue = oCompany.ID
+                                         frm.txtFieldSep.Text = ";"
+                                         frm.txtFilePath.Text = sCsv
+                                         frm.btnConnectByName.PerformClick()
+                                         frm.btnOk.PerformClick()
+                                     End Sub)
+        Finally
+            frm.Dispose()
+            IO.File.Delete(sCsv)
+        End Try
+        Assert.Empty(lDialogs)
+        Using cmd As New SqlClient.SqlCommand("select BarCode from Employees where CompanyId = @C order by Name", ConnectionManager.GetConnection)
+            cmd.Parameters.AddWithValue("@C", oCompany.ID)
+            Dim dt As New DataTable
+            dt.Load(cmd.ExecuteReader())
+            cmd.Connection.Close()
+            Assert.Equal({"70000011", "70000012"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
+        End Using
+    End Sub
+
 #End Region
 
 #Region " Change the check-in time "
