@@ -184,6 +184,35 @@ Public Class LogScreenTests
         Assert.All(lDialogs, Sub(d) Assert.StartsWith("Utskrift", d))
     End Sub
 
+    ''' <summary>
+    ''' A barcode typed into a new visit's barcode box is the one saved. A visit left with the
+    ''' barcode it was shown with gets that number reserved, so the next one is shown a new number.
+    ''' </summary>
+    <Fact>
+    Public Sub ManualVisit_TypedBarcodeIsSaved_AndAShownOneIsReserved()
+        Company()
+        Dim sTyped As String = "9" & New Random().Next(1000000, 9999999).ToString
+        Dim lSaved As New List(Of Entry)
+        For Each sBarcode As String In {sTyped, Nothing}
+            Dim frm As frmNewManual = NewManual(Nothing, True)
+            Try
+                CloseDialogs(Sub() frm.Show())
+                FirstFieldBox(frm).Text = "Kort " & sTyped
+                FirstFieldBox(frm).DataBindings(0).WriteValue()
+                If sBarcode IsNot Nothing Then frm.txtBarcode.Text = sBarcode
+                Answer(Sub() Invoke(frm, "btnOk_Click", frm, EventArgs.Empty), "", "Ikke skriv ut")
+                lSaved.Add(frm.GetEntry)
+            Finally
+                frm.Dispose()
+            End Try
+        Next
+
+        Dim inH As New Collections.EntryHolder
+        Assert.True(inH.LoadEntries(Entry.State.OnSite))
+        Assert.Equal(sTyped, inH.Entries(lSaved(0).Id).Barcode)
+        Assert.NotEqual(Barcodes.ReadBarcode(), inH.Entries(lSaved(1).Id).Barcode)
+    End Sub
+
     <Fact>
     Public Sub LogSearch_ShowsOnlyMatches_IsSavedAndRun()
         Dim oCompany As Company = Company()
