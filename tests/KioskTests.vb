@@ -201,6 +201,17 @@ Public Class KioskTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The kiosk's date box gives a date typed with a time as that date and its hours and minutes.
+    ''' </summary>
+    <Fact>
+    Public Sub Kiosk_DateWithATimeKeepsItsTime()
+        Using oDate As New CoolDate
+            oDate.txt.Text = "2024-03-15 14:30"
+            Assert.Equal(CStr(New Date(2024, 3, 15)) & " " & New Date(2024, 3, 15, 14, 30, 0).ToString("HH:mm"), oDate.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Kiosk_ReturningVisitorIsFoundAndRegisteredAgain()
         LoadFields()
@@ -399,6 +410,32 @@ Public Class KioskTests
         ButtonDAC.SaveFunctions(New List(Of ButtonCompanyFunction) From {New ButtonCompanyFunction With {.ButtonId = oButton.Id, .CompanyId = sCompany, .PhoneNumber = "41234567"}})
         PressButton(oButton)
         Assert.Contains(String.Join(vbTab, "Sendega", "4741234567", "Kiosk", sMessage) & vbLf, ReceivedSms())
+    End Sub
+
+    ''' <summary>
+    ''' A path button with a caption in English only: the path screen in the start language still
+    ''' shows it, without a caption, and it takes its caption when the visitor picks English.
+    ''' </summary>
+    <Fact>
+    Public Sub FunctionButton_WithACaptionInOneLanguageOnly()
+        LoadFields()
+        KioskCompany()
+        Dim oButton As New Types.Button With {.Id = Guid.NewGuid.ToString, .Name = "Levering", .DisplayOrder = 1}
+        ButtonDAC.Save(New List(Of Types.Button) From {oButton}, New List(Of String))
+        ButtonDAC.SaveText(New List(Of ButtonText) From {New ButtonText With {.ButtonId = oButton.Id, .Language = "en", .Text = "Delivery"}})
+        Dim frm As frmSelfService = Nothing
+        Try
+            frm = OpenKiosk(ValidLicence(bPaths:=True))
+            Assert.NotEqual("en", frmSelfService.CurrentLanguage)
+            Dim btn As Control = frm.pnlMain.Controls("PathPanel").Controls(oButton.Id)
+            Assert.Equal("", btn.Text)
+            Assert.False(frm.CoolMessage1.Visible)
+            CType(frm.hbbBottom.Controls("en"), System.Windows.Forms.Button).PerformClick()
+            Assert.Equal("Delivery", btn.Text)
+        Finally
+            If frm IsNot Nothing Then frm.Dispose()
+            ButtonDAC.Save(New List(Of Types.Button), New List(Of String) From {oButton.Id})
+        End Try
     End Sub
 
 #End Region
