@@ -480,8 +480,8 @@ Partial Public Class frmSelfService
                 If ValidateEnteredText(CoolChoice1.lvChoice.FocusedItem.Text) Then
                     ' The last field finishes the entry only when the selected company has
                     ' LabelImgVisitor off. Otherwise the flow goes on to the next step.
-                    ' sSelectedCompany must be a key in colCompanies here.
-                    If fh.IsLastVisible(iCurField) AndAlso Not colCompanies(sSelectedCompany).LabelImgVisitor Then
+                    ' With no company selected, the entry finishes.
+                    If fh.IsLastVisible(iCurField) AndAlso Not (colCompanies.ContainsKey(sSelectedCompany) AndAlso colCompanies(sSelectedCompany).LabelImgVisitor) Then
                         StoreCurrentField()
                         DoFinish()
                     Else
