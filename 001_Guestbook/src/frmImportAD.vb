@@ -254,7 +254,7 @@ Public Class frmImportAD
                 End Try
             Next
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Removal waits until after the loop because removing earlier would shift the indexes read
@@ -288,7 +288,7 @@ Public Class frmImportAD
                 End Try
             Next
         Finally
-            cmd.Connection.Close()
+            If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
             cmd.Dispose()
         End Try
         ' Reloads from the directory so users just taken off the skip list appear for import
@@ -307,7 +307,7 @@ Public Class frmImportAD
         Catch ex As Exception
             HandleError(ex.Message, 0, "frmImportAD.GetData()", 0, False)
         Finally
-            da.SelectCommand.Connection.Close()
+            If da.SelectCommand.Connection IsNot Nothing Then da.SelectCommand.Connection.Close()
             da.Dispose()
         End Try
         Return ds
@@ -327,7 +327,7 @@ Public Class frmImportAD
         Catch ex As Exception
             HandleError(ex.Message, 0, "frmImportAD.GetData()", 0, False)
         Finally
-            da.SelectCommand.Connection.Close()
+            If da.SelectCommand.Connection IsNot Nothing Then da.SelectCommand.Connection.Close()
             da.Dispose()
         End Try
         Return ds
