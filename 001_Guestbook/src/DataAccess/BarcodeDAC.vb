@@ -44,7 +44,7 @@ Namespace DataAccess
                 LastError = ex.Message
                 Return False
             Finally
-                SQL.Connection.Close()
+                If SQL.Connection IsNot Nothing Then SQL.Connection.Close()
                 SQL.Dispose()
             End Try
         End Function
@@ -86,7 +86,7 @@ Namespace DataAccess
             Catch ex As Exception
                 HandleError(ex.Message, 0, "SaveSettings()")
             Finally
-                SQL.Connection.Close()
+                If SQL.Connection IsNot Nothing Then SQL.Connection.Close()
                 SQL.Dispose()
             End Try
         End Sub
@@ -133,7 +133,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "BarcodeDAC.CheckBarcode()")
                 Return -1
             Finally
-                sql.Connection.Close()
+                If sql.Connection IsNot Nothing Then sql.Connection.Close()
                 sql.Dispose()
             End Try
         End Function
