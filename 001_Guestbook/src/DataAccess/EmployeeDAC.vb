@@ -291,7 +291,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "Employee.Fill()", 0, False)
             Finally
                 ' Closing the connection also ends any reader still open after an exception.
-                EmployeesDataAdapter.SelectCommand.Connection.Close()
+                If EmployeesDataAdapter.SelectCommand.Connection IsNot Nothing Then EmployeesDataAdapter.SelectCommand.Connection.Close()
                 EmployeesDataAdapter.Dispose()
             End Try
         End Sub
@@ -315,7 +315,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "EmployeeDAC.GetData()", 0, False)
                 Throw
             Finally
-                EmployeesDataAdapter.SelectCommand.Connection.Close()
+                If EmployeesDataAdapter.SelectCommand.Connection IsNot Nothing Then EmployeesDataAdapter.SelectCommand.Connection.Close()
                 EmployeesDataAdapter.Dispose()
             End Try
             Return ds
@@ -338,7 +338,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "EmployeeDAC.GetData()", 0, False)
                 Throw
             Finally
-                EmployeesDataAdapter.SelectCommand.Connection.Close()
+                If EmployeesDataAdapter.SelectCommand.Connection IsNot Nothing Then EmployeesDataAdapter.SelectCommand.Connection.Close()
                 EmployeesDataAdapter.Dispose()
             End Try
             Return ds
@@ -362,7 +362,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "EmployeeDAC.GetData()", 0, False)
                 Throw
             Finally
-                EmployeesDataAdapter.SelectCommand.Connection.Close()
+                If EmployeesDataAdapter.SelectCommand.Connection IsNot Nothing Then EmployeesDataAdapter.SelectCommand.Connection.Close()
                 EmployeesDataAdapter.Dispose()
             End Try
             Return ds
@@ -392,7 +392,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "EmployeeDAC.GetData()", 0, False)
                 Throw
             Finally
-                EmployeesDataAdapter.SelectCommand.Connection.Close()
+                If EmployeesDataAdapter.SelectCommand.Connection IsNot Nothing Then EmployeesDataAdapter.SelectCommand.Connection.Close()
                 EmployeesDataAdapter.Dispose()
             End Try
             Return list
@@ -423,7 +423,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "EmployeeDAC.GetData()", 0, False)
                 Throw
             Finally
-                EmployeesDataAdapter.SelectCommand.Connection.Close()
+                If EmployeesDataAdapter.SelectCommand.Connection IsNot Nothing Then EmployeesDataAdapter.SelectCommand.Connection.Close()
                 EmployeesDataAdapter.Dispose()
             End Try
             Return list
@@ -524,7 +524,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "Employee.GetEmployee()", 0, False)
                 Return Nothing
             Finally
-                command.Connection.Close()
+                If command.Connection IsNot Nothing Then command.Connection.Close()
                 command.Dispose()
             End Try
         End Function
@@ -604,7 +604,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "Employees.Save()", 0, False)
                 Throw
             Finally
-                command.Connection.Close()
+                If command.Connection IsNot Nothing Then command.Connection.Close()
                 command.Dispose()
             End Try
         End Sub
@@ -679,7 +679,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "Employee.SaveFromAD", 0, False)
                 Throw
             Finally
-                command.Connection.Close()
+                If command.Connection IsNot Nothing Then command.Connection.Close()
                 command.Dispose()
             End Try
         End Sub
@@ -704,7 +704,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "Employee.Delete()", 0, False)
                 Return False
             Finally
-                command.Connection.Close()
+                If command.Connection IsNot Nothing Then command.Connection.Close()
                 command.Dispose()
             End Try
         End Function
