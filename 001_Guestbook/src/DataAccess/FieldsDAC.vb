@@ -28,7 +28,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "LoadFields()", 0, False)
                 Throw
             Finally
-                adp.SelectCommand.Connection.Close()
+                If adp.SelectCommand.Connection IsNot Nothing Then adp.SelectCommand.Connection.Close()
                 adp.Dispose()
 
             End Try
