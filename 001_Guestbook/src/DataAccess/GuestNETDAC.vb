@@ -51,7 +51,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, ex.StackTrace, 0, False)
                 Return Nothing
             Finally
-                comm.Connection.Close()
+                If comm.Connection IsNot Nothing Then comm.Connection.Close()
                 comm.Dispose()
             End Try
 
@@ -126,7 +126,7 @@ Namespace DataAccess
             Catch ex As Exception
                 HandleError(ex.Message, 0, "GuestNETDAC.SaveSettings()", 0, False)
             Finally
-                comm.Connection.Close()
+                If comm.Connection IsNot Nothing Then comm.Connection.Close()
                 comm.Dispose()
             End Try
 
