@@ -104,7 +104,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "Settings.Save()", 0, False)
                 Throw
             Finally
-                sqlCmd.Connection.Close()
+                If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
                 sqlCmd.Dispose()
             End Try
         End Sub
@@ -194,7 +194,7 @@ Namespace DataAccess
             Finally
                 ' Runs after the Return as well, so the connection is closed whether Load succeeds
                 ' or fails.
-                sqlCmd.Connection.Close()
+                If sqlCmd.Connection IsNot Nothing Then sqlCmd.Connection.Close()
                 sqlCmd.Dispose()
             End Try
         End Function
