@@ -507,7 +507,7 @@ Public Class Company
         Catch ex As Exception
             HandleError(ex.Message, 0, ex.TargetSite.ToString(), 0, False)
         Finally
-            sqlCom.Connection.Close()
+            If sqlCom.Connection IsNot Nothing Then sqlCom.Connection.Close()
             sqlCom.Dispose()
         End Try
 
