@@ -303,7 +303,7 @@ Partial Public Class frmSelfService
             Catch ex As Exception
                 HandleError(ex.Message, 0, "SelfService.ShowVisitor()", 0, False)
             Finally
-                comSelect.Connection.Close()
+                If comSelect.Connection IsNot Nothing Then comSelect.Connection.Close()
                 comSelect.Dispose()
             End Try
             Dim numRows As Int32 = dt.Rows.Count
