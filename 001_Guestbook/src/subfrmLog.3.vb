@@ -147,7 +147,7 @@ Partial Public Class subfrmLog
         End If
         s.Name = name
         If Not DataAccess.SearchDAC.SaveSearch(s) Then
-            MsgBox(PMSG(My.Resources.ERR_DB_LOG_SEARCHSAVEERROR, "") & Environment.NewLine & logH.LastError)
+            MsgBox(PMSG(My.Resources.ERR_DB_LOG_SEARCHSAVEERROR, "") & Environment.NewLine & DataAccess.SearchDAC.LastError)
         Else
             ' Reloaded so the new search appears among the saved ones.
             ReloadDefaults()
