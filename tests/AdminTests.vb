@@ -236,6 +236,45 @@ Public Class AdminTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The register's copy to the clipboard once the list is sorted by name: one selected row gives
+    ''' that employee, all three rows give the three, one after the other with no blank line between.
+    ''' </summary>
+    <Fact>
+    Public Sub Employees_CopyToClipboardAfterSorting()
+        Dim oCompany As Company = NewCompany("Kopi AS")
+        Dim sKey As String = Unique()
+        Dim sNames As String() = {"Anne " & sKey, "Bente " & sKey, "Cato " & sKey}
+        For Each sName As String In sNames
+            EmployeeDAC.Save(New Employee With {.Id = Guid.NewGuid.ToString, .Name = sName, .CompanyId = oCompany.ID})
+        Next
+        Dim frm As New subfrmEmployee
+        Try
+            Answering(Sub() frm.Show(), Nothing)
+            frm.txtSearchText.Text = sKey
+            Click(frm, "btnSearch_Click")
+            Dim g As DataGridView = frm.ListDataGridView
+            Assert.Equal(3, g.RowCount)
+            ' Sorted so that the row found first no longer comes first.
+            Dim sFound As String = CStr(g.Rows(0).Cells("Name").Value)
+            g.Sort(g.Columns("Name"), ComponentModel.ListSortDirection.Descending)
+            If CStr(g.Rows(0).Cells("Name").Value) = sFound Then g.Sort(g.Columns("Name"), ComponentModel.ListSortDirection.Ascending)
+            g.ClearSelection()
+            g.Rows(0).Selected = True
+            Assert.Empty(Answering(Sub() frm.CopyToClipBoardAsText(), Nothing))
+            Assert.Contains(CStr(g.Rows(0).Cells("Name").Value), Clipboard.GetText())
+            Assert.DoesNotContain(sFound, Clipboard.GetText())
+
+            g.SelectAll()
+            Assert.Empty(Answering(Sub() frm.CopyToClipBoardAsText(), Nothing))
+            Dim sText As String = Clipboard.GetText()
+            Assert.All(sNames, Sub(sName) Assert.Contains(sName, sText))
+            Assert.DoesNotContain(Environment.NewLine & Environment.NewLine, sText)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
 #End Region
 
 #Region " Employees from the directory "
