@@ -399,6 +399,40 @@ Public Class SetupAndWifiTests
     End Sub
 
     <Fact>
+    Public Sub Setup_TemplateSavedUnderAnotherTemplatesNameGetsTheColours()
+        Dim sKey As String = Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim restore As Action = Keep(globalsettings, "SelfServiceOwnColor", "SelfServiceDefaultColor", "SelfServiceColorTemplate")
+        ' Two stored templates, sea blue and forest green text.
+        For Each kv In {Tuple.Create("Hav " & sKey, System.Drawing.Color.Blue), Tuple.Create("Skog " & sKey, System.Drawing.Color.Green)}
+            Using cmd As New SqlClient.SqlCommand("Insert into SelfColorTemplates Values(@Id, @Name, 0, 0, 0, @Text)", ConnectionManager.GetConnection)
+                cmd.Parameters.AddWithValue("@Id", Guid.NewGuid.ToString)
+                cmd.Parameters.AddWithValue("@Name", kv.Item1)
+                cmd.Parameters.AddWithValue("@Text", kv.Item2.ToArgb)
+                cmd.ExecuteNonQuery()
+                cmd.Connection.Close()
+            End Using
+        Next
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.selfserviceTabPage
+            frm.rbUseSelfColor.Checked = True
+            ' The sea template chosen in the list, then the forest one's name typed with red text.
+            frm.ColorTemplatesBindingSource.Position = frm.ColorTemplatesBindingSource.List.Cast(Of ColorTemplates).ToList.FindIndex(Function(t) t.Name = "Hav " & sKey)
+            Assert.Equal("Hav " & sKey, frm.txtTemplate.Text)
+            frm.txtTemplate.Text = "Skog " & sKey
+            frm.pnlText.BackColor = System.Drawing.Color.Red
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "btnSaveAsTemplate_Click")))
+
+            Assert.Equal(System.Drawing.Color.Red.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Skog " & sKey)))
+            Assert.Equal(System.Drawing.Color.Blue.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Hav " & sKey)))
+        Finally
+            frm.Dispose()
+            restore()
+            SettingsDAC.Save(globalsettings)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Setup_GuestWifiProviderSaved()
         Dim sUrl As String = "http://127.0.0.1:8090/hp/SOAP?" & Guid.NewGuid.ToString("N").Substring(0, 8)
         Dim oBefore As Proxy.Types.GuestNetHP = GuestNetDAC.LoadSettings()
