@@ -256,6 +256,25 @@ Public Class SetupAndWifiTests
     End Sub
 
     <Fact>
+    Public Sub Setup_CompanyLogoKeptWhenTheFileDialogIsCancelled()
+        Dim oCompany As Company = NewCompany("Logo AS")
+        Dim sLogo As String = Path.Combine(Path.GetTempPath(), "logo-" & Guid.NewGuid.ToString("N").Substring(0, 8) & ".png")
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.companyTabPage
+            frm.CompanyBindingSource.Position = frm.CompanyBindingSource.IndexOf(colCompanies(oCompany.ID))
+            CType(frm.CompanyBindingSource.Current, Company).LogoLabel = sLogo
+            frm.CompanyBindingSource.ResetCurrentItem()
+            ' The label logo's file dialog is opened and cancelled.
+            Dim lDialogs As List(Of String) = Answer(Sub() Invoke(frm, "logoLabelButton_Click"), Sub(f) f.Close())
+            Assert.Single(lDialogs)
+            Assert.Equal(sLogo, CType(frm.CompanyBindingSource.Current, Company).LogoLabel)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Setup_NoNewCompanyBeyondTheLicence()
         Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
         Try
