@@ -395,9 +395,9 @@ Public Class ISEXMLRequest
     ''' <remarks></remarks>
     Private Function ISEDate(ByVal dato As Date) As String
         ' The month comes before the day, the hour uses a 24-hour clock and seconds are dropped.
-        ' The "/" separators come from the current culture's date separator, so the result depends
-        ' on the thread culture.
-        Return dato.ToString("MM/dd/yyyy HH:mm")
+        ' The invariant culture applies, so "/" and ":" stay as written and the year follows the
+        ' Gregorian calendar.
+        Return dato.ToString("MM/dd/yyyy HH:mm", System.Globalization.CultureInfo.InvariantCulture)
     End Function
 
 End Class
