@@ -121,7 +121,7 @@ Public Class ISEXMLRequest
                 ' is empty.
                 response.Load(reader)
                 reader.Close()
-                MsgBox("Response from Cisco ISE: " & response.OuterXml)
+                System.Diagnostics.Trace.WriteLine("Response from Cisco ISE: " & response.OuterXml)
                 Return response
             End Using
         End Using
