@@ -59,6 +59,28 @@ Public Class ServicesTests
         Assert.Equal("Enabled/2", Account("hp", sUser)("inactiveRemoval"))
     End Sub
 
+    <Fact>
+    Public Sub HpFaultWithoutDetailKeepsTheControllersMessage()
+        ' An address that answers with a SOAP fault of its own, with no HP error detail
+        Dim gn As Proxy.Types.GuestNetHP = Guest(1, "http://127.0.0.1:8090/clearpass/soap")
+        Dim ex = Assert.ThrowsAny(Of Exception)(Sub() WLAN.AddLocalUser(gn.CreateUsername("1"), "passord", gn))
+        Assert.Contains("AddUserAccount", ex.Message)
+    End Sub
+
+    <Fact>
+    Public Sub IseAccountDatesAreWrittenAsTheControllerReadsThemOnANorwegianMachine()
+        Dim gn As Proxy.Types.GuestNetHP = Guest(3, "127.0.0.1:8443")
+        Dim sUser As String = gn.CreateUsername(New Random().Next(100000, 999999).ToString)
+        Dim ciWas As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("nb-NO")
+        Try
+            CloseDialogs(Sub() WLAN.AddLocalUser(sUser, gn.CreatePassword(), gn))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = ciWas
+        End Try
+        Assert.Matches("^\d\d/\d\d/\d{4} \d\d:\d\d$", Account("ise", sUser)("fromDate"))
+    End Sub
+
     <Theory>
     <InlineData("Sendega", "4791234567")>
     <InlineData("PSWinCom", "4791234567")>
@@ -77,6 +99,13 @@ Public Class ServicesTests
         ' AlertProc counts a reply that is a whole number as sent
         Assert.True(Integer.TryParse(sResult, Nothing), sResult)
         Assert.Contains(String.Join(vbTab, sProvider, sRecipient, "Resepsjon", sText) & vbLf, Read("/sms"))
+    End Sub
+
+    <Fact>
+    Public Sub NetComSmsWithASlashInThePasswordReachesTheGateway()
+        Dim sText As String = "Du har besøk av Ola Nordmann " & Guid.NewGuid.ToString("N")
+        Assert.Equal("200", New SmsClass().SendSMS("bruker", "pass/ord", "", "+47 912 34 567", sText))
+        Assert.Contains(String.Join(vbTab, "NetCom", "4791234567", "", sText) & vbLf, Read("/sms"))
     End Sub
 
     ''' <summary>
