@@ -297,6 +297,7 @@ Public Class DataAccessTests
         ' The same user a second time is refused.
         Assert.Single(CloseDialogs(Sub() AddUser(sLogin, "Hemmelig1", "Hemmelig1")))
         Assert.Equal(1, UserCount(sLogin))
+        Assert.Empty(CloseDialogs(Sub() AddUser(sLogin & "b", "Hemmelig;1", "Hemmelig;1")))
 
         Try
             ConnectionManager.Username = sLogin
@@ -311,6 +312,11 @@ Public Class DataAccessTests
             ConnectionManager.MakeConnectionString()
             Dim ex As SqlException = Assert.Throws(Of SqlException)(Sub() ConnectionManager.GetConnection())
             Assert.Equal(18456, ex.Number)
+            ' A password with a semicolon signs in as typed.
+            ConnectionManager.Username = sLogin & "b"
+            ConnectionManager.Password = "Hemmelig;1"
+            ConnectionManager.MakeConnectionString()
+            ConnectionManager.GetConnection().Close()
         Finally
             ConnectionManager.Username = "sa"
             ConnectionManager.Password = "Passw0rd"
@@ -332,6 +338,18 @@ Public Class DataAccessTests
         Assert.Equal(207, Assert.Throws(Of SqlException)(Sub() VisitsDAC.GetData(cmd)).Number)
         Assert.False(VisitsDAC.ExecuteQuery("Update Besokende Set Status = 1", 0))
         Assert.Contains("Besokende", VisitsDAC.LastError)
+
+        ' No connection to be had: the reads that log and go on do so.
+        Try
+            ConnectionManager.Password = "Feil"
+            ConnectionManager.MakeConnectionString()
+            Assert.False(AlertsDAC.LoadSettings())
+            Assert.False(String.IsNullOrEmpty(AlertsDAC.LastError))
+            Assert.Empty(EmployeeSkipData.GetData("1").Tables)
+        Finally
+            ConnectionManager.Password = "Passw0rd"
+            ConnectionManager.MakeConnectionString()
+        End Try
     End Sub
 
     ''' <summary>The add-user form filled in for a SQL login, and its Save button's handler.</summary>
