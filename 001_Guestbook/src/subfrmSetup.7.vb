@@ -30,7 +30,9 @@ Partial Public Class subfrmSetup
     Private Sub txtCompanySelector_LostFocus(sender As System.Object, e As System.EventArgs) Handles txtCompanySelector.LostFocus
         Try
             If (System.IO.File.Exists(txtCompanySelector.Text)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanySelector.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -56,7 +58,9 @@ Partial Public Class subfrmSetup
         Try
             txtCompanySelector.Text = filename
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             End If
         Catch ex As System.IO.FileNotFoundException
@@ -91,7 +95,9 @@ Partial Public Class subfrmSetup
         Try
             txtCompanyLogoLabel.Text = filename
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             End If
         Catch ex As System.IO.FileNotFoundException
@@ -126,7 +132,9 @@ Partial Public Class subfrmSetup
         Try
             txtCompanyLogoParking.Text = filename
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             End If
         Catch ex As System.IO.FileNotFoundException
@@ -156,7 +164,9 @@ Partial Public Class subfrmSetup
     Private Sub txtCompanyLogoSelf_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCompanyLogoSelf.Validated
         Try
             If (System.IO.File.Exists(txtCompanyLogoSelf.Text)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoSelf.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -175,7 +185,9 @@ Partial Public Class subfrmSetup
         filename = txtCompanyLogoSelf.Text
         Try
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -190,7 +202,9 @@ Partial Public Class subfrmSetup
         filename = txtCompanySelector.Text
         Try
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -206,7 +220,9 @@ Partial Public Class subfrmSetup
         filename = txtCompanyLogoLabel.Text
         Try
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -222,7 +238,9 @@ Partial Public Class subfrmSetup
         filename = txtCompanyLogoParking.Text
         Try
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -243,7 +261,9 @@ Partial Public Class subfrmSetup
                 cboSizeMode.SelectedIndex = CType(CompanyBindingSource.Current, Types.Company).SizeMode
             End If
             If (System.IO.File.Exists(txtCompanyLogoSelf.Text)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoSelf.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             End If
         Catch ex As Exception
