@@ -587,7 +587,9 @@ Partial Public Class subfrmSetup
     Private Sub txtCompanyLogoLabel_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCompanyLogoLabel.LostFocus
         Try
             If System.IO.File.Exists(txtCompanyLogoLabel.Text) Then
+                Dim oldImage As Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoLabel.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else : logoCompanyPictureBox.Image = Nothing
                 logoCompanyPictureBox.Refresh()
