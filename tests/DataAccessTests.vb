@@ -125,6 +125,28 @@ Public Class DataAccessTests
     End Sub
 
     ''' <summary>
+    ''' A location deleted by a save is gone from the list the set-up screen reads when it opens
+    ''' again, so saving that list goes through and does not bring the location back.
+    ''' </summary>
+    <Fact>
+    Public Sub Locations_DeletedLocationStaysDeleted()
+        LocationDAC.Load()
+        Dim lLocs As New List(Of Location)(LocationDAC.LocationList)
+        Dim oLoc As New Location With {.Name = "Filial " & Guid.NewGuid.ToString("N").Substring(0, 8)}
+        lLocs.Add(oLoc)
+        LocationDAC.Save(lLocs)
+        lLocs.Remove(oLoc)
+        LocationDAC.Save(lLocs)
+
+        LocationDAC.Save(LocationDAC.LocationList)
+        Using con As SqlConnection = ConnectionManager.GetConnection()
+            Dim cmd As New SqlCommand("Select Count(*) From Location Where ID = @ID", con)
+            cmd.Parameters.AddWithValue("@ID", oLoc.Id)
+            Assert.Equal(0, CInt(cmd.ExecuteScalar()))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A setting kept in the ini file beside the program: written as the main window closes, read
     ''' again as the next start loads that file.
     ''' </summary>
@@ -132,15 +154,24 @@ Public Class DataAccessTests
     Public Sub SettingsIni_WrittenOnClosingIsReadAtTheNextStart()
         Dim oSettings = Global.Guestbook.My.MySettings.Default
         Dim bShown As Boolean = oSettings.DisplayEvacButton
+        Dim iGuestSize As Short = oSettings.GuestListFontSize, iEmployeeSize As Short = oSettings.EmployeeListFontSize
         Dim frm As New MDIMain()
         Try
             oSettings.DisplayEvacButton = Not bShown
+            ' The employee list keeps a font size of its own, apart from the guest list's.
+            oSettings.GuestListFontSize = 9
+            oSettings.EmployeeListFontSize = 12
             GetType(MDIMain).GetMethod("MDIMain_FormClosing", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm, New FormClosingEventArgs(CloseReason.UserClosing, False)})
             oSettings.DisplayEvacButton = bShown
+            oSettings.EmployeeListFontSize = iEmployeeSize
             Types.Settings.Load()
             Assert.Equal(Not bShown, oSettings.DisplayEvacButton)
+            Assert.Equal(9S, oSettings.GuestListFontSize)
+            Assert.Equal(12S, oSettings.EmployeeListFontSize)
         Finally
             oSettings.DisplayEvacButton = bShown
+            oSettings.GuestListFontSize = iGuestSize
+            oSettings.EmployeeListFontSize = iEmployeeSize
             oSettings.Save()
             frm.Dispose()
         End Try
@@ -266,6 +297,7 @@ Public Class DataAccessTests
         ' The same user a second time is refused.
         Assert.Single(CloseDialogs(Sub() AddUser(sLogin, "Hemmelig1", "Hemmelig1")))
         Assert.Equal(1, UserCount(sLogin))
+        Assert.Empty(CloseDialogs(Sub() AddUser(sLogin & "b", "Hemmelig;1", "Hemmelig;1")))
 
         Try
             ConnectionManager.Username = sLogin
@@ -280,6 +312,11 @@ Public Class DataAccessTests
             ConnectionManager.MakeConnectionString()
             Dim ex As SqlException = Assert.Throws(Of SqlException)(Sub() ConnectionManager.GetConnection())
             Assert.Equal(18456, ex.Number)
+            ' A password with a semicolon signs in as typed.
+            ConnectionManager.Username = sLogin & "b"
+            ConnectionManager.Password = "Hemmelig;1"
+            ConnectionManager.MakeConnectionString()
+            ConnectionManager.GetConnection().Close()
         Finally
             ConnectionManager.Username = "sa"
             ConnectionManager.Password = "Passw0rd"
@@ -301,6 +338,18 @@ Public Class DataAccessTests
         Assert.Equal(207, Assert.Throws(Of SqlException)(Sub() VisitsDAC.GetData(cmd)).Number)
         Assert.False(VisitsDAC.ExecuteQuery("Update Besokende Set Status = 1", 0))
         Assert.Contains("Besokende", VisitsDAC.LastError)
+
+        ' No connection to be had: the reads that log and go on do so.
+        Try
+            ConnectionManager.Password = "Feil"
+            ConnectionManager.MakeConnectionString()
+            Assert.False(AlertsDAC.LoadSettings())
+            Assert.False(String.IsNullOrEmpty(AlertsDAC.LastError))
+            Assert.Empty(EmployeeSkipData.GetData("1").Tables)
+        Finally
+            ConnectionManager.Password = "Passw0rd"
+            ConnectionManager.MakeConnectionString()
+        End Try
     End Sub
 
     ''' <summary>The add-user form filled in for a SQL login, and its Save button's handler.</summary>

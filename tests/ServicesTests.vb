@@ -59,6 +59,28 @@ Public Class ServicesTests
         Assert.Equal("Enabled/2", Account("hp", sUser)("inactiveRemoval"))
     End Sub
 
+    <Fact>
+    Public Sub HpFaultWithoutDetailKeepsTheControllersMessage()
+        ' An address that answers with a SOAP fault of its own, with no HP error detail
+        Dim gn As Proxy.Types.GuestNetHP = Guest(1, "http://127.0.0.1:8090/clearpass/soap")
+        Dim ex = Assert.ThrowsAny(Of Exception)(Sub() WLAN.AddLocalUser(gn.CreateUsername("1"), "passord", gn))
+        Assert.Contains("AddUserAccount", ex.Message)
+    End Sub
+
+    <Fact>
+    Public Sub IseAccountDatesAreWrittenAsTheControllerReadsThemOnANorwegianMachine()
+        Dim gn As Proxy.Types.GuestNetHP = Guest(3, "127.0.0.1:8443")
+        Dim sUser As String = gn.CreateUsername(New Random().Next(100000, 999999).ToString)
+        Dim ciWas As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("nb-NO")
+        Try
+            CloseDialogs(Sub() WLAN.AddLocalUser(sUser, gn.CreatePassword(), gn))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = ciWas
+        End Try
+        Assert.Matches("^\d\d/\d\d/\d{4} \d\d:\d\d$", Account("ise", sUser)("fromDate"))
+    End Sub
+
     <Theory>
     <InlineData("Sendega", "4791234567")>
     <InlineData("PSWinCom", "4791234567")>
@@ -77,6 +99,13 @@ Public Class ServicesTests
         ' AlertProc counts a reply that is a whole number as sent
         Assert.True(Integer.TryParse(sResult, Nothing), sResult)
         Assert.Contains(String.Join(vbTab, sProvider, sRecipient, "Resepsjon", sText) & vbLf, Read("/sms"))
+    End Sub
+
+    <Fact>
+    Public Sub NetComSmsWithASlashInThePasswordReachesTheGateway()
+        Dim sText As String = "Du har besøk av Ola Nordmann " & Guid.NewGuid.ToString("N")
+        Assert.Equal("200", New SmsClass().SendSMS("bruker", "pass/ord", "", "+47 912 34 567", sText))
+        Assert.Contains(String.Join(vbTab, "NetCom", "4791234567", "", sText) & vbLf, Read("/sms"))
     End Sub
 
     ''' <summary>
@@ -121,6 +150,34 @@ Public Class ServicesTests
             File.Delete(Published & "readme.txt")
         End Try
         Assert.Equal(sReadme, sShown)
+        Assert.False(bUpdate)
+    End Sub
+
+    ''' <summary>
+    ''' "Last ned oppdatering" with a setup file the update server does not have: the form says the
+    ''' download failed and the update check starts nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub UpdateDownloadThatFailsIsNotStarted()
+        Const Published As String = "/tmp/guestbook-updates/"
+        File.WriteAllText(Published & "versjon.txt", "[Gjestebok]" & vbLf & "Versjon=99.0.0" & vbLf & "Link=http://www.updates.example/filer/mangler-" & Guid.NewGuid.ToString("N") & ".exe" & vbLf)
+        File.WriteAllText(Published & "readme.txt", "Gjestebok 99.0.0")
+        Dim bUpdate As Boolean = True
+        Dim frm As Global.Guestbook.UpdateForm = Nothing
+        Try
+            Answer(Sub() bUpdate = Global.Guestbook.AutoUpdate.CheckForUpdate(),
+                   Sub(f)
+                       If frm IsNot Nothing Then Exit Sub
+                       frm = CType(f, Global.Guestbook.UpdateForm)
+                       frm.Button2.PerformClick()
+                   End Sub)
+            Assert.Equal(DialogResult.No, frm.DialogResult)
+            Assert.StartsWith("Nedlasting feilet: ", frm.Label1.Text)
+        Finally
+            If frm IsNot Nothing Then frm.Dispose()
+            File.Delete(Published & "versjon.txt")
+            File.Delete(Published & "readme.txt")
+        End Try
         Assert.False(bUpdate)
     End Sub
 

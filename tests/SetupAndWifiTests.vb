@@ -256,6 +256,25 @@ Public Class SetupAndWifiTests
     End Sub
 
     <Fact>
+    Public Sub Setup_CompanyLogoKeptWhenTheFileDialogIsCancelled()
+        Dim oCompany As Company = NewCompany("Logo AS")
+        Dim sLogo As String = Path.Combine(Path.GetTempPath(), "logo-" & Guid.NewGuid.ToString("N").Substring(0, 8) & ".png")
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.companyTabPage
+            frm.CompanyBindingSource.Position = frm.CompanyBindingSource.IndexOf(colCompanies(oCompany.ID))
+            CType(frm.CompanyBindingSource.Current, Company).LogoLabel = sLogo
+            frm.CompanyBindingSource.ResetCurrentItem()
+            ' The label logo's file dialog is opened and cancelled.
+            Dim lDialogs As List(Of String) = Answer(Sub() Invoke(frm, "logoLabelButton_Click"), Sub(f) f.Close())
+            Assert.Single(lDialogs)
+            Assert.Equal(sLogo, CType(frm.CompanyBindingSource.Current, Company).LogoLabel)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Setup_NoNewCompanyBeyondTheLicence()
         Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
         Try
@@ -391,6 +410,40 @@ Public Class SetupAndWifiTests
             Assert.True(CBool(Scalar("select SelfServicePassword from Settings where SelfServicePasswordValue = @V", sPassword)))
             Assert.Equal(45, CInt(Scalar("select SelfServiceRefreshWindow from Settings where SelfServicePasswordValue = @V", sPassword)))
             Assert.Equal(1, CInt(Scalar("select count(*) from SelfColorTemplates where Name = @V", sTemplate)))
+        Finally
+            frm.Dispose()
+            restore()
+            SettingsDAC.Save(globalsettings)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Setup_TemplateSavedUnderAnotherTemplatesNameGetsTheColours()
+        Dim sKey As String = Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim restore As Action = Keep(globalsettings, "SelfServiceOwnColor", "SelfServiceDefaultColor", "SelfServiceColorTemplate")
+        ' Two stored templates, sea blue and forest green text.
+        For Each kv In {Tuple.Create("Hav " & sKey, System.Drawing.Color.Blue), Tuple.Create("Skog " & sKey, System.Drawing.Color.Green)}
+            Using cmd As New SqlClient.SqlCommand("Insert into SelfColorTemplates Values(@Id, @Name, 0, 0, 0, @Text)", ConnectionManager.GetConnection)
+                cmd.Parameters.AddWithValue("@Id", Guid.NewGuid.ToString)
+                cmd.Parameters.AddWithValue("@Name", kv.Item1)
+                cmd.Parameters.AddWithValue("@Text", kv.Item2.ToArgb)
+                cmd.ExecuteNonQuery()
+                cmd.Connection.Close()
+            End Using
+        Next
+        Dim frm As subfrmSetup = OpenSetup(Licence(False, 50, 1))
+        Try
+            frm.setupTabControl.SelectedTab = frm.selfserviceTabPage
+            frm.rbUseSelfColor.Checked = True
+            ' The sea template chosen in the list, then the forest one's name typed with red text.
+            frm.ColorTemplatesBindingSource.Position = frm.ColorTemplatesBindingSource.List.Cast(Of ColorTemplates).ToList.FindIndex(Function(t) t.Name = "Hav " & sKey)
+            Assert.Equal("Hav " & sKey, frm.txtTemplate.Text)
+            frm.txtTemplate.Text = "Skog " & sKey
+            frm.pnlText.BackColor = System.Drawing.Color.Red
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "btnSaveAsTemplate_Click")))
+
+            Assert.Equal(System.Drawing.Color.Red.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Skog " & sKey)))
+            Assert.Equal(System.Drawing.Color.Blue.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Hav " & sKey)))
         Finally
             frm.Dispose()
             restore()

@@ -45,10 +45,23 @@ Public Class frmCompanyNumber
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        ' The prompt text is not a function name; keep the form open until one is entered.
+        If Me.txtFunctionName.Enabled AndAlso Me.txtFunctionName.Text = "**Skriv funksjonsnavn her" Then
+            Me.DialogResult = Windows.Forms.DialogResult.None
+            Me.txtFunctionName.Focus()
+            Exit Sub
+        End If
         Me.FunctionName = Me.txtFunctionName.Text
         ' Commits pending edits to the current row before the whole list is saved.
         Me.ButtonCompanyFunctionBindingSource.EndEdit()
-        DataAccess.ButtonDAC.SaveFunctions(_functions)
+        Try
+            DataAccess.ButtonDAC.SaveFunctions(_functions)
+        Catch ex As SqlClient.SqlException
+            ' The numbers were not saved: the form stays open so they can be saved again.
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Me.DialogResult = Windows.Forms.DialogResult.None
+            Exit Sub
+        End Try
 
 
         Me.DialogResult = Windows.Forms.DialogResult.OK

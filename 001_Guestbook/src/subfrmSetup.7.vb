@@ -10,7 +10,9 @@ Partial Public Class subfrmSetup
         Try
             If (System.IO.File.Exists(txtCompanyLogoParking.Text)) Then
                 ' Image.FromFile keeps the file open for as long as the image is in use.
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoParking.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -28,7 +30,9 @@ Partial Public Class subfrmSetup
     Private Sub txtCompanySelector_LostFocus(sender As System.Object, e As System.EventArgs) Handles txtCompanySelector.LostFocus
         Try
             If (System.IO.File.Exists(txtCompanySelector.Text)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanySelector.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -45,14 +49,18 @@ Partial Public Class subfrmSetup
         ' Show the file open dialog.
         Dim saveFileDialog1 As New OpenFileDialog
         saveFileDialog1.Filter = My.Resources.STATIC_BROWSEFOR_IMAGE_EXT
-        saveFileDialog1.ShowDialog()
+        If saveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
         ' filename is a form-level field shared by several handlers. It is reset to empty once the
         ' handler finishes.
         filename = saveFileDialog1.FileName
         Try
             txtCompanySelector.Text = filename
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             End If
         Catch ex As System.IO.FileNotFoundException
@@ -69,7 +77,7 @@ Partial Public Class subfrmSetup
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Catch ex As System.Exception
             HandleError(ex.Message, 0, ex.Source, 0, False)
-            MsgBox(ex.InnerException.Message, MsgBoxStyle.Exclamation, ex.Source)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Finally
             Me.Validate()
         End Try
@@ -80,12 +88,16 @@ Partial Public Class subfrmSetup
         ' Show the file open dialog.
         Dim saveFileDialog1 As New OpenFileDialog
         saveFileDialog1.Filter = My.Resources.STATIC_BROWSEFOR_IMAGE_EXT
-        saveFileDialog1.ShowDialog()
+        If saveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
         filename = saveFileDialog1.FileName
         Try
             txtCompanyLogoLabel.Text = filename
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             End If
         Catch ex As System.IO.FileNotFoundException
@@ -102,7 +114,7 @@ Partial Public Class subfrmSetup
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Catch ex As System.Exception
             HandleError(ex.Message, 0, ex.Source, 0, False)
-            MsgBox(ex.InnerException.Message, MsgBoxStyle.Exclamation, ex.Source)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Finally
             Me.Validate()
         End Try
@@ -113,12 +125,16 @@ Partial Public Class subfrmSetup
         ' Show the file open dialog.
         Dim saveFileDialog1 As New OpenFileDialog
         saveFileDialog1.Filter = My.Resources.STATIC_BROWSEFOR_IMAGE_EXT
-        saveFileDialog1.ShowDialog()
+        If saveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
         filename = saveFileDialog1.FileName
         Try
             txtCompanyLogoParking.Text = filename
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             End If
         Catch ex As System.IO.FileNotFoundException
@@ -135,7 +151,7 @@ Partial Public Class subfrmSetup
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Catch ex As System.Exception
             HandleError(ex.Message, 0, ex.Source, 0, False)
-            MsgBox(ex.InnerException.Message, MsgBoxStyle.Exclamation, ex.Source)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         Finally
             Me.Validate()
         End Try
@@ -146,13 +162,19 @@ Partial Public Class subfrmSetup
     ''' This only updates the preview. The path itself reaches the data through binding validation.
     ''' </summary>
     Private Sub txtCompanyLogoSelf_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCompanyLogoSelf.Validated
-        If (System.IO.File.Exists(txtCompanyLogoSelf.Text)) Then
-            logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoSelf.Text)
-            logoCompanyPictureBox.Refresh()
-        Else
-            logoCompanyPictureBox.Image = Nothing
-            logoCompanyPictureBox.Refresh()
-        End If
+        Try
+            If (System.IO.File.Exists(txtCompanyLogoSelf.Text)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
+                logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoSelf.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
+                logoCompanyPictureBox.Refresh()
+            Else
+                logoCompanyPictureBox.Image = Nothing
+                logoCompanyPictureBox.Refresh()
+            End If
+        Catch ex As Exception
+            HandleError(ex.Message, 0, ex.Source, 0, False)
+        End Try
     End Sub
 
     ''' <summary>
@@ -163,7 +185,9 @@ Partial Public Class subfrmSetup
         filename = txtCompanyLogoSelf.Text
         Try
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -178,7 +202,9 @@ Partial Public Class subfrmSetup
         filename = txtCompanySelector.Text
         Try
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -194,7 +220,9 @@ Partial Public Class subfrmSetup
         filename = txtCompanyLogoLabel.Text
         Try
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -210,7 +238,9 @@ Partial Public Class subfrmSetup
         filename = txtCompanyLogoParking.Text
         Try
             If (System.IO.File.Exists(filename)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(filename)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             Else
                 logoCompanyPictureBox.Image = Nothing
@@ -231,7 +261,9 @@ Partial Public Class subfrmSetup
                 cboSizeMode.SelectedIndex = CType(CompanyBindingSource.Current, Types.Company).SizeMode
             End If
             If (System.IO.File.Exists(txtCompanyLogoSelf.Text)) Then
+                Dim oldImage As System.Drawing.Image = logoCompanyPictureBox.Image
                 logoCompanyPictureBox.Image = System.Drawing.Image.FromFile(txtCompanyLogoSelf.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 logoCompanyPictureBox.Refresh()
             End If
         Catch ex As Exception
@@ -326,7 +358,9 @@ Partial Public Class subfrmSetup
         ' Switching location rebinds the company grid to that location's own Companies list.
         ' Company edits then go into that location. Mono raises this while the list is still empty.
         If LocationBindingSource.Position < 0 OrElse LocationBindingSource.Position >= LocationBindingSource.Count Then Exit Sub
-        CompanyBindingSource.DataSource = CType(LocationBindingSource.Current, Types.Location).Companies
+        If LocationBindingSource.Current IsNot Nothing Then
+            CompanyBindingSource.DataSource = CType(LocationBindingSource.Current, Types.Location).Companies
+        End If
         CompanyBindingSource.ResetBindings(False)
 
         ' Licence limit on companies per location. New companies are allowed only while the count

@@ -48,7 +48,7 @@ Namespace DataAccess
             Finally
                 ' Finally runs after the Return too, so the connection is closed on success and on
                 ' both error paths.
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -70,11 +70,15 @@ Namespace DataAccess
             cmd.Parameters.AddWithValue("@Name", If(theSearch.Name, ""))
             cmd.Parameters.AddWithValue("@Options", If(theSearch.OptionsToString, ""))
             cmd.Parameters.AddWithValue("@SQL", If(theSearch.SQLCommandText, ""))
+            Dim tx As SqlClient.SqlTransaction = Nothing
             Try
                 cmd.Connection = ConnectionManager.GetConnection
+                tx = cmd.Connection.BeginTransaction()
+                cmd.Transaction = tx
                 cmd.ExecuteNonQuery()
                 cmd.CommandText = sSQL
                 cmd.ExecuteNonQuery()
+                tx.Commit()
                 Return True
             Catch ex As SqlClient.SqlException
                 LastError = ex.Message
@@ -85,7 +89,8 @@ Namespace DataAccess
                 LastError = ex.Message
                 HandleError(ex.Message, 0, "EntryHolder:SaveSearch()", 0, False)
             Finally
-                cmd.Connection.Close()
+                If tx IsNot Nothing AndAlso tx.Connection IsNot Nothing Then tx.Rollback()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
@@ -109,7 +114,7 @@ Namespace DataAccess
                 HandleError(ex.Message, 0, "EntryHolder:DeleteSearch()", 0, False)
                 Return False
             Finally
-                cmd.Connection.Close()
+                If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
                 cmd.Dispose()
             End Try
         End Function
