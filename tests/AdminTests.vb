@@ -237,6 +237,31 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
+    ''' The search tab with a company and its match mode picked: of two employees found by the same
+    ''' text, only the one at that company is listed.
+    ''' </summary>
+    <Fact>
+    Public Sub Employees_SearchByCompanyAndMode()
+        Dim sKey As String = Unique()
+        Dim oCompany As Company = NewCompany("Søk AS")
+        For Each c As Company In {oCompany, NewCompany("Annen AS")}
+            EmployeeDAC.Save(New Employee With {.Id = Guid.NewGuid.ToString, .Name = c.Name & " " & sKey, .CompanyId = c.ID})
+        Next
+        Dim frm As New subfrmEmployee
+        Try
+            Answering(Sub() frm.Show(), Nothing)
+            frm.txtSearchText.Text = sKey
+            frm.cboCompany.SelectedValue = oCompany.ID
+            frm.cboCompanyMode.SelectedIndex = 0
+            Click(frm, "btnRunSearch_Click")
+            Dim rw As DataGridViewRow = Assert.Single(frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
+            Assert.Equal(oCompany.ID, CStr(rw.Cells("CompanyId").Value))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The register's copy to the clipboard once the list is sorted by name: one selected row gives
     ''' that employee, all three rows give the three, one after the other with no blank line between.
     ''' </summary>

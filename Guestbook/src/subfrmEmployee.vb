@@ -519,9 +519,10 @@ Public Class subfrmEmployee
 			search.Text = txtSearchText.Text
 		End If
 
-		If cboCompany.SelectedValue <> "" And cboCompanyMode.SelectedValue <> "" Then
+		If cboCompany.SelectedValue <> "" And cboCompanyMode.SelectedIndex <> -1 Then
 			search.Company = colCompanies(CStr(cboCompany.SelectedValue))
-			search.CompanyMatchMode = CStr(cboCompanyMode.SelectedValue)
+			' LoadCBO lists the modes in the order of their values: like, not like, is empty, is not empty.
+			search.CompanyMatchMode = CStr(cboCompanyMode.SelectedIndex)
 		End If
 
 		' A field criterion applies only when field, mode and text are all given.
