@@ -383,6 +383,29 @@ Public Class ScreensTests
                      AlertsAndEvacuationTests.Sms(sTag))
     End Sub
 
+    ''' <summary>
+    ''' The sign-in panel built with Felt 1 and 2 as text and Felt 3 as the host list between them:
+    ''' every field gets its control and the setup says it succeeded.
+    ''' </summary>
+    <Fact>
+    Public Sub SignInPanel_BuildsEveryFieldWithTheHostList()
+        LoadFields()
+        Dim frm As New CoolForm With {.Company = NewCompany("Panel AS")}
+        Try
+            For Each fld As Types.Field In fh.Fields
+                fld.IsInUse = fld.StoreIndex <= 3
+                fld.FieldType = CShort(If(fld.StoreIndex = 3, 1, 0))
+                fld.IsEmployee = fld.StoreIndex = 3
+            Next
+            Assert.True(frm.SetupFields("no"))
+            Assert.Equal(2, frm.ControlPanel.Controls.OfType(Of CoolTextBox).Count)
+            Assert.Single(frm.ControlPanel.Controls.OfType(Of CoolComboBox))
+        Finally
+            frm.Dispose()
+            LoadFields()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Languages_AddedWithItsFieldTexts()
         LoadFields()

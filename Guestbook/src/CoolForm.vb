@@ -91,7 +91,7 @@ Public Class CoolForm
             'addCompany
             myEntry.VisitCompany = m_Company
             ' m_Company must be set before this call; if it is Nothing this throws, the catch
-            ' below ends setup silently, and the panel stays empty.
+            ' below logs it and returns False, and the panel stays empty.
             myEntry.CompanyId = m_Company.ID
 
             Dim sr As Search = New Search
@@ -258,7 +258,9 @@ Public Class CoolForm
                 End If
 
             Next
+            Return True
         Catch ex As Exception
+            HandleError(ex.Message, 0, "CoolForm:SetupFields()", 0, False)
         End Try
     End Function
 
@@ -287,12 +289,12 @@ Public Class CoolForm
                             DirectCast(ctl, CoolComboBox).Datasource = Nothing
                             DirectCast(ctl, CoolComboBox).Items.Clear()
                             For Each s As String In f.Options
-                                DirectCast(ctl, ComboBox).Items.Add(s)
+                                DirectCast(ctl, CoolComboBox).Items.Add(s)
                             Next
                         End If
                         ' Leaves no employee preselected, so the bound value stays as the entry
                         ' had it.
-                        DirectCast(ctl, ComboBox).SelectedIndex = -1
+                        DirectCast(ctl, CoolComboBox).FieldCombo.SelectedIndex = -1
 
                         ' Stops at the first employee field that has a combo on the panel, so one
                         ' call refreshes only that one.
