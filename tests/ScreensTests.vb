@@ -406,6 +406,36 @@ Public Class ScreensTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Felt 1 required and Felt 2 optional on the sign-in panel, both left empty: only Felt 1 is
+    ''' marked, and the mark goes once it is filled in.
+    ''' </summary>
+    <Fact>
+    Public Sub SignInPanel_MarksOnlyTheEmptyRequiredField()
+        LoadFields()
+        Dim frm As New CoolForm With {.Company = NewCompany("Panel AS")}
+        Try
+            For Each fld As Types.Field In fh.Fields
+                fld.IsInUse = fld.StoreIndex <= 2
+                fld.FieldType = 0
+                fld.IsObligatory = fld.StoreIndex = 1
+            Next
+            Assert.True(frm.SetupFields("no"))
+            Dim txt As CoolTextBox() = frm.ControlPanel.Controls.OfType(Of CoolTextBox).ToArray
+            Dim er As ErrorProvider = CType(GetType(CoolForm).GetField("er", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), ErrorProvider)
+            For Each cb As CoolTextBox In txt
+                LogScreenTests.Invoke(cb, "OnValidated", EventArgs.Empty)
+            Next
+            Assert.Equal({"Error!", ""}, txt.Select(Function(cb) er.GetError(cb.FieldText)))
+            txt(0).FieldText.Text = "Kari"
+            LogScreenTests.Invoke(txt(0), "OnValidated", EventArgs.Empty)
+            Assert.Equal("", er.GetError(txt(0).FieldText))
+        Finally
+            frm.Dispose()
+            LoadFields()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Languages_AddedWithItsFieldTexts()
         LoadFields()

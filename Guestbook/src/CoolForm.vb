@@ -129,7 +129,7 @@ Public Class CoolForm
                                     er.SetIconAlignment(CB, ErrorIconAlignment.MiddleRight)
                                     er.SetIconPadding(CB, 2)
                                 End If
-                                AddHandler .Validated, AddressOf Text_Validated
+                                If f.IsObligatory Then AddHandler .Validated, AddressOf Text_Validated
                                 'end textbox valid
                                 ControlPanel.Controls.Add(CB)
                                 ' Binds to the entry property named "Value" plus the store index,
@@ -316,7 +316,7 @@ Public Class CoolForm
         If er Is Nothing Then Exit Sub
         ' Any non-empty text clears the mark, whitespace included.
         If DirectCast(sender, Guestbook.CoolTextBox).FieldText.Text.Length > 0 Then
-            er.SetError(sender, "")
+            er.SetError(DirectCast(sender, CoolTextBox).FieldText, "")
         Else
             er.SetError(DirectCast(sender, CoolTextBox).FieldText, "Error!")
         End If
