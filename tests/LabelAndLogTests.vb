@@ -1,3 +1,4 @@
+Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
 Imports System.Reflection
@@ -57,6 +58,33 @@ Public Class LabelAndLogTests
             ' "%" is the scanner prefix that frames the code (APPLICATION_BARCODEPREFIX).
             Assert.Equal("%" & sBarcode & "%", result.Text)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The label designer opened, a field from its list dropped on the label and clicked: the grid
+    ''' offers only its Text, and the labels of the rest of the program keep their properties.
+    ''' </summary>
+    <Fact>
+    Public Sub LabelDesigner_DroppedFieldShowsOnlyItsText()
+        Dim frm As New frmLabelDesigner()
+        Try
+            frm.Show()
+            ' The first entry of the field list, as dragging it gives it.
+            Dim sField As String = frm.lbFields.GetItemText(frm.lbFields.Items(0))
+            Dim e As New DragEventArgs(New DataObject(DataFormats.Text, sField), 0, 10, 10, DragDropEffects.Copy, DragDropEffects.Copy)
+            frm.GetType().GetMethod("cpLabel_DragDrop", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {frm.cpLabel, e})
+            Dim lbl As Label = frm.cpLabel.Controls.OfType(Of Label).Single()
+            Assert.Equal(sField, lbl.Text)
+            frm.Label_GotFocus(lbl, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            Dim root As GridItem = frm.pgField.SelectedGridItem
+            While root.Parent IsNot Nothing
+                root = root.Parent
+            End While
+            Assert.Equal({"Text"}, root.GridItems.Cast(Of GridItem).SelectMany(Function(c) c.GridItems.Cast(Of GridItem)).Select(Function(g) g.Label))
+            Assert.True(BrowsableAttribute.Yes.Browsable)
+        Finally
+            frm.Dispose()
+        End Try
     End Sub
 
     <Fact>

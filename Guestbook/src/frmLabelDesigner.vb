@@ -28,7 +28,7 @@ Public Class frmLabelDesigner
 
         Dim dv As New DataView
         ' Only fields marked InUse are listed, ordered by DisplayOrder.
-        dv = (From t In fieldTable Where t.Field(Of Boolean)("InUse") = True Order By t.Field(Of Integer)("DisplayOrder") Select t).AsDataView
+        dv = New DataView(fieldTable, "InUse = True", "DisplayOrder", DataViewRowState.CurrentRows)
 
         ' Built-in entries go through the view, so each EndEdit adds the row to fieldTable.
         ' StoreIndex and DisplayOrder get the same value for each.
@@ -97,24 +97,10 @@ Public Class frmLabelDesigner
             lbl.Location = cpLabel.PointToClient(New Point(e.X, e.Y))
             lbl.BorderStyle = BorderStyle.FixedSingle
 
-            ' Hide every property first and re-enable Text below, so the property grid shows only
-            ' Text. The reverse order would hide Text as well.
-            For Each prop As PropertyDescriptor In TypeDescriptor.GetProperties(lbl)
-                Dim propDesc As PropertyDescriptor = prop
-                Dim attr As BrowsableAttribute = CType(propDesc.Attributes(GetType(BrowsableAttribute)), BrowsableAttribute)
-
-                Dim FieldA As Object = attr.GetType.GetField("browsable", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
-                FieldA.SetValue(attr, False)
-            Next
-
-
-            Dim pdc As PropertyDescriptorCollection
-            pdc = TypeDescriptor.GetProperties(lbl)
-            Dim BrowsableProperty As PropertyDescriptor = pdc.Find("Text", False)
-            Dim baseAtt As BrowsableAttribute = CType(BrowsableProperty.Attributes(GetType(BrowsableAttribute)), BrowsableAttribute)
-
-            Dim FieldB As Object = baseAtt.GetType.GetField("browsable", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
-            FieldB.SetValue(baseAtt, True)
+            ' The grid lists only the properties that carry this attribute, and of a label's
+            ' properties only Text carries the dispatch id -517, so the grid shows only Text. Mono
+            ' takes a new filter only once the grid's own has been read, hence the Count.
+            If pgField.BrowsableAttributes.Count > 0 Then pgField.BrowsableAttributes = New AttributeCollection(New Runtime.InteropServices.DispIdAttribute(-517))
 
             AddHandler lbl.MouseClick, AddressOf Label_GotFocus
             rc = New ResizeableControl(lbl)
