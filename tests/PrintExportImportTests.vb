@@ -19,15 +19,16 @@ Public Class PrintExportImportTests
 #Region " Helpers "
 
     ''' <summary>
-    ''' A company of its own at location "1" and a checked-in visitor there.
+    ''' A company of its own at location "1" and a checked-in visitor there, with the photo and scanned document given.
     ''' </summary>
-    Private Shared Function AddVisit(ByVal sName As String) As Types.Entry
+    Private Shared Function AddVisit(ByVal sName As String, Optional ByVal bPhoto As Byte() = Nothing, Optional ByVal bDocument As Byte() = Nothing) As Types.Entry
         Dim oCompany As Types.Company = NewCompany("Trykk AS")
         ' Whole seconds, as the export writes them.
         Dim dIn As Date = Now
         dIn = dIn.AddTicks(-(dIn.Ticks Mod TimeSpan.TicksPerSecond))
         Dim oVisit As New Types.Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Types.Entry.State.OnSite, .InDate = dIn,
-                                            .CompanyId = oCompany.ID, .Value1 = sName, .Barcode = Types.Barcodes.CreateBarcode()}
+                                            .CompanyId = oCompany.ID, .Value1 = sName, .Barcode = Types.Barcodes.CreateBarcode(),
+                                            .Picture = bPhoto, .Document = bDocument}
         Assert.True(VisitsDAC.SaveEntry(oVisit))
         Return oVisit
     End Function
@@ -69,10 +70,11 @@ Public Class PrintExportImportTests
     ''' <summary>
     ''' Runs a print action and returns the text of each new PDF that cups-pdf writes (in the
     ''' user's ~/PDF, or the ANONYMOUS spool folder) holding sMark, waiting until iCount have come;
-    ''' other tests' jobs may come out meanwhile. The PDFs taken are removed. Message boxes get answer.
+    ''' other tests' jobs may come out meanwhile. The PDFs taken are removed, their pages drawn into lPages
+    ''' if given. Message boxes get answer.
     ''' </summary>
     Friend Shared Function PrintedPdfTexts(ByVal iCount As Integer, ByVal sMark As String, ByVal action As Action, ByRef lDialogs As List(Of String),
-                                           Optional ByVal answer As DialogResult = DialogResult.None) As List(Of String)
+                                           Optional ByVal answer As DialogResult = DialogResult.None, Optional ByVal lPages As List(Of Drawing.Bitmap) = Nothing) As List(Of String)
         Dim lFolders As String() = {IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"), "/var/spool/cups-pdf/ANONYMOUS"}
         Dim lSeen As New HashSet(Of String)(PdfFiles(lFolders))
         Dim lTexts As New List(Of String)
@@ -87,6 +89,7 @@ Public Class PrintExportImportTests
                 lSeen.Add(sFile)
                 If sText.Contains(sMark) Then
                     lTexts.Add(sText)
+                    If lPages IsNot Nothing Then lPages.AddRange(PdfPages(sFile))
                     IO.File.Delete(sFile)
                 End If
             Next
@@ -110,6 +113,42 @@ Public Class PrintExportImportTests
             ' Ghostscript sets "ff" as one ligature glyph, which pdftotext gives as U+FB00.
             Return If(p.ExitCode = 0, sText.Replace(ChrW(&HFB00), "ff"), Nothing)
         End Using
+    End Function
+
+    ''' <summary>
+    ''' The PDF's pages drawn at 36 dots an inch.
+    ''' </summary>
+    Private Shared Function PdfPages(ByVal sFile As String) As List(Of Drawing.Bitmap)
+        Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString)
+        Process.Start(New ProcessStartInfo("pdftoppm", "-r 36 -png """ & sFile & """ " & sRoot) With {.UseShellExecute = False}).WaitForExit()
+        Return IO.Directory.GetFiles(IO.Path.GetTempPath, IO.Path.GetFileName(sRoot) & "*.png").OrderBy(Function(f) f).Select(Function(f) New Drawing.Bitmap(f)).ToList
+    End Function
+
+    ''' <summary>
+    ''' A one-colour image, as a photo or scanned document is stored.
+    ''' </summary>
+    Private Shared Function Png(ByVal oColour As Drawing.Color) As Byte()
+        Using bmp As New Drawing.Bitmap(30, 40), g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp), ms As New IO.MemoryStream
+            g.Clear(oColour)
+            bmp.Save(ms, Drawing.Imaging.ImageFormat.Png)
+            Return ms.ToArray
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The x of each pixel on the pages near oColour.
+    ''' </summary>
+    Private Shared Function ColourXs(ByVal lPages As List(Of Drawing.Bitmap), ByVal oColour As Drawing.Color) As List(Of Integer)
+        Dim lXs As New List(Of Integer)
+        For Each bmp As Drawing.Bitmap In lPages
+            For x As Integer = 0 To bmp.Width - 1
+                For y As Integer = 0 To bmp.Height - 1
+                    Dim c As Drawing.Color = bmp.GetPixel(x, y)
+                    If Math.Abs(CInt(c.R) - oColour.R) + Math.Abs(CInt(c.G) - oColour.G) + Math.Abs(CInt(c.B) - oColour.B) < 100 Then lXs.Add(x)
+                Next
+            Next
+        Next
+        Return lXs
     End Function
 
     ''' <summary>
@@ -203,13 +242,14 @@ Public Class PrintExportImportTests
         ' The list goes to the default printer, which must be A4, A3 or A5.
         Assert.Equal(PDF_PRINTER, New PrinterSettings().PrinterName)
         Dim sTag As String = Guid.NewGuid.ToString.Substring(0, 6)
-        Dim lVisits As List(Of Types.Entry) = Enumerable.Range(1, 18).Select(Function(i) AddVisit("Liv Listerud " & sTag & "-" & i)).ToList
+        Dim lVisits As List(Of Types.Entry) = Enumerable.Range(1, 18).Select(Function(i) AddVisit("Liv Listerud " & sTag & "-" & i, Nothing, If(i = 1, Png(Drawing.Color.Blue), Nothing))).ToList
 
         Dim frm As subfrmLog = OpenLog(lVisits.Select(Function(v) v.Id).ToArray)
         Dim lDialogs As List(Of String) = Nothing
         Dim lTexts As List(Of String)
+        Dim lPages As New List(Of Drawing.Bitmap)
         Try
-            lTexts = PrintedPdfTexts(1, sTag, Sub() Invoke(frm, "PrintList_Click"), lDialogs)
+            lTexts = PrintedPdfTexts(1, sTag, Sub() Invoke(frm, "PrintList_Click"), lDialogs, , lPages)
         Finally
             frm.Dispose()
         End Try
@@ -221,6 +261,8 @@ Public Class PrintExportImportTests
         ' Each page's number stands at its foot.
         Assert.Contains("Side 1 / 2", lTexts(0))
         Assert.Contains("Side 2 / 2", lTexts(0))
+        ' The first visit's scanned document is on the page, though the visit has no photo.
+        Assert.NotEmpty(ColourXs(lPages, Drawing.Color.Blue))
         ' PrintListByIds empties the log's holder when it is done.
         Assert.Equal(0, logH.Entries.Count)
     End Sub

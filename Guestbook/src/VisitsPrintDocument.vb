@@ -550,6 +550,7 @@ Public Class VisitsPrintDocument
 
                     'Always draw the image at the top
                     printLine = 0
+                    ImageWidth = 0
                     If Not ImageToPrint Is Nothing Then
                         Dim com As Single = ImageToPrint.Height / ImageToPrint.Width
                         ' The photo spans the text block just printed. Here EntryY - image equals
