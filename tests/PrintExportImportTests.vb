@@ -273,14 +273,15 @@ Public Class PrintExportImportTests
     <Fact>
     Public Sub Evacuation_PrintsEveryoneOnSiteAsPdf()
         Dim sTag As String = Guid.NewGuid.ToString.Substring(0, 6)
-        Dim lVisits As List(Of Types.Entry) = Enumerable.Range(1, 18).Select(Function(i) AddVisit("Eli Evakuert " & sTag & "-" & i)).ToList
+        Dim lVisits As List(Of Types.Entry) = Enumerable.Range(1, 18).Select(Function(i) AddVisit("Eli Evakuert " & sTag & "-" & i, If(i = 1, Png(Drawing.Color.Red), Nothing), If(i = 1, Png(Drawing.Color.Lime), Nothing))).ToList
         Global.Guestbook.My.MySettings.Default.EvakPrint = True
 
         Dim frm As New MDIMain()
         Dim lDialogs As List(Of String) = Nothing
         Dim lTexts As List(Of String)
+        Dim lPages As New List(Of Drawing.Bitmap)
         Try
-            lTexts = PrintedPdfTexts(1, sTag, Sub() Invoke(frm, "btnEvacuate_Click"), lDialogs, DialogResult.Yes)
+            lTexts = PrintedPdfTexts(1, sTag, Sub() Invoke(frm, "btnEvacuate_Click"), lDialogs, DialogResult.Yes, lPages)
         Finally
             Global.Guestbook.My.MySettings.Default.Reload()
             frm.Dispose()
@@ -289,6 +290,12 @@ Public Class PrintExportImportTests
         Assert.Single(lTexts)
         Assert.Contains("Evakueringsliste", lTexts(0))
         AssertEveryVisitWhole(lTexts(0), lVisits)
+        ' The first visit's scanned document stands left of its photo, not over it.
+        Dim lPhoto As List(Of Integer) = ColourXs(lPages, Drawing.Color.Red)
+        Dim lDocument As List(Of Integer) = ColourXs(lPages, Drawing.Color.Lime)
+        Assert.NotEmpty(lPhoto)
+        Assert.NotEmpty(lDocument)
+        Assert.True(lDocument.Max < lPhoto.Min, "the document overlaps the photo")
     End Sub
 
     <Fact>

@@ -707,6 +707,7 @@ Public Class VisitsPrintDocument
                 Dim bodyheight As Single = Me.printText(sb.ToString, VisitBounds, e)
                 EntryY += bodyheight + 10
 
+                ImageWidth = 0
                 If Not ImageToPrint Is Nothing Then
                     Dim com As Single = ImageToPrint.Height / ImageToPrint.Width
                     Dim diff1 As Single = EntryY - image - 10
@@ -723,12 +724,13 @@ Public Class VisitsPrintDocument
                     ImageToPrint = Nothing
                 End If
 
+                start = ImageWidth
                 If Not ImageToPrint Is Nothing Then
                     Dim com As Single = ImageToPrint.Height / ImageToPrint.Width
                     Dim diff1 As Single = EntryY - image - 10
                     ImageHeight = diff1
                     ImageWidth = ImageHeight / com
-                    imageLeft = e.MarginBounds.Width - ImageWidth - 10
+                    imageLeft = e.MarginBounds.Width - start - ImageWidth - 10
                     Dim ImageBounds1 As RectangleF = New RectangleF(imageLeft, image, ImageWidth, ImageHeight)
                     printImage(ImageBounds1, e)
                 End If
