@@ -33,8 +33,7 @@ Partial Public Class frmSelfService
                             If ftpThread Is Nothing Then
                                 ftpThread = New Thread(AddressOf Me.UploadFileUsingFTP)
                                 ftpThread.Start()
-                            End If
-                            If ftpThread.ThreadState <> System.Threading.ThreadState.Running Then
+                            ElseIf Not ftpThread.IsAlive Then
                                 ftpThread = New Thread(AddressOf Me.UploadFileUsingFTP)
                                 ftpThread.Start()
                             End If
