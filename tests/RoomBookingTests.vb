@@ -53,6 +53,21 @@ Public Class RoomBookingTests
     End Sub
 
     ''' <summary>
+    ''' Delete confirmed with no booking selected in the day view: the form stays, and says so.
+    ''' </summary>
+    <Fact>
+    Public Sub BookRoom_DeleteWithNoBookingSelectedKeepsTheForm()
+        Dim frm As New subfrmRoom()
+        Try
+            Handler(frm, "subfrmRoom_Load")
+            Dim lDialogs As List(Of String) = CloseDialogs(Sub() Handler(frm, "btnDeleteReservation_Click"), DialogResult.Yes)
+            Assert.Equal(2, lDialogs.Count)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A room saved without description or capacity, and a booking with a message in it that the
     ''' room screen's Save writes back as it was listed.
     ''' </summary>

@@ -64,13 +64,17 @@ Public Class subfrmRoom
     End Sub
 
     Private Sub btnDeleteReservation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteReservation.Click
-        If MsgBox("Er du sikker på at du vil slette reservasjon!", MsgBoxStyle.YesNo, "Slette?") = MsgBoxResult.Yes Then
-            ' This deletes the appointment selected in the day view, not the grid row.
-            ' It is also taken out of m_Appointments, so the next Save does not insert it again.
-            RoomBookingDAC.DeleteBooking(CStr(DayView1.SelectedAppointment.Id))
-            m_Appointments.Remove(DayView1.SelectedAppointment)
-            DayView1.Invalidate()
-        End If
+        Try
+            If MsgBox("Er du sikker på at du vil slette reservasjon!", MsgBoxStyle.YesNo, "Slette?") = MsgBoxResult.Yes Then
+                ' This deletes the appointment selected in the day view, not the grid row.
+                ' It is also taken out of m_Appointments, so the next Save does not insert it again.
+                RoomBookingDAC.DeleteBooking(CStr(DayView1.SelectedAppointment.Id))
+                m_Appointments.Remove(DayView1.SelectedAppointment)
+                DayView1.Invalidate()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub mcReservation_DateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles mcReservation.DateChanged
