@@ -66,6 +66,11 @@ Public Class DataAccessTests
         ' The magnetic stripe comes from the stored card number, which then moves on by one.
         Assert.Equal("12-0099-1", loaded.GenerateMagnetStripe())
         Assert.Equal("12-0100-1", loaded.GenerateMagnetStripe())
+        ' Installation and version left out are stored as NULL and come out empty.
+        oCompany.Installation = Nothing
+        oCompany.Version = Nothing
+        holder.Save(oCompany)
+        Assert.Equal("-0099-", loaded.GenerateMagnetStripe())
 
         ' A company removed from the holder is deleted on save, with its employees (an Id not
         ' found reads back as a new employee with an Id of its own).

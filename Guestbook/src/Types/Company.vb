@@ -465,10 +465,10 @@ Public Class Company
             ' With no matching row the properties keep their earlier values.
             If result.HasRows Then
                 While result.Read()
-                    Me.Installation = IIf(result.Item("MAGInstallationNo") Is Nothing, "", result.Item("MAGInstallationNo"))
-                    Me.Card = IIf(result.Item("MAGCardNo") Is Nothing, "", result.Item("MAGCardNo"))
-                    Me.Version = IIf(result.Item("MAGVersionNo") Is Nothing, "", result.Item("MAGVersionNo"))
-                    Me.Separator = IIf(result.Item("MAGSeparator") Is Nothing, "", result.Item("MAGSeparator"))
+                    Me.Installation = IIf(result.Item("MAGInstallationNo") Is DBNull.Value, "", result.Item("MAGInstallationNo"))
+                    Me.Card = IIf(result.Item("MAGCardNo") Is DBNull.Value, "", result.Item("MAGCardNo"))
+                    Me.Version = IIf(result.Item("MAGVersionNo") Is DBNull.Value, "", result.Item("MAGVersionNo"))
+                    Me.Separator = IIf(result.Item("MAGSeparator") Is DBNull.Value, "", result.Item("MAGSeparator"))
                 End While
             End If
             result.Close()
