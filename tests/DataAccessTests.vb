@@ -82,6 +82,22 @@ Public Class DataAccessTests
         Assert.NotEqual(oEmployee.Id, EmployeeDAC.GetEmployee(oEmployee.Id).Id)
     End Sub
 
+    ''' <summary>
+    ''' Stripes made for one company by several clients at once each get a card number of their own.
+    ''' </summary>
+    <Fact>
+    Public Sub Companies_MagnetStripesMadeAtOnceAreUnique()
+        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Kort AS", .Location = "1",
+                                          .Installation = "12", .Card = "0001", .Version = "1", .Separator = "-"c}
+        Dim holder As New Collections.CompanyHolder
+        holder.Save(oCompany)
+        Dim tasks As Task(Of String)() = Enumerable.Range(0, 8).Select(Function(i) Task.Factory.StartNew(
+            Function() New Company With {.ID = oCompany.ID}.GenerateMagnetStripe(), TaskCreationOptions.LongRunning)).ToArray()
+        Dim lStripes As String() = Task.WhenAll(tasks).Result
+        Assert.Equal(8, lStripes.Distinct().Count())
+        Assert.Equal("12-0009-1", New Company With {.ID = oCompany.ID}.GenerateMagnetStripe())
+    End Sub
+
     <Fact>
     Public Sub Employees_SaveGetSearchDelete()
         Dim oCompany As Company = NewCompany("Ansatte AS")

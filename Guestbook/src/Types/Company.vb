@@ -451,7 +451,9 @@ Public Class Company
     Public Function GenerateMagnetStripe() As String
         Dim mstrip As New StringBuilder
 
-        Dim sqlCom As New SqlCommand("Select MAGInstallationNo,MAGCardNo,MAGVersionNo,MAGSeparator From Company Where ID = @Company")
+        ' The first statement changes nothing but locks the row until the commit below, so a second
+        ' client waits here and then reads the number this one stores.
+        Dim sqlCom As New SqlCommand("Update Company Set MAGCardNo=MAGCardNo Where ID=@Company Select MAGInstallationNo,MAGCardNo,MAGVersionNo,MAGSeparator From Company Where ID = @Company")
         sqlCom.Parameters.Add("@Company", SqlDbType.VarChar).Value = Me.ID
 
         ' Errors go to HandleError and are not rethrown; the caller gets whatever was appended so
@@ -460,6 +462,7 @@ Public Class Company
             Dim result As SqlDataReader
 
             sqlCom.Connection = ConnectionManager.GetConnection()
+            sqlCom.Transaction = sqlCom.Connection.BeginTransaction()
 
             result = sqlCom.ExecuteReader()
             ' With no matching row the properties keep their earlier values.
@@ -501,6 +504,7 @@ Public Class Company
             sqlCom.CommandText = "Update Company Set MAGCardNo=@Card Where ID=@Company"
             sqlCom.Parameters.Add("@Card", SqlDbType.VarChar).Value = sb.ToString()
             sqlCom.ExecuteNonQuery()
+            sqlCom.Transaction.Commit()
 
         Catch e As SqlException
             HandleError(e.Message, e.ErrorCode, e.StackTrace, 1, False)
