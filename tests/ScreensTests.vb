@@ -265,6 +265,26 @@ Public Class ScreensTests
     End Sub
 
     ''' <summary>
+    ''' A list file saved in the system's own encoding, with a plus sign and Norwegian letters,
+    ''' gives its options as written, with a separator and without.
+    ''' </summary>
+    <Fact>
+    Public Sub Fields_ListFileOptionsReadAsWritten()
+        Dim sFile As String = IO.Path.GetTempFileName()
+        Try
+            IO.File.WriteAllBytes(sFile, Text.Encoding.Default.GetBytes("Kaffe+te;Brød" & vbCrLf & "Øl" & vbCrLf))
+            Dim fld As New Types.Field With {.ListMode = 1}
+            Assert.True(fld.BuildOptions(sFile))
+            Assert.Equal({"Kaffe+te", "Brød", "Øl"}, fld.Options.Cast(Of String))
+            fld.ListFileFieldSep = ""
+            Assert.True(fld.BuildOptions(sFile))
+            Assert.Equal({"Kaffe+te;Brød", "Øl"}, fld.Options.Cast(Of String))
+        Finally
+            IO.File.Delete(sFile)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Felt 15, in use, moved below Felt 16, not in use, and saved: read back, the fields in use
     ''' are still those marked in use, whatever order the rows come in.
     ''' </summary>

@@ -734,8 +734,8 @@ Namespace Types
         ' Options will be added to aOptions list of type ArrayList
         ' Will not clear options in list, just add new options
         Private Sub GetOptionsFromFile(ByRef aOptions As IList, ByVal sFile As String)
-            ' The file is decoded as UTF-7, so a file saved in another encoding may yield
-            ' different text.
+            ' The file is decoded in the system's default code page, or as the Unicode encoding
+            ' its byte order mark names.
             Try
 
 
@@ -746,7 +746,7 @@ Namespace Types
                     ' -----
                     ' File uses fixed length, ie not separated by seperator
                     ' read lines
-                    Using sr As New IO.StreamReader(sFile, System.Text.Encoding.UTF7)
+                    Using sr As New IO.StreamReader(sFile, System.Text.Encoding.Default)
 
                     Do While sr.EndOfStream = False
                         Try
@@ -766,7 +766,7 @@ Namespace Types
 
                     Dim sOptField() As String
 
-                    Using oFile As New FileIO.TextFieldParser(sFile, System.Text.Encoding.UTF7)
+                    Using oFile As New FileIO.TextFieldParser(sFile, System.Text.Encoding.Default)
                         With oFile
                             .TextFieldType = FileIO.FieldType.Delimited
                             ' The whole separator string is one delimiter, for example "||" splits
