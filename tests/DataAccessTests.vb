@@ -119,6 +119,11 @@ Public Class DataAccessTests
         Assert.NotNull(row)
         Assert.Equal("Ansatte AS", row("CompanyName"))
         Assert.Contains(EmployeeDAC.GetList(oCompany.ID), Function(e) e.Id = oEmployee.Id)
+        ' An employee saved without a registration date is listed too.
+        Dim oUndated As New Employee With {.Id = Guid.NewGuid.ToString, .Name = "Uten dato", .CompanyId = oCompany.ID, .RegDate = Nothing}
+        EmployeeDAC.Save(oUndated)
+        Assert.NotNull(EmployeeDAC.GetData(New SearchEmployee With {.Text = "Uten dato"}).Tables(0).Rows.Find(oUndated.Id))
+        Assert.True(EmployeeDAC.Delete(oUndated.Id))
 
         Assert.True(EmployeeDAC.Delete(oEmployee.Id))
         Assert.NotEqual(oEmployee.Id, EmployeeDAC.GetEmployee(oEmployee.Id).Id)

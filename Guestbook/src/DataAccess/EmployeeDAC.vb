@@ -54,8 +54,8 @@ Namespace DataAccess
             Status.DefaultValue = 1
             Img = table.Columns.Add("img", GetType(System.Drawing.Bitmap))
             Registered = table.Columns.Add("RegDate", GetType(DateTime))
-            ' A row without RegDate is rejected as soon as it is added to the table.
-            Registered.AllowDBNull = False
+            ' Save stores an unset RegDate as NULL, so a row may come without one.
+            Registered.AllowDBNull = True
             InDate = table.Columns.Add("InDate", GetType(DateTime))
             OutDate = table.Columns.Add("OutDate", GetType(DateTime))
             Barcode = table.Columns.Add("Barcode", GetType(String))
