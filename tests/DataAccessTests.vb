@@ -129,6 +129,20 @@ Public Class DataAccessTests
         Assert.NotEqual(oEmployee.Id, EmployeeDAC.GetEmployee(oEmployee.Id).Id)
     End Sub
 
+    ''' <summary>
+    ''' A row deleted in the dataset a search loaded is deleted from the table by SaveData.
+    ''' </summary>
+    <Fact>
+    Public Sub Employees_DataSetDeletionSaved()
+        Dim oCompany As Company = NewCompany("Tabell AS")
+        Dim oEmployee As New Employee With {.Id = Guid.NewGuid.ToString, .Name = "Kari Tabell", .CompanyId = oCompany.ID}
+        EmployeeDAC.Save(oEmployee)
+        Dim ds As DataSet = EmployeeDAC.GetData(New SearchEmployee With {.Text = "Kari Tabell"})
+        ds.Tables(0).Rows.Find(oEmployee.Id).Delete()
+        EmployeeDAC.SaveData(ds)
+        Assert.NotEqual(oEmployee.Id, EmployeeDAC.GetEmployee(oEmployee.Id).Id)
+    End Sub
+
     <Fact>
     Public Sub Settings_SaveLoad()
         Dim original As Settings = SettingsDAC.Load()

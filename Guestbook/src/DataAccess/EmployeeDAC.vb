@@ -9,9 +9,8 @@ Imports System.ComponentModel
 Namespace DataAccess
     Public NotInheritable Class EmployeeDAC
         ''' <summary>
-        ''' Shared by every method, and each load call replaces it. SaveData writes through
-        ''' whichever adapter the latest load left here, and only GetData(s) gives it insert, update
-        ''' and delete commands.
+        ''' Shared by every method, and each load call replaces it. SaveData puts an adapter of its
+        ''' own here, with insert, update and delete commands.
         ''' </summary>
         Private Shared EmployeesDataAdapter As SqlDataAdapter
 #Region "DataSet methods"
@@ -100,13 +99,13 @@ Namespace DataAccess
             adapter.InsertCommand.Parameters.Add("@Mobile", SqlDbType.VarChar, 50).SourceColumn = "Mobile"
             adapter.InsertCommand.Parameters.Add("@MailAddress", SqlDbType.VarChar, 100).SourceColumn = "MailAddress"
             adapter.InsertCommand.Parameters.Add("@WebAddress", SqlDbType.VarChar, 100).SourceColumn = "WebAddress"
-            adapter.InsertCommand.Parameters.Add("@Status", SqlDbType.TinyInt).SourceColumn = "InStatus"
+            adapter.InsertCommand.Parameters.Add("@InStatus", SqlDbType.TinyInt).SourceColumn = "InStatus"
             adapter.InsertCommand.Parameters.Add("@RegDate", SqlDbType.DateTime).SourceColumn = "RegDate"
             adapter.InsertCommand.Parameters.Add("@InDate", SqlDbType.DateTime).SourceColumn = "InDate"
             adapter.InsertCommand.Parameters.Add("@OutDate", SqlDbType.DateTime).SourceColumn = "OutDate"
             adapter.InsertCommand.Parameters.Add("@Barcode", SqlDbType.VarChar, 50).SourceColumn = "Barcode"
             adapter.InsertCommand.Parameters.Add("@CompanyId", SqlDbType.VarChar, 50).SourceColumn = "CompanyId"
-            adapter.InsertCommand.Parameters.Add("@RegFunc", SqlDbType.TinyInt).SourceColumn = "RegFunction"
+            adapter.InsertCommand.Parameters.Add("@RegFunction", SqlDbType.TinyInt).SourceColumn = "RegFunction"
 
 
             'Update Command
@@ -126,13 +125,13 @@ Namespace DataAccess
             adapter.UpdateCommand.Parameters.Add("@mobile", SqlDbType.VarChar, 50).SourceColumn = "Mobile"
             adapter.UpdateCommand.Parameters.Add("@mailaddress", SqlDbType.VarChar, 100).SourceColumn = "MailAddress"
             adapter.UpdateCommand.Parameters.Add("@webaddress", SqlDbType.VarChar, 100).SourceColumn = "WebAddress"
-            adapter.UpdateCommand.Parameters.Add("@Status", SqlDbType.TinyInt).SourceColumn = "InStatus"
+            adapter.UpdateCommand.Parameters.Add("@InStatus", SqlDbType.TinyInt).SourceColumn = "InStatus"
             adapter.UpdateCommand.Parameters.Add("@RegDate", SqlDbType.DateTime).SourceColumn = "RegDate"
             adapter.UpdateCommand.Parameters.Add("@InDate", SqlDbType.DateTime).SourceColumn = "InDate"
             adapter.UpdateCommand.Parameters.Add("@OutDate", SqlDbType.DateTime).SourceColumn = "OutDate"
             adapter.UpdateCommand.Parameters.Add("@Barcode", SqlDbType.VarChar, 50).SourceColumn = "Barcode"
             adapter.UpdateCommand.Parameters.Add("@CompanyId", SqlDbType.VarChar, 50).SourceColumn = "CompanyId"
-            adapter.UpdateCommand.Parameters.Add("@RegFunc", SqlDbType.TinyInt).SourceColumn = "RegFunction"
+            adapter.UpdateCommand.Parameters.Add("@RegFunction", SqlDbType.TinyInt).SourceColumn = "RegFunction"
 
             'Delete Command
             command = EmployeeDAC.MakeDeleteSQLString()
@@ -436,6 +435,13 @@ Namespace DataAccess
         ''' </summary>
         Public Shared Sub SaveData(ByRef changesDataSet As DataSet)
             If Not changesDataSet Is Nothing Then
+                ' Loads dispose the shared adapter, so a new one is made. Its commands share a
+                ' closed connection, which Update opens and closes around each batch.
+                EmployeesDataAdapter = EmployeeDAC.CreateDataAdapter(New SearchEmployee)
+                Dim con As New SqlConnection(ConnectionManager.ConnectionString)
+                EmployeesDataAdapter.InsertCommand.Connection = con
+                EmployeesDataAdapter.UpdateCommand.Connection = con
+                EmployeesDataAdapter.DeleteCommand.Connection = con
                 Dim ds As DataSet = changesDataSet.GetChanges(DataRowState.Added)
                 If Not ds Is Nothing Then
                     EmployeesDataAdapter.Update(ds.Tables("Employees"))
