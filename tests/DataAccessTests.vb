@@ -66,6 +66,11 @@ Public Class DataAccessTests
         ' The magnetic stripe comes from the stored card number, which then moves on by one.
         Assert.Equal("12-0099-1", loaded.GenerateMagnetStripe())
         Assert.Equal("12-0100-1", loaded.GenerateMagnetStripe())
+        ' Installation and version left out are stored as NULL and come out empty.
+        oCompany.Installation = Nothing
+        oCompany.Version = Nothing
+        holder.Save(oCompany)
+        Assert.Equal("-0099-", loaded.GenerateMagnetStripe())
 
         ' A company removed from the holder is deleted on save, with its employees (an Id not
         ' found reads back as a new employee with an Id of its own).
@@ -75,6 +80,22 @@ Public Class DataAccessTests
         holder.SaveCompanies()
         Assert.False(holder.LoadCompanies().ContainsKey(oCompany.ID))
         Assert.NotEqual(oEmployee.Id, EmployeeDAC.GetEmployee(oEmployee.Id).Id)
+    End Sub
+
+    ''' <summary>
+    ''' Stripes made for one company by several clients at once each get a card number of their own.
+    ''' </summary>
+    <Fact>
+    Public Sub Companies_MagnetStripesMadeAtOnceAreUnique()
+        Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Kort AS", .Location = "1",
+                                          .Installation = "12", .Card = "0001", .Version = "1", .Separator = "-"c}
+        Dim holder As New Collections.CompanyHolder
+        holder.Save(oCompany)
+        Dim tasks As Task(Of String)() = Enumerable.Range(0, 8).Select(Function(i) Task.Factory.StartNew(
+            Function() New Company With {.ID = oCompany.ID}.GenerateMagnetStripe(), TaskCreationOptions.LongRunning)).ToArray()
+        Dim lStripes As String() = Task.WhenAll(tasks).Result
+        Assert.Equal(8, lStripes.Distinct().Count())
+        Assert.Equal("12-0009-1", New Company With {.ID = oCompany.ID}.GenerateMagnetStripe())
     End Sub
 
     <Fact>
@@ -98,8 +119,27 @@ Public Class DataAccessTests
         Assert.NotNull(row)
         Assert.Equal("Ansatte AS", row("CompanyName"))
         Assert.Contains(EmployeeDAC.GetList(oCompany.ID), Function(e) e.Id = oEmployee.Id)
+        ' An employee saved without a registration date is listed too.
+        Dim oUndated As New Employee With {.Id = Guid.NewGuid.ToString, .Name = "Uten dato", .CompanyId = oCompany.ID, .RegDate = Nothing}
+        EmployeeDAC.Save(oUndated)
+        Assert.NotNull(EmployeeDAC.GetData(New SearchEmployee With {.Text = "Uten dato"}).Tables(0).Rows.Find(oUndated.Id))
+        Assert.True(EmployeeDAC.Delete(oUndated.Id))
 
         Assert.True(EmployeeDAC.Delete(oEmployee.Id))
+        Assert.NotEqual(oEmployee.Id, EmployeeDAC.GetEmployee(oEmployee.Id).Id)
+    End Sub
+
+    ''' <summary>
+    ''' A row deleted in the dataset a search loaded is deleted from the table by SaveData.
+    ''' </summary>
+    <Fact>
+    Public Sub Employees_DataSetDeletionSaved()
+        Dim oCompany As Company = NewCompany("Tabell AS")
+        Dim oEmployee As New Employee With {.Id = Guid.NewGuid.ToString, .Name = "Kari Tabell", .CompanyId = oCompany.ID}
+        EmployeeDAC.Save(oEmployee)
+        Dim ds As DataSet = EmployeeDAC.GetData(New SearchEmployee With {.Text = "Kari Tabell"})
+        ds.Tables(0).Rows.Find(oEmployee.Id).Delete()
+        EmployeeDAC.SaveData(ds)
         Assert.NotEqual(oEmployee.Id, EmployeeDAC.GetEmployee(oEmployee.Id).Id)
     End Sub
 

@@ -451,7 +451,9 @@ Public Class Company
     Public Function GenerateMagnetStripe() As String
         Dim mstrip As New StringBuilder
 
-        Dim sqlCom As New SqlCommand("Select MAGInstallationNo,MAGCardNo,MAGVersionNo,MAGSeparator From Company Where ID = @Company")
+        ' The first statement changes nothing but locks the row until the commit below, so a second
+        ' client waits here and then reads the number this one stores.
+        Dim sqlCom As New SqlCommand("Update Company Set MAGCardNo=MAGCardNo Where ID=@Company Select MAGInstallationNo,MAGCardNo,MAGVersionNo,MAGSeparator From Company Where ID = @Company")
         sqlCom.Parameters.Add("@Company", SqlDbType.VarChar).Value = Me.ID
 
         ' Errors go to HandleError and are not rethrown; the caller gets whatever was appended so
@@ -460,15 +462,16 @@ Public Class Company
             Dim result As SqlDataReader
 
             sqlCom.Connection = ConnectionManager.GetConnection()
+            sqlCom.Transaction = sqlCom.Connection.BeginTransaction()
 
             result = sqlCom.ExecuteReader()
             ' With no matching row the properties keep their earlier values.
             If result.HasRows Then
                 While result.Read()
-                    Me.Installation = IIf(result.Item("MAGInstallationNo") Is Nothing, "", result.Item("MAGInstallationNo"))
-                    Me.Card = IIf(result.Item("MAGCardNo") Is Nothing, "", result.Item("MAGCardNo"))
-                    Me.Version = IIf(result.Item("MAGVersionNo") Is Nothing, "", result.Item("MAGVersionNo"))
-                    Me.Separator = IIf(result.Item("MAGSeparator") Is Nothing, "", result.Item("MAGSeparator"))
+                    Me.Installation = IIf(result.Item("MAGInstallationNo") Is DBNull.Value, "", result.Item("MAGInstallationNo"))
+                    Me.Card = IIf(result.Item("MAGCardNo") Is DBNull.Value, "", result.Item("MAGCardNo"))
+                    Me.Version = IIf(result.Item("MAGVersionNo") Is DBNull.Value, "", result.Item("MAGVersionNo"))
+                    Me.Separator = IIf(result.Item("MAGSeparator") Is DBNull.Value, "", result.Item("MAGSeparator"))
                 End While
             End If
             result.Close()
@@ -501,6 +504,7 @@ Public Class Company
             sqlCom.CommandText = "Update Company Set MAGCardNo=@Card Where ID=@Company"
             sqlCom.Parameters.Add("@Card", SqlDbType.VarChar).Value = sb.ToString()
             sqlCom.ExecuteNonQuery()
+            sqlCom.Transaction.Commit()
 
         Catch e As SqlException
             HandleError(e.Message, e.ErrorCode, e.StackTrace, 1, False)
