@@ -425,6 +425,23 @@ Public Class PrintExportImportTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Disconnect on the visitor import with no field row focused, as the dialog opens: nothing
+    ''' happens.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportDisconnectWithNoFieldFocused_DoesNothing()
+        Dim frm As New frmImport
+        Try
+            frm.Show()
+            frm.lvfld.FocusedItem = Nothing
+            frm.btnDisconnect.PerformClick()
+            Assert.Null(frm.lvfld.FocusedItem)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
 #End Region
 
 #Region " Import employees "

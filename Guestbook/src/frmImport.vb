@@ -102,7 +102,7 @@ Friend Class frmImport
 
     Private Sub cmdKobleFra_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnDisconnect.Click
         ' A row with one subitem has no column mapped yet; index 1 holds the mapping.
-        If Not lvfld.FocusedItem Is Nothing And Not lvfld.FocusedItem.SubItems.Count = 1 Then
+        If Not lvfld.FocusedItem Is Nothing AndAlso Not lvfld.FocusedItem.SubItems.Count = 1 Then
             lvfld.FocusedItem.SubItems.RemoveAt(1)
             lvfld.Refresh()
         End If
