@@ -459,6 +459,55 @@ Public Class AdminTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' OK on the register's directory import while the database refuses the program's login: the
+    ''' person listed is not saved, and the import says so.
+    ''' </summary>
+    <Fact>
+    Public Sub Directory_ImportDialogTellsWhenAnEmployeeIsNotSaved()
+        Dim sFolder As String = Path.Combine(Path.GetTempPath(), "guestbook-ldap-" & Unique())
+        Dim iPort As Integer
+        Dim pSlapd As Process = StartDirectory(sFolder, Person("Kari Nordmann", "sn: Nordmann", "displayName: Kari Nordmann", "sAMAccountName: kari"), iPort)
+        Dim frm As New subfrmEmployee
+        Try
+            Dim oCompany As New Company With {.ID = Guid.NewGuid.ToString, .Name = "Katalog AS", .Location = "1",
+                                              .Schema = True, .SchemaPath = "127.0.0.1:" & iPort & "/dc=guestbook,dc=test",
+                                              .Login = True, .UserName = "cn=admin,dc=guestbook,dc=test", .Password = "Hemmelig1",
+                                              .ObjectCategory = True, .ObjectCategoryName = "(objectClass=person)"}
+            colCompanies.Save(oCompany)
+            colCompanies.LoadCompanies()
+            LocationDAC.Load()
+            Dim sListed As String = Nothing
+            Answering(Sub() frm.Show(), Nothing)
+            Dim lMessages As List(Of String) = Answering(Sub() Click(frm, "btnImportAD_Click"),
+                Sub(f)
+                    Dim dlg As frmImportAD = CType(f, frmImportAD)
+                    Try
+                        dlg.CompanyBindingSource.Position = dlg.CompanyBindingSource.IndexOf(dlg.CompanyBindingSource.Cast(Of Company).Single(Function(c) c.ID = oCompany.ID))
+                        dlg.cboCompany.SelectedIndex = dlg.CompanyBindingSource.Position
+                        Click(dlg, "btnLoadFromAD_Click")
+                        sListed = String.Join(",", dlg.ADDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("UserNameDataGridViewTextBoxColumn").Value)))
+                        ConnectionManager.Password = "Feil"
+                        ConnectionManager.MakeConnectionString()
+                        dlg.btnOk.PerformClick()
+                    Finally
+                        ConnectionManager.Password = "Passw0rd"
+                        ConnectionManager.MakeConnectionString()
+                        dlg.Close()
+                    End Try
+                End Sub)
+
+            Assert.Equal("kari", sListed)
+            Assert.StartsWith(Global.Guestbook.My.Resources.ERR_DB_UNABLETO_SAVE & Environment.NewLine & "Login failed for user 'sa'.", Assert.Single(lMessages))
+            Assert.Empty(EmployeeDAC.GetList(oCompany.ID))
+        Finally
+            frm.Dispose()
+            pSlapd.Kill()
+            pSlapd.WaitForExit()
+            Directory.Delete(sFolder, True)
+        End Try
+    End Sub
+
 #End Region
 
 #Region " Info screen "

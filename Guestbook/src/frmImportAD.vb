@@ -200,7 +200,7 @@ Public Class frmImportAD
             Try
                 DataAccess.EmployeeDAC.SaveFromAD(emp)
             Catch ex As Exception
-
+                MsgBox(My.Resources.ERR_DB_UNABLETO_SAVE & Environment.NewLine & ex.Message, Exclamation)
             End Try
         Next
     End Sub
