@@ -277,6 +277,7 @@ Public Class MDIMain
                 My.Application.SaveMySettingsOnExit = False
                 Me.Close()
                 Application.Exit()
+                Exit Sub
             End Try
 
             ' License
