@@ -221,8 +221,10 @@ Public Class MDIMain
             End If
         Catch ex As Exception
             HandleError(ex.Message, 0, "Startup.CheckForUpdate()")
+            My.Application.SaveMySettingsOnExit = False
             Me.Close()
             Application.Exit()
+            Exit Sub
         End Try
 
         Try
