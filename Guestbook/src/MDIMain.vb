@@ -218,6 +218,7 @@ Public Class MDIMain
                 My.Application.SaveMySettingsOnExit = False
                 Me.Close()
                 Application.Exit()
+                Exit Sub
             End If
         Catch ex As Exception
             HandleError(ex.Message, 0, "Startup.CheckForUpdate()")
@@ -238,6 +239,7 @@ Public Class MDIMain
                 My.Application.SaveMySettingsOnExit = False
                 Me.Close()
                 Application.Exit()
+                Exit Sub
             End If
 
             Main()
