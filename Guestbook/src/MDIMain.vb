@@ -218,11 +218,14 @@ Public Class MDIMain
                 My.Application.SaveMySettingsOnExit = False
                 Me.Close()
                 Application.Exit()
+                Exit Sub
             End If
         Catch ex As Exception
             HandleError(ex.Message, 0, "Startup.CheckForUpdate()")
+            My.Application.SaveMySettingsOnExit = False
             Me.Close()
             Application.Exit()
+            Exit Sub
         End Try
 
         Try
@@ -236,6 +239,7 @@ Public Class MDIMain
                 My.Application.SaveMySettingsOnExit = False
                 Me.Close()
                 Application.Exit()
+                Exit Sub
             End If
 
             Main()
@@ -277,6 +281,7 @@ Public Class MDIMain
                 My.Application.SaveMySettingsOnExit = False
                 Me.Close()
                 Application.Exit()
+                Exit Sub
             End Try
 
             ' License
