@@ -174,6 +174,29 @@ Public Class SetupAndWifiTests
     End Sub
 
     ''' <summary>
+    ''' Cisco ISE answers a delete with 204 No Content: check-out removes the account and logs no
+    ''' error for it.
+    ''' </summary>
+    <Fact>
+    Public Sub GuestWifiAccount_IseRemovalOnCheckOutLogsNoError()
+        Dim sPrefix As String = "gjest" & Guid.NewGuid.ToString("N").Substring(0, 6) & "-"
+        Dim sLog As String = Application.StartupPath & "\errorlog.htm"
+        Dim oBefore As Proxy.Types.GuestNetHP = GuestNetDAC.LoadSettings()
+        Dim sAccounts As String()
+        Dim sLogged As String = If(File.Exists(sLog), File.ReadAllText(sLog), "")
+        GuestNetDAC.SaveSettings(New Proxy.Types.GuestNetHP With {.Provider = 3, .TargetUrl = "127.0.0.1:8443",
+            .Username = "admin", .Password = "hemmelig", .PreUsername = sPrefix, .PasswordLength = 8, .ValidFor = 8,
+            .DeleteByCheckOut = True})
+        Try
+            sAccounts = CheckInAndOut(sPrefix, "ise")
+        Finally
+            GuestNetDAC.SaveSettings(oBefore)
+        End Try
+        Assert.Null(sAccounts(1))
+        Assert.Equal("", If(File.Exists(sLog), File.ReadAllText(sLog), "").Substring(sLogged.Length))
+    End Sub
+
+    ''' <summary>
     ''' With no label printer chosen, the Wi-Fi slip printed from the log screen (on the label
     ''' printer) goes to the default printer, as the visitor list does. The visitor label and the
     ''' parking permit take the same choice, but their printing reads the stored licence key first.

@@ -1,8 +1,8 @@
 ' Stands in for a Cisco ISE node's External RESTful Services (ERS) guest-user API, served over HTTPS
 ' at /ers/config/guestuser: the requests Proxy.ISE.ISEXMLRequest sends for provider 3 (version info,
 ' create, search by user name, update and delete by id). Requests must carry HTTP Basic credentials.
-' Every answer has an XML body, as the client loads one from each reply. Guest users are kept in
-' memory (GET /accounts/ise lists them).
+' Every answer has an XML body, but a delete's: 204 No Content, as an ISE node gives. Guest users are
+' kept in memory (GET /accounts/ise lists them).
 Public Module CiscoIse
     Private Const MediaType As String = "application/vnd.com.cisco.ise.identity.guestuser.1.0+xml; charset=utf-8"
     Private Const Collection As String = "/ers/config/guestuser"
@@ -50,7 +50,7 @@ Public Module CiscoIse
             Case "DELETE"
                 Dim sUser As String = oAccounts.FindBy("id", sId)
                 If sUser Is Nothing OrElse Not oAccounts.Remove(sUser) Then Return Ers(404, "DELETE", "ERROR", "Resource " & sId & " not found")
-                Return Ers(200, "DELETE", "INFO", "Guest user " & sUser & " deleted")
+                Return HttpResponse.Text(204, "")
         End Select
         Return Ers(405, oRequest.Method, "ERROR", "Method not allowed on " & oRequest.Path)
     End Function

@@ -114,6 +114,8 @@ Public Class ISEXMLRequest
         myResponse = DirectCast(myRequest.GetResponse(), HttpWebResponse)
         Using myResponse
             Using sr As New StreamReader(myResponse.GetResponseStream())
+                ' A delete is answered with 204 No Content: an empty body gives an empty document.
+                If sr.Peek() = -1 Then Return response
                 'Any results from the call
                 Dim reader As New XmlTextReader(sr)
                 response = New XmlDocument()
