@@ -751,14 +751,12 @@ Public Class MDIMain
                             If Not My.Settings.UploadFtp Then
                             Else
 
-                                ' An upload still in Running state is left alone rather than
+                                ' An upload still alive is left alone rather than
                                 ' starting a second one.
                                 If Me.ftpThread Is Nothing Then
                                     ftpThread = New System.Threading.Thread(AddressOf UploadFileUsingFTP)
                                     ftpThread.Start()
-                                End If
-
-                                If ftpThread.ThreadState = System.Threading.ThreadState.Running Then
+                                ElseIf ftpThread.IsAlive Then
                                     'Just leave it
 
                                 Else
