@@ -404,11 +404,12 @@ Public Class ScreensTests
     End Sub
 
     ''' <summary>
-    ''' The sign-in panel built with Felt 1 and 2 as text and Felt 3 as the host list between them:
-    ''' every field gets its control and the setup says it succeeded.
+    ''' The sign-in panel built with Felt 1 (required) and 2 (optional) as text and Felt 3 as the host
+    ''' list: every field gets its control and the setup says it succeeded. Both texts left empty: only
+    ''' Felt 1 is marked, and the mark goes once it is filled in.
     ''' </summary>
     <Fact>
-    Public Sub SignInPanel_BuildsEveryFieldWithTheHostList()
+    Public Sub SignInPanel_BuildsEveryFieldAndMarksOnlyTheEmptyRequiredOne()
         LoadFields()
         Dim frm As New CoolForm With {.Company = NewCompany("Panel AS")}
         Try
@@ -416,32 +417,12 @@ Public Class ScreensTests
                 fld.IsInUse = fld.StoreIndex <= 3
                 fld.FieldType = CShort(If(fld.StoreIndex = 3, 1, 0))
                 fld.IsEmployee = fld.StoreIndex = 3
-            Next
-            Assert.True(frm.SetupFields("no"))
-            Assert.Equal(2, frm.ControlPanel.Controls.OfType(Of CoolTextBox).Count)
-            Assert.Single(frm.ControlPanel.Controls.OfType(Of CoolComboBox))
-        Finally
-            frm.Dispose()
-            LoadFields()
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Felt 1 required and Felt 2 optional on the sign-in panel, both left empty: only Felt 1 is
-    ''' marked, and the mark goes once it is filled in.
-    ''' </summary>
-    <Fact>
-    Public Sub SignInPanel_MarksOnlyTheEmptyRequiredField()
-        LoadFields()
-        Dim frm As New CoolForm With {.Company = NewCompany("Panel AS")}
-        Try
-            For Each fld As Types.Field In fh.Fields
-                fld.IsInUse = fld.StoreIndex <= 2
-                fld.FieldType = 0
                 fld.IsObligatory = fld.StoreIndex = 1
             Next
             Assert.True(frm.SetupFields("no"))
             Dim txt As CoolTextBox() = frm.ControlPanel.Controls.OfType(Of CoolTextBox).ToArray
+            Assert.Equal(2, txt.Length)
+            Assert.Single(frm.ControlPanel.Controls.OfType(Of CoolComboBox))
             Dim er As ErrorProvider = CType(GetType(CoolForm).GetField("er", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), ErrorProvider)
             For Each cb As CoolTextBox In txt
                 LogScreenTests.Invoke(cb, "OnValidated", EventArgs.Empty)
