@@ -289,14 +289,19 @@ Public Class DataAccessTests
         Dim oSearch As New Search With {.Id = Guid.NewGuid.ToString, .Name = "Mine søk", .Text = "Kari", .State = "1",
                                         .StateMatchMode = StateMatchType.NotEqual, .Company = oCompany}
         Assert.True(SearchDAC.SaveSearch(oSearch))
-        oSearch.Text = "Ola"
+        ' A typed "&" (the stored separator) and "%" keep every part in its place.
+        oSearch.Text = "Ola & Kari"
+        oSearch.FieldValue = "50% & mer"
+        oSearch.Arrangement = "Møte&lunsj"
         Assert.True(SearchDAC.SaveSearch(oSearch))
 
         Dim col As List(Of Search) = Nothing
         Assert.True(SearchDAC.LoadSearches(col))
         Dim loaded As Search = Assert.Single(col, Function(s) s.Id = oSearch.Id)
         Assert.Equal("Mine søk", loaded.Name)
-        Assert.Equal("Ola", loaded.Text)
+        Assert.Equal("Ola & Kari", loaded.Text)
+        Assert.Equal("50% & mer", loaded.FieldValue)
+        Assert.Equal("Møte&lunsj", loaded.Arrangement)
         Assert.Equal("1", loaded.State)
         Assert.Equal(CStr(StateMatchType.NotEqual), loaded.StateMatchMode)
         Assert.Equal(oCompany.ID, loaded.Company.ID)

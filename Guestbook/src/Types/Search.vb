@@ -37,6 +37,15 @@ Public Class Search
     ''' </summary>
     Private Const Sep As String = "&"
 
+    ' Free-text parts are stored with "%" as "%25" and Sep as "%26", so typed text never adds a
+    ' part. Text without either character is stored as before.
+    Private Shared Function EscapePart(ByVal s As String) As String
+        Return If(s, "").Replace("%", "%25").Replace(Sep, "%26")
+    End Function
+    Private Shared Function UnescapePart(ByVal s As String) As String
+        Return s.Replace("%26", Sep).Replace("%25", "%")
+    End Function
+
     Property Id() As String
         Get
             Return _id
@@ -233,11 +242,12 @@ Public Class Search
             ' ToOut, 5 Field, 6 FieldValue, 7 State, 8 FieldMatchMode, 9 StateMatchMode, 10
             ' company id, 11 CompanyMatchMode, 12 Arrangement, 13 ArrangementMatchMode.
             ' OptionsFromString reads the same indexes. New parts go at the end, where its UBound
-            ' checks let shorter strings still load.
-            OptionsToString = Text & Sep & _
+            ' checks let shorter strings still load. The free-text parts 0, 6 and 12 pass through
+            ' EscapePart, so a Sep typed in them is no separator.
+            OptionsToString = EscapePart(Text) & Sep & _
                               sFromIn & Sep & sToIn & Sep & sFromOut & Sep & sToOut & Sep & _
-                              Field & Sep & FieldValue & Sep & State & Sep & FieldMatchMode & Sep & _
-                              StateMatchMode & Sep & sCompany & Sep & CompanyMatchMode & Sep & Arrangement & Sep & ArrangementMatchMode
+                              Field & Sep & EscapePart(FieldValue) & Sep & State & Sep & FieldMatchMode & Sep & _
+                              StateMatchMode & Sep & sCompany & Sep & CompanyMatchMode & Sep & EscapePart(Arrangement) & Sep & ArrangementMatchMode
             OptionsToString = Tools.StripIllegals(OptionsToString, 0)
 
             Return OptionsToString
@@ -262,7 +272,7 @@ Public Class Search
             ' handler reports it. Properties assigned before that point keep their new values, and
             ' the rest keep what they held.
             sOords = Split(sOptions, Sep)
-            Text = sOords(0)
+            Text = UnescapePart(sOords(0))
 
             '0: keine Angabe, kein Datumcharacter im String
             If sOords(1) = "" Then
@@ -315,7 +325,7 @@ Public Class Search
             End If
 
             Field = sOords(5)
-            FieldValue = sOords(6)
+            FieldValue = UnescapePart(sOords(6))
             State = sOords(7)
             ' FieldMatchMode and the later parts are optional, so strings saved before they
             ' existed still load. A missing part leaves that property as it was.
@@ -329,7 +339,7 @@ Public Class Search
                 End If
             End If
             If UBound(sOords) >= 11 Then CompanyMatchMode = sOords(11)
-            If UBound(sOords) >= 12 Then Arrangement = sOords(12)
+            If UBound(sOords) >= 12 Then Arrangement = UnescapePart(sOords(12))
             If UBound(sOords) >= 13 Then ArrangementMatchMode = sOords(13)
         Catch Excp As Exception
             modError.HandleError(Excp.Message, 0, "Search:OptionsFromString()", 0, False)
