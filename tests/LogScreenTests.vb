@@ -265,6 +265,33 @@ Public Class LogScreenTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Company mode 2 (is empty) on the log screen: of two visits found by the same text, only the
+    ''' one saved without a company is listed.
+    ''' </summary>
+    <Fact>
+    Public Sub LogSearch_CompanyIsEmpty_ShowsTheVisitWithoutCompany()
+        Dim oCompany As Company = Company()
+        Dim sKey As String = "Tom" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim lSaved As New List(Of Entry)
+        For Each sCompanyId As String In {Nothing, oCompany.ID}
+            lSaved.Add(New Entry With {.Id = Guid.NewGuid.ToString, .VisitStatus = Entry.State.OnSite, .InDate = Now, .RegDate = Now,
+                                       .CompanyId = sCompanyId, .Value1 = "Kari " & sKey, .Barcode = Barcodes.CreateBarcode()})
+            Assert.True(VisitsDAC.SaveEntry(lSaved.Last))
+        Next
+
+        Dim log As subfrmLog = OpenLog()
+        Try
+            log.optNoDate.Checked = True
+            log.txtFieldText.Text = sKey
+            log.cboCompanyMode.SelectedIndex = 2
+            Assert.Empty(CloseDialogs(Sub() Invoke(log, "btnSearch_Click", log, EventArgs.Empty)))
+            Assert.Equal({lSaved(0).Id}, GridIds(log))
+        Finally
+            log.Dispose()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ManualVisit_RequiredFieldEmpty_DialogStaysOpenWithTheInput()
         Company()

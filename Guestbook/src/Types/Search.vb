@@ -665,8 +665,8 @@ Public Class Search
         End If
 
         ' This filter is always added, so every result is limited to companies at
-        ' My.Settings.Location. Because it tests a Company column, visits without a matching
-        ' company row drop out even though the join is LEFT.
+        ' My.Settings.Location. A visit without a matching company row belongs to no site, so it
+        ' passes only in NotEqualCompany mode, which asks for it.
         If bClose Then
             objSb.Append(" where ")
             bClose = False
@@ -675,7 +675,7 @@ Public Class Search
         End If
         ' & "" turns a Nothing setting into an empty string, so the parameter always has a value.
         objCmd.Parameters.AddWithValue("@Location", My.Settings.Location & "")
-        objSb.Append(" Company.LocationId = @Location")
+        objSb.Append(If(CompanyMatchMode = CompanyMatchType.NotEqualCompany, " (Company.LocationId = @Location OR Company.Id IS NULL)", " Company.LocationId = @Location"))
 
         objCmd.CommandText = (objSb.ToString)
         objCmd.CommandType = CommandType.Text
