@@ -382,8 +382,8 @@ Public Class PrintExportImportTests
     End Sub
 
     ''' <summary>
-    ''' The sheet's rows are read, and each stops at the stored key read again before its save: the
-    ''' import's own catch ends it without a message, and no visitor is saved.
+    ''' The sheet's rows are read, and the first stops at the stored key read again before its save:
+    ''' the error is shown, as for a text file, and no visitor is saved.
     ''' </summary>
     <Fact>
     Public Sub ImportVisitorsFromXlsx_IsRefusedWithoutAValidStoredKey()
@@ -402,7 +402,7 @@ Public Class PrintExportImportTests
         Assert.Equal(2, ReadFromExcel(sFile).Rows.Count)
         IO.File.Delete(sFile)
 
-        Assert.DoesNotContain(lDialogs, Function(s) s.StartsWith("Guestbook:"))
+        Assert.Equal({"Guestbook: Feil i lisensnøkkel!"}, lDialogs.Where(Function(s) s.StartsWith("Guestbook:")))
         Assert.Empty(ImportedVisits(oCompany.ID).Rows)
     End Sub
 

@@ -748,6 +748,8 @@ Friend Class frmImport
             End If
 
         Catch excep As Exception
+            Call HandleError(excep.Message, 0, "ImporterXL()", 1)
+            MsgBox(excep.Message)
         End Try
     End Sub
 
