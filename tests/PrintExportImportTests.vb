@@ -406,6 +406,31 @@ Public Class PrintExportImportTests
         Assert.Empty(ImportedVisits(oCompany.ID).Rows)
     End Sub
 
+    ''' <summary>
+    ''' A sheet whose header has a blank caption before "Firma": the blank is listed as a column of
+    ''' its own, so each listed position is the sheet column the import reads.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportVisitorsFromXlsx_ABlankCaptionKeepsItsPlace()
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".xlsx")
+        Dim ds As New DataSet
+        Dim dtSheet As DataTable = ds.Tables.Add("Besok")
+        dtSheet.Columns.Add("Navn")
+        dtSheet.Columns.Add(" ")
+        dtSheet.Columns.Add("Firma")
+        Excel2010.ExcelFile.CreateExcelDocument(ds, sFile)
+        Dim frm As New frmImport
+        Try
+            frm.Show()
+            frm.txtFieldSep.Text = ";"
+            frm.txtFilePath.Text = sFile
+            Assert.Equal({"Navn", " ", "Firma"}, frm.lvxl.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        Finally
+            frm.Dispose()
+            IO.File.Delete(sFile)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ImportVisitors_WithoutAHost_AsksForOneAndSavesNothing()
         Dim oCompany As Types.Company = NewCompany("Tom AS")

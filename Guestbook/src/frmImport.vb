@@ -502,16 +502,13 @@ Friend Class frmImport
             Dim i As Integer
             For i = 0 To iFields - 1
                 sReadString = dv.Columns(i).Caption
-                ' Blank captions are skipped, so positions after one no longer match the DataTable
+                ' Blank captions are kept as empty entries, so each position matches the DataTable
                 ' column index ImporterXL reads. Example with ";": "Name", "", "Email" gives
-                ' "Name;Email". A blank last caption leaves a trailing ";", which lists as an
-                ' empty column.
-                If Trim(sReadString) <> "" Then
-                    If i = iFields - 1 Then
-                        sb.Append(sReadString)
-                    Else
-                        sb.Append(sReadString & txtFieldSep.Text)
-                    End If
+                ' "Name;;Email".
+                If i = iFields - 1 Then
+                    sb.Append(sReadString)
+                Else
+                    sb.Append(sReadString & txtFieldSep.Text)
                 End If
             Next
 
