@@ -408,7 +408,8 @@ Public Class PrintExportImportTests
 
     ''' <summary>
     ''' A sheet whose header has a blank caption before "Firma": the blank is listed as a column of
-    ''' its own, so each listed position is the sheet column the import reads.
+    ''' its own, so each listed position is the sheet column the import reads, also after the
+    ''' separator is changed.
     ''' </summary>
     <Fact>
     Public Sub ImportVisitorsFromXlsx_ABlankCaptionKeepsItsPlace()
@@ -424,6 +425,9 @@ Public Class PrintExportImportTests
             frm.Show()
             frm.txtFieldSep.Text = ";"
             frm.txtFilePath.Text = sFile
+            Assert.Equal({"Navn", " ", "Firma"}, frm.lvxl.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+            ' A new separator lists the sheet's captions again, not the workbook read as text.
+            frm.txtFieldSep.Text = ","
             Assert.Equal({"Navn", " ", "Firma"}, frm.lvxl.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
         Finally
             frm.Dispose()

@@ -985,10 +985,10 @@ Friend Class frmImport
 
         Try
             If Trim(Me.txtFilePath.Text) <> "" Then
-                ' Cleared first because SetupXLListing only rebuilds while the flag is False. The
-                ' file is read as text here, whatever its extension.
+                ' Cleared first because SetupXLListing only rebuilds while the flag is False. An
+                ' .xlsx file is read as a sheet, as when it is chosen; any other file as text.
                 bxlFieldsLoaded = False
-                colOptions = GetListFromFile(txtFilePath.Text)
+                colOptions = If(New System.IO.FileInfo(txtFilePath.Text).Extension = ".xlsx", GetListFromXLFile(txtFilePath.Text), GetListFromFile(txtFilePath.Text))
 
                 Call SetupXLListing(colOptions)
 
