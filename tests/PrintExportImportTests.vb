@@ -382,8 +382,8 @@ Public Class PrintExportImportTests
     End Sub
 
     ''' <summary>
-    ''' The sheet's rows are read, and each stops at the stored key read again before its save: the
-    ''' import's own catch ends it without a message, and no visitor is saved.
+    ''' The sheet's rows are read, and the first stops at the stored key read again before its save:
+    ''' the error is shown, as for a text file, and no visitor is saved.
     ''' </summary>
     <Fact>
     Public Sub ImportVisitorsFromXlsx_IsRefusedWithoutAValidStoredKey()
@@ -402,8 +402,37 @@ Public Class PrintExportImportTests
         Assert.Equal(2, ReadFromExcel(sFile).Rows.Count)
         IO.File.Delete(sFile)
 
-        Assert.DoesNotContain(lDialogs, Function(s) s.StartsWith("Guestbook:"))
+        Assert.Equal({"Guestbook: Feil i lisensnøkkel!"}, lDialogs.Where(Function(s) s.StartsWith("Guestbook:")))
         Assert.Empty(ImportedVisits(oCompany.ID).Rows)
+    End Sub
+
+    ''' <summary>
+    ''' A sheet whose header has a blank caption before "Firma": the blank is listed as a column of
+    ''' its own, so each listed position is the sheet column the import reads, also after the
+    ''' separator is changed.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportVisitorsFromXlsx_ABlankCaptionKeepsItsPlace()
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".xlsx")
+        Dim ds As New DataSet
+        Dim dtSheet As DataTable = ds.Tables.Add("Besok")
+        dtSheet.Columns.Add("Navn")
+        dtSheet.Columns.Add(" ")
+        dtSheet.Columns.Add("Firma")
+        Excel2010.ExcelFile.CreateExcelDocument(ds, sFile)
+        Dim frm As New frmImport
+        Try
+            frm.Show()
+            frm.txtFieldSep.Text = ";"
+            frm.txtFilePath.Text = sFile
+            Assert.Equal({"Navn", " ", "Firma"}, frm.lvxl.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+            ' A new separator lists the sheet's captions again, not the workbook read as text.
+            frm.txtFieldSep.Text = ","
+            Assert.Equal({"Navn", " ", "Firma"}, frm.lvxl.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        Finally
+            frm.Dispose()
+            IO.File.Delete(sFile)
+        End Try
     End Sub
 
     <Fact>

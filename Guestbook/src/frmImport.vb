@@ -502,16 +502,13 @@ Friend Class frmImport
             Dim i As Integer
             For i = 0 To iFields - 1
                 sReadString = dv.Columns(i).Caption
-                ' Blank captions are skipped, so positions after one no longer match the DataTable
+                ' Blank captions are kept as empty entries, so each position matches the DataTable
                 ' column index ImporterXL reads. Example with ";": "Name", "", "Email" gives
-                ' "Name;Email". A blank last caption leaves a trailing ";", which lists as an
-                ' empty column.
-                If Trim(sReadString) <> "" Then
-                    If i = iFields - 1 Then
-                        sb.Append(sReadString)
-                    Else
-                        sb.Append(sReadString & txtFieldSep.Text)
-                    End If
+                ' "Name;;Email".
+                If i = iFields - 1 Then
+                    sb.Append(sReadString)
+                Else
+                    sb.Append(sReadString & txtFieldSep.Text)
                 End If
             Next
 
@@ -748,6 +745,8 @@ Friend Class frmImport
             End If
 
         Catch excep As Exception
+            Call HandleError(excep.Message, 0, "ImporterXL()", 1)
+            MsgBox(excep.Message)
         End Try
     End Sub
 
@@ -986,10 +985,10 @@ Friend Class frmImport
 
         Try
             If Trim(Me.txtFilePath.Text) <> "" Then
-                ' Cleared first because SetupXLListing only rebuilds while the flag is False. The
-                ' file is read as text here, whatever its extension.
+                ' Cleared first because SetupXLListing only rebuilds while the flag is False. An
+                ' .xlsx file is read as a sheet, as when it is chosen; any other file as text.
                 bxlFieldsLoaded = False
-                colOptions = GetListFromFile(txtFilePath.Text)
+                colOptions = If(New System.IO.FileInfo(txtFilePath.Text).Extension = ".xlsx", GetListFromXLFile(txtFilePath.Text), GetListFromFile(txtFilePath.Text))
 
                 Call SetupXLListing(colOptions)
 
