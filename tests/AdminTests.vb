@@ -427,6 +427,19 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
+    ''' The directory save run twice for a person with no company: the second run updates that row
+    ''' rather than adding another.
+    ''' </summary>
+    <Fact>
+    Public Sub Directory_SaveTwiceWithoutCompanyKeepsOneRow()
+        Dim sUser As String = Unique()
+        For Each sName As String In {"Første", "Andre"}
+            EmployeeDAC.SaveFromAD(New Employee With {.Id = Guid.NewGuid.ToString, .UserName = sUser, .Name = sName})
+        Next
+        Assert.Equal("Andre", Assert.Single(EmployeeDAC.GetList().Where(Function(e) e.UserName = sUser)).Name)
+    End Sub
+
+    ''' <summary>
     ''' The register's directory import for the company the dialog shows first, one of several: the
     ''' people are listed, one skipped with "Hopp over" moves to the skip grid, "&lt; Ta med" brings
     ''' that one back, and Importer saves both as the company's employees.

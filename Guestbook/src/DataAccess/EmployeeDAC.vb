@@ -619,7 +619,7 @@ Namespace DataAccess
             Dim command As New SqlCommand()
             Try
                 command.Connection = ConnectionManager.GetConnection
-                command.CommandText = "Update Employees set UserId = @Uid, EmployeeNo = @EmpNo, Name = @Name, Firstname=@fn, Lastname=@ln, Department=@dep, Title = @Title, Phone = @Phone, HomePhone = @HPhone, Mobile = @MPhone, MailAddress = @Mail, WebAddress = @Web, InStatus = @Status, RegDate = @RegDate, InDate = @Indate, OutDate = @OutDate, BarCode = @Barcode, MagnetCode = @Magnet, CompanyId = @Company, RegFunction = @RegFunc Where UserId = @Uid and CompanyId = @Company"
+                command.CommandText = "Update Employees set UserId = @Uid, EmployeeNo = @EmpNo, Name = @Name, Firstname=@fn, Lastname=@ln, Department=@dep, Title = @Title, Phone = @Phone, HomePhone = @HPhone, Mobile = @MPhone, MailAddress = @Mail, WebAddress = @Web, InStatus = @Status, RegDate = @RegDate, InDate = @Indate, OutDate = @OutDate, BarCode = @Barcode, MagnetCode = @Magnet, CompanyId = @Company, RegFunction = @RegFunc Where UserId = @Uid and (CompanyId = @Company OR (CompanyId IS NULL AND @Company IS NULL))"
                 command.Parameters.Add("@Id", SqlDbType.VarChar, 50, "Id")
                 command.Parameters.Add("@UId", SqlDbType.VarChar, 50, "UserId")
                 command.Parameters.Add("@EmpNo", SqlDbType.VarChar, 50, "EmployeeNo")
