@@ -237,14 +237,15 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
-    ''' The search tab with a company and its match mode picked: of two employees found by the same
-    ''' text, only the one at that company is listed.
+    ''' The search tab with a company and its match mode picked: of three employees found by the same
+    ''' text, only the one at that company is listed, and with mode 2 (is empty) only the one with no
+    ''' company.
     ''' </summary>
     <Fact>
     Public Sub Employees_SearchByCompanyAndMode()
         Dim sKey As String = Unique()
         Dim oCompany As Company = NewCompany("Søk AS")
-        For Each c As Company In {oCompany, NewCompany("Annen AS")}
+        For Each c As Company In {oCompany, NewCompany("Annen AS"), New Company With {.Name = "Uten firma"}}
             EmployeeDAC.Save(New Employee With {.Id = Guid.NewGuid.ToString, .Name = c.Name & " " & sKey, .CompanyId = c.ID})
         Next
         Dim frm As New subfrmEmployee
@@ -256,6 +257,10 @@ Public Class AdminTests
             Click(frm, "btnRunSearch_Click")
             Dim rw As DataGridViewRow = Assert.Single(frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
             Assert.Equal(oCompany.ID, CStr(rw.Cells("CompanyId").Value))
+            frm.cboCompanyMode.SelectedIndex = 2
+            Click(frm, "btnRunSearch_Click")
+            rw = Assert.Single(frm.ListDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
+            Assert.Equal("Uten firma " & sKey, CStr(rw.Cells("Name").Value))
         Finally
             frm.Dispose()
         End Try

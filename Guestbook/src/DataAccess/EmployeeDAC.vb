@@ -216,15 +216,15 @@ Namespace DataAccess
             End If
 
             ' The site filter is always appended. It tests the Company side of the LEFT JOIN, so
-            ' an employee with no matching company row has a null LocationId and is never returned
-            ' by this query.
+            ' an employee with no matching company row has a null LocationId. Such a row belongs
+            ' to no site, so it passes only in company mode 2, which asks for it.
             If hasWhere Then
                 sBuilder.Append(" Where ")
                 hasWhere = False
             Else
                 sBuilder.Append(" and ")
             End If
-            sBuilder.Append("Company.LocationId = @Location")
+            sBuilder.Append(If(s.Company.ID IsNot Nothing AndAlso s.CompanyMatchMode = "2", "(Company.LocationId = @Location OR Company.Id IS NULL)", "Company.LocationId = @Location"))
             ' An empty Location setting matches only companies whose LocationId is an empty
             ' string.
             parameters.AddWithValue("@Location", If(My.Settings.Location, ""))
