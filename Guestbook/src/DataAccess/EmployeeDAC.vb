@@ -216,15 +216,15 @@ Namespace DataAccess
             End If
 
             ' The site filter is always appended. It tests the Company side of the LEFT JOIN, so
-            ' an employee with no matching company row has a null LocationId and is never returned
-            ' by this query.
+            ' an employee with no matching company row has a null LocationId. Such a row belongs
+            ' to no site, so it passes only in company mode 2, which asks for it.
             If hasWhere Then
                 sBuilder.Append(" Where ")
                 hasWhere = False
             Else
                 sBuilder.Append(" and ")
             End If
-            sBuilder.Append("Company.LocationId = @Location")
+            sBuilder.Append(If(s.Company.ID IsNot Nothing AndAlso s.CompanyMatchMode = "2", "(Company.LocationId = @Location OR Company.Id IS NULL)", "Company.LocationId = @Location"))
             ' An empty Location setting matches only companies whose LocationId is an empty
             ' string.
             parameters.AddWithValue("@Location", If(My.Settings.Location, ""))
@@ -619,7 +619,7 @@ Namespace DataAccess
             Dim command As New SqlCommand()
             Try
                 command.Connection = ConnectionManager.GetConnection
-                command.CommandText = "Update Employees set UserId = @Uid, EmployeeNo = @EmpNo, Name = @Name, Firstname=@fn, Lastname=@ln, Department=@dep, Title = @Title, Phone = @Phone, HomePhone = @HPhone, Mobile = @MPhone, MailAddress = @Mail, WebAddress = @Web, InStatus = @Status, RegDate = @RegDate, InDate = @Indate, OutDate = @OutDate, BarCode = @Barcode, MagnetCode = @Magnet, CompanyId = @Company, RegFunction = @RegFunc Where UserId = @Uid and CompanyId = @Company"
+                command.CommandText = "Update Employees set UserId = @Uid, EmployeeNo = @EmpNo, Name = @Name, Firstname=@fn, Lastname=@ln, Department=@dep, Title = @Title, Phone = @Phone, HomePhone = @HPhone, Mobile = @MPhone, MailAddress = @Mail, WebAddress = @Web, InStatus = @Status, RegDate = @RegDate, InDate = @Indate, OutDate = @OutDate, BarCode = @Barcode, MagnetCode = @Magnet, CompanyId = @Company, RegFunction = @RegFunc Where UserId = @Uid and (CompanyId = @Company OR (CompanyId IS NULL AND @Company IS NULL))"
                 command.Parameters.Add("@Id", SqlDbType.VarChar, 50, "Id")
                 command.Parameters.Add("@UId", SqlDbType.VarChar, 50, "UserId")
                 command.Parameters.Add("@EmpNo", SqlDbType.VarChar, 50, "EmployeeNo")
