@@ -443,7 +443,7 @@ Public Class SetupAndWifiTests
     <Fact>
     Public Sub Setup_TemplateSavedUnderAnotherTemplatesNameGetsTheColours()
         Dim sKey As String = Guid.NewGuid.ToString("N").Substring(0, 8)
-        Dim restore As Action = Keep(globalsettings, "SelfServiceOwnColor", "SelfServiceDefaultColor", "SelfServiceColorTemplate")
+        Dim restore As Action = Keep(globalsettings, "SelfServiceOwnColor", "SelfServiceDefaultColor", "SelfServiceColorTemplate", "InfoSelfColor", "InfoDefaultColor", "InfoTemplate")
         ' Two stored templates, sea blue and forest green text.
         For Each kv In {Tuple.Create("Hav " & sKey, System.Drawing.Color.Blue), Tuple.Create("Skog " & sKey, System.Drawing.Color.Green)}
             Using cmd As New SqlClient.SqlCommand("Insert into SelfColorTemplates Values(@Id, @Name, 0, 0, 0, @Text)", ConnectionManager.GetConnection)
@@ -466,6 +466,18 @@ Public Class SetupAndWifiTests
             Assert.Empty(CloseDialogs(Sub() Invoke(frm, "btnSaveAsTemplate_Click")))
 
             Assert.Equal(System.Drawing.Color.Red.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Skog " & sKey)))
+            Assert.Equal(System.Drawing.Color.Blue.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Hav " & sKey)))
+
+            ' The same on the info screen's templates, with yellow text.
+            frm.setupTabControl.SelectedTab = frm.infoTabPage
+            frm.rbInfoSelf.Checked = True
+            frm.InfoTemplateBindingSource.Position = frm.InfoTemplateBindingSource.List.Cast(Of ColorTemplates).ToList.FindIndex(Function(t) t.Name = "Hav " & sKey)
+            Assert.Equal("Hav " & sKey, frm.txtInfoTemplateName.Text)
+            frm.txtInfoTemplateName.Text = "Skog " & sKey
+            frm.pnlInfoText.BackColor = System.Drawing.Color.Yellow
+            Assert.Empty(CloseDialogs(Sub() Invoke(frm, "btnInfoSaveAsTemplate_Click")))
+
+            Assert.Equal(System.Drawing.Color.Yellow.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Skog " & sKey)))
             Assert.Equal(System.Drawing.Color.Blue.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Hav " & sKey)))
         Finally
             frm.Dispose()

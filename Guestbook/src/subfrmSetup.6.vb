@@ -306,11 +306,10 @@ Partial Public Class subfrmSetup
                     InfoTemplateBindingSource.ResetBindings(False)
                     ColorTemplatesBindingSource.ResetBindings(False)
                 Else
-                    ' When the name already exists, the colours go into the row selected in the
-                    ' grid (InfoTemplateBindingSource.Current). The loop above only decides
-                    ' between adding and updating.
+                    ' When the name already exists, the colours go into the template of that
+                    ' name, which the loop above left in ct, not into the row selected in the grid.
                     If Not rbInfoDefault.Checked Then
-                        With CType(InfoTemplateBindingSource.Current, ColorTemplates)
+                        With ct
                             .ForeColor = pnlInfoText.BackColor.ToArgb
                             .DarkColor = pnlInfoDark.BackColor.ToArgb
                             .MidColor = pnlInfoMid.BackColor.ToArgb
