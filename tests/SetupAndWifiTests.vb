@@ -444,8 +444,8 @@ Public Class SetupAndWifiTests
     Public Sub Setup_TemplateSavedUnderAnotherTemplatesNameGetsTheColours()
         Dim sKey As String = Guid.NewGuid.ToString("N").Substring(0, 8)
         Dim restore As Action = Keep(globalsettings, "SelfServiceOwnColor", "SelfServiceDefaultColor", "SelfServiceColorTemplate", "InfoSelfColor", "InfoDefaultColor", "InfoTemplate")
-        ' Two stored templates, sea blue and forest green text.
-        For Each kv In {Tuple.Create("Hav " & sKey, System.Drawing.Color.Blue), Tuple.Create("Skog " & sKey, System.Drawing.Color.Green)}
+        ' Three stored templates, sea blue, forest green and meadow white text.
+        For Each kv In {Tuple.Create("Hav " & sKey, System.Drawing.Color.Blue), Tuple.Create("Skog " & sKey, System.Drawing.Color.Green), Tuple.Create("Eng " & sKey, System.Drawing.Color.White)}
             Using cmd As New SqlClient.SqlCommand("Insert into SelfColorTemplates Values(@Id, @Name, 0, 0, 0, @Text)", ConnectionManager.GetConnection)
                 cmd.Parameters.AddWithValue("@Id", Guid.NewGuid.ToString)
                 cmd.Parameters.AddWithValue("@Name", kv.Item1)
@@ -479,6 +479,15 @@ Public Class SetupAndWifiTests
 
             Assert.Equal(System.Drawing.Color.Yellow.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Skog " & sKey)))
             Assert.Equal(System.Drawing.Color.Blue.ToArgb, CInt(Scalar("select ForeColor from SelfColorTemplates where Name = @V", "Hav " & sKey)))
+
+            ' Deleting with another template's name typed over the selected sea row asks for that
+            ' template and removes it, on both screens.
+            frm.txtTemplate.Text = "Skog " & sKey
+            Assert.Contains("Skog " & sKey, Assert.Single(CloseDialogs(Sub() Invoke(frm, "btnColorDelete_Click"), DialogResult.Yes)))
+            frm.InfoTemplateBindingSource.Position = frm.InfoTemplateBindingSource.IndexOf(lSelfColors.Find(Function(t) t.Name = "Hav " & sKey))
+            frm.txtInfoTemplateName.Text = "Eng " & sKey
+            Assert.Contains("Eng " & sKey, Assert.Single(CloseDialogs(Sub() Invoke(frm, "btnInfoColorDelete_Click"), DialogResult.Yes)))
+            Assert.Equal({"Hav " & sKey}, lSelfColors.Select(Function(t) t.Name).Where(Function(n) n.EndsWith(sKey)))
         Finally
             frm.Dispose()
             restore()

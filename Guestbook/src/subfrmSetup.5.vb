@@ -507,8 +507,9 @@ Partial Public Class subfrmSetup
 
   Private Sub btnColorDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorDelete.Click
     If MsgBox(PMSG(My.Resources.QUESTION_COLOR_DELETE, txtTemplate.Text), vbQuestion + vbYesNo) = vbYes Then
-      ' This removes the template from the list only. SaveColors deletes its row on the next save.
-      lSelfColors.Remove(ColorTemplatesBindingSource.Current)
+      ' This removes the template named in the question, not the selected row, from the list
+      ' only. SaveColors deletes its row on the next save.
+      lSelfColors.Remove(lSelfColors.Find(Function(t) t.Name = txtTemplate.Text))
       ColorTemplatesBindingSource.ResetBindings(False)
       InfoTemplateBindingSource.ResetBindings(False)
     End If

@@ -330,9 +330,9 @@ Partial Public Class subfrmSetup
         Dim Msg As String
         Msg = PMSG(My.Resources.QUESTION_COLOR_DELETE, txtInfoTemplateName.Text)
         If MsgBox(Msg, MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
-            ' This removes the template from the shared list only. This handler writes nothing to
-            ' the database.
-            lSelfColors.Remove(CType(InfoTemplateBindingSource.Current, ColorTemplates))
+            ' This removes the template named in the question, not the selected row, from the
+            ' shared list only. This handler writes nothing to the database.
+            lSelfColors.Remove(lSelfColors.Find(Function(t) t.Name = txtInfoTemplateName.Text))
             InfoTemplateBindingSource.ResetBindings(False)
             ColorTemplatesBindingSource.ResetBindings(False)
         End If
