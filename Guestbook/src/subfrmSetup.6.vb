@@ -306,11 +306,10 @@ Partial Public Class subfrmSetup
                     InfoTemplateBindingSource.ResetBindings(False)
                     ColorTemplatesBindingSource.ResetBindings(False)
                 Else
-                    ' When the name already exists, the colours go into the row selected in the
-                    ' grid (InfoTemplateBindingSource.Current). The loop above only decides
-                    ' between adding and updating.
+                    ' When the name already exists, the colours go into the template of that
+                    ' name, which the loop above left in ct, not into the row selected in the grid.
                     If Not rbInfoDefault.Checked Then
-                        With CType(InfoTemplateBindingSource.Current, ColorTemplates)
+                        With ct
                             .ForeColor = pnlInfoText.BackColor.ToArgb
                             .DarkColor = pnlInfoDark.BackColor.ToArgb
                             .MidColor = pnlInfoMid.BackColor.ToArgb
@@ -331,9 +330,9 @@ Partial Public Class subfrmSetup
         Dim Msg As String
         Msg = PMSG(My.Resources.QUESTION_COLOR_DELETE, txtInfoTemplateName.Text)
         If MsgBox(Msg, MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
-            ' This removes the template from the shared list only. This handler writes nothing to
-            ' the database.
-            lSelfColors.Remove(CType(InfoTemplateBindingSource.Current, ColorTemplates))
+            ' This removes the template named in the question, not the selected row, from the
+            ' shared list only. This handler writes nothing to the database.
+            lSelfColors.Remove(lSelfColors.Find(Function(t) t.Name = txtInfoTemplateName.Text))
             InfoTemplateBindingSource.ResetBindings(False)
             ColorTemplatesBindingSource.ResetBindings(False)
         End If
