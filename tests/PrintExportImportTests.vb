@@ -491,6 +491,32 @@ Public Class PrintExportImportTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Firma (the second field) connected by name and then with Connect: each time the mapping
+    ''' the imports read names Firma, not the first field in fh.Fields.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportConnect_MappingNamesTheRowsOwnField()
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "hprint-" & Guid.NewGuid.ToString & ".csv")
+        IO.File.WriteAllLines(sFile, {"Navn;Firma", "Anne Import;Bedrift A"})
+        Dim frm As New frmImport
+        Try
+            frm.Show()
+            frm.txtFieldSep.Text = ";"
+            frm.txtFilePath.Text = sFile
+            frm.btnConnectByName.PerformClick()
+            Assert.Equal(2, fh.Fields(CInt(frm.lvfld.Items("Field_2").SubItems(1).Tag)).StoreIndex)
+            frm.lvfld.FocusedItem = frm.lvfld.Items("Field_2")
+            frm.lvxl.FocusedItem = frm.lvxl.Items(0)
+            frm.btnConnect.PerformClick()
+            Assert.Equal("Col_0", frm.lvfld.Items("Field_2").SubItems(1).Name)
+            Assert.Equal(2, fh.Fields(CInt(frm.lvfld.Items("Field_2").SubItems(1).Tag)).StoreIndex)
+        Finally
+            frm.Dispose()
+            IO.File.Delete(sFile)
+        End Try
+    End Sub
+
 #End Region
 
 #Region " Import employees "

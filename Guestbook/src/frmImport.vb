@@ -130,6 +130,7 @@ Friend Class frmImport
                     ' Example: the third header gives "Col_2". The importers split on "_" and read
                     ' column 2.
                     tSub.Name = "Col_" & xlitem.Index
+                    tSub.Tag = flditem.Tag
                     flditem.SubItems.Add(tSub)
                 End If
 
@@ -146,6 +147,7 @@ Friend Class frmImport
             Dim tSub As New ListViewItem.ListViewSubItem
             tSub.Text = lvxl.FocusedItem.Text
             tSub.Name = "Col_" & lvxl.FocusedItem.Index
+            tSub.Tag = lvfld.FocusedItem.Tag
             lvfld.FocusedItem.SubItems.Add(tSub)
         End If
 
@@ -347,9 +349,11 @@ Friend Class frmImport
                             ' The number after "_" is the StoreIndex, which picks Value1 to
                             ' Value16 at import.
                             li = lvfld.Items.Add("Field_" & curFp.StoreIndex, IIf(curFp.Name = "", "(" & PMSG(My.Resources.STATIC_EMPTY) & ")", curFp.Name), "")
+                            ' Every row carries its field's index in fh.Fields. Connect copies it
+                            ' to the mapping the importers read.
+                            li.Tag = curFp.DisplayOrder - 1
                             If curFp.IsEmployee Then
                                 li.Name = "Employee_" & curFp.StoreIndex
-                                li.Tag = curFp.DisplayOrder - 1
                             End If
                         End If
                     Else
