@@ -517,6 +517,29 @@ Public Class PrintExportImportTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Own barcodes and registration time both ticked, then one of them unticked: its own row goes
+    ''' and the other stays, in either order.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportUntickOwnBarcodeOrRegDate_RemovesOnlyItsOwnRow()
+        Dim frm As New frmImport
+        Try
+            frm.Show()
+            frm.chkOwnBarCode.CheckState = CheckState.Checked
+            frm.chkRegDate.CheckState = CheckState.Checked
+            frm.chkOwnBarCode.CheckState = CheckState.Unchecked
+            Assert.False(frm.lvfld.Items.ContainsKey("Barcode"))
+            Assert.True(frm.lvfld.Items.ContainsKey("RegDate"))
+            frm.chkOwnBarCode.CheckState = CheckState.Checked
+            frm.chkRegDate.CheckState = CheckState.Unchecked
+            Assert.False(frm.lvfld.Items.ContainsKey("RegDate"))
+            Assert.True(frm.lvfld.Items.ContainsKey("Barcode"))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
 #End Region
 
 #Region " Import employees "

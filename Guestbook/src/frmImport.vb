@@ -61,9 +61,9 @@ Friend Class frmImport
             lvfld.FocusedItem = lvfld.Items(lvfld.Items.Count - 1)
             lvfld.Focus()
         Else
-            ' The count guard keeps the rows built from fh.Fields. Only the last row is removed,
-            ' and only when it lies past fh.iInUseCount.
-            If lvfld.Items.Count > fh.iInUseCount Then lvfld.Items.RemoveAt(lvfld.Items.Count - 1)
+            ' The count guard keeps the rows built from fh.Fields. The Barcode row is removed by
+            ' its key, so a RegDate row added after it stays.
+            If lvfld.Items.Count > fh.iInUseCount Then lvfld.Items.RemoveByKey("Barcode")
         End If
     End Sub
 
@@ -73,7 +73,7 @@ Friend Class frmImport
             lvfld.FocusedItem = lvfld.Items(lvfld.Items.Count - 1)
             lvfld.Focus()
         Else
-            If lvfld.Items.Count > fh.iInUseCount Then lvfld.Items.RemoveAt(lvfld.Items.Count - 1)
+            If lvfld.Items.Count > fh.iInUseCount Then lvfld.Items.RemoveByKey("RegDate")
         End If
     End Sub
 
