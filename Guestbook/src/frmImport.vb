@@ -61,9 +61,9 @@ Friend Class frmImport
             lvfld.FocusedItem = lvfld.Items(lvfld.Items.Count - 1)
             lvfld.Focus()
         Else
-            ' The count guard keeps the rows built from fh.Fields. Only the last row is removed,
-            ' and only when it lies past fh.iInUseCount.
-            If lvfld.Items.Count > fh.iInUseCount Then lvfld.Items.RemoveAt(lvfld.Items.Count - 1)
+            ' The count guard keeps the rows built from fh.Fields. The Barcode row is removed by
+            ' its key, so a RegDate row added after it stays.
+            If lvfld.Items.Count > fh.iInUseCount Then lvfld.Items.RemoveByKey("Barcode")
         End If
     End Sub
 
@@ -73,7 +73,7 @@ Friend Class frmImport
             lvfld.FocusedItem = lvfld.Items(lvfld.Items.Count - 1)
             lvfld.Focus()
         Else
-            If lvfld.Items.Count > fh.iInUseCount Then lvfld.Items.RemoveAt(lvfld.Items.Count - 1)
+            If lvfld.Items.Count > fh.iInUseCount Then lvfld.Items.RemoveByKey("RegDate")
         End If
     End Sub
 
@@ -130,6 +130,7 @@ Friend Class frmImport
                     ' Example: the third header gives "Col_2". The importers split on "_" and read
                     ' column 2.
                     tSub.Name = "Col_" & xlitem.Index
+                    tSub.Tag = flditem.Tag
                     flditem.SubItems.Add(tSub)
                 End If
 
@@ -146,6 +147,7 @@ Friend Class frmImport
             Dim tSub As New ListViewItem.ListViewSubItem
             tSub.Text = lvxl.FocusedItem.Text
             tSub.Name = "Col_" & lvxl.FocusedItem.Index
+            tSub.Tag = lvfld.FocusedItem.Tag
             lvfld.FocusedItem.SubItems.Add(tSub)
         End If
 
@@ -347,9 +349,11 @@ Friend Class frmImport
                             ' The number after "_" is the StoreIndex, which picks Value1 to
                             ' Value16 at import.
                             li = lvfld.Items.Add("Field_" & curFp.StoreIndex, IIf(curFp.Name = "", "(" & PMSG(My.Resources.STATIC_EMPTY) & ")", curFp.Name), "")
+                            ' Every row carries its field's index in fh.Fields. Connect copies it
+                            ' to the mapping the importers read.
+                            li.Tag = curFp.DisplayOrder - 1
                             If curFp.IsEmployee Then
                                 li.Name = "Employee_" & curFp.StoreIndex
-                                li.Tag = curFp.DisplayOrder - 1
                             End If
                         End If
                     Else
